@@ -1,0 +1,73 @@
+Namespace AIS
+Partial Class ctlKD_Kunde
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents radART_Flyer As System.Windows.Forms.RadioButton
+    Friend WithEvents radART_Bikini As System.Windows.Forms.RadioButton
+    Friend WithEvents radART_Herren As System.Windows.Forms.RadioButton
+    Friend WithEvents radART_Strand As System.Windows.Forms.RadioButton
+    Friend WithEvents radART_Badeanzug As System.Windows.Forms.RadioButton
+    Friend WithEvents radART_Tankini As System.Windows.Forms.RadioButton
+    Friend WithEvents btnDrucken As System.Windows.Forms.Button
+    Friend WithEvents LL As combit.Reporting.ListLabel
+    Friend WithEvents cbxDesign As System.Windows.Forms.CheckBox
+    Friend WithEvents tabLieferung As System.Windows.Forms.TabPage
+    Friend WithEvents menAdresse As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents menAdresseCopy As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents radART_B2B As System.Windows.Forms.RadioButton
+    Friend WithEvents lblRCHMail As System.Windows.Forms.Label
+    Friend WithEvents pbxMarke5 As System.Windows.Forms.PictureBox
+    Friend WithEvents tabB2B As System.Windows.Forms.TabPage
+    Friend WithEvents tabPRL As TabPage
+    Friend WithEvents dgWKZ As DevExpress.XtraGrid.GridControl
+    Friend WithEvents vwWKZ As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents DsKundenstamm As dsKundenstamm
+    Friend WithEvents colRPSAI As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRKRCHDAT As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRPWAE As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colRKWAEKZ As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPGBEZ As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnEnde As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents lcAllgemein As DevExpress.XtraLayout.LayoutControl
+    Friend WithEvents lblKundengruppe As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblTelefon As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblAnsprechpartner As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lcgAllgemein As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents lciTelefon As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lciKundengruppe As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lblValuta As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblZahlungsbedingung As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblRabatt As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblSonderposten As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblVerband As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lciVerband As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lciRabatt As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lciZahlungsbedingung As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lciValuta As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lciKPANSPR As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lciSonderposten As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents dgSOPO As DevExpress.XtraGrid.GridControl
+    Friend WithEvents vwSOPO As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colAPSAI As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAKBESTDAT As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAPWAE As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colAKWAEKZ As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents lcFinanzstatus As DevExpress.XtraLayout.LayoutControl
+    Friend WithEvents lblKFMAHNST3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblKPUID As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblSTATUS As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblKFLMAHNDAT As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblKFGUTHABEN As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblKFMAHNST2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblKFMAHNST1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblKFOFFEN As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Root As DevExpress.XtraLayout.LayoutControlGroup
+    Friend WithEvents lciKFOFFEN As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents EmptySpaceItem1 As DevExpress.XtraLayout.EmptySpaceItem
+    Friend WithEvents lciKFMAHNST1 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lciKFMAHNST2 As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lciKFGUTHABEN As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lciKFLMAHNDAT As DevExpress.XtraLayout.LayoutControlItem
+    Friend WithEvents lciSTATUS As DevExpress.XtraLayout.LayoutControlItem
+End Class
+End Namespace

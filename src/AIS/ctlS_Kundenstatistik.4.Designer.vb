@@ -1,0 +1,77 @@
+Namespace AIS
+Partial Class ctlS_Kundenstatistik
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents DsPDM1 As dsKunden
+    Friend WithEvents ribKundenliste As DevExpress.XtraBars.Ribbon.RibbonControl
+    Friend WithEvents btnPGR_Bikini As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnPGR_Anzug As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnPGR_Strand As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnFKT_ohneSchale As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnTEIARB As DevExpress.XtraBars.BarEditItem
+    Friend WithEvents btnPGR_Tankini As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnDelete As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnPGR_Herren As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnFKT_Bügel As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnFKT_BügelSchale As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnFKT_mitSchale As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnFKT_Prothesen As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnFKT_Corsagen As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnFRM_StrandHerren As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnFRM_SchaleHeraus As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnFRM_Bandeau As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnFRM_normaleHO As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnFRM_TaillienHose As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnFRM_HüftHose As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnMAT_Lycra As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnMAT_GOAQ As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnMAT_H13 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnMAT_BFAQ As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnMAT_Darwin As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnMAT_Polyester As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnMAT_Beauty As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnMAT_Wonder As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnMAT_extra As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnCUP_A As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnCUP_D As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnCUP_G As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnCUP_B As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnCUP_E As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnCUP_ As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnCUP_C As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnCUP_F As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnCUP_NO As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnSIZ_34 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnSIZ_46 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnSIZ_S As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnSIZ_36 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnSIZ_48 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnSIZ_M As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnSIZ_38 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnSIZ_50 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnSIZ_L As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnSIZ_40 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnSIZ_52 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnSIZ_54 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnSIZ_42 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnSIZ_44 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnSIZ_XXL As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnSIZ_56 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnSIZ_XL As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnSIZ_3XL As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnSCM_Albrecht As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnSCM_Dirauf As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnSCM_Duschner As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnSCM_Linhardt As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnSCM_Pachelbel As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnSCM_Poser As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnSCM_Rauch As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnSCM_Reißig As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnSCM_Schlinger As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnSCM_Schliwa As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnSCM_Wachter As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnSCM_Weinberger As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnOPT_TXTsearch As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnOPT_Fontsize As DevExpress.XtraBars.BarCheckItem
+End Class
+End Namespace

@@ -1,0 +1,69 @@
+Namespace AIS
+Partial Class ctlS_Kundenstatistik
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents btnOPT_Autofilter As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents pagSuche As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents grpOptionen As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents pagFilter As DevExpress.XtraBars.Ribbon.RibbonPage
+    Friend WithEvents btnOPT_Liste As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnOPT_Adresse As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnCOL_Black As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnCOL_Yellow As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnCOL_Green As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnCOL_White As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnCOL_Brown As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnCOL_Turquoise As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnCOL_Blue As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnCOL_Red As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnCOL_Multi As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnOPT_Titel As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnOPT_Uni As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnOPT_Bunt As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnOPT_Animal As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnOPT_Maritim As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnOPT_SWeiss As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnOPT_Ethno As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnOPT_Paisley As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnOPT_Karo As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnOPT_Streifen As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnOPT_Blumen As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnOPT_Tupfen As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnOPT_Struktur As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnOPT_Allover As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnOPT_Platzierung As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnLIT_1 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnLIT_2 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnTOP_10 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnTOP_50 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnTOP_Flyer As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnBZG_HW As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnBZG_Lohn As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnBZG_Direkt As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnSON_NOS As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btn_SON_Weiterläufer As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnSON_NoWLNOS As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnSPZ_Beautyform As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnSPZ_CaB As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnSPZ_Diamonds As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnSPZ_Maternity As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnSPZ_Mastectomy As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnSPZ_Corsagen As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnFilterReset As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarToggleSwitchItem1 As DevExpress.XtraBars.BarToggleSwitchItem
+    Friend WithEvents C1SuperTooltip1 As C1.Win.C1SuperTooltip.C1SuperTooltip
+    Friend WithEvents dgKundenliste As DevExpress.XtraGrid.GridControl
+    Friend WithEvents DsKunde1 As AIS.dsKunden
+    Friend WithEvents vwKundenliste As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents MainMap As GMap.NET.WindowsForms.GMapControl
+    Friend WithEvents btnAE_ab_0 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents tabKunde As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents tabListe As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents tabMap As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents btnGoogleMap As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents grpGEOMAP As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents btnGoogleHybridMap As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnBingHybridMap As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents colKDKDN As DevExpress.XtraGrid.Columns.GridColumn
+End Class
+End Namespace

@@ -1,0 +1,75 @@
+Namespace AIS
+Partial Class ctlS_Kundenstatistik
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents colKDNAM As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colKDSTR As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colKDLND As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colKDSTATE As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colKDPLZ As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colKDORT As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPBR_1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPBR_2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPBR_3 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPBR_4 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colPBR_5 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents grpAE As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents btnAE_bis_1000 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnAE_ab_1 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnMAR_2 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents rpgPBR As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents btnMAR_1 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnMAR_3 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnMAR_4 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnMAR_5 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnAE_ab_5 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnAE_ab_10 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnDEU_Thüringen As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnAE_LJ_LE_VJ As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnAE_LJ_GT_VJ As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnMahnkunden As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents grpMerkmale As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents btnB2B As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnRechnungPDF As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnSOPO As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents BarCheckItem2 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnEDI As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnPGR_Kinder As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnDEU_SchleswigHolstein As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnAE_Neukunden As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents grpAE_Vergleich As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents btnWiederbesteller As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnPRIO20 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnPRIO10 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnPRIO30 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnPRIO40 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnPRIO50 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnPRIO99 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnDirekt As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnNoB2B As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnAE_ohne As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnGEOohne As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents colSAI_1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSAI_2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSAI_3 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSAI_4 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colSAI_5 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colKFOFFEN As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colKFLMAHNDAT As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colKFMAHNST As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colKPTEL As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colKDEMAIL As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colKDWWW As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents bntNoNOS As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents colNOS_ANT As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colCUL_ANT As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnNOS2 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents btnAE_LJVJ0 As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents colKPANSPR As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colLJOFFENMNG As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colLJOFFENEUR As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colKBANZ As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colKBLASTDAT As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents btnZoomOut As DevExpress.XtraBars.BarButtonItem
+End Class
+End Namespace

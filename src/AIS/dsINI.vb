@@ -1,0 +1,5 @@
+Namespace AIS
+Partial Public Class dsINI
+
+End Class
+End Namespace

@@ -1,0 +1,27 @@
+namespace AIS {
+    
+    
+    public partial class stiffener {
+        protected System.Web.UI.HtmlControls.HtmlForm form1;
+        protected System.Web.UI.ScriptManager ScriptManager1;
+        protected AIS.menu menu1;
+        protected System.Web.UI.WebControls.TextBox part_number;
+        protected System.Web.UI.WebControls.TextBox description;
+        protected System.Web.UI.WebControls.TextBox vendor;
+        protected System.Web.UI.WebControls.TextBox manufacturer;
+        protected System.Web.UI.WebControls.TextBox location;
+        protected System.Web.UI.WebControls.TextBox vendor_part_number;
+        protected System.Web.UI.WebControls.TextBox halogenFree;
+        protected System.Web.UI.WebControls.TextBox adhThickness;
+        protected System.Web.UI.WebControls.TextBox dimLength;
+        protected System.Web.UI.WebControls.TextBox dimWidth;
+        protected System.Web.UI.WebControls.TextBox signalCode;
+        protected System.Web.UI.WebControls.TextBox maf;
+        protected System.Web.UI.WebControls.CheckBox b1;
+        protected System.Web.UI.WebControls.CheckBox b3;
+        protected System.Web.UI.WebControls.CheckBox b4;
+        protected System.Web.UI.WebControls.CheckBox b5;
+        protected System.Web.UI.WebControls.CheckBox b2f;
+        protected AIS.GridView_btn GridView_btn1;
+    }
+}

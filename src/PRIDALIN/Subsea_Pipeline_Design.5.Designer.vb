@@ -1,0 +1,86 @@
+Namespace PRIDALIN
+Partial Class Subsea_Pipeline_Design
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Txt_Min_X_Coordinate As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Min_Y_Coordinate As System.Windows.Forms.TextBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents Btn_Installation As System.Windows.Forms.Button
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+    Friend WithEvents Label173 As System.Windows.Forms.Label
+    Friend WithEvents Label97 As System.Windows.Forms.Label
+    Friend WithEvents Txt_Max_X_Coordinate As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Max_Y_Coordinate As System.Windows.Forms.TextBox
+    Friend WithEvents Label175 As System.Windows.Forms.Label
+    Friend WithEvents Drawing As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox26 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_Allow_HoopStress As System.Windows.Forms.Label
+    Friend WithEvents Label211 As System.Windows.Forms.Label
+    Friend WithEvents Label212 As System.Windows.Forms.Label
+    Friend WithEvents Label210 As System.Windows.Forms.Label
+    Friend WithEvents Txt_Allow_Longitudinal_Stress As System.Windows.Forms.Label
+    Friend WithEvents Label214 As System.Windows.Forms.Label
+    Friend WithEvents Label213 As System.Windows.Forms.Label
+    Friend WithEvents Txt_Allow_Equivalent_Stress As System.Windows.Forms.Label
+    Friend WithEvents Label216 As System.Windows.Forms.Label
+    Friend WithEvents Label215 As System.Windows.Forms.Label
+    Friend WithEvents PictureHoop As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureEquiv As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureLong As System.Windows.Forms.PictureBox
+    Friend WithEvents Picture_Burst As System.Windows.Forms.PictureBox
+    Friend WithEvents Picture_Collapse As System.Windows.Forms.PictureBox
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents Txt_Wall_Thick_Tolerance As System.Windows.Forms.TextBox
+    Friend WithEvents Label152 As System.Windows.Forms.Label
+    Friend WithEvents Label151 As System.Windows.Forms.Label
+    Friend WithEvents Label217 As System.Windows.Forms.Label
+    Friend WithEvents Label209 As System.Windows.Forms.Label
+    Friend WithEvents Txt_Corrosion_Allowance As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Design_Year As System.Windows.Forms.TextBox
+    Friend WithEvents Label220 As System.Windows.Forms.Label
+    Friend WithEvents Label221 As System.Windows.Forms.Label
+    Friend WithEvents Label222 As System.Windows.Forms.Label
+    Friend WithEvents Label219 As System.Windows.Forms.Label
+    Friend WithEvents Txt_Selected_Wall_Thickness As System.Windows.Forms.TextBox
+    Friend WithEvents Label218 As System.Windows.Forms.Label
+    Friend WithEvents Txt_DTRatio As System.Windows.Forms.TextBox
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox30 As System.Windows.Forms.GroupBox
+    Friend WithEvents ComboBox4 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox3 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label270 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox5 As System.Windows.Forms.ComboBox
+    Friend WithEvents Cbx_Method As System.Windows.Forms.ComboBox
+    Friend WithEvents Label223 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox31 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_Anchor_length As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_P_allow As System.Windows.Forms.TextBox
+    Friend WithEvents Label269 As System.Windows.Forms.Label
+    Friend WithEvents Label271 As System.Windows.Forms.Label
+    Friend WithEvents Txt_S_allow As System.Windows.Forms.TextBox
+    Friend WithEvents Label330 As System.Windows.Forms.Label
+    Friend WithEvents Cbx_Soil_Stiff As System.Windows.Forms.ComboBox
+    Friend WithEvents Label314 As System.Windows.Forms.Label
+    Friend WithEvents Label322 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox8 As System.Windows.Forms.ComboBox
+    Friend WithEvents Txt_life_pipe As System.Windows.Forms.TextBox
+    Friend WithEvents Label338 As System.Windows.Forms.Label
+    Friend WithEvents Label329 As System.Windows.Forms.Label
+    Friend WithEvents Txt_Inner_Diameter As System.Windows.Forms.TextBox
+    Friend WithEvents Label342 As System.Windows.Forms.Label
+    Friend WithEvents Label346 As System.Windows.Forms.Label
+    Friend WithEvents ComboBox9 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label348 As System.Windows.Forms.Label
+    Friend WithEvents Label347 As System.Windows.Forms.Label
+    Friend WithEvents Label349 As System.Windows.Forms.Label
+    Friend WithEvents Label350 As System.Windows.Forms.Label
+    Friend WithEvents Label351 As System.Windows.Forms.Label
+    Friend WithEvents Label352 As System.Windows.Forms.Label
+    Friend WithEvents Label353 As System.Windows.Forms.Label
+End Class
+
+End Namespace

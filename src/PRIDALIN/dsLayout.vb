@@ -1,0 +1,4 @@
+Namespace PRIDALIN
+Partial Class dsLayout
+End Class
+End Namespace
