@@ -142,6 +142,8 @@ Namespace DevExpress.XtraGrid
             FilterRow.BackgroundColor = SystemColors.Window
             FilterRow.BorderStyle = BorderStyle.None
             FilterRow.Visible = False
+            FilterRow.DefaultCellStyle.SelectionBackColor = SystemColors.Window
+            FilterRow.DefaultCellStyle.SelectionForeColor = SystemColors.WindowText
 
             Footer.Dock = DockStyle.Bottom
             Footer.Height = Font.Height + 8

@@ -171,6 +171,11 @@ Namespace DevExpress.XtraGrid.Columns
             End Set
         End Property
 
+        ''' <summary>Keeps the shown width while the grid builds its columns anew.</summary>
+        Friend Sub KeepWidth(width As Integer)
+            _width = width
+        End Sub
+
         Friend ReadOnly Property DesignWidth As Integer
             Get
                 Return _width

@@ -283,7 +283,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private Sub Attach(grid As GridControl)
             Dim g = grid.Rows
             AddHandler grid.Binding.ListChanged, Sub(s, e) ListChanged(e)
-            AddHandler g.CurrentCellChanged, Sub() CheckFocusChanged()
+            AddHandler grid.Binding.PositionChanged, Sub() CheckFocusChanged()
             AddHandler g.DoubleClick, Sub()
                                           Dim p = grid.PointToClient(Cursor.Position)
                                           RaiseEvent DoubleClick(Me, New MouseEventArgs(MouseButtons.Left, 2, p.X, p.Y, 0))
@@ -344,15 +344,23 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return If(pd Is Nothing, Nothing, pd.PropertyType)
         End Function
 
-        ''' <summary>One DataGridView column per GridColumn, of the kind its editor or data type asks for.</summary>
+        ''' <summary>
+        ''' One DataGridView column per GridColumn, of the kind its editor or data type asks for, the shown ones
+        ''' first in their order (built anew when the order changes).
+        ''' </summary>
         Private Sub BuildCells()
             Dim g = Rows
             _syncing = True
+            If Not OptionsView.ColumnAutoWidth Then
+                For Each kv In _cells
+                    kv.Key.KeepWidth(kv.Value.Width)
+                Next
+            End If
             g.Columns.Clear()
             _cells.Clear()
             _unbound.Clear()
             _unboundValues.Clear()
-            For Each col In Columns
+            For Each col In _shown.Concat(Columns.Where(Function(c) Not _shown.Contains(c))).ToList()
                 Dim t = FieldType(col.FieldName)
                 Dim dc As DataGridViewColumn
                 If TypeOf col.ColumnEdit Is RepositoryItemPictureEdit OrElse t Is GetType(Byte()) Then
@@ -413,13 +421,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 If col.AppearanceCell.Options.UseTextOptions Then dc.DefaultCellStyle.Alignment = col.AppearanceCell.HorizontalAlignment()
                 If col.AppearanceHeader.Options.UseTextOptions Then dc.HeaderCell.Style.Alignment = col.AppearanceHeader.HorizontalAlignment()
             Next
-            Dim i = 0
-            For Each col In _shown
-                Dim dc As DataGridViewColumn = Nothing
-                If Not _cells.TryGetValue(col, dc) Then Continue For
-                dc.DisplayIndex = i
-                i += 1
-            Next
             For Each col In _shown
                 If col.Fixed = FixedStyle.Left AndAlso _cells.ContainsKey(col) Then _cells(col).Frozen = True
             Next
@@ -445,7 +446,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If _grid Is Nothing OrElse Not _grid.FilterRow.Visible OrElse _syncing Then Return
             Dim f = _grid.FilterRow
             Dim g = Rows
-            If f.Columns.Count <> g.Columns.Count Then
+            If f.Columns.Count <> g.Columns.Count OrElse Enumerable.Range(0, g.Columns.Count).Any(Function(i) f.Columns(i).Tag IsNot g.Columns(i).Tag) Then
                 f.Columns.Clear()
                 For Each dc As DataGridViewColumn In g.Columns
                     f.Columns.Add(New DataGridViewTextBoxColumn With {.Tag = dc.Tag, .SortMode = DataGridViewColumnSortMode.NotSortable})
@@ -516,7 +517,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End If
             _shown.Remove(col)
             If index >= 0 Then _shown.Insert(Math.Min(index, _shown.Count), col)
-            SyncColumns()
+            If _grid IsNot Nothing Then BuildCells()
         End Sub
 
         Friend Function ShownWidth(col As GridColumn) As Integer
@@ -615,12 +616,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return rowHandle >= 0 AndAlso rowHandle < RowCount
         End Function
 
-        ''' <summary>The handle of the row with the focus; InvalidRowHandle when there is none.</summary>
+        ''' <summary>The handle of the row with the focus (the current row of the list); InvalidRowHandle when there is none.</summary>
         Public ReadOnly Property FocusedRowHandle As Integer
             Get
-                Dim g = Rows
-                If g Is Nothing OrElse g.CurrentCell Is Nothing Then Return InvalidRowHandle
-                Dim r = g.CurrentCell.RowIndex
+                If _grid Is Nothing Then Return InvalidRowHandle
+                Dim r = _grid.Binding.Position
                 Return If(IsValidHandle(r), r, InvalidRowHandle)
             End Get
         End Property
@@ -756,8 +756,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If col IsNot Nothing AndAlso col.IsUnbound Then e.Value = GetRowCellValue(e.RowIndex, col)
         End Sub
 
-        ''' <summary>Display format of the column (or of its text editor); markup removed for hypertext labels.</summary>
+        ''' <summary>
+        ''' The application-wide appearance font; the display format of the column (or of its text editor);
+        ''' markup removed for hypertext labels.
+        ''' </summary>
         Private Sub Rows_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)
+            If e.CellStyle.Font IsNot AppearanceObject.DefaultFont Then e.CellStyle.Font = AppearanceObject.DefaultFont
             Dim col = ColumnAt(e.ColumnIndex)
             If col Is Nothing OrElse Not TypeOf Rows.Columns(e.ColumnIndex) Is DataGridViewTextBoxColumn AndAlso Not TypeOf Rows.Columns(e.ColumnIndex) Is DataGridViewLinkColumn AndAlso Not TypeOf Rows.Columns(e.ColumnIndex) Is DataGridViewButtonColumn Then Return
             If TypeOf col.ColumnEdit Is RepositoryItemHypertextLabel AndAlso TypeOf e.Value Is String Then
