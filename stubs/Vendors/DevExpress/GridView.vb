@@ -214,6 +214,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private ReadOnly _unbound As New Dictionary(Of GridColumn, DataTable)
         Private ReadOnly _unboundValues As New Dictionary(Of GridColumn, Dictionary(Of DataRow, Object))
         Private _boundList As IBindingList
+        Private ReadOnly _images As New Dictionary(Of Byte(), Image)
 
         Public ReadOnly Property Columns As GridColumnCollection
         Public ReadOnly Property OptionsView As New GridOptionsView
@@ -367,7 +368,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                     dc = New DataGridViewImageColumn With {.ImageLayout = DataGridViewImageCellLayout.Zoom}
                     dc.DefaultCellStyle.NullValue = Nothing
                 ElseIf TypeOf col.ColumnEdit Is RepositoryItemHyperLinkEdit Then
-                    dc = New DataGridViewLinkColumn With {.TrackVisitedState = False}
+                    dc = New DataGridViewLinkColumn
                 ElseIf TypeOf col.ColumnEdit Is RepositoryItemButtonEdit AndAlso Not TypeOf col.ColumnEdit Is RepositoryItemDateEdit Then
                     dc = New DataGridViewButtonColumn
                 ElseIf t Is GetType(Boolean) Then
@@ -560,6 +561,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             For Each cache In _unboundValues.Values
                 cache.Clear()
             Next
+            If e.ListChangedType = ListChangedType.Reset Then _images.Clear()
             If e.ListChangedType = ListChangedType.Reset OrElse e.ListChangedType = ListChangedType.ItemAdded Then LayoutChanged()
             If _grid IsNot Nothing Then _grid.Footer.Invalidate()
             CheckFocusChanged()
@@ -763,6 +765,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private Sub Rows_CellFormatting(sender As Object, e As DataGridViewCellFormattingEventArgs)
             If e.CellStyle.Font IsNot AppearanceObject.DefaultFont Then e.CellStyle.Font = AppearanceObject.DefaultFont
             Dim col = ColumnAt(e.ColumnIndex)
+            If TypeOf Rows.Columns(e.ColumnIndex) Is DataGridViewImageColumn Then
+                e.Value = If(ImageOf(e.Value), NoImage)
+                e.FormattingApplied = True
+                Return
+            End If
             If col Is Nothing OrElse Not TypeOf Rows.Columns(e.ColumnIndex) Is DataGridViewTextBoxColumn AndAlso Not TypeOf Rows.Columns(e.ColumnIndex) Is DataGridViewLinkColumn AndAlso Not TypeOf Rows.Columns(e.ColumnIndex) Is DataGridViewButtonColumn Then Return
             If TypeOf col.ColumnEdit Is RepositoryItemHypertextLabel AndAlso TypeOf e.Value Is String Then
                 e.Value = System.Text.RegularExpressions.Regex.Replace(CStr(e.Value), "<[^>]*>", "")
@@ -777,6 +784,25 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 e.FormattingApplied = True
             End If
         End Sub
+
+        Private Shared ReadOnly NoImage As New Bitmap(1, 1)
+
+        ''' <summary>The picture stored in an image cell's bytes; Nothing for no picture.</summary>
+        Private Function ImageOf(value As Object) As Image
+            If TypeOf value Is Image Then Return DirectCast(value, Image)
+            Dim bytes = TryCast(value, Byte())
+            If bytes Is Nothing OrElse bytes.Length = 0 Then Return Nothing
+            Dim img As Image = Nothing
+            If Not _images.TryGetValue(bytes, img) Then
+                Try
+                    img = Image.FromStream(New IO.MemoryStream(bytes))
+                Catch ex As ArgumentException
+                    img = Nothing
+                End Try
+                _images(bytes) = img
+            End If
+            Return img
+        End Function
 
         ''' <summary>CustomDrawCell: the handler's colours are used and its drawing is put over the cell.</summary>
         Private Sub Rows_CellPainting(sender As Object, e As DataGridViewCellPaintingEventArgs)
