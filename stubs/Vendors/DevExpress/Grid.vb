@@ -109,7 +109,6 @@ Namespace DevExpress.XtraGrid
         Private _mainView As GridView
         Private _initializing As Boolean
         Private _updating As Integer
-        Private _menu As ContextMenuStrip
 
         Friend ReadOnly Rows As New DataGridView
         Friend ReadOnly FilterRow As New DataGridView
@@ -187,20 +186,7 @@ Namespace DevExpress.XtraGrid
 
         Private Sub Rows_MouseUp(sender As Object, e As MouseEventArgs)
             OnMouseUp(ToGrid(e))
-            If e.Button <> MouseButtons.Right Then Return
-            If _mainView IsNot Nothing AndAlso Not _mainView.AllowMenu(e.Location) Then Return
-            If _menu IsNot Nothing Then _menu.Show(Me, PointToClient(Rows.PointToScreen(e.Location)))
         End Sub
-
-        ''' <summary>The menu shown on a right click in the rows; opened with this grid as its SourceControl.</summary>
-        Public Shadows Property ContextMenuStrip As ContextMenuStrip
-            Get
-                Return _menu
-            End Get
-            Set(value As ContextMenuStrip)
-                _menu = value
-            End Set
-        End Property
 
         Public Property DataSource As Object
             Get

@@ -214,6 +214,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private ReadOnly _unbound As New Dictionary(Of GridColumn, DataTable)
         Private ReadOnly _unboundValues As New Dictionary(Of GridColumn, Dictionary(Of DataRow, Object))
         Private _boundList As IBindingList
+        Private _checkValidated As Boolean
         Private ReadOnly _images As New Dictionary(Of Byte(), Image)
 
         Public ReadOnly Property Columns As GridColumnCollection
@@ -294,10 +295,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
             AddHandler g.CellValueNeeded, AddressOf Rows_CellValueNeeded
             AddHandler g.CellPainting, AddressOf Rows_CellPainting
             AddHandler g.CellParsing, AddressOf Rows_CellParsing
-            AddHandler g.CellContentClick, AddressOf Rows_CellContentClick
-            AddHandler g.CurrentCellDirtyStateChanged, Sub()
-                                                           If TypeOf g.CurrentCell Is DataGridViewCheckBoxCell Then g.CommitEdit(DataGridViewDataErrorContexts.Commit)
-                                                       End Sub
+            AddHandler g.CellClick, AddressOf Rows_CellClick
+            AddHandler g.CurrentCellDirtyStateChanged, AddressOf Rows_CurrentCellDirtyStateChanged
+            AddHandler g.CellValueChanged, AddressOf Rows_CellValueChanged
             AddHandler g.DataError, Sub(s, e) e.ThrowException = False
             AddHandler g.ColumnDisplayIndexChanged, Sub() ReadUserOrder()
             AddHandler g.ColumnWidthChanged, Sub() SyncFilterRow()
@@ -735,15 +735,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return info
         End Function
 
-        ''' <summary>Raises PopupMenuShowing for a right click in the rows; False when a handler forbids the menu.</summary>
-        Friend Function AllowMenu(rowsPoint As Point) As Boolean
-            Dim hit = CalcHitInfo(_grid.PointToClient(Rows.PointToScreen(rowsPoint)))
-            Dim kind = If(hit.InColumnPanel, GridMenuType.Column, If(hit.InRow, GridMenuType.Row, GridMenuType.User))
-            Dim e As New PopupMenuShowingEventArgs(kind, hit)
-            RaiseEvent PopupMenuShowing(Me, e)
-            Return e.Allow
-        End Function
-
 #End Region
 
 #Region "Cell display and editing"
@@ -825,13 +816,32 @@ Namespace DevExpress.XtraGrid.Views.Grid
             e.Handled = True
         End Sub
 
-        ''' <summary>ValidatingEditor with the edited value (DBNull for an empty text) before it is stored.</summary>
+        ''' <summary>A ticked or cleared check box is validated (ValidatingEditor) and stored at once.</summary>
+        Private Sub Rows_CurrentCellDirtyStateChanged(sender As Object, e As EventArgs)
+            Dim g = Rows
+            If Not TypeOf g.CurrentCell Is DataGridViewCheckBoxCell OrElse Not g.IsCurrentCellDirty Then Return
+            Dim value As Object = g.CurrentCell.EditedFormattedValue
+            If TypeOf value Is CheckState Then value = (DirectCast(value, CheckState) = CheckState.Checked)
+            RaiseEvent ValidatingEditor(Me, New BaseContainerValidateEditorEventArgs(value))
+            _checkValidated = True
+            g.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        End Sub
+
+        ''' <summary>A check box whose new value arrived without an edit (Mono sets it directly) is validated now.</summary>
+        Private Sub Rows_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs)
+            If e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse Not TypeOf Rows.Columns(e.ColumnIndex) Is DataGridViewCheckBoxColumn Then Return
+            If _checkValidated Then
+                _checkValidated = False
+                Return
+            End If
+            RaiseEvent ValidatingEditor(Me, New BaseContainerValidateEditorEventArgs(Rows(e.ColumnIndex, e.RowIndex).Value))
+        End Sub
+
+        ''' <summary>ValidatingEditor with the edited text's value (DBNull for an empty text) before it is stored.</summary>
         Private Sub Rows_CellParsing(sender As Object, e As DataGridViewCellParsingEventArgs)
-            If ValidatingEditorEvent Is Nothing Then Return
+            If ValidatingEditorEvent Is Nothing OrElse TypeOf Rows.Columns(e.ColumnIndex) Is DataGridViewCheckBoxColumn Then Return
             Dim value As Object = e.Value
-            If TypeOf value Is CheckState Then
-                value = (DirectCast(value, CheckState) = CheckState.Checked)
-            ElseIf TypeOf value Is String AndAlso CStr(value) = "" Then
+            If TypeOf value Is String AndAlso CStr(value) = "" Then
                 value = DBNull.Value
             ElseIf TypeOf value Is String AndAlso e.DesiredType IsNot Nothing AndAlso e.DesiredType IsNot GetType(String) Then
                 Try
@@ -848,7 +858,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
 
         ''' <summary>A click on a link or button cell raises the editor's OpenLink or ButtonClick.</summary>
-        Private Sub Rows_CellContentClick(sender As Object, e As DataGridViewCellEventArgs)
+        Private Sub Rows_CellClick(sender As Object, e As DataGridViewCellEventArgs)
             Dim col = ColumnAt(e.ColumnIndex)
             If col Is Nothing OrElse e.RowIndex < 0 Then Return
             If TypeOf col.ColumnEdit Is RepositoryItemHyperLinkEdit Then
