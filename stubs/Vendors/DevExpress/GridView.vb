@@ -215,6 +215,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private ReadOnly _unboundValues As New Dictionary(Of GridColumn, Dictionary(Of DataRow, Object))
         Private _boundList As IBindingList
         Private _checkValidated As Boolean
+        Private ReadOnly _summaries As New Dictionary(Of GridColumn, String)
         Private ReadOnly _images As New Dictionary(Of Byte(), Image)
 
         Public ReadOnly Property Columns As GridColumnCollection
@@ -299,6 +300,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             AddHandler g.CurrentCellDirtyStateChanged, AddressOf Rows_CurrentCellDirtyStateChanged
             AddHandler g.CellValueChanged, AddressOf Rows_CellValueChanged
             AddHandler g.DataError, Sub(s, e) e.ThrowException = False
+            AddHandler g.RowsAdded, Sub(s, e) SetRowHeights(e.RowIndex, e.RowCount)
             AddHandler g.ColumnDisplayIndexChanged, Sub() ReadUserOrder()
             AddHandler g.ColumnWidthChanged, Sub() SyncFilterRow()
             AddHandler g.Scroll, Sub()
@@ -497,6 +499,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
 
         Friend Sub ColumnChanged(col As GridColumn, structural As Boolean)
+            _summaries.Clear()
             If _initializing OrElse _grid Is Nothing Then Return
             If structural Then BuildCells() Else SyncColumns()
         End Sub
@@ -537,24 +540,36 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Friend Sub LayoutChanged()
             Dim g = Rows
             If g Is Nothing OrElse _initializing Then Return
-            Dim minimum = g.Font.Height + 7
-            Dim height = If(_rowHeight > 0, Math.Max(_rowHeight, minimum), minimum)
-            g.RowTemplate.Height = height
-            If OptionsView.RowAutoHeight AndAlso _rowHeight <= 0 Then
-                g.AutoResizeRows(DataGridViewAutoSizeRowsMode.AllCells)
-            Else
-                For i = 0 To g.Rows.Count - 1
-                    Dim h = height
-                    If CalcRowHeightEvent IsNot Nothing Then
-                        Dim e As New RowHeightEventArgs(i, h)
-                        RaiseEvent CalcRowHeight(Me, e)
-                        h = Math.Max(e.RowHeight, 2)
-                    End If
-                    g.Rows(i).Height = h
-                Next
-            End If
+            g.RowTemplate.Height = BaseRowHeight()
+            SetRowHeights(0, g.Rows.Count)
+            _summaries.Clear()
             _grid.Footer.Invalidate()
             RaiseEvent Layout(Me, EventArgs.Empty)
+        End Sub
+
+        ''' <summary>RowHeight, but at least the height of a line of text.</summary>
+        Private Function BaseRowHeight() As Integer
+            Dim minimum = Rows.Font.Height + 7
+            Return If(_rowHeight > 0, Math.Max(_rowHeight, minimum), minimum)
+        End Function
+
+        ''' <summary>Heights of <paramref name="count"/> rows from <paramref name="first"/>, each asked of CalcRowHeight.</summary>
+        Private Sub SetRowHeights(first As Integer, count As Integer)
+            Dim g = Rows
+            Dim height = BaseRowHeight()
+            For i = first To Math.Min(first + count, g.Rows.Count) - 1
+                If OptionsView.RowAutoHeight AndAlso _rowHeight <= 0 Then
+                    g.AutoResizeRow(i, DataGridViewAutoSizeRowMode.AllCells)
+                    Continue For
+                End If
+                Dim h = height
+                If CalcRowHeightEvent IsNot Nothing Then
+                    Dim e As New RowHeightEventArgs(i, h)
+                    RaiseEvent CalcRowHeight(Me, e)
+                    h = Math.Max(e.RowHeight, 2)
+                End If
+                If g.Rows(i).Height <> h Then g.Rows(i).Height = h
+            Next
         End Sub
 
         Private Sub ListChanged(e As ListChangedEventArgs)
@@ -562,7 +577,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 cache.Clear()
             Next
             If e.ListChangedType = ListChangedType.Reset Then _images.Clear()
-            If e.ListChangedType = ListChangedType.Reset OrElse e.ListChangedType = ListChangedType.ItemAdded Then LayoutChanged()
+            _summaries.Clear()
             If _grid IsNot Nothing Then _grid.Footer.Invalidate()
             CheckFocusChanged()
         End Sub
@@ -981,7 +996,17 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return Enumerable.Range(0, n).Select(Function(i) If(fieldName = col.FieldName, GetRowCellValue(i, col), GetRowCellValue(i, fieldName)))
         End Function
 
+        ''' <summary>The footer text of a column, computed once per change of the rows.</summary>
         Private Function SummaryText(col As GridColumn) As String
+            Dim text As String = Nothing
+            If Not _summaries.TryGetValue(col, text) Then
+                text = ComputeSummaryText(col)
+                _summaries(col) = text
+            End If
+            Return text
+        End Function
+
+        Private Function ComputeSummaryText(col As GridColumn) As String
             Dim texts As New List(Of String)
             For Each item In col.Summary
                 If item.SummaryType = SummaryItemType.None Then Continue For
