@@ -102,10 +102,8 @@ Namespace DevExpress.XtraEditors
 
         Protected Overrides Sub OnCreateControl()
             AppearanceApplier.Apply(Me, Appearance)
-            Dim img As Image = ImageOptions.Image
-            If img Is Nothing AndAlso ImageOptions.SvgImage IsNot Nothing Then img = ImageOptions.SvgImage.Image
-            If img IsNot Nothing Then
-                Image = img
+            If ImageOptions.Image IsNot Nothing Then
+                Image = ImageOptions.Image
                 If ImageOptions.Location = ImageLocation.MiddleCenter Then ImageAlign = System.Drawing.ContentAlignment.MiddleCenter Else ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
                 If Not String.IsNullOrEmpty(Text) Then TextImageRelation = TextImageRelation.ImageBeforeText
             End If

@@ -576,7 +576,10 @@ Namespace DevExpress.XtraGrid.Views.Grid
             For Each cache In _unboundValues.Values
                 cache.Clear()
             Next
-            If e.ListChangedType = ListChangedType.Reset Then _images.Clear()
+            If e.ListChangedType = ListChangedType.Reset Then
+                _images.Clear()
+                If Rows IsNot Nothing AndAlso Not Appearance.Empty.BackColor.IsEmpty Then Rows.BackgroundColor = Appearance.Empty.BackColor
+            End If
             _summaries.Clear()
             If _grid IsNot Nothing Then _grid.Footer.Invalidate()
             CheckFocusChanged()

@@ -238,13 +238,8 @@ End Namespace
 
 Namespace DevExpress.Utils.Svg
 
-    ''' <summary>A vector image from the resources; the stand-in keeps a raster image if one was given.</summary>
+    ''' <summary>A vector image from the resources (kept, not drawn by the stand-ins).</summary>
     Public Class SvgImage
-        Public Property Image As Image
-
-        Public Shared Widening Operator CType(img As Image) As SvgImage
-            Return New SvgImage With {.Image = img}
-        End Operator
     End Class
 
 End Namespace
