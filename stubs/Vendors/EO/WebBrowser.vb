@@ -41,6 +41,7 @@ Namespace EO.WebBrowser
     ''' <summary>A loaded page as the stand-in keeps it: its text and links, or a picture.</summary>
     Friend Class LoadedPage
         Public Text As String = ""
+        Public Title As String
         Public Links As New List(Of KeyValuePair(Of String, Boolean))
         Public Picture As Image
     End Class
@@ -89,6 +90,7 @@ Namespace EO.WebBrowser
         Private Sub Completed(ByVal number As Integer, ByVal address As String, ByVal loaded As LoadedPage, ByVal status As Integer)
             If number <> _loadNumber Then Return
             Page = loaded
+            Title = loaded.Title
             RaiseEvent PageChanged(Me, EventArgs.Empty)
             RaiseEvent LoadCompleted(Me, New LoadCompletedEventArgs(address, status))
         End Sub
@@ -148,7 +150,7 @@ Namespace EO.WebBrowser
             End If
             Dim html As String = Text.Encoding.UTF8.GetString(bytes)
             Dim titleMatch As Match = Regex.Match(html, "<title[^>]*>(.*?)</title>", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
-            If titleMatch.Success Then Title = Net.WebUtility.HtmlDecode(titleMatch.Groups(1).Value.Trim())
+            If titleMatch.Success Then page.Title = Net.WebUtility.HtmlDecode(titleMatch.Groups(1).Value.Trim())
             For Each link As Match In Regex.Matches(html, "<a\s[^>]*href\s*=\s*[""']([^""']+)[""'][^>]*>", RegexOptions.IgnoreCase)
                 Dim target As String = link.Groups(1).Value
                 Dim absolute As Uri = Nothing

@@ -217,6 +217,8 @@ Namespace GMap.NET.WindowsForms
         Inherits UserControl
 
         Private Const TileSize As Double = 256
+        ''' <summary>Pixels kept free around the markers when zooming to fit.</summary>
+        Private Const FitMargin As Integer = 40
         Private _zoom As Double
         Private _position As New PointLatLng(51.0, 10.0)
         Private _dragStart As Point?
@@ -300,7 +302,7 @@ Namespace GMap.NET.WindowsForms
             For level As Integer = MaxZoom To MinZoom Step -1
                 Dim topLeft As PointF = WorldPixel(New PointLatLng(rect.Top, rect.Left), level)
                 Dim bottomRight As PointF = WorldPixel(New PointLatLng(rect.Bottom, rect.Right), level)
-                If bottomRight.X - topLeft.X <= ClientSize.Width AndAlso bottomRight.Y - topLeft.Y <= ClientSize.Height Then fit = level : Exit For
+                If bottomRight.X - topLeft.X <= ClientSize.Width - FitMargin AndAlso bottomRight.Y - topLeft.Y <= ClientSize.Height - FitMargin Then fit = level : Exit For
             Next
             Position = rect.LocationMiddle
             Zoom = fit

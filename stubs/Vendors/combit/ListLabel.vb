@@ -250,7 +250,7 @@ Namespace combit.Reporting
         ''' <summary>Takes the current values of Fields as the next record.</summary>
         Public Function LlPrintFields() As Integer
             If _jobRecords Is Nothing Then _jobRecords = New ReportTable
-            _jobRecords.AddRecord(_owner.Fields.Snapshot())
+            If _owner.Fields.Count > 0 Then _jobRecords.AddRecord(_owner.Fields.Snapshot())
             Return RecordFits
         End Function
 
