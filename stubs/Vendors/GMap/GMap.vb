@@ -398,7 +398,12 @@ Namespace GMap.NET.WindowsForms
 
         Private Function MarkerAt(ByVal location As Point) As GMapMarker
             If Not MarkersEnabled Then Return Nothing
-            Return AllMarkers().LastOrDefault(Function(m) m.LocalArea.Contains(location))
+            Dim found As GMapMarker = Nothing
+            For Each marker In AllMarkers()
+                marker.LocalPosition = FromLatLngToLocal(marker.Position)
+                If marker.LocalArea.Contains(location) Then found = marker
+            Next
+            Return found
         End Function
 
         Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
