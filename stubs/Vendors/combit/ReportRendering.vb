@@ -42,7 +42,7 @@ Namespace combit.Reporting
             Dim lines As New List(Of String) From {Title, Now.ToString("g"), ""}
             If Variables.Count > 0 Then
                 For Each pair In Variables
-                    lines.Add(pair.Key & ": " & FormatValue(pair.Value))
+                    Wrap(lines, pair.Key & ": " & FormatValue(pair.Value))
                 Next
                 lines.Add("")
             End If
