@@ -1,14 +1,12 @@
 Option Strict Off
 Option Explicit On
 
-Namespace PRIDALIN
+Namespace AIS
 Partial Public Class dsKundenstamm
     Inherits Global.System.Data.DataSet
     
     Partial Public Class KundenListeRow
         Inherits Global.System.Data.DataRow
-        
-        Private tableKundenListe As KundenListeDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
@@ -511,8 +509,6 @@ Partial Public Class dsKundenstamm
     '''</summary>
     Partial Public Class KDSTAT_VO_NORow
         Inherits Global.System.Data.DataRow
-        
-        Private tableKDSTAT_VO_NO As KDSTAT_VO_NODataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _

@@ -8,7 +8,7 @@ Imports DevExpress.XtraGrid.Views.Grid
 Imports System.Data.Common
 Imports System.Windows
 
-Namespace PRIDALIN
+Namespace AIS
 
 Public Class clsDXGridFilter
 

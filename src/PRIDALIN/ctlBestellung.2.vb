@@ -1,8 +1,8 @@
 Imports System.Data.SqlClient
-Imports PRIDALIN.Spracheinstellungen
-Imports PRIDALIN.PRIDALINUtils
+Imports AIS.Spracheinstellungen
+Imports AIS.AISUtils
 
-Namespace PRIDALIN
+Namespace AIS
 Partial Public Class ctlBestellung
     Inherits System.Windows.Forms.UserControl
 

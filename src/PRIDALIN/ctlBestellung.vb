@@ -1,6 +1,6 @@
 Imports C1.Win.C1FlexGrid
 
-Namespace PRIDALIN
+Namespace AIS
 Partial Public Class ctlBestellung
     Inherits System.Windows.Forms.UserControl
 
@@ -306,7 +306,7 @@ Partial Public Class ctlBestellung
 
             K_Bezeichnung_showhide()
 
-            If pdObj.cbxDrucken.CheckState = CheckState.Checked Then drucken_PRIDALINKunden(pdObj.parmUSR, pdObj.parmFIR, pdObj.parmPBR, pdObj.parmKDN, pdObj.parmERFDAT, "Drucken", Nothing)
+            If pdObj.cbxDrucken.CheckState = CheckState.Checked Then drucken_AISKunden(pdObj.parmUSR, pdObj.parmFIR, pdObj.parmPBR, pdObj.parmKDN, pdObj.parmERFDAT, "Drucken", Nothing)
         End If
         ' Disposed only after all values have been read from its controls.
         pdObj.Dispose()

@@ -1,4 +1,4 @@
-Namespace PRIDALIN
+Namespace AIS
 Partial Class ctlBestellungVW
     Inherits System.Windows.Forms.UserControl
 
@@ -40,7 +40,7 @@ Partial Class ctlBestellungVW
     Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
     Private WithEvents dgVerarbeitet As C1.Win.C1TrueDBGrid.C1TrueDBGrid
     Private WithEvents dgErfasst As C1.Win.C1TrueDBGrid.C1TrueDBGrid
-    Private WithEvents dgPRIDALINKunden As C1.Win.C1TrueDBGrid.C1TrueDBGrid
+    Private WithEvents dgAISKunden As C1.Win.C1TrueDBGrid.C1TrueDBGrid
     Private WithEvents dgPosBilder As C1.Win.C1TrueDBGrid.C1TrueDBGrid
     Private WithEvents C1SuperTooltip1 As C1.Win.C1SuperTooltip.C1SuperTooltip
     Private WithEvents dgDirektauftraege As C1.Win.C1TrueDBGrid.C1TrueDBGrid

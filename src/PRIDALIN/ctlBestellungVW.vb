@@ -1,4 +1,4 @@
-Namespace PRIDALIN
+Namespace AIS
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class ctlBestellungVW
     Inherits System.Windows.Forms.UserControl
@@ -61,7 +61,7 @@ Partial Public Class ctlBestellungVW
     ''' RaiseEvent does nothing when no handler is attached, so this control also works without the
     ''' main form listening.
     ''' </summary>
-    Public Event show_PRIDALINModul As show_PRIDALINModulEventHandler
+    Public Event show_AISModul As show_AISModulEventHandler
     Public Event Bestellung As BestellungEventHandler
 
 #End Region

@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 
 
-Namespace PRIDALIN
+Namespace AIS
 Partial Public Class ctlBestellung
     Inherits System.Windows.Forms.UserControl
 

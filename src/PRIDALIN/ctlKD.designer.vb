@@ -1,4 +1,4 @@
-Namespace PRIDALIN
+Namespace AIS
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class ctlKD
     Inherits System.Windows.Forms.UserControl

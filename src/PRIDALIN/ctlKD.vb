@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 Imports DevExpress.XtraBars.Navigation
 
-Namespace PRIDALIN
+Namespace AIS
 Public Class ctlKD
 #Region "subs"
     ''' <summary>

@@ -1,4 +1,4 @@
-Namespace PRIDALIN
+Namespace AIS
 Partial Class ctlLagerbestand
     Inherits System.Windows.Forms.UserControl
 

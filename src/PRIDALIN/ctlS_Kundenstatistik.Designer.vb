@@ -1,4 +1,4 @@
-Namespace PRIDALIN
+Namespace AIS
 Partial Class ctlS_Kundenstatistik
     Inherits System.Windows.Forms.UserControl
 
@@ -61,7 +61,7 @@ Partial Class ctlS_Kundenstatistik
         Dim ToolTipTitleItem55 As DevExpress.Utils.ToolTipTitleItem = New DevExpress.Utils.ToolTipTitleItem
         Dim SuperToolTip49 As DevExpress.Utils.SuperToolTip = New DevExpress.Utils.SuperToolTip
         Dim ToolTipTitleItem56 As DevExpress.Utils.ToolTipTitleItem = New DevExpress.Utils.ToolTipTitleItem
-        Me.DsPDM1 = New PRIDALIN.dsKunden
+        Me.DsPDM1 = New AIS.dsKunden
         Me.ribKundenliste = New DevExpress.XtraBars.Ribbon.RibbonControl
         Me.btnPGR_Bikini = New DevExpress.XtraBars.BarCheckItem
         Me.btnPGR_Anzug = New DevExpress.XtraBars.BarCheckItem
@@ -259,7 +259,7 @@ Partial Class ctlS_Kundenstatistik
         Me.rpgUVTR = New DevExpress.XtraBars.Ribbon.RibbonPageGroup
         Me.MainMap = New GMap.NET.WindowsForms.GMapControl
         Me.dgKundenliste = New DevExpress.XtraGrid.GridControl
-        Me.DsKunde1 = New PRIDALIN.dsKunden
+        Me.DsKunde1 = New AIS.dsKunden
         Me.vwKundenliste = New DevExpress.XtraGrid.Views.Grid.GridView
         Me.colKDNAM = New DevExpress.XtraGrid.Columns.GridColumn
         Me.colKDKDN = New DevExpress.XtraGrid.Columns.GridColumn

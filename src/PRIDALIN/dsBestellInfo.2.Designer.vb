@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace PRIDALIN
+Namespace AIS
 Partial Public Class dsBestellInfo
     Inherits Global.System.Data.DataSet
     
@@ -362,38 +362,6 @@ Partial Public Class dsBestellInfo
     Partial Public Class BSTINFODataTable
         Inherits Global.System.Data.TypedTableBase(Of BSTINFORow)
         
-        Private columnMARBEZ As Global.System.Data.DataColumn
-        
-        Private columnMARMNG As Global.System.Data.DataColumn
-        
-        Private columnMARWRT As Global.System.Data.DataColumn
-        
-        Private columnMARWAE As Global.System.Data.DataColumn
-        
-        Private columnPGRBEZ As Global.System.Data.DataColumn
-        
-        Private columnPGRMNG As Global.System.Data.DataColumn
-        
-        Private columnPGRWRT As Global.System.Data.DataColumn
-        
-        Private columnPGRWAE As Global.System.Data.DataColumn
-        
-        Private columnKDWBEZ As Global.System.Data.DataColumn
-        
-        Private columnKDWMNG As Global.System.Data.DataColumn
-        
-        Private columnKDWWRT As Global.System.Data.DataColumn
-        
-        Private columnKDWWAE As Global.System.Data.DataColumn
-        
-        Private columnZGRBEZ As Global.System.Data.DataColumn
-        
-        Private columnZGRMNG As Global.System.Data.DataColumn
-        
-        Private columnZGRWRT As Global.System.Data.DataColumn
-        
-        Private columnZGRWAE As Global.System.Data.DataColumn
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub New()
@@ -532,18 +500,6 @@ Partial Public Class dsBestellInfo
                 Return Me.columnZGRBEZ
             End Get
         End Property
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event BSTINFORowChanging As BSTINFORowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event BSTINFORowChanged As BSTINFORowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event BSTINFORowDeleting As BSTINFORowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event BSTINFORowDeleted As BSTINFORowChangeEventHandler
         
     End Class
     

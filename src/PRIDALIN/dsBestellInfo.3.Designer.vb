@@ -1,14 +1,12 @@
 Option Strict Off
 Option Explicit On
 
-Namespace PRIDALIN
+Namespace AIS
 Partial Public Class dsBestellInfo
     Inherits Global.System.Data.DataSet
     
     Partial Public Class EANRow
         Inherits Global.System.Data.DataRow
-        
-        Private tableEAN As EANDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
@@ -286,8 +284,6 @@ Partial Public Class dsBestellInfo
     '''</summary>
     Partial Public Class ArtikelbilderRow
         Inherits Global.System.Data.DataRow
-        
-        Private tableArtikelbilder As ArtikelbilderDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _

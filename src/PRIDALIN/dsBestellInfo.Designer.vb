@@ -1,48 +1,12 @@
 Option Strict Off
 Option Explicit On
 
-Namespace PRIDALIN
+Namespace AIS
 Partial Public Class dsBestellInfo
     Inherits Global.System.Data.DataSet
     
     Partial Public Class CUPDataTable
         Inherits Global.System.Data.TypedTableBase(Of CUPRow)
-        
-        Private columnPGR As Global.System.Data.DataColumn
-        
-        Private columnCUP As Global.System.Data.DataColumn
-        
-        Private columnMNG01 As Global.System.Data.DataColumn
-        
-        Private columnMNG02 As Global.System.Data.DataColumn
-        
-        Private columnMNG03 As Global.System.Data.DataColumn
-        
-        Private columnMNG04 As Global.System.Data.DataColumn
-        
-        Private columnMNG05 As Global.System.Data.DataColumn
-        
-        Private columnMNG06 As Global.System.Data.DataColumn
-        
-        Private columnMNG07 As Global.System.Data.DataColumn
-        
-        Private columnMNG08 As Global.System.Data.DataColumn
-        
-        Private columnMNG09 As Global.System.Data.DataColumn
-        
-        Private columnMNG10 As Global.System.Data.DataColumn
-        
-        Private columnMNG11 As Global.System.Data.DataColumn
-        
-        Private columnMNG12 As Global.System.Data.DataColumn
-        
-        Private columnMNG13 As Global.System.Data.DataColumn
-        
-        Private columnMNG14 As Global.System.Data.DataColumn
-        
-        Private columnMNG15 As Global.System.Data.DataColumn
-        
-        Private columnTOTAL As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
@@ -156,18 +120,6 @@ Partial Public Class dsBestellInfo
                 Return CType(Me.Rows(index),CUPRow)
             End Get
         End Property
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event CUPRowChanging As CUPRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event CUPRowChanged As CUPRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event CUPRowDeleting As CUPRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event CUPRowDeleted As CUPRowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
@@ -412,12 +364,6 @@ Partial Public Class dsBestellInfo
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class KDWDATVDataTable
         Inherits Global.System.Data.TypedTableBase(Of KDWDATVRow)
-        
-        Private columnKDWDATV As Global.System.Data.DataColumn
-        
-        Private columnMNG As Global.System.Data.DataColumn
-        
-        Private columnWRT As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _

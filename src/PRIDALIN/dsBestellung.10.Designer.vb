@@ -1,4 +1,4 @@
-Namespace PRIDALIN
+Namespace AIS
 Partial Public Class dsBestellung
     Inherits Global.System.Data.DataSet
     
@@ -34,8 +34,6 @@ Partial Public Class dsBestellung
     
     Partial Public Class PosBilderRow
         Inherits Global.System.Data.DataRow
-        
-        Private tablePosBilder As PosBilderDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _

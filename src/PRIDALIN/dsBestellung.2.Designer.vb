@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace PRIDALIN
+Namespace AIS
 Partial Public Class dsBestellung
     Inherits Global.System.Data.DataSet
     
@@ -10,7 +10,7 @@ Partial Public Class dsBestellung
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Function AddARTKOPFRow(ByVal ean As Long, ByVal fir As Short, ByVal sai As Short, ByVal kol As Short, ByVal MAR As Boolean, ByVal pbr As Short, ByVal art As Integer, ByVal var As Short, ByVal pos As Integer, ByVal pgr As Short, _
+        Public Overloads Function AddARTKOPFRow(ByVal ean As Long, ByVal fir As Short, ByVal sai As Short, ByVal kol As Short, ByVal MAR As Boolean, ByVal pbr As Short, ByVal art As Integer, ByVal var As Short, ByVal pos As Integer, ByVal pgr As Short, _
                     ByVal pgbez As String, ByVal name As String, ByVal katseite As Integer, ByVal Rang As Integer, ByVal FLY As Boolean, ByVal FL2 As Boolean, ByVal EZT As Boolean, ByVal CAB As Boolean, ByVal CUL As Boolean, ByVal MAC As Boolean, _
                     ByVal UNI As Boolean, ByVal NOS As Boolean, ByVal MAS As Boolean, ByVal MAT As Boolean, ByVal ser As Integer, ByVal schnitt As String, ByVal schnitt2 As String, ByVal matzus As String, ByVal Qual1 As String, ByVal Qual2 As String, _
                     ByVal Qual3 As String, ByVal liefdatvon As Date, ByVal liefdatbis As Date, ByVal ALO As Boolean, ByVal ANI As Boolean, ByVal BLU As Boolean, ByVal BLW As Boolean, ByVal BUN As Boolean, ByVal ETH As Boolean, _

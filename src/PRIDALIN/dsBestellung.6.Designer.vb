@@ -1,42 +1,12 @@
 Option Strict Off
 Option Explicit On
 
-Namespace PRIDALIN
+Namespace AIS
 Partial Public Class dsBestellung
     Inherits Global.System.Data.DataSet
     
     Partial Public Class PosBilderDataTable
         Inherits Global.System.Data.TypedTableBase(Of PosBilderRow)
-        
-        Private columnDATEI As Global.System.Data.DataColumn
-        
-        Private columnUSR As Global.System.Data.DataColumn
-        
-        Private columnFIR As Global.System.Data.DataColumn
-        
-        Private columnBST As Global.System.Data.DataColumn
-        
-        Private columnSAI As Global.System.Data.DataColumn
-        
-        Private columnPBR As Global.System.Data.DataColumn
-        
-        Private columnART As Global.System.Data.DataColumn
-        
-        Private columnPGR As Global.System.Data.DataColumn
-        
-        Private columnPGRBEZ As Global.System.Data.DataColumn
-        
-        Private columnFARBE As Global.System.Data.DataColumn
-        
-        Private columnFBBEZ As Global.System.Data.DataColumn
-        
-        Private columnBild As Global.System.Data.DataColumn
-        
-        Private columnBEZ As Global.System.Data.DataColumn
-        
-        Private columnMNG As Global.System.Data.DataColumn
-        
-        Private columnWRT As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
@@ -282,12 +252,6 @@ Partial Public Class dsBestellung
     Partial Public Class Kunden_ComboDataTable
         Inherits Global.System.Data.TypedTableBase(Of Kunden_ComboRow)
         
-        Private columnKDKDN As Global.System.Data.DataColumn
-        
-        Private columnKDNAM As Global.System.Data.DataColumn
-        
-        Private columnKDORT As Global.System.Data.DataColumn
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Sub New()
@@ -363,18 +327,6 @@ Partial Public Class dsBestellung
                 Return CType(Me.Rows(index),Kunden_ComboRow)
             End Get
         End Property
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event Kunden_ComboRowChanging As Kunden_ComboRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event Kunden_ComboRowChanged As Kunden_ComboRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event Kunden_ComboRowDeleting As Kunden_ComboRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event Kunden_ComboRowDeleted As Kunden_ComboRowChangeEventHandler
         
     End Class
     

@@ -1,11 +1,9 @@
-Namespace PRIDALIN
+Namespace AIS
 Partial Public Class dsBestellung
     Inherits Global.System.Data.DataSet
     
     Partial Public Class ARTKOPFRow
         Inherits Global.System.Data.DataRow
-        
-        Private tableARTKOPF As ARTKOPFDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _

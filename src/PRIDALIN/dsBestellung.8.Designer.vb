@@ -1,14 +1,12 @@
 Option Strict Off
 Option Explicit On
 
-Namespace PRIDALIN
+Namespace AIS
 Partial Public Class dsBestellung
     Inherits Global.System.Data.DataSet
     
     Partial Public Class ARTPOSRow
         Inherits Global.System.Data.DataRow
-        
-        Private tableARTPOS As ARTPOSDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace PRIDALIN
+Namespace AIS
 Partial Public Class dsBestellung
     Inherits Global.System.Data.DataSet
     
@@ -196,8 +196,6 @@ Partial Public Class dsBestellung
     '''</summary>
     Partial Public Class BSTkopfRow
         Inherits Global.System.Data.DataRow
-        
-        Private tableBSTkopf As BSTkopfDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _

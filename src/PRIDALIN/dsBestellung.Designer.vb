@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace PRIDALIN
+Namespace AIS
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>
@@ -722,18 +722,6 @@ Partial Public Class dsBestellung
             Me.InitClass
             Me.EndInit
         End Sub
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event ARTKOPFRowChanging As ARTKOPFRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event ARTKOPFRowChanged As ARTKOPFRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event ARTKOPFRowDeleting As ARTKOPFRowChangeEventHandler
-        
-        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Event ARTKOPFRowDeleted As ARTKOPFRowChangeEventHandler
         
     End Class
     

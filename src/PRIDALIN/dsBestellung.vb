@@ -1,4 +1,4 @@
-Namespace PRIDALIN
+Namespace AIS
 Partial Class dsBestellung
     Partial Class ARTKOPFDataTable
         ''' <summary>

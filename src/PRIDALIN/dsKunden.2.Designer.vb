@@ -1,4 +1,4 @@
-Namespace PRIDALIN
+Namespace AIS
 Partial Public Class dsKunden
     Inherits Global.System.Data.DataSet
     
@@ -28,7 +28,7 @@ Partial Public Class dsKunden
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-    Private Function ShouldSerializePRIDALINKunden() As Boolean
+    Private Function ShouldSerializeAISKunden() As Boolean
         Return false
     End Function
     

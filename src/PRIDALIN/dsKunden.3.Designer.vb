@@ -1,33 +1,9 @@
-Namespace PRIDALIN
+Namespace AIS
 Partial Public Class dsKunden
     Inherits Global.System.Data.DataSet
     
     Partial Public Class TopKundenDataTable
         Inherits Global.System.Data.TypedTableBase(Of TopKundenRow)
-        
-        Private columnAKKDN As Global.System.Data.DataColumn
-        
-        Private columnKDNAM As Global.System.Data.DataColumn
-        
-        Private columnKDLND As Global.System.Data.DataColumn
-        
-        Private columnSTAAT As Global.System.Data.DataColumn
-        
-        Private columnKDPLZ As Global.System.Data.DataColumn
-        
-        Private columnKDORT As Global.System.Data.DataColumn
-        
-        Private columnAPMNG As Global.System.Data.DataColumn
-        
-        Private columnAPFAKTMNG As Global.System.Data.DataColumn
-        
-        Private columnAPOFFENMNG As Global.System.Data.DataColumn
-        
-        Private columnAEFSLJ As Global.System.Data.DataColumn
-        
-        Private columnAETRLJ As Global.System.Data.DataColumn
-        
-        Private columnAETOT As Global.System.Data.DataColumn
         
         <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
         Public Event TopKundenRowDeleted As TopKundenRowChangeEventHandler

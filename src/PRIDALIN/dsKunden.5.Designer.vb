@@ -1,14 +1,12 @@
 Option Strict Off
 Option Explicit On
 
-Namespace PRIDALIN
+Namespace AIS
 Partial Public Class dsKunden
     Inherits Global.System.Data.DataSet
     
     Partial Public Class KundenRow
         Inherits Global.System.Data.DataRow
-        
-        Private tableKunden As KundenDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
@@ -460,8 +458,6 @@ Partial Public Class dsKunden
     '''</summary>
     Partial Public Class MahnkundenRow
         Inherits Global.System.Data.DataRow
-        
-        Private tableMahnkunden As MahnkundenDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _

@@ -1,14 +1,12 @@
 Option Strict Off
 Option Explicit On
 
-Namespace PRIDALIN
+Namespace AIS
 Partial Public Class dsKunden
     Inherits Global.System.Data.DataSet
     
     Partial Public Class RetourenkundenRow
         Inherits Global.System.Data.DataRow
-        
-        Private tableRetourenkunden As RetourenkundenDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
@@ -241,8 +239,6 @@ Partial Public Class dsKunden
     '''</summary>
     Partial Public Class DirektaufträgeRow
         Inherits Global.System.Data.DataRow
-        
-        Private tableDirektaufträge As DirektaufträgeDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _

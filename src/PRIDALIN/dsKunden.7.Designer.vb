@@ -1,11 +1,9 @@
-Namespace PRIDALIN
+Namespace AIS
 Partial Public Class dsKunden
     Inherits Global.System.Data.DataSet
     
     Partial Public Class Kundenliste_SIKRow
         Inherits Global.System.Data.DataRow
-        
-        Private tableKundenliste_SIK As Kundenliste_SIKDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
@@ -180,16 +178,16 @@ Partial Public Class dsKunden
     '''Row event argument class
     '''</summary>
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-    Public Class PRIDALINKundenRowChangeEvent
+    Public Class AISKundenRowChangeEvent
         Inherits Global.System.EventArgs
         
-        Private eventRow As PRIDALINKundenRow
+        Private eventRow As AISKundenRow
         
         Private eventAction As Global.System.Data.DataRowAction
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Sub New(ByVal row As PRIDALINKundenRow, ByVal action As Global.System.Data.DataRowAction)
+        Public Sub New(ByVal row As AISKundenRow, ByVal action As Global.System.Data.DataRowAction)
             MyBase.New
             Me.eventRow = row
             Me.eventAction = action
@@ -197,7 +195,7 @@ Partial Public Class dsKunden
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public ReadOnly Property Row() As PRIDALINKundenRow
+        Public ReadOnly Property Row() As AISKundenRow
             Get
                 Return Me.eventRow
             End Get
@@ -729,7 +727,7 @@ Partial Public Class dsKunden
     Public Delegate Sub BestandRowChangeEventHandler(ByVal sender As Object, ByVal e As BestandRowChangeEvent)
     
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-    Public Delegate Sub PRIDALINKundenRowChangeEventHandler(ByVal sender As Object, ByVal e As PRIDALINKundenRowChangeEvent)
+    Public Delegate Sub AISKundenRowChangeEventHandler(ByVal sender As Object, ByVal e As AISKundenRowChangeEvent)
     
     <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
     Public Delegate Sub KundentextRowChangeEventHandler(ByVal sender As Object, ByVal e As KundentextRowChangeEvent)

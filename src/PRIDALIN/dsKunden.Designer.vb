@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace PRIDALIN
+Namespace AIS
 <Global.System.Serializable(),  _
  Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
  Global.System.ComponentModel.ToolboxItem(true),  _
@@ -19,7 +19,7 @@ Partial Public Class dsKunden
     
     Private tableBestand As BestandDataTable
     
-    Private tablePRIDALINKunden As PRIDALINKundenDataTable
+    Private tableAISKunden As AISKundenDataTable
     
     Private tableKundentext As KundentextDataTable
     
@@ -90,8 +90,8 @@ Partial Public Class dsKunden
             If (Not (ds.Tables("Bestand")) Is Nothing) Then
                 MyBase.Tables.Add(New BestandDataTable(ds.Tables("Bestand")))
             End If
-            If (Not (ds.Tables("PRIDALINKunden")) Is Nothing) Then
-                MyBase.Tables.Add(New PRIDALINKundenDataTable(ds.Tables("PRIDALINKunden")))
+            If (Not (ds.Tables("AISKunden")) Is Nothing) Then
+                MyBase.Tables.Add(New AISKundenDataTable(ds.Tables("AISKunden")))
             End If
             If (Not (ds.Tables("Kundentext")) Is Nothing) Then
                 MyBase.Tables.Add(New KundentextDataTable(ds.Tables("Kundentext")))
@@ -196,9 +196,9 @@ Partial Public Class dsKunden
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0"),  _
      Global.System.ComponentModel.Browsable(false),  _
      Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
-    Public ReadOnly Property PRIDALINKunden() As PRIDALINKundenDataTable
+    Public ReadOnly Property AISKunden() As AISKundenDataTable
         Get
-            Return Me.tablePRIDALINKunden
+            Return Me.tableAISKunden
         End Get
     End Property
     
@@ -421,8 +421,8 @@ Partial Public Class dsKunden
             If (Not (ds.Tables("Bestand")) Is Nothing) Then
                 MyBase.Tables.Add(New BestandDataTable(ds.Tables("Bestand")))
             End If
-            If (Not (ds.Tables("PRIDALINKunden")) Is Nothing) Then
-                MyBase.Tables.Add(New PRIDALINKundenDataTable(ds.Tables("PRIDALINKunden")))
+            If (Not (ds.Tables("AISKunden")) Is Nothing) Then
+                MyBase.Tables.Add(New AISKundenDataTable(ds.Tables("AISKunden")))
             End If
             If (Not (ds.Tables("Kundentext")) Is Nothing) Then
                 MyBase.Tables.Add(New KundentextDataTable(ds.Tables("Kundentext")))
@@ -522,10 +522,10 @@ Partial Public Class dsKunden
                 Me.tableBestand.InitVars
             End If
         End If
-        Me.tablePRIDALINKunden = CType(MyBase.Tables("PRIDALINKunden"),PRIDALINKundenDataTable)
+        Me.tableAISKunden = CType(MyBase.Tables("AISKunden"),AISKundenDataTable)
         If (initTable = true) Then
-            If (Not (Me.tablePRIDALINKunden) Is Nothing) Then
-                Me.tablePRIDALINKunden.InitVars
+            If (Not (Me.tableAISKunden) Is Nothing) Then
+                Me.tableAISKunden.InitVars
             End If
         End If
         Me.tableKundentext = CType(MyBase.Tables("Kundentext"),KundentextDataTable)
@@ -630,8 +630,8 @@ Partial Public Class dsKunden
         MyBase.Tables.Add(Me.tableAnwaltskunden)
         Me.tableBestand = New BestandDataTable()
         MyBase.Tables.Add(Me.tableBestand)
-        Me.tablePRIDALINKunden = New PRIDALINKundenDataTable()
-        MyBase.Tables.Add(Me.tablePRIDALINKunden)
+        Me.tableAISKunden = New AISKundenDataTable()
+        MyBase.Tables.Add(Me.tableAISKunden)
         Me.tableKundentext = New KundentextDataTable()
         MyBase.Tables.Add(Me.tableKundentext)
         Me.tableKundeKunde = New KundeKundeDataTable()

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace PRIDALIN
+Namespace AIS
 Partial Public Class dsKundenstamm
     Inherits Global.System.Data.DataSet
     
@@ -349,8 +349,6 @@ Partial Public Class dsKundenstamm
     '''</summary>
     Partial Public Class RetourenRow
         Inherits Global.System.Data.DataRow
-        
-        Private tableRetouren As RetourenDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _

@@ -1,14 +1,12 @@
 Option Strict Off
 Option Explicit On
 
-Namespace PRIDALIN
+Namespace AIS
 Partial Public Class dsKundenstamm
     Inherits Global.System.Data.DataSet
     
     Partial Public Class RechkopfRow
         Inherits Global.System.Data.DataRow
-        
-        Private tableRechkopf As RechkopfDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
@@ -154,8 +152,6 @@ Partial Public Class dsKundenstamm
     '''</summary>
     Partial Public Class RechposRow
         Inherits Global.System.Data.DataRow
-        
-        Private tableRechpos As RechposDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _

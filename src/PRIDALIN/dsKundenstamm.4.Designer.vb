@@ -1,14 +1,12 @@
 Option Strict Off
 Option Explicit On
 
-Namespace PRIDALIN
+Namespace AIS
 Partial Public Class dsKundenstamm
     Inherits Global.System.Data.DataSet
     
     Partial Public Class CDHKundeRow
         Inherits Global.System.Data.DataRow
-        
-        Private tableCDHKunde As CDHKundeDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
@@ -22,8 +20,6 @@ Partial Public Class dsKundenstamm
     '''</summary>
     Partial Public Class Kunden_PBRRow
         Inherits Global.System.Data.DataRow
-        
-        Private tableKunden_PBR As Kunden_PBRDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _

@@ -1,11 +1,9 @@
-Namespace PRIDALIN
+Namespace AIS
 Partial Public Class dsKundenstamm
     Inherits Global.System.Data.DataSet
     
     Partial Public Class Kunden_ComboRow
         Inherits Global.System.Data.DataRow
-        
-        Private tableKunden_Combo As Kunden_ComboDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 
-Namespace PRIDALIN
+Namespace AIS
 Partial Public Class dsKundenstamm
     Inherits Global.System.Data.DataSet
     
@@ -248,8 +248,6 @@ Partial Public Class dsKundenstamm
     '''</summary>
     Partial Public Class KD_UebersichtRow
         Inherits Global.System.Data.DataRow
-        
-        Private tableKD_Uebersicht As KD_UebersichtDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _

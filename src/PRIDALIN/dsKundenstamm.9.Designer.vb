@@ -1,14 +1,12 @@
 Option Strict Off
 Option Explicit On
 
-Namespace PRIDALIN
+Namespace AIS
 Partial Public Class dsKundenstamm
     Inherits Global.System.Data.DataSet
     
     Partial Public Class KD_AufPosDelRow
         Inherits Global.System.Data.DataRow
-        
-        Private tableKD_AufPosDel As KD_AufPosDelDataTable
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
@@ -562,8 +560,6 @@ Partial Public Class dsKundenstamm
         Inherits Global.System.EventArgs
         
         Private eventRow As BSTKopfKDNRow
-        
-        Private eventAction As Global.System.Data.DataRowAction
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _

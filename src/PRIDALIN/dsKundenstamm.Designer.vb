@@ -1,36 +1,12 @@
 Option Strict Off
 Option Explicit On
 
-Namespace PRIDALIN
+Namespace AIS
 Partial Public Class dsKundenstamm
     Inherits Global.System.Data.DataSet
     
     Partial Public Class WerbungDataTable
         Inherits Global.System.Data.TypedTableBase(Of WerbungRow)
-        
-        Private columnAKBESTDAT As Global.System.Data.DataColumn
-        
-        Private columnAKFIR As Global.System.Data.DataColumn
-        
-        Private columnMABEZ As Global.System.Data.DataColumn
-        
-        Private columnAPSAI As Global.System.Data.DataColumn
-        
-        Private columnAPAUF As Global.System.Data.DataColumn
-        
-        Private columnAPKDWDATV As Global.System.Data.DataColumn
-        
-        Private columnAPKDWDATB As Global.System.Data.DataColumn
-        
-        Private columnAPART As Global.System.Data.DataColumn
-        
-        Private columnARBEZ As Global.System.Data.DataColumn
-        
-        Private columnAPMNG As Global.System.Data.DataColumn
-        
-        Private columnAPWAE As Global.System.Data.DataColumn
-        
-        Private columnAKWAEKZ As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
@@ -188,46 +164,6 @@ Partial Public Class dsKundenstamm
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class Kunden_FibuDataTable
         Inherits Global.System.Data.TypedTableBase(Of Kunden_FibuRow)
-        
-        Private columnOPFIR As Global.System.Data.DataColumn
-        
-        Private columnOPPKNR As Global.System.Data.DataColumn
-        
-        Private columnOPYRCH As Global.System.Data.DataColumn
-        
-        Private columnOPBUKR As Global.System.Data.DataColumn
-        
-        Private columnOPBLNR As Global.System.Data.DataColumn
-        
-        Private columnOPBETR As Global.System.Data.DataColumn
-        
-        Private columnOPMWS1 As Global.System.Data.DataColumn
-        
-        Private columnOPWAER As Global.System.Data.DataColumn
-        
-        Private columnOPWESL As Global.System.Data.DataColumn
-        
-        Private columnOPKURS As Global.System.Data.DataColumn
-        
-        Private columnOPVRTR As Global.System.Data.DataColumn
-        
-        Private columnOPYBCH As Global.System.Data.DataColumn
-        
-        Private columnOPYFLG As Global.System.Data.DataColumn
-        
-        Private columnOPYVLT As Global.System.Data.DataColumn
-        
-        Private columnOPZABD As Global.System.Data.DataColumn
-        
-        Private columnOPXTSC As Global.System.Data.DataColumn
-        
-        Private columnOPZTXT As Global.System.Data.DataColumn
-        
-        Private columnOPMSTF As Global.System.Data.DataColumn
-        
-        Private columnOPYMAN As Global.System.Data.DataColumn
-        
-        Private columnOPAKTDAT As Global.System.Data.DataColumn
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _

@@ -1,4 +1,4 @@
-Namespace PRIDALIN
+Namespace AIS
 '''<summary>
 '''Represents a strongly typed in-memory cache of data.
 '''</summary>

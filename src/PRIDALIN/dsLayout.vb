@@ -1,4 +1,4 @@
-Namespace PRIDALIN
+Namespace AIS
 Partial Class dsLayout
 End Class
 End Namespace
