@@ -15,8 +15,6 @@ Partial Public Class ctlBestellungVW
 #Region "VARs"
 
     Public Titel As String
-    Private dicGroessen As SortedList(Of String, Int32)
-    Private WAE As String
 
 #End Region
 

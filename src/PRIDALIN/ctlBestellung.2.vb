@@ -6,29 +6,7 @@ Namespace AIS
 Partial Public Class ctlBestellung
     Inherits System.Windows.Forms.UserControl
 
-    Friend WithEvents btnFlyer As System.Windows.Forms.Button
-    Friend WithEvents K_aew As System.Windows.Forms.ComboBox
-    Friend WithEvents dsBestellung As PRIDALIN.dsBestellung
-    Friend WithEvents dvkopf_ean As System.Data.DataView
 
-    Public BSTPos As Integer
-    Dim SAI, FIR, PBR, KOL, MAR, PGR, ART, VAR, POS, KatSeite, SER, Rang As Integer
-    Dim SCHNITT, SCHNITT2 As String
-    Dim EAN As Decimal
-    Dim LIEFDATVON As Date
-    Dim LIEFDATBIS As Date
-    Dim ARBEZ As String
-    Dim PGBEZ As String
-    Dim ArtName As String
-    Dim LIEFSET As String
-    Dim MatZus As String
-    Dim QUAL1, QUAL2, QUAL3 As String
-    Dim FLY, FL2, EZT, CAB, CUL, MAC, UNI, NOS, MAS, MAT, BEA As Boolean
-    Dim ALO, ANI, BLU, BLW, BUN, ETH, FOT, GRA, KAR, MARI, PAI, PLA, STK, STR, TUP As Boolean
-    Dim BAN, BLA, TRI, PUP, BUS, BUE, IBU, HUE, TSL, VSH, TRV, TAU, TAB, TWA, SCL, HSC As Boolean
-    Dim SPC, SUC, STU, HST, HRU, TRU, KRU, SRU, KMV, PRDEND As Boolean
-    Dim HBU As String
-    Dim strSQL_ArtikelMerkmale As String
 
     Public Sub add_Flyer(ByVal FlyerNr As Integer)
         ' Allowed only while the order has no positions, because the numbering below restarts at 1

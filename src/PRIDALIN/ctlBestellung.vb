@@ -4,66 +4,15 @@ Namespace AIS
 Partial Public Class ctlBestellung
     Inherits System.Windows.Forms.UserControl
 
-    Friend WithEvents lblKDVerbund As System.Windows.Forms.Label
-    Friend WithEvents cbxSAI As System.Windows.Forms.ComboBox
-    Friend WithEvents cbxPBR As System.Windows.Forms.ComboBox
-    Friend WithEvents tvwArtikel As System.Windows.Forms.TreeView
 
-    Friend WithEvents fgAuf As C1.Win.C1FlexGrid.C1FlexGrid
-    Friend WithEvents btnKunde As System.Windows.Forms.Button
-    Friend WithEvents C1SuperTooltip1 As C1.Win.C1SuperTooltip.C1SuperTooltip
-    Friend WithEvents C1SuperTooltip3 As C1.Win.C1SuperTooltip.C1SuperTooltip
-    Friend WithEvents btnKDNInfo As System.Windows.Forms.Button
-    Friend WithEvents K_rchstr As Label
-    Friend WithEvents K_rchnam3 As Label
-    Friend WithEvents K_rchnam2 As Label
-    Friend WithEvents K_rchnam As Label
-    Friend WithEvents K_www As LinkLabel
-    Friend WithEvents K_mail As LinkLabel
-    Friend WithEvents K_rchplz As Label
-    Friend WithEvents K_rchlnd As Label
-    Friend WithEvents K_Tel As Label
-    Friend WithEvents K_Ansprech As Label
-    Friend WithEvents K_VBN As Label
-    Friend WithEvents K_rchort As Label
-    Friend WithEvents K_KDRCHEMAIL As LinkLabel
-    Friend WithEvents K_mail2 As LinkLabel
-    Friend WithEvents K_KDN As Label
-    Friend WithEvents K_VSA_Plz As Label
-    Friend WithEvents K_VSA_Lnd As Label
-    Friend WithEvents K_VSA_Str As Label
-    Friend WithEvents K_VSA_Nam3 As Label
-    Friend WithEvents K_VSA_Nam2 As Label
-    Friend WithEvents K_VSA_Ort As Label
-    Friend WithEvents K_VSA_Nam As Label
 
-    Private cbxFIR As Integer
 
-    Public VWModus As String ' Old / Spediteur / PreisAenderung / StornoReaktivierung
-    Public parmUSR As Integer
-    Public parmFIR As Integer
 
-    Public K_WAE As String        ' Währung
-    Public K_REFLND As String     ' Land des Referenz-Kunden
-    Public K_PRL As Integer       ' Preisliste des Kunden über die Sparte
-    Public K_REFPRL As Integer        ' Referenz Preisliste der Sparte des Kunden
 
-    Public K_K2USR As Integer
-    Public K_K2FIR As Integer
-    Public K_K2KDN As Integer
-    Public K_K2PBR As Integer
-    Public K_K2ERFDAT As Date
 
-    Public K_NeukundeKZ As Boolean
 
-    Private Kunde_STORNO As Boolean
 
-    Public cs_an As CellStyle
 
-    Public LAGBEST_AKTDAT As Date
-    Private ToolTipText As String
-    Private LB_Sofort As Integer
-    Private LB_Termin As Integer
 
 
     Public Sub fgAuf_CellChanged(ByVal sender As Object, ByVal e As C1.Win.C1FlexGrid.RowColEventArgs)

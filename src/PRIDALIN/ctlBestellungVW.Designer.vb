@@ -2,7 +2,6 @@ Namespace AIS
 Partial Class ctlBestellungVW
     Inherits System.Windows.Forms.UserControl
 
-    Friend WithEvents tabVerarbeitet As System.Windows.Forms.TabPage
     Friend WithEvents menMenu As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents menAnzeigen As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents menAendern As System.Windows.Forms.ToolStripMenuItem
@@ -22,33 +21,20 @@ Partial Class ctlBestellungVW
     Friend WithEvents menKopierenZA As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents menExcel As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents menLayoutRestore As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents tabBestellung As System.Windows.Forms.TabControl
-    Friend WithEvents tabErfasst As System.Windows.Forms.TabPage
     Friend WithEvents tabKundendatenblatt As System.Windows.Forms.TabPage
     Friend WithEvents cbxBestellung As System.Windows.Forms.ComboBox
     Friend WithEvents btnSenden As System.Windows.Forms.Button
     Friend WithEvents btnAktualisieren As System.Windows.Forms.Button
-    Friend WithEvents cbxDesign As System.Windows.Forms.CheckBox
-    Friend WithEvents LL As combit.Reporting.ListLabel
-    Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
     Friend WithEvents menDruckenListe As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents tabDirektAuftraege As System.Windows.Forms.TabPage
-    Friend WithEvents btnSplitter As System.Windows.Forms.Button
-    Friend WithEvents btnLetzterKD As System.Windows.Forms.Button
     Friend WithEvents menBestellinfo As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
-    Private WithEvents dgVerarbeitet As C1.Win.C1TrueDBGrid.C1TrueDBGrid
-    Private WithEvents dgErfasst As C1.Win.C1TrueDBGrid.C1TrueDBGrid
     Private WithEvents dgAISKunden As C1.Win.C1TrueDBGrid.C1TrueDBGrid
     Private WithEvents dgPosBilder As C1.Win.C1TrueDBGrid.C1TrueDBGrid
     Private WithEvents C1SuperTooltip1 As C1.Win.C1SuperTooltip.C1SuperTooltip
     Private WithEvents dgDirektauftraege As C1.Win.C1TrueDBGrid.C1TrueDBGrid
     Friend WithEvents menPDF As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents btnHeute As Button
-    Friend WithEvents dsErfasst As dsBestellung
-    Friend WithEvents dsVerarbeitet As dsBestellung
     Friend WithEvents dsKunden As dsKunden
-    Friend WithEvents dsBestellinfo As dsBestellInfo
 End Class
 End Namespace

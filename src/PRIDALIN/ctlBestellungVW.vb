@@ -24,7 +24,6 @@ Partial Public Class ctlBestellungVW
 
 #Region "Klasseneigenschaften"
 
-    Public Titel As String
 
     Private menge As Decimal
     Private menge2 As Decimal

@@ -5,15 +5,6 @@ Namespace AIS
 Partial Public Class ctlBestellung
     Inherits System.Windows.Forms.UserControl
 
-    Friend WithEvents K_lifstr As System.Windows.Forms.TextBox
-    Friend WithEvents K_liflnd As System.Windows.Forms.TextBox
-    Friend WithEvents K_lifplz As System.Windows.Forms.TextBox
-    Friend WithEvents K_lifort As System.Windows.Forms.TextBox
-    Friend WithEvents K_lifnam As System.Windows.Forms.TextBox
-    Friend WithEvents cbxNeulif As System.Windows.Forms.CheckBox
-    Friend WithEvents cbxLieferadresse As System.Windows.Forms.ComboBox
-    Friend WithEvents K_lifnam2 As System.Windows.Forms.TextBox
-    Friend WithEvents sqlcmd As System.Data.SqlClient.SqlCommand
 
     Public Sub cbxNeulif_CheckedChanged(sender As Object, e As EventArgs) Handles cbxNeulif.CheckedChanged
         If cbxNeulif.CheckState = CheckState.Checked Then
