@@ -236,8 +236,7 @@ Namespace DevExpress.XtraBars
             If CheckBoxVisibility = CheckBoxVisibility.None AndAlso CheckStyle <> BarCheckStyles.Radio Then
                 c.Appearance = Appearance.Button
                 c.FlatStyle = FlatStyle.Flat
-                c.FlatAppearance.BorderSize = 0
-                c.FlatAppearance.CheckedBackColor = Color.LightSteelBlue
+                c.FlatAppearance.BorderColor = SystemColors.ControlDark
             End If
             AddHandler c.Click, Sub(s, e) OnUserClick(link)
             Return c
@@ -246,7 +245,11 @@ Namespace DevExpress.XtraBars
         Protected Friend Overrides Sub UpdateView(ByVal view As Control)
             MyBase.UpdateView(view)
             Dim c As CheckBox = TryCast(view, CheckBox)
-            If c IsNot Nothing Then c.Checked = Checked
+            If c IsNot Nothing Then
+                c.Checked = Checked
+                ' A pressed toggle button is shown by its colour.
+                If c.Appearance = Appearance.Button Then c.BackColor = If(Checked, Color.LightSteelBlue, SystemColors.Control)
+            End If
         End Sub
     End Class
 
