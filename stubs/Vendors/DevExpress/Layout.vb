@@ -255,7 +255,7 @@ Namespace DevExpress.XtraLayout
         End Sub
 
         Protected Function CaptionFont(ByVal font As Font) As Font
-            Return If(AppearanceItemCaption.Font, font)
+            Return If(AppearanceItemCaption.Options.UseFont, AppearanceItemCaption.Font, font)
         End Function
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

@@ -17,7 +17,17 @@ Namespace DevExpress.XtraBars.Navigation
             End Set
         End Property
 
+        ''' <summary>Shown as the tab's tooltip (its text when it is set).</summary>
         Public Property SuperTip As DevExpress.Utils.SuperToolTip
+            Get
+                Return _superTip
+            End Get
+            Set(ByVal value As DevExpress.Utils.SuperToolTip)
+                _superTip = value
+                ToolTipText = If(value Is Nothing, "", value.PlainText())
+            End Set
+        End Property
+        Private _superTip As DevExpress.Utils.SuperToolTip
     End Class
 
     Public Class TabNavigationPage
@@ -74,6 +84,7 @@ Namespace DevExpress.XtraBars.Navigation
         Implements ISupportInitialize
 
         Public Sub New()
+            ShowToolTips = True
             Pages = New TabPanePageCollection(Me)
         End Sub
 

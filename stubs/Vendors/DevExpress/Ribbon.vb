@@ -26,6 +26,7 @@ Namespace DevExpress.XtraBars.Ribbon
 
         Private ReadOnly _tabs As New TabControl With {.Dock = DockStyle.Fill}
         Private ReadOnly _header As New FlowLayoutPanel With {.Dock = DockStyle.Right, .AutoSize = True, .WrapContents = False}
+        Friend ReadOnly ToolTip As New ToolTip
         Private _initCount As Integer
         Private _rebuildPending As Boolean
         Private _rebuildQueued As Boolean
@@ -126,7 +127,7 @@ Namespace DevExpress.XtraBars.Ribbon
                 Dim tp As New TabPage(page.Text) With {.Tag = page, .Name = page.Name}
                 Dim strip As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .WrapContents = False, .AutoScroll = True}
                 For Each group As RibbonPageGroup In page.Groups
-                    If group.Visible Then strip.Controls.Add(New RibbonGroupView(group))
+                    If group.Visible Then strip.Controls.Add(New RibbonGroupView(Me, group))
                 Next
                 AddHandler strip.Resize, Sub(s, e)
                                              Dim panel As Control = CType(s, Control)
@@ -142,10 +143,22 @@ Namespace DevExpress.XtraBars.Ribbon
                 c.Dispose()
             Next
             For Each link As BarItemLink In PageHeaderItemLinks
-                _header.Controls.Add(link.Item.CreateView(link))
+                _header.Controls.Add(NewView(link))
             Next
             ResumeLayout(True)
         End Sub
+
+        Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+            If disposing Then ToolTip.Dispose()
+            MyBase.Dispose(disposing)
+        End Sub
+
+        ''' <summary>The control of one link, with the item's SuperTip as its tooltip.</summary>
+        Friend Function NewView(ByVal link As BarItemLink) As Control
+            Dim view As Control = link.Item.CreateView(link)
+            If link.Item.SuperTip IsNot Nothing Then ToolTip.SetToolTip(view, link.Item.SuperTip.PlainText())
+            Return view
+        End Function
     End Class
 
     Public Class RibbonPage
@@ -267,13 +280,13 @@ Namespace DevExpress.XtraBars.Ribbon
         Private ReadOnly _group As RibbonPageGroup
         Private Const CaptionHeight As Integer = 16
 
-        Public Sub New(ByVal group As RibbonPageGroup)
+        Public Sub New(ByVal ribbon As RibbonControl, ByVal group As RibbonPageGroup)
             _group = group
             SetStyle(ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.AllPaintingInWmPaint, True)
             Margin = New Padding(0, 2, 0, 2)
             Height = 90
             For Each link As BarItemLink In group.ItemLinks
-                Controls.Add(link.Item.CreateView(link))
+                Controls.Add(ribbon.NewView(link))
             Next
         End Sub
 
