@@ -33,6 +33,7 @@ Namespace DevExpress.XtraTab
         Implements ISupportInitialize
 
         Private _lastPage As XtraTabPage
+        Private _initCount As Integer
 
         Public Event SelectedPageChanged As TabPageChangedEventHandler
 
@@ -62,13 +63,17 @@ Namespace DevExpress.XtraTab
             If page Is _lastPage Then Return
             Dim prev As XtraTabPage = _lastPage
             _lastPage = page
+            ' The designer's selection (between BeginInit and EndInit) raises nothing.
+            If _initCount > 0 Then Return
             RaiseEvent SelectedPageChanged(Me, New TabPageChangedEventArgs(prev, page))
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            _initCount += 1
         End Sub
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            If _initCount > 0 Then _initCount -= 1
         End Sub
     End Class
 
