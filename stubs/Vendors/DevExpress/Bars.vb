@@ -23,14 +23,14 @@ Namespace DevExpress.XtraBars
     End Class
 
     Public Enum BarCheckStyles
-        Standard = 0
-        Radio = 1
+        Standard
+        Radio
     End Enum
 
     Public Enum CheckBoxVisibility
-        None = 0
-        BeforeText = 1
-        AfterText = 2
+        None
+        BeforeText
+        AfterText
     End Enum
 
     Public Class BarItemImageOptions
@@ -327,9 +327,9 @@ Namespace DevExpress.XtraBars
             Else
                 Dim box As New TextBox
                 AddHandler box.KeyDown, Sub(s, e)
-                                            If e.KeyCode = Keys.Enter Then EditValue = box.Text : e.SuppressKeyPress = True
+                                            If e.KeyCode = Keys.Enter Then TakeText(box) : e.SuppressKeyPress = True
                                         End Sub
-                AddHandler box.Leave, Sub(s, e) EditValue = box.Text
+                AddHandler box.Leave, Sub(s, e) TakeText(box)
                 editor = box
             End If
             editor.Name = "editor"
@@ -337,6 +337,10 @@ Namespace DevExpress.XtraBars
             panel.Controls.Add(editor)
             Return panel
         End Function
+
+        Private Sub TakeText(ByVal box As TextBox)
+            If box.Text <> If(EditValue Is Nothing, "", EditValue.ToString()) Then EditValue = box.Text
+        End Sub
 
         Protected Friend Overrides Sub UpdateView(ByVal view As Control)
             view.Enabled = Enabled

@@ -33,20 +33,20 @@ Namespace DevExpress.XtraLayout.Utils
     End Structure
 
     Public Enum InsertType
-        Left = 0
-        Right = 1
-        Top = 2
-        Bottom = 3
+        Left
+        Right
+        Top
+        Bottom
     End Enum
 
     Public Enum MoveType
-        Inside = 0
-        Outside = 1
+        Inside
+        Outside
     End Enum
 
     Public Enum LayoutMode
-        Regular = 0
-        Flow = 1
+        Regular
+        Flow
     End Enum
 
 End Namespace

@@ -7,17 +7,17 @@ Imports DevExpress.StandIn
 Namespace DevExpress.XtraBars.Ribbon
 
     Public Enum RibbonItemStyles
-        [Default] = 0
-        Large = 1
-        SmallWithText = 2
-        SmallWithoutText = 4
+        [Default]
+        Large
+        SmallWithText
+        SmallWithoutText
     End Enum
 
     Public Enum RibbonQuickAccessToolbarLocation
-        [Default] = 0
-        Above = 1
-        Below = 2
-        Hidden = 3
+        [Default]
+        Above
+        Below
+        Hidden
     End Enum
 
     Public Class RibbonControl

@@ -8,10 +8,10 @@ Imports DevExpress.XtraTreeList.Nodes
 Namespace DevExpress.XtraTreeList
 
     Public Enum TreeListAnimationType
-        [Default] = 0
-        AnimateFocusedNode = 1
-        AnimateAllContent = 2
-        NeverAnimate = 3
+        [Default]
+        AnimateFocusedNode
+        AnimateAllContent
+        NeverAnimate
     End Enum
 
     Public Delegate Sub FocusedNodeChangedEventHandler(ByVal sender As Object, ByVal e As FocusedNodeChangedEventArgs)
@@ -292,9 +292,9 @@ End Namespace
 Namespace DevExpress.XtraTreeList.Columns
 
     Public Enum AutoFilterCondition
-        [Default] = 0
-        [Like] = 1
-        Contains = 3
+        [Default]
+        [Like]
+        Contains
     End Enum
 
     Public Class TreeListOptionsColumnFilter
