@@ -125,16 +125,10 @@ Namespace DevExpress.XtraBars.Ribbon
             Next
             For Each page As RibbonPage In Pages
                 Dim tp As New TabPage(page.Text) With {.Tag = page, .Name = page.Name}
-                Dim strip As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .WrapContents = False, .AutoScroll = True}
+                Dim strip As New RibbonPageStrip
                 For Each group As RibbonPageGroup In page.Groups
                     If group.Visible Then strip.Controls.Add(New RibbonGroupView(Me, group))
                 Next
-                AddHandler strip.Resize, Sub(s, e)
-                                             Dim panel As Control = CType(s, Control)
-                                             For Each v As Control In panel.Controls
-                                                 v.Height = Math.Max(40, panel.ClientSize.Height - 8)
-                                             Next
-                                         End Sub
                 tp.Controls.Add(strip)
                 _tabs.TabPages.Add(tp)
                 If page Is selected Then _tabs.SelectedTab = tp
@@ -271,6 +265,26 @@ Namespace DevExpress.XtraBars.Ribbon
     ''' <summary>Declared by the order-entry designer; holds nothing.</summary>
     Public Class RadialMenu
         Inherits Component
+    End Class
+
+    ''' <summary>The row of group panels on a ribbon tab; it scrolls sideways when they do not fit.</summary>
+    Friend Class RibbonPageStrip
+        Inherits FlowLayoutPanel
+
+        Public Sub New()
+            Dock = DockStyle.Fill
+            WrapContents = False
+            AutoScroll = True
+        End Sub
+
+        Protected Overrides Sub OnLayout(ByVal levent As LayoutEventArgs)
+            Dim total As Integer = Controls.Cast(Of Control).Sum(Function(c) c.Width + c.Margin.Horizontal)
+            Dim h As Integer = Math.Max(40, Height - If(total > Width, SystemInformation.HorizontalScrollBarHeight, 0) - 6)
+            For Each c As Control In Controls
+                If c.Height <> h Then c.Height = h
+            Next
+            MyBase.OnLayout(levent)
+        End Sub
     End Class
 
     ''' <summary>The panel of one group on a ribbon tab: item controls in columns, the caption below.</summary>
