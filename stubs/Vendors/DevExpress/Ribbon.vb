@@ -60,19 +60,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Property ShowApplicationButton As DevExpress.Utils.DefaultBoolean
         Public Property ToolbarLocation As RibbonQuickAccessToolbarLocation
 
-        ''' <summary>The page whose tab is selected.</summary>
-        Public Property SelectedPage As RibbonPage
-            Get
-                If _tabs.SelectedTab Is Nothing Then Return Pages.FirstOrDefault()
-                Return CType(_tabs.SelectedTab.Tag, RibbonPage)
-            End Get
-            Set(ByVal value As RibbonPage)
-                For Each tp As TabPage In _tabs.TabPages
-                    If tp.Tag Is value Then _tabs.SelectedTab = tp
-                Next
-            End Set
-        End Property
-
         Friend ReadOnly Property IsInitializing As Boolean
             Get
                 Return _initCount > 0
