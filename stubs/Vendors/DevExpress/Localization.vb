@@ -1,6 +1,6 @@
 ' Stand-in for the localizer base classes the program inherits (GermanGridLocalizer, GermanEditorsLocalizer):
 ' each answers a text per string id; Active holds the localizer the stand-in grid reads its captions from.
-' The default text is the id's name split into words.
+' The default text is the id's name split into words ("Find"/"Clear" for the find panel's buttons).
 
 Namespace DevExpress.XtraGrid.Localization
 
@@ -51,7 +51,14 @@ Namespace DevExpress.XtraGrid.Localization
         End Property
 
         Public Overridable Function GetLocalizedString(id As GridStringId) As String
-            Return Global.DevExpress.XtraEditors.Controls.Localizer.SplitWords(id.ToString())
+            Select Case id
+                Case GridStringId.FindControlFindButton
+                    Return "Find"
+                Case GridStringId.FindControlClearButton
+                    Return "Clear"
+                Case Else
+                    Return Global.DevExpress.XtraEditors.Controls.Localizer.SplitWords(id.ToString())
+            End Select
         End Function
     End Class
 
