@@ -65,10 +65,7 @@ Namespace DevExpress.XtraEditors.Repository
             Dim e As New OpenLinkEventArgs(value)
             RaiseEvent OpenLink(sender, e)
             If Not e.Handled AndAlso e.EditValue IsNot Nothing AndAlso Not IsDBNull(e.EditValue) AndAlso CStr(e.EditValue) <> "" Then
-                Try
-                    Process.Start(CStr(e.EditValue))
-                Catch ex As Exception
-                End Try
+                Process.Start(CStr(e.EditValue))
             End If
         End Sub
     End Class
