@@ -596,6 +596,41 @@ Namespace C1.Win.C1FlexGrid
             If style IsNot Nothing AndAlso Not style.ForeColor.IsEmpty Then e.CellStyle.ForeColor = style.ForeColor
         End Sub
 
+        ''' <summary>Draws the cell's text itself, so that it shows in rows as low as the program makes them.</summary>
+        Protected Overrides Sub OnCellPainting(ByVal e As DataGridViewCellPaintingEventArgs)
+            MyBase.OnCellPainting(e)
+            If e.Handled OrElse e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
+            e.Paint(e.ClipBounds, DataGridViewPaintParts.All And Not DataGridViewPaintParts.ContentForeground)
+            Dim text = Convert.ToString(e.FormattedValue)
+            If text <> "" Then
+                Dim selected = (e.State And DataGridViewElementStates.Selected) <> 0
+                Dim bounds As New Rectangle(e.CellBounds.X + 2, e.CellBounds.Y, e.CellBounds.Width - 4, e.CellBounds.Height - 1)
+                TextRenderer.DrawText(e.Graphics, text, e.CellStyle.Font, bounds,
+                                      If(selected, e.CellStyle.SelectionForeColor, e.CellStyle.ForeColor),
+                                      ToTextFormatFlags(e.CellStyle.Alignment) Or TextFormatFlags.SingleLine Or TextFormatFlags.EndEllipsis Or TextFormatFlags.NoPrefix)
+            End If
+            e.Handled = True
+        End Sub
+
+        Private Shared Function ToTextFormatFlags(ByVal align As DataGridViewContentAlignment) As TextFormatFlags
+            Dim flags As TextFormatFlags
+            Select Case align
+                Case DataGridViewContentAlignment.TopLeft, DataGridViewContentAlignment.TopCenter, DataGridViewContentAlignment.TopRight
+                    flags = TextFormatFlags.Top
+                Case DataGridViewContentAlignment.BottomLeft, DataGridViewContentAlignment.BottomCenter, DataGridViewContentAlignment.BottomRight
+                    flags = TextFormatFlags.Bottom
+                Case Else
+                    flags = TextFormatFlags.VerticalCenter
+            End Select
+            Select Case align
+                Case DataGridViewContentAlignment.TopCenter, DataGridViewContentAlignment.MiddleCenter, DataGridViewContentAlignment.BottomCenter
+                    flags = flags Or TextFormatFlags.HorizontalCenter
+                Case DataGridViewContentAlignment.TopRight, DataGridViewContentAlignment.MiddleRight, DataGridViewContentAlignment.BottomRight
+                    flags = flags Or TextFormatFlags.Right
+            End Select
+            Return flags
+        End Function
+
         ''' <summary>The row of the current cell.</summary>
         Public ReadOnly Property RowSel As Integer
             Get

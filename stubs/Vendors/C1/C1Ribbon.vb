@@ -87,6 +87,8 @@ Namespace C1.Win.C1Ribbon
             Set(value As Boolean)
                 _visible = value
                 View.Visible = value
+                Dim group = TryCast(Owner, RibbonGroup)
+                If group IsNot Nothing Then group.ArrangeItems()
             End Set
         End Property
 
@@ -181,6 +183,7 @@ Namespace C1.Win.C1Ribbon
     Public Class RibbonToggleButton
         Inherits RibbonItem
 
+        Private Shared ReadOnly PressedColor As Color = Color.FromArgb(255, 214, 140)
         Private ReadOnly _box As CheckBox = MakeButton(Of CheckBox)()
         Private _pressed As Boolean
 
@@ -207,6 +210,7 @@ Namespace C1.Win.C1Ribbon
             Set(value As Boolean)
                 _pressed = value
                 _box.Checked = value
+                _box.BackColor = If(value, PressedColor, SystemColors.Control)
                 If value AndAlso Not String.IsNullOrEmpty(ToggleGroupName) Then
                     For Each other In ToggleGroupMembers()
                         If other IsNot Me Then other.Pressed = False
@@ -530,30 +534,66 @@ Namespace C1.Win.C1Ribbon
     Public Class RibbonGroup
         Inherits Component
 
-        Private ReadOnly _box As New GroupBox() With {.Margin = New Padding(2, 0, 2, 0)}
-        Private ReadOnly _flow As New FlowLayoutPanel() With {.AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink,
-                                                              .FlowDirection = FlowDirection.TopDown, .WrapContents = True,
-                                                              .MaximumSize = New Size(0, 76), .Location = New Point(3, 16)}
-        Private ReadOnly _launcher As New Button() With {.Text = "...", .Size = New Size(18, 14), .FlatStyle = FlatStyle.Flat,
+        ''' <summary>The height of the item area: items stand top-down in columns of this height.</summary>
+        Private Const ItemAreaHeight As Integer = 63
+        Private ReadOnly _box As New GroupBox() With {.Margin = New Padding(2, 0, 2, 0), .Height = 15 + ItemAreaHeight + 4}
+        Private ReadOnly _itemArea As New Panel() With {.Location = New Point(3, 15), .Height = ItemAreaHeight}
+        Private ReadOnly _launcher As New Button() With {.Text = "...", .Size = New Size(18, 13), .FlatStyle = FlatStyle.Flat,
                                                          .Visible = False, .Font = New Font(FontFamily.GenericSansSerif, 6.0!)}
+        Private _arranging As Boolean
 
         Public Event DialogLauncherClick As EventHandler
 
         Public Sub New()
             _launcher.FlatAppearance.BorderSize = 0
-            _box.Controls.Add(_flow)
+            _box.Controls.Add(_itemArea)
             _box.Controls.Add(_launcher)
-            Items = New RibbonItemCollection(Me, _flow)
+            Items = New RibbonItemCollection(Me, _itemArea)
             AddHandler _launcher.Click, Sub() RaiseEvent DialogLauncherClick(Me, EventArgs.Empty)
-            AddHandler _flow.SizeChanged, Sub() FitBox()
-            FitBox()
+            AddHandler _itemArea.ControlAdded, Sub(s, e)
+                                                   AddHandler e.Control.SizeChanged, AddressOf Item_SizeChanged
+                                                   ArrangeItems()
+                                               End Sub
+            AddHandler _itemArea.ControlRemoved, Sub(s, e)
+                                                     RemoveHandler e.Control.SizeChanged, AddressOf Item_SizeChanged
+                                                     ArrangeItems()
+                                                 End Sub
+            ArrangeItems()
         End Sub
 
-        ''' <summary>Sizes the group box around its items and caption, the launcher in its bottom right corner.</summary>
-        Private Sub FitBox()
-            Dim captionWidth = TextRenderer.MeasureText(_box.Text, _box.Font).Width + 12
-            _box.Size = New Size(Math.Max(_flow.Width + 6, captionWidth), 98)
-            _launcher.Location = New Point(_box.Width - _launcher.Width - 2, _box.Height - _launcher.Height - 2)
+        Private Sub Item_SizeChanged(ByVal sender As Object, ByVal e As EventArgs)
+            ArrangeItems()
+        End Sub
+
+        ''' <summary>
+        ''' Places the visible items top-down in columns, sizes the box around them and its caption, and puts the
+        ''' launcher button at the right end of the caption line.
+        ''' </summary>
+        Friend Sub ArrangeItems()
+            If _arranging Then Return
+            _arranging = True
+            Try
+                Dim x = 0, y = 0, columnWidth = 0
+                For Each item In Items
+                    If Not item.Visible Then Continue For
+                    Dim view = item.View
+                    Dim size = If(view.AutoSize, view.PreferredSize, view.Size)
+                    If y > 0 AndAlso y + size.Height > ItemAreaHeight Then
+                        x += columnWidth + 3
+                        y = 0
+                        columnWidth = 0
+                    End If
+                    view.Location = New Point(x, y)
+                    y += size.Height + 1
+                    columnWidth = Math.Max(columnWidth, size.Width)
+                Next
+                _itemArea.Width = Math.Max(1, x + columnWidth)
+                Dim captionWidth = TextRenderer.MeasureText(_box.Text, _box.Font).Width + 12 + If(_launcher.Visible, _launcher.Width, 0)
+                _box.Width = Math.Max(_itemArea.Right + 3, captionWidth)
+                _launcher.Location = New Point(_box.Width - _launcher.Width - 3, 0)
+            Finally
+                _arranging = False
+            End Try
         End Sub
 
         Friend ReadOnly Property View As Control
@@ -574,7 +614,7 @@ Namespace C1.Win.C1Ribbon
             End Get
             Set(value As String)
                 _box.Text = value
-                FitBox()
+                ArrangeItems()
             End Set
         End Property
 
@@ -593,6 +633,7 @@ Namespace C1.Win.C1Ribbon
             End Get
             Set(value As Boolean)
                 _launcher.Visible = value
+                ArrangeItems()
             End Set
         End Property
 
@@ -762,7 +803,7 @@ Namespace C1.Win.C1Ribbon
     End Class
 
     ''' <summary>
-    ''' The ribbon: a strip for the toolbars above a tab control with the tabs. Keys set as ShortcutKeys on a
+    ''' The ribbon: a tab control with the tabs, the toolbars at the right of its tab header line. Keys set as ShortcutKeys on a
     ''' ribbon button click that button anywhere on the ribbon's form.
     ''' </summary>
     Public Class C1Ribbon
@@ -770,16 +811,18 @@ Namespace C1.Win.C1Ribbon
         Implements ISupportInitialize
 
         Private ReadOnly _tabControl As New TabControl() With {.Dock = DockStyle.Fill}
-        Private ReadOnly _toolStrip As New FlowLayoutPanel() With {.Dock = DockStyle.Top, .Height = 26, .FlowDirection = FlowDirection.RightToLeft, .WrapContents = False}
+        Private ReadOnly _toolStrip As New FlowLayoutPanel() With {.AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink, .WrapContents = False,
+                                                                   .Anchor = AnchorStyles.Top Or AnchorStyles.Right}
         Private _applicationMenu As RibbonApplicationMenu
         Private ReadOnly _toolBars(3) As RibbonToolBarBase
 
         Public Sub New()
             Dock = DockStyle.Top
             Height = 132
-            Controls.Add(_tabControl)
             Controls.Add(_toolStrip)
+            Controls.Add(_tabControl)
             Tabs = New RibbonTabCollection(Me)
+            AddHandler _toolStrip.SizeChanged, Sub() PlaceToolStrip()
             AddHandler _tabControl.SelectedIndexChanged, AddressOf TabControl_SelectedIndexChanged
         End Sub
 
@@ -836,6 +879,16 @@ Namespace C1.Win.C1Ribbon
                 SetToolBar(3, value)
             End Set
         End Property
+
+        ''' <summary>The toolbars stand at the right end of the tab header line.</summary>
+        Private Sub PlaceToolStrip()
+            _toolStrip.Location = New Point(Math.Max(0, ClientSize.Width - _toolStrip.Width - 2), 0)
+        End Sub
+
+        Protected Overrides Sub OnResize(ByVal e As EventArgs)
+            MyBase.OnResize(e)
+            PlaceToolStrip()
+        End Sub
 
         Private Sub SetToolBar(ByVal index As Integer, ByVal toolBar As RibbonToolBarBase)
             If _toolBars(index) IsNot Nothing Then
