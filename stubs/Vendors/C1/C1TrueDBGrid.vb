@@ -1,7 +1,8 @@
 ' Stand-in for ComponentOne C1.Win.C1TrueDBGrid (the vendor's library can't be had here): only the members the
 ' program uses, written from its callers. The grid is a plain WinForms DataGridView bound to a DataView of the
 ' table handed to SetDataBinding; the columns' FilterText and SortDirection filter and sort that view, and the
-' indexers answer with the values of the rows as shown. Appearance settings are plain properties.
+' indexers answer with the values of the rows as shown. With FilterBar on, a text box under each column header
+' edits that column's FilterText. Appearance settings are plain properties.
 Imports System.Collections.ObjectModel
 Imports System.Drawing.Printing
 Imports System.Globalization
@@ -98,6 +99,7 @@ Namespace C1.Win.C1TrueDBGrid
             Set(value As String)
                 _filterText = If(value, "")
                 Owner.ApplyFilterAndSort()
+                Owner.ShowFilterText(Me)
             End Set
         End Property
 
@@ -364,10 +366,98 @@ Namespace C1.Win.C1TrueDBGrid
                 bound.Add(column)
             Next
             If bound.Count = 0 Then Return
+            If bound.SequenceEqual(Columns) Then
+                PlaceFilterBoxes()
+                Return
+            End If
             Columns.Clear()
             For Each column In bound
                 Columns.Add(column)
             Next
+            RebuildFilterBoxes()
+        End Sub
+
+        Private _filterBar As Boolean
+        Private _plainHeaderHeight As Integer
+        Private ReadOnly _filterBoxes As New Dictionary(Of C1DataColumn, TextBox)
+        Private _showingFilterText As Boolean
+
+        ''' <summary>Shows a text box under each column header; what is typed there is the column's FilterText.</summary>
+        Public Property FilterBar As Boolean
+            Get
+                Return _filterBar
+            End Get
+            Set(value As Boolean)
+                If value = _filterBar Then Return
+                _filterBar = value
+                If _plainHeaderHeight = 0 Then _plainHeaderHeight = ColumnHeadersHeight
+                ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
+                ColumnHeadersHeight = _plainHeaderHeight + If(value, New TextBox().PreferredHeight + 4, 0)
+                ColumnHeadersDefaultCellStyle.Alignment = If(value, DataGridViewContentAlignment.TopLeft, DataGridViewContentAlignment.MiddleLeft)
+                RebuildFilterBoxes()
+            End Set
+        End Property
+
+        Private Sub RebuildFilterBoxes()
+            For Each box In _filterBoxes.Values
+                Controls.Remove(box)
+                box.Dispose()
+            Next
+            _filterBoxes.Clear()
+            If Not _filterBar Then Return
+            For Each column In Columns
+                If column.GridColumn Is Nothing Then Continue For
+                Dim box As New TextBox() With {.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle, .Text = column.FilterText}
+                Dim filtered = column
+                AddHandler box.TextChanged, Sub()
+                                                If Not _showingFilterText Then filtered.FilterText = box.Text
+                                            End Sub
+                _filterBoxes(column) = box
+                Controls.Add(box)
+            Next
+            PlaceFilterBoxes()
+        End Sub
+
+        ''' <summary>Puts each filter box under its column's header.</summary>
+        Private Sub PlaceFilterBoxes()
+            If _filterBoxes.Count = 0 Then Return
+            For Each pair In _filterBoxes
+                Dim gridColumn = pair.Key.GridColumn
+                Dim rect = If(gridColumn.DataGridView Is Me, GetColumnDisplayRectangle(gridColumn.Index, True), Rectangle.Empty)
+                pair.Value.Visible = rect.Width > 0 AndAlso gridColumn.Visible
+                pair.Value.SetBounds(rect.X, ColumnHeadersHeight - pair.Value.Height, rect.Width, pair.Value.Height)
+            Next
+        End Sub
+
+        Friend Sub ShowFilterText(ByVal column As C1DataColumn)
+            Dim box As TextBox = Nothing
+            If Not _filterBoxes.TryGetValue(column, box) OrElse box.Text = column.FilterText Then Return
+            _showingFilterText = True
+            Try
+                box.Text = column.FilterText
+            Finally
+                _showingFilterText = False
+            End Try
+        End Sub
+
+        Protected Overrides Sub OnColumnWidthChanged(ByVal e As DataGridViewColumnEventArgs)
+            MyBase.OnColumnWidthChanged(e)
+            PlaceFilterBoxes()
+        End Sub
+
+        Protected Overrides Sub OnColumnDisplayIndexChanged(ByVal e As DataGridViewColumnEventArgs)
+            MyBase.OnColumnDisplayIndexChanged(e)
+            PlaceFilterBoxes()
+        End Sub
+
+        Protected Overrides Sub OnScroll(ByVal e As ScrollEventArgs)
+            MyBase.OnScroll(e)
+            PlaceFilterBoxes()
+        End Sub
+
+        Protected Overrides Sub OnSizeChanged(ByVal e As EventArgs)
+            MyBase.OnSizeChanged(e)
+            PlaceFilterBoxes()
         End Sub
 
         ''' <summary>Filters and sorts the bound view from the columns' FilterText and SortDirection.</summary>
@@ -572,7 +662,6 @@ Namespace C1.Win.C1TrueDBGrid
         Public Property CaptionHeight As Integer
         Public Property ColumnFooters As Boolean
         Public Property DirectionAfterEnter As DirectionAfterEnterEnum
-        Public Property FilterBar As Boolean
         Public Property GroupByAreaVisible As Boolean
         Public Property GroupByCaption As String
         Public Property LinesPerRow As Integer = 1
