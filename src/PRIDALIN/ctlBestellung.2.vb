@@ -6,8 +6,6 @@ Namespace AIS
 Partial Public Class ctlBestellung
     Inherits System.Windows.Forms.UserControl
 
-
-
     Public Sub add_Flyer(ByVal FlyerNr As Integer)
         ' Allowed only while the order has no positions, because the numbering below restarts at 1
         ' and would collide with positions already entered.

@@ -4,17 +4,6 @@ Namespace AIS
 Partial Public Class ctlBestellung
     Inherits System.Windows.Forms.UserControl
 
-
-
-
-
-
-
-
-
-
-
-
     Public Sub fgAuf_CellChanged(ByVal sender As Object, ByVal e As C1.Win.C1FlexGrid.RowColEventArgs)
         ' Only columns 4 to 18 hold per-size quantities; column 19 is the row total and is written
         ' here, not typed in.

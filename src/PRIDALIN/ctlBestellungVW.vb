@@ -24,7 +24,6 @@ Partial Public Class ctlBestellungVW
 
 #Region "Klasseneigenschaften"
 
-
     Private menge As Decimal
     Private menge2 As Decimal
     Private wert As Decimal

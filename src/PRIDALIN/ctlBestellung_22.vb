@@ -5,7 +5,6 @@ Namespace AIS
 Partial Public Class ctlBestellung
     Inherits System.Windows.Forms.UserControl
 
-
     Public Sub cbxNeulif_CheckedChanged(sender As Object, e As EventArgs) Handles cbxNeulif.CheckedChanged
         If cbxNeulif.CheckState = CheckState.Checked Then
 
