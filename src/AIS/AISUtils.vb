@@ -345,6 +345,24 @@ Public Module AISUtils
         End Try
     End Function
 
+    ''' <summary>Attaches a database file to the server (sp_attach_db); returns a status or the error text.</summary>
+    Public Function attach_DB(ByVal Datenbank As String, ByVal Datei As String) As String
+        Try
+            Using con As New SqlClient.SqlConnection(Verbindung("master"))
+                con.Open()
+                Using cmd As New SqlClient.SqlCommand("sp_attach_db", con)
+                    cmd.CommandType = CommandType.StoredProcedure
+                    cmd.Parameters.Add(Par("@dbname", SqlDbType.NVarChar, Datenbank))
+                    cmd.Parameters.Add(Par("@filename1", SqlDbType.NVarChar, Datei))
+                    cmd.ExecuteNonQuery()
+                End Using
+            End Using
+            Return "Datenbank " & Datenbank & " angehängt"
+        Catch ex As Exception
+            Return ">" & ex.Message
+        End Try
+    End Function
+
     ' A column of a reader; DBNull gives "" for text, 0 for numbers, Date.MinValue for dates.
     Private Function Feldwert(ByVal rd As SqlClient.SqlDataReader, ByVal Feld As String, ByVal Formatierung As String) As Object
         Dim i As Integer = rd.GetOrdinal(Feld)
