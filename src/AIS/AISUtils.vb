@@ -686,7 +686,9 @@ Public Module AISUtils
             Select Case cbx.Name
                 Case "cbxKundengruppe"
                     For Each r As DataRow In Tabelle("select KGKDNGRP,KGBEZ from KUNDENGRUPPE order by KGKDNGRP").Rows
-                        cbx.Items.Add(r(0).ToString.Trim & " - " & r(1).ToString.Trim)
+                        ' The entry must start with the group code (the form searches it with FindString).
+                        Dim bez As String = r(1).ToString.Trim
+                        cbx.Items.Add(If(bez.StartsWith(r(0).ToString.Trim & " "), bez, r(0).ToString.Trim & " - " & bez))
                     Next
                 Case "cbxRCHLand", "cbxLIFLand"
                     For Each r As DataRow In Tabelle("select distinct KDLND from KUNDEN where KDLND is not null order by KDLND").Rows
