@@ -258,13 +258,42 @@ Public Module Rewriter
             i += 1
         End While
         If Not ddl Then Concatenation(t, ctx)
-        types = Nothing
-        Dim items = SelectItems(t)
-        If items IsNot Nothing AndAlso Not items.Any(Function(it) it.Count = 0 OrElse it(it.Count - 1).Is("*")) Then
-            types = items.Select(Function(it) Infer(it, Matches(it), 0, it.Count, ctx)).ToList()
-        End If
         Top(t)
         Pivot(t, ctx)
+        ' types of the selected columns; aliases of derived tables (innermost first) count as columns
+        types = Nothing
+        Dim local As New LocalSchema(ctx)
+        Dim depth = 0
+        Dim selects As New List(Of KeyValuePair(Of Integer, Integer))
+        For j = 0 To t.Count - 1
+            If t(j).Is("(") Then depth += 1
+            If t(j).Is(")") Then depth -= 1
+            If t(j).Is("select") AndAlso j > 0 Then selects.Add(New KeyValuePair(Of Integer, Integer)(j, depth))
+        Next
+        For Each sel In selects.OrderByDescending(Function(x) x.Value)
+            Dim aliases As New List(Of String)
+            Dim sub1 = SelectItems(t.GetRange(sel.Key, t.Count - sel.Key), aliases)
+            If sub1 Is Nothing Then Continue For
+            For x = 0 To sub1.Count - 1
+                If aliases(x) Is Nothing Then Continue For
+                Dim ct = Infer(sub1(x), Matches(sub1(x)), 0, sub1(x).Count, local)
+                Dim had As ColType = Nothing
+                local.Aliases.TryGetValue(aliases(x), had)
+                If ct IsNot Nothing Then local.Aliases(aliases(x)) = Wider(had, ct)
+            Next
+        Next
+        Dim items = SelectItems(t)
+        If items IsNot Nothing AndAlso Not items.Any(Function(it) it.Count = 0 OrElse it(it.Count - 1).Is("*")) Then
+            types = items.Select(Function(it) Infer(it, Matches(it), 0, it.Count, local)).ToList()
+            ' the other branches of a UNION at the top level widen the types
+            For Each sel In selects.Where(Function(x) x.Value = 0)
+                Dim branch = SelectItems(t.GetRange(sel.Key, t.Count - sel.Key))
+                If branch Is Nothing OrElse branch.Count <> types.Count Then Continue For
+                For x = 0 To types.Count - 1
+                    If types(x) IsNot Nothing Then types(x) = Wider(types(x), Infer(branch(x), Matches(branch(x)), 0, branch(x).Count, local))
+                Next
+            Next
+        End If
         ' text literals and text variables compare like SQL Server: case- and trailing-blank-insensitive
         Dim out As New List(Of Token)
         For j = 0 To t.Count - 1
@@ -366,6 +395,7 @@ Public Module Rewriter
                 Return Infer(t, m, a + 1, b - 1, ctx)
             End If
             If f.Is("case") Then
+                Dim best As ColType = Nothing
                 For j = a + 1 To b - 2
                     If t(j).Is("then", "else") Then
                         Dim e = j + 1
@@ -373,14 +403,13 @@ Public Module Rewriter
                             If t(e).Is("(", "case") AndAlso m(e) >= 0 Then e = m(e)
                             e += 1
                         End While
-                        Dim ct = Infer(t, m, j + 1, Math.Min(e, b - 1), ctx)
-                        If ct IsNot Nothing Then Return ct
+                        best = Wider(best, Infer(t, m, j + 1, Math.Min(e, b - 1), ctx))
                         j = e - 1
                     ElseIf t(j).Is("(", "case") AndAlso m(j) >= 0 Then
                         j = m(j)
                     End If
                 Next
-                Return Nothing
+                Return best
             End If
             Dim name = f.Text.ToLowerInvariant()
             Dim argEnd = a + 2
@@ -432,12 +461,18 @@ Public Module Rewriter
         Return If(sawOp, result, Nothing)
     End Function
 
+    Public Function Wider(a As ColType, b As ColType) As ColType
+        If a Is Nothing Then Return b
+        If b Is Nothing Then Return a
+        Return If(Rank(b) > Rank(a) OrElse (b.Kind = a.Kind AndAlso b.Scale > a.Scale), b, a)
+    End Function
+
     Private Function Rank(c As ColType) As Integer
         Return Array.IndexOf({"bit", "tinyint", "smallint", "int", "bigint", "decimal", "real", "float", "datetime", "nvarchar", "varbinary"}, c.Kind)
     End Function
 
     ''' <summary>The items of the first select list at the top level (aliases removed), or Nothing.</summary>
-    Public Function SelectItems(t As List(Of Token)) As List(Of List(Of Token))
+    Public Function SelectItems(t As List(Of Token), Optional aliases As List(Of String) = Nothing) As List(Of List(Of Token))
         Dim i = 0
         While i < t.Count AndAlso t(i).Is("(") : i += 1 : End While
         If i >= t.Count OrElse Not t(i).Is("select") Then Return Nothing
@@ -461,15 +496,20 @@ Public Module Rewriter
         items.Add(cur)
         For x = 0 To items.Count - 1
             Dim it = items(x)
+            Dim aliasName As String = Nothing
             If it.Count >= 3 AndAlso it(it.Count - 2).Is("as") Then
+                aliasName = it(it.Count - 1).Text
                 it = it.GetRange(0, it.Count - 2)
             ElseIf it.Count >= 3 AndAlso it(1).Is("=") AndAlso it(0).Kind <> "v"c AndAlso (it(0).Kind = "w"c OrElse it(0).Kind = "q"c) Then
+                aliasName = it(0).Text
                 it = it.GetRange(2, it.Count - 2)
             ElseIf it.Count >= 2 AndAlso (it(it.Count - 1).Kind = "w"c OrElse it(it.Count - 1).Kind = "q"c OrElse it(it.Count - 1).Kind = "s"c) _
                 AndAlso Not it(it.Count - 1).Is("end", "COLLATE TSQL") AndAlso Not it(it.Count - 2).Is(".", "+", "-", "*", "/", "||", "collate") Then
+                aliasName = it(it.Count - 1).Text
                 it = it.GetRange(0, it.Count - 1)
             End If
             items(x) = it
+            aliases?.Add(aliasName)
         Next
         Return items
     End Function
@@ -551,7 +591,7 @@ Public Module Rewriter
             If others.Count > 0 Then sb.Append(" GROUP BY ").Append(String.Join(", ", others.Select(Function(c) """" & c & """")))
             sb.Append(" ) AS ").Append(pAlias.ToString())
             t.RemoveRange(qOpen, endIdx - qOpen + 1)
-            t.Insert(qOpen, New Token("w"c, sb.ToString()))
+            t.InsertRange(qOpen, Tokenize(sb.ToString()))
         Loop
     End Sub
 
@@ -604,6 +644,26 @@ Public Module Rewriter
         Return t
     End Function
 End Module
+
+''' <summary>Column types known inside one statement: aliases of derived tables first, then the tables.</summary>
+Public Class LocalSchema
+    Implements ISchema
+    Public ReadOnly Aliases As New Dictionary(Of String, ColType)(StringComparer.OrdinalIgnoreCase)
+    Private ReadOnly inner As ISchema
+    Public Sub New(inner As ISchema)
+        Me.inner = inner
+    End Sub
+    Public Function ColumnType(name As String) As ColType Implements ISchema.ColumnType
+        Dim c As ColType = Nothing
+        Return If(Aliases.TryGetValue(name, c), c, inner.ColumnType(name))
+    End Function
+    Public Function VarType(name As String) As ColType Implements ISchema.VarType
+        Return inner.VarType(name)
+    End Function
+    Public Function ColumnsOf(sqliteQuery As String) As List(Of String) Implements ISchema.ColumnsOf
+        Return inner.ColumnsOf(sqliteQuery)
+    End Function
+End Class
 
 ''' <summary>An error that goes back to the client with a SQL Server number.</summary>
 Public Class TSqlException

@@ -451,7 +451,11 @@ Public Class Session
         If kinds.Count = 0 Then Return New ColType("int")
         If kinds.Contains(GetType(String)) Then Return New ColType("nvarchar")
         If kinds.Contains(GetType(Byte())) Then Return New ColType("varbinary")
-        If kinds.Contains(GetType(Double)) Then Return New ColType("float")
+        ' decimals are kept as REAL, so a REAL computed from them is a decimal again
+        If kinds.Contains(GetType(Double)) Then
+            Dim scale = rows.Select(Function(x) x(i)).OfType(Of Double)().Select(Function(d) Math.Max(0, d.ToString("R", Globalization.CultureInfo.InvariantCulture).Length - d.ToString("R", Globalization.CultureInfo.InvariantCulture).IndexOf("."c) - 1)).DefaultIfEmpty(0).Max()
+            Return New ColType("decimal", Math.Min(6, If(scale > 12, 6, scale)))
+        End If
         Return New ColType("int")
     End Function
 
