@@ -211,6 +211,7 @@ Public Module Rewriter
                     Case "substring" : If nextOpen Then k = New Token("w"c, "substr")
                     Case "datalength" : If nextOpen Then k = New Token("w"c, "length")
                     Case "getdate", "sysdatetime" : If nextOpen Then k = New Token("w"c, "tsql_now")
+                    Case "scope_identity" : If nextOpen Then k = New Token("w"c, "last_insert_rowid")
                     Case "current_timestamp"
                         t.InsertRange(i + 1, {New Token("o"c, "("), New Token("o"c, ")")}) : k = New Token("w"c, "tsql_now")
                     Case "dateadd", "datediff", "datepart", "datename"
@@ -599,11 +600,47 @@ Public Module Rewriter
     ''' <summary>Column types of CREATE TABLE / ALTER TABLE ADD: decimals stored as REAL, text with the T-SQL collation.</summary>
     Public Function TableDdl(src As List(Of Token)) As List(Of Token)
         Dim t As New List(Of Token)(src)
+        t.RemoveAll(Function(x) x.Is("clustered", "nonclustered"))
         Dim i = 0
-        ' IDENTITY(1,1), COLLATE x, NOT FOR REPLICATION, ROWGUIDCOL go
+        ' IDENTITY(1,1), COLLATE x, NOT FOR REPLICATION, ROWGUIDCOL go; an identity column that is the whole key
+        ' (or the table has none) becomes SQLite's INTEGER PRIMARY KEY AUTOINCREMENT
         While i < t.Count
             If t(i).Is("identity") Then
-                t.RemoveRange(i, If(i + 1 < t.Count AndAlso t(i + 1).Is("("), Close(t, i + 1) - i + 1, 1)) : Continue While
+                t.RemoveRange(i, If(i + 1 < t.Count AndAlso t(i + 1).Is("("), Close(t, i + 1) - i + 1, 1))
+                If t(0).Is("create") Then
+                    Dim st = i - 1, d = 0
+                    While st > 0
+                        If t(st).Is(")") Then d += 1
+                        If t(st).Is("(") Then
+                            If d = 0 Then Exit While
+                            d -= 1
+                        End If
+                        If d = 0 AndAlso t(st).Is(",") Then Exit While
+                        st -= 1
+                    End While
+                    Dim col = t(st + 1).Text
+                    Dim pk = t.FindIndex(Function(x) x.Is("primary"))
+                    Dim ok = pk < 0
+                    If pk >= 0 AndAlso pk + 2 < t.Count AndAlso t(pk + 2).Is("(") Then
+                        Dim pc = Close(t, pk + 2)
+                        Dim cols = t.GetRange(pk + 3, pc - pk - 3).Where(Function(x) Not x.Is("asc", "desc")).ToList()
+                        If cols.Count = 1 AndAlso cols(0).Text.Equals(col, StringComparison.OrdinalIgnoreCase) Then
+                            Dim cs = If(t(pk - 2).Is("constraint"), pk - 2, pk)
+                            t.RemoveRange(cs - 1, pc - cs + 2)
+                            ok = True
+                        End If
+                    ElseIf pk > st AndAlso pk + 1 < t.Count AndAlso t(pk + 1).Is("key") AndAlso pk < t.FindIndex(st + 1, Function(x) x.Is(",")) Then
+                        t.RemoveRange(pk, 2)
+                        ok = True
+                    End If
+                    If ok Then
+                        Dim typeEnd = st + 3
+                        If typeEnd < t.Count AndAlso t(typeEnd).Is("(") Then typeEnd = Close(t, typeEnd) + 1
+                        t.RemoveRange(st + 2, typeEnd - st - 2)
+                        t.InsertRange(st + 2, {New Token("w"c, "INTEGER"), New Token("w"c, "PRIMARY"), New Token("w"c, "KEY"), New Token("w"c, "AUTOINCREMENT")})
+                    End If
+                End If
+                Continue While
             End If
             If t(i).Is("collate") Then t.RemoveRange(i, 2) : Continue While
             If t(i).Is("rowguidcol", "sparse") Then t.RemoveAt(i) : Continue While

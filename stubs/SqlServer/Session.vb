@@ -324,14 +324,10 @@ Public Class Session
                 If first = "backup" Then
                     If Not Exists(name) Then Throw New TSqlException(911, "Database '" & name & "' does not exist. Make sure that the name is entered correctly.")
                     If File.Exists(fileTok.Text) Then File.Delete(fileTok.Text)
-                    Using c As New SqliteConnection("Data Source=" & DbPath(name) & ";Pooling=False")
-                        c.Open()
-                        Using cmd = c.CreateCommand()
-                            cmd.CommandText = "VACUUM INTO $f"
-                            cmd.Parameters.AddWithValue("$f", Path.GetFullPath(fileTok.Text))
-                            cmd.ExecuteNonQuery()
-                        End Using
-                    End Using
+                    Dim other As New Session(DataDir)
+                    other.Open(name)
+                    other.Sql("VACUUM INTO '" & Path.GetFullPath(fileTok.Text).Replace("'", "''") & "'")
+                    other.Close()
                     w.Error(3014, 0, "BACKUP DATABASE successfully processed.", info:=True)
                 Else
                     Attach(name, fileTok.Text, True)
