@@ -54,7 +54,8 @@ Public Module Rewriter
         "round", "floor", "ceiling", "lag", "lead"}
     Private ReadOnly StatementStart As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
         "select", "insert", "update", "delete", "declare", "set", "exec", "execute", "create", "drop", "alter", "backup",
-        "use", "begin", "commit", "rollback", "print", "truncate", "restore", "return"}
+        "use", "begin", "commit", "rollback", "print", "truncate", "restore", "return", "if", "else", "while", "end",
+        "raiserror", "throw"}
 
     ' ---------------------------------------------------------------- tokens
     Public Function Tokenize(sql As String) As List(Of Token)
@@ -144,6 +145,7 @@ Public Module Rewriter
                 If k.Is("select") AndAlso (prev.Is("union", "all", "except", "intersect") OrElse
                     (cur(0).Is("insert") AndAlso Not cur.Any(Function(x) x.Is("select", "values")))) Then newStmt = False
                 If k.Is("set") AndAlso cur(0).Is("update") Then newStmt = False
+                If k.Is("if") AndAlso prev.Is("table", "view", "procedure", "proc", "index", "database") Then newStmt = False
                 If k.Is("delete", "update", "insert") AndAlso prev.Is("on", "for", "after", "of") Then newStmt = False
                 If newStmt Then res.Add(cur) : cur = New List(Of Token)
             End If
@@ -442,6 +444,7 @@ Public Module Rewriter
         Dim s = a, jj = a
         Dim sawOp = False
         While jj <= b
+            If jj = b AndAlso Not sawOp Then Return Nothing
             If jj = b OrElse t(jj).Is("+", "-", "*", "/", "%", "||") Then
                 If jj < b AndAlso t(jj).Is("||") Then Return New ColType("nvarchar")
                 If jj < b Then sawOp = True

@@ -173,9 +173,9 @@ Public Class Session
     ''' <summary>Runs a T-SQL batch; on the first error writes it and stops. Returns False after an error.</summary>
     Public Function RunBatch(sqlText As String, w As TdsWriter, inProc As Boolean) As Boolean
         Try
-            For Each st In Rewriter.SplitStatements(Rewriter.Tokenize(sqlText))
-                Execute(st, w, inProc)
-            Next
+            ExecList(Rewriter.SplitStatements(Rewriter.Tokenize(sqlText)), w, inProc)
+            Return True
+        Catch ex As ReturnSignal
             Return True
         Catch ex As Exception
             WriteError(ex, w, inProc)
@@ -247,10 +247,6 @@ Public Class Session
     End Function
 
     Private Sub Execute(t As List(Of Token), w As TdsWriter, inProc As Boolean)
-        ' a T-SQL block's END left at the end of a statement
-        While t.Count > 1 AndAlso t(t.Count - 1).Is("end") AndAlso t.Where(Function(x) x.Is("case")).Count() < t.Where(Function(x) x.Is("end")).Count()
-            t = t.GetRange(0, t.Count - 1)
-        End While
         Dim first = t(0).Text.ToLowerInvariant()
         Dim second = If(t.Count > 1, t(1).Text.ToLowerInvariant(), "")
         Select Case first
@@ -337,7 +333,12 @@ Public Class Session
                 If second = "tran" OrElse second = "transaction" Then Transaction("begin")
             Case "commit", "rollback"
                 Transaction(first)
-            Case "print", "return"
+            Case "print", "end", "else"
+            Case "return"
+                Throw New ReturnSignal()
+            Case "raiserror", "throw"
+                Dim msg = t.FirstOrDefault(Function(x) x.Kind = "s"c)
+                Throw New TSqlException(If(first = "throw" AndAlso t.Count > 1 AndAlso t(1).Kind = "n"c, CInt(t(1).Text), 50000), If(msg?.Text, "Error raised."))
             Case "truncate"
                 Query(New List(Of Token) From {New Token("w"c, "DELETE"), New Token("w"c, "FROM"), t(2)}, w, inProc, False)
             Case "select"
@@ -346,7 +347,7 @@ Public Class Session
                 Else
                     Query(t, w, inProc, False)
                 End If
-            Case "if", "while", "goto", "waitfor", "raiserror", "throw", "merge"
+            Case "goto", "waitfor", "merge"
                 Throw New TSqlException(50000, first.ToUpperInvariant() & " is not supported by the SQL Server stand-in.")
             Case Else
                 Query(t, w, inProc, False)
@@ -584,7 +585,7 @@ Public Class Session
                     If a.Name Is Nothing Then Continue For
                     Dim tn As String = Nothing
                     If Not declTypes.TryGetValue(a.Name, tn) Then tn = a.Type
-                    vars(a.Name) = New Var(Values.Coerce(a.Value, If(tn, "sql_variant")), tn)
+                    vars(a.Name) = New Var(a.Value, If(tn, a.Type))
                 Next
                 Try
                     RunOrThrow(Values.ToText(argOf("@stmt", 0)), w)
@@ -648,8 +649,58 @@ Public Class Session
     End Sub
 
     Private Sub RunOrThrow(sqlText As String, w As TdsWriter)
-        For Each st In Rewriter.SplitStatements(Rewriter.Tokenize(If(sqlText, "")))
-            Execute(st, w, True)
-        Next
+        Try
+            ExecList(Rewriter.SplitStatements(Rewriter.Tokenize(If(sqlText, ""))), w, True)
+        Catch ex As ReturnSignal
+        End Try
     End Sub
+
+    Private Class ReturnSignal
+        Inherits Exception
+    End Class
+
+    Private Sub ExecList(sts As List(Of List(Of Token)), w As TdsWriter, inProc As Boolean)
+        Dim i = 0
+        While i < sts.Count
+            i = ExecUnit(sts, i, True, w, inProc)
+        End While
+    End Sub
+
+    Private Function Truth(cond As List(Of Token)) As Boolean
+        Dim e As New List(Of Token) From {New Token("w"c, "CASE"), New Token("w"c, "WHEN")}
+        e.AddRange(cond)
+        e.AddRange(Rewriter.Tokenize("THEN 1 ELSE 0 END"))
+        Return Values.ToNumber(Eval(e)) = 1
+    End Function
+
+    ''' <summary>Runs (or, when run is off, skips) the statement at i with what belongs to it: BEGIN ... END,
+    ''' IF ... ELSE, WHILE. Returns the index after it.</summary>
+    Private Function ExecUnit(sts As List(Of List(Of Token)), i As Integer, run As Boolean, w As TdsWriter, inProc As Boolean) As Integer
+        Dim st = sts(i)
+        If st(0).Is("begin") AndAlso st.Count = 1 Then
+            Dim j = i + 1
+            While j < sts.Count AndAlso Not (sts(j)(0).Is("end") AndAlso sts(j).Count = 1)
+                j = ExecUnit(sts, j, run, w, inProc)
+            End While
+            Return j + 1
+        End If
+        If st(0).Is("if") Then
+            Dim cond = run AndAlso Truth(st.GetRange(1, st.Count - 1))
+            Dim j = If(i + 1 < sts.Count, ExecUnit(sts, i + 1, cond, w, inProc), i + 1)
+            If j < sts.Count AndAlso sts(j)(0).Is("else") AndAlso sts(j).Count = 1 Then j = ExecUnit(sts, j + 1, run AndAlso Not cond, w, inProc)
+            Return j
+        End If
+        If st(0).Is("while") Then
+            Dim n = 0
+            Do
+                Dim c = run AndAlso Truth(st.GetRange(1, st.Count - 1))
+                Dim j = ExecUnit(sts, i + 1, c, w, inProc)
+                If Not c Then Return j
+                n += 1
+                If n > 100000 Then Throw New TSqlException(50000, "WHILE ran more than 100000 times.")
+            Loop
+        End If
+        If run Then Execute(st, w, inProc)
+        Return i + 1
+    End Function
 End Class
