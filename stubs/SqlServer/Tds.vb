@@ -239,7 +239,8 @@ Public Class TdsWriter
                 Case Else
                     Sized(If(isNull, Nothing, Encoding.Unicode.GetBytes(Values.ToText(v))), c.Max)
             End Select
-        Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is OverflowException OrElse TypeOf ex Is InvalidCastException
+        Catch ex As Exception
+            ' every conversion happens before the first byte is written, so NULL can still go out
             Value(Nothing, c)
         End Try
     End Sub
