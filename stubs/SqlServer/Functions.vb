@@ -289,6 +289,23 @@ Public Module SqlFunctions
                                       Dim k = Math.Max(0, Math.Min(t.Length, CInt(ToNumber(n))))
                                       Return t.Substring(t.Length - k)
                                   End Function)
+        ' text of a number as SQL Server writes it (1000001, not 1000001.0); upper/lower beyond ASCII
+        c.CreateFunction("rtrim", Function(s As Object) As Object
+                                      If IsNull(s) Then Return DBNull.Value
+                                      Return ToText(s).TrimEnd(" "c)
+                                  End Function)
+        c.CreateFunction("ltrim", Function(s As Object) As Object
+                                      If IsNull(s) Then Return DBNull.Value
+                                      Return ToText(s).TrimStart(" "c)
+                                  End Function)
+        c.CreateFunction("upper", Function(s As Object) As Object
+                                      If IsNull(s) Then Return DBNull.Value
+                                      Return ToText(s).ToUpperInvariant()
+                                  End Function)
+        c.CreateFunction("lower", Function(s As Object) As Object
+                                      If IsNull(s) Then Return DBNull.Value
+                                      Return ToText(s).ToLowerInvariant()
+                                  End Function)
         c.CreateFunction("len", Function(s As Object) As Object
                                     If IsNull(s) Then Return DBNull.Value
                                     Return CLng(ToText(s).TrimEnd(" "c).Length)
