@@ -1,4 +1,5 @@
 <%@ Control Language="C#" AutoEventWireup="true" Inherits="AIS.menu" %>
+<style type="text/css">.selected { background-color: #e8eef8; }</style>
 <asp:Panel ID="ais" runat="server">
   <b>Material search:</b>
   <a href="laminate.aspx">Laminate</a> |
