@@ -7,7 +7,7 @@ set -uo pipefail
 cd "$(dirname "$0")"
 SITE=$PWD
 dotnet build Web.csproj -v:q -nologo >/dev/null || exit 1
-RUN=$(mktemp -d /tmp/aisweb.XXXXXX)
+RUN=$(mktemp -d /tmp/aisweb.XXXXXX) && chmod 755 "$RUN"   # nginx workers (nobody) write temp files here
 sed "s|@SITE@|$SITE|g; s|@RUN@|$RUN|g" host/nginx.conf > "$RUN/nginx.conf"
 fastcgi-mono-server4 --applications=/:"$SITE" --socket=tcp:127.0.0.1:9089 > "$RUN/fastcgi.log" 2>&1 &
 FCGI=$!
