@@ -12,7 +12,7 @@ Partial Public Class ctlBestellung
 
     End Sub
 
-    Public Sub K_rchnam_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Public Sub K_rchnam_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles K_rchnam.TextChanged
 
         set_Titel()
 

@@ -95,7 +95,7 @@ Partial Public Class ctlBestellung
 
         For Each _row As DataRowView In dv_artpos
             row_it += 1
-            fgAuf.AddItem(Str(_row.Item("farbe")) & "-" & sprache_FAR(_row.Item("fbbez").ToString().Trim()))
+            fgAuf.AddItem(Microsoft.VisualBasic.Str(_row.Item("farbe")) & "-" & sprache_FAR(_row.Item("fbbez").ToString().Trim()))
 
             ' Maps the colour number to a cell style name for the cup cell. Unlisted colours use
             ' their own number as the style name.
