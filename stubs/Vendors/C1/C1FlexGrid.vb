@@ -150,10 +150,10 @@ Namespace C1.Win.C1FlexGrid
             Me.c1 = Math.Min(c1, c2) : Me.c2 = Math.Max(c1, c2)
         End Sub
 
-        Public ReadOnly r1 As Integer
-        Public ReadOnly c1 As Integer
-        Public ReadOnly r2 As Integer
-        Public ReadOnly c2 As Integer
+        Private ReadOnly r1 As Integer
+        Private ReadOnly c1 As Integer
+        Private ReadOnly r2 As Integer
+        Private ReadOnly c2 As Integer
 
         ''' <summary>The range's style as shown; setting its alignment aligns every cell of the range.</summary>
         Public ReadOnly Property StyleDisplay As CellStyle

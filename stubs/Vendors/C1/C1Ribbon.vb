@@ -21,10 +21,9 @@ Namespace C1.Win.C1Ribbon
         Private _text As String = ""
         Private _toolTip As String = ""
         Private _enabled As Boolean = True
-        Private _visible As Boolean = True
         Private _smallImage As Image
 
-        ''' <summary>The group, toolbar or combo box the item was added to.</summary>
+        ''' <summary>The group or toolbar the item was added to.</summary>
         Friend Property Owner As Object
 
         Friend MustOverride ReadOnly Property View As Control
@@ -77,18 +76,6 @@ Namespace C1.Win.C1Ribbon
             Set(value As Boolean)
                 _enabled = value
                 View.Enabled = value
-            End Set
-        End Property
-
-        Public Property Visible As Boolean
-            Get
-                Return _visible
-            End Get
-            Set(value As Boolean)
-                _visible = value
-                View.Visible = value
-                Dim group = TryCast(Owner, RibbonGroup)
-                If group IsNot Nothing Then group.ArrangeItems()
             End Set
         End Property
 
@@ -406,7 +393,6 @@ Namespace C1.Win.C1Ribbon
             End Get
         End Property
 
-        Public Property Minimum As Decimal = 0D
         Public Property Maximum As Decimal = 100D
 
         Public Property Format As String
@@ -455,7 +441,7 @@ Namespace C1.Win.C1Ribbon
                     RaiseEvent ValueChanged(Me, EventArgs.Empty)
                 End If
             ElseIf Decimal.TryParse(typed, number) Then
-                Value = Math.Min(Maximum, Math.Max(Minimum, number))
+                Value = Math.Min(Maximum, Math.Max(0D, number))
             Else
                 ShowValue()
             End If
@@ -510,13 +496,10 @@ Namespace C1.Win.C1Ribbon
             End Set
         End Property
 
-        Public Property SelectedItem As Object
+        Public ReadOnly Property SelectedItem As Object
             Get
                 Return _combo.SelectedItem
             End Get
-            Set(value As Object)
-                _combo.SelectedItem = value
-            End Set
         End Property
 
         Public Overrides Property Text As String
@@ -566,7 +549,7 @@ Namespace C1.Win.C1Ribbon
         End Sub
 
         ''' <summary>
-        ''' Places the visible items top-down in columns, sizes the box around them and its caption, and puts the
+        ''' Places the items top-down in columns, sizes the box around them and its caption, and puts the
         ''' launcher button at the right end of the caption line.
         ''' </summary>
         Friend Sub ArrangeItems()
@@ -575,7 +558,6 @@ Namespace C1.Win.C1Ribbon
             Try
                 Dim x = 0, y = 0, columnWidth = 0
                 For Each item In Items
-                    If Not item.Visible Then Continue For
                     Dim view = item.View
                     Dim size = If(view.AutoSize, view.PreferredSize, view.Size)
                     If y > 0 AndAlso y + size.Height > ItemAreaHeight Then

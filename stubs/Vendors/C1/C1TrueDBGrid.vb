@@ -219,11 +219,6 @@ Namespace C1.Win.C1TrueDBGrid
             End Get
         End Property
 
-        Public ReadOnly Property Count As Integer
-            Get
-                Return 1
-            End Get
-        End Property
     End Class
 
     ''' <summary>The indexes of the selected rows.</summary>
@@ -243,30 +238,17 @@ Namespace C1.Win.C1TrueDBGrid
             _grid.ClearSelection()
         End Sub
 
-        Public ReadOnly Property Count As Integer
-            Get
-                Return _grid.GridSelectedRows.Count
-            End Get
-        End Property
-
-        Default Public ReadOnly Property Item(ByVal index As Integer) As Integer
-            Get
-                Return _grid.GridSelectedRows(index).Index
-            End Get
-        End Property
     End Class
 
     Public Class FetchCellTipsEventArgs
         Inherits EventArgs
 
-        Public Sub New(ByVal row As Integer, ByVal colIndex As Integer, ByVal column As C1DisplayColumn, ByVal cellTip As String)
-            Me.Row = row
+        Public Sub New(ByVal colIndex As Integer, ByVal column As C1DisplayColumn, ByVal cellTip As String)
             Me.ColIndex = colIndex
             Me.Column = column
             Me.CellTip = cellTip
         End Sub
 
-        Public ReadOnly Property Row As Integer
         Public ReadOnly Property ColIndex As Integer
         Public ReadOnly Property Column As C1DisplayColumn
         ''' <summary>Comes in with the cell's text; the text left here is shown as the tip (none when empty).</summary>
@@ -308,12 +290,6 @@ Namespace C1.Win.C1TrueDBGrid
         Friend ReadOnly Property GridRows As DataGridViewRowCollection
             Get
                 Return MyBase.Rows
-            End Get
-        End Property
-
-        Friend ReadOnly Property GridSelectedRows As DataGridViewSelectedRowCollection
-            Get
-                Return MyBase.SelectedRows
             End Get
         End Property
 
@@ -563,7 +539,7 @@ Namespace C1.Win.C1TrueDBGrid
             MyBase.OnCellMouseEnter(e)
             If _cellTips = CellTipEnum.NoCellTips OrElse e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
             Dim cell = MyBase.Rows(e.RowIndex).Cells(e.ColumnIndex)
-            Dim args As New FetchCellTipsEventArgs(e.RowIndex, e.ColumnIndex, Splits(0).DisplayColumns(e.ColumnIndex), Convert.ToString(cell.FormattedValue))
+            Dim args As New FetchCellTipsEventArgs(e.ColumnIndex, Splits(0).DisplayColumns(e.ColumnIndex), Convert.ToString(cell.FormattedValue))
             RaiseEvent FetchCellTips(Me, args)
             _tip.SetToolTip(Me, If(args.CellTip, ""))
         End Sub
