@@ -231,11 +231,30 @@ Public Module Rewriter
                             t.Insert(i + 2, New Token("s"c, sb.ToString().ToLowerInvariant()))
                             k = New Token("w"c, "tsql_convert")
                         End If
+                    Case "cast"
+                        ' cast(x AS type) -> tsql_convert('type', x): SQLite's CAST reads only a number prefix of text
+                        If nextOpen Then
+                            Dim c = Close(t, i + 1), d = 0, asAt = -1
+                            For j = i + 2 To c - 1
+                                If t(j).Is("(") Then d += 1
+                                If t(j).Is(")") Then d -= 1
+                                If d = 0 AndAlso t(j).Is("as") Then asAt = j
+                            Next
+                            If asAt > 0 Then
+                                Dim typeText = String.Concat(t.GetRange(asAt + 1, c - asAt - 1).Select(Function(x) x.Text)).ToLowerInvariant()
+                                Dim expr = t.GetRange(i + 2, asAt - i - 2)
+                                t.RemoveRange(i, c - i + 1)
+                                t.InsertRange(i, {New Token("w"c, "tsql_convert"), New Token("o"c, "("), New Token("s"c, typeText), New Token("o"c, ",")}.Concat(expr).Concat({New Token("o"c, ")")}))
+                                Continue While
+                            End If
+                        End If
                     Case "with"
                         ' table and index hints: WITH (NOLOCK), WITH (PAD_INDEX = OFF, ...)
                         If nextOpen Then t.RemoveRange(i, Close(t, i + 1) - i + 1) : Continue While
                     Case "clustered", "nonclustered"
                         t.RemoveAt(i) : Continue While
+                    Case "include"
+                        If nextOpen AndAlso t(0).Is("create") Then t.RemoveRange(i, Close(t, i + 1) - i + 1) : Continue While
                     Case "on", "textimage_on"
                         If i + 1 < t.Count AndAlso String.Equals(t(i + 1).Name, "primary", StringComparison.OrdinalIgnoreCase) AndAlso (t(i + 1).Kind = "q"c OrElse i + 2 >= t.Count OrElse Not t(i + 2).Is("key")) Then
                             t.RemoveRange(i, 2) : Continue While
