@@ -427,8 +427,9 @@ Public Class Session
                     If ct Is Nothing AndAlso declared(i) IsNot Nothing AndAlso Not {"INTEGER", "REAL", "TEXT", "BLOB"}.Contains(declared(i)) Then ct = ColType.FromName(declared(i))
                     If ct Is Nothing Then ct = FromValues(rows, i)
                     ' widen where the values need it
-                    If ct.Kind = "int" AndAlso rows.Any(Function(x) TypeOf x(i) Is Long AndAlso (CLng(x(i)) > Integer.MaxValue OrElse CLng(x(i)) < Integer.MinValue)) Then ct = New ColType("bigint")
-                    If (ct.Kind = "nvarchar" OrElse ct.Kind = "varbinary") AndAlso rows.Any(Function(x) (TypeOf x(i) Is String AndAlso DirectCast(x(i), String).Length > 4000) OrElse (TypeOf x(i) Is Byte() AndAlso DirectCast(x(i), Byte()).Length > 8000)) Then
+                    Dim c = i
+                    If ct.Kind = "int" AndAlso rows.Any(Function(x) TypeOf x(c) Is Long AndAlso (CLng(x(c)) > Integer.MaxValue OrElse CLng(x(c)) < Integer.MinValue)) Then ct = New ColType("bigint")
+                    If (ct.Kind = "nvarchar" OrElse ct.Kind = "varbinary") AndAlso rows.Any(Function(x) (TypeOf x(c) Is String AndAlso DirectCast(x(c), String).Length > 4000) OrElse (TypeOf x(c) Is Byte() AndAlso DirectCast(x(c), Byte()).Length > 8000)) Then
                         ct = New ColType(ct.Kind) With {.Max = True}
                     End If
                     types.Add(ct)
@@ -484,7 +485,7 @@ Public Class Session
         If Not IO.File.Exists(file) Then Throw New TSqlException(5120, "Unable to open the physical file """ & file & """. Operating system error 2: ""2(The system cannot find the file specified.)"".")
         Dim head(15) As Byte
         Using f = IO.File.OpenRead(file)
-            f.Read(head, 0, 16)
+            f.ReadAtLeast(head, 16, False)
         End Using
         If Text.Encoding.ASCII.GetString(head) <> "SQLite format 3" & ChrW(0) Then Throw New TSqlException(5172, "The header for file '" & file & "' is not a valid database file header. The FILE SIZE property is incorrect.")
         If Not replace AndAlso Exists(name) Then Throw New TSqlException(1801, "Database '" & name & "' already exists. Choose a different database name.")
