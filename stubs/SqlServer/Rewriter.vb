@@ -133,7 +133,8 @@ Public Module Rewriter
         Dim depth = 0, caseDepth = 0
         For i = 0 To t.Count - 1
             Dim k = t(i)
-            Dim inModule = cur.Count > 1 AndAlso cur(0).Is("create", "alter") AndAlso cur(1).Is("procedure", "proc", "view", "function", "trigger")
+            Dim inModule = cur.Count > 1 AndAlso cur(0).Is("create", "alter") AndAlso (cur(1).Is("procedure", "proc", "view", "function", "trigger") OrElse
+                (cur.Count > 3 AndAlso cur(1).Is("or") AndAlso cur(3).Is("procedure", "proc", "view", "function", "trigger")))
             If k.Is(";") AndAlso depth = 0 AndAlso Not inModule Then
                 If cur.Count > 0 Then res.Add(cur)
                 cur = New List(Of Token) : Continue For
@@ -145,6 +146,7 @@ Public Module Rewriter
                 If k.Is("select") AndAlso (prev.Is("union", "all", "except", "intersect") OrElse
                     (cur(0).Is("insert") AndAlso Not cur.Any(Function(x) x.Is("select", "values")))) Then newStmt = False
                 If k.Is("set") AndAlso cur(0).Is("update") Then newStmt = False
+                If k.Is("alter") AndAlso prev.Is("or") Then newStmt = False
                 If k.Is("if") AndAlso prev.Is("table", "view", "procedure", "proc", "index", "database") Then newStmt = False
                 If k.Is("delete", "update", "insert") AndAlso prev.Is("on", "for", "after", "of") Then newStmt = False
                 If newStmt Then res.Add(cur) : cur = New List(Of Token)

@@ -247,6 +247,8 @@ Public Class Session
     End Function
 
     Private Sub Execute(t As List(Of Token), w As TdsWriter, inProc As Boolean)
+        ' CREATE OR ALTER x is ALTER x (which creates when missing)
+        If t.Count > 3 AndAlso t(0).Is("create") AndAlso t(1).Is("or") AndAlso t(2).Is("alter") Then t = t.Skip(2).ToList()
         Dim first = t(0).Text.ToLowerInvariant()
         Dim second = If(t.Count > 1, t(1).Text.ToLowerInvariant(), "")
         Select Case first
@@ -288,7 +290,7 @@ Public Class Session
                 ElseIf first = "alter" Then
                     Return
                 Else
-                    Query(t, w, inProc, True)
+                    Query(t, w, inProc, Not second.Equals("view"))
                 End If
             Case "drop"
                 If second = "database" Then
