@@ -87,9 +87,10 @@ Public Class Session
         If Not Database.Equals(LoginDatabase, StringComparison.OrdinalIgnoreCase) Then Open(LoginDatabase)
     End Sub
 
-    Private Sub Sql(text As String)
+    Private Sub Sql(text As String, Optional value As Object = Nothing)
         Using cmd = conn.CreateCommand()
             cmd.CommandText = text
+            If value IsNot Nothing Then cmd.Parameters.AddWithValue("$v", value)
             cmd.ExecuteNonQuery()
         End Using
     End Sub
@@ -202,6 +203,8 @@ Public Class Session
             If m.Success Then num = 515 : msg = "Cannot insert the value NULL into column '" & m.Groups(2).Value & "', table '" & Database & ".dbo." & m.Groups(1).Value & "'; column does not allow nulls. INSERT fails."
             m = Regex.Match(msg, "(?:table|view|index) ""?(\w+)""? already exists")
             If m.Success Then num = 2714 : msg = "There is already an object named '" & m.Groups(1).Value & "' in the database."
+            m = Regex.Match(msg, "no such (view|index): ([\w$#]+)")
+            If m.Success Then num = 3701 : msg = "Cannot drop the " & m.Groups(1).Value & " '" & m.Groups(2).Value & "', because it does not exist or you do not have permission."
             m = Regex.Match(msg, "ambiguous column name: ([\w$#.]+)")
             If m.Success Then num = 209 : msg = "Ambiguous column name '" & m.Groups(1).Value.Split("."c).Last() & "'."
             m = Regex.Match(msg, "no such function: (\w+)")
@@ -324,7 +327,7 @@ Public Class Session
                     If File.Exists(fileTok.Text) Then File.Delete(fileTok.Text)
                     Dim other As New Session(DataDir)
                     other.Open(name)
-                    other.Sql("VACUUM INTO '" & Path.GetFullPath(fileTok.Text).Replace("'", "''") & "'")
+                    other.Sql("VACUUM INTO $v", Path.GetFullPath(fileTok.Text))
                     other.Close()
                     w.Error(3014, 0, "BACKUP DATABASE successfully processed.", info:=True)
                 Else
