@@ -467,7 +467,7 @@ Public Class B_Spline
         m = n - 1
         k = 2
         k1 = 1
-        k2 = Math.Min(4, n)
+        k2 = System.Math.Min(4, n)
         ip = 1
 
         'END CONDITIONS.
@@ -504,7 +504,7 @@ Public Class B_Spline
             If i <> 1 Then
                 ' At the right end the polynomial uses the last four points, or all of them when n
                 ' < 4, and ip = n is the point where the slope is taken.
-                k1 = Math.Max(1, n - 3)
+                k1 = System.Math.Max(1, n - 3)
                 k2 = n
                 ip = n
             End If
@@ -520,12 +520,12 @@ Public Class B_Spline
                             r2 = X(j) - X(jj)
                             ' Two points with equal x would divide by zero here, so that case is
                             ' rejected instead.
-                            If Math.Abs(r1) <= EPSMC Or Math.Abs(r2) <= EPSMC Then GoTo 110
+                            If System.Math.Abs(r1) <= EPSMC Or System.Math.Abs(r2) <= EPSMC Then GoTo 110
                             prod = prod * r1 / r2
                         End If
                     Next jj
                     r3 = X(j) - X(ip)
-                    If Math.Abs(r3) <= EPSMC Then GoTo 110
+                    If System.Math.Abs(r3) <= EPSMC Then GoTo 110
                     gamma(i) = gamma(i) + prod * Y(j) / r3
                     sum = sum - ONE / r3
                 End If

@@ -8,63 +8,9 @@ Imports System.Math
 Imports System.Numerics
 Imports System.Linq
 
-Namespace AIS
+Namespace PRIDALIN
 Partial Public Class Subsea_Pipeline_Design
     Inherits System.Windows.Forms.Form
-
-    Dim Eff_Out_Diameter As Single
-    Dim Initial_Pipe_Thickness As Single
-    Dim Modulus_Young As Single
-    Dim Water_Depth As Single
-    Dim d As Single
-    Dim Empty_Weight As Single
-    Dim a As Integer
-    Dim g As Integer
-    Dim Moment_In As Single
-    Dim Moment_Con As Single
-    Dim Eff_In_Diameter As Single
-    Dim Material_Strength_Factor As Single
-    Dim Safety_Factors As Single
-    Dim Fabrication_Factor As Single
-    Dim Hoop_Stress_Factor As Single
-    Dim Long_Stress_Factor As Single
-    Dim Equiv_Stress_Factor As Single
-    Dim Max_Deflection As Single
-    Dim Angle As Single
-
-    Friend WithEvents txtHorizontalForce As System.Windows.Forms.TextBox
-    Friend WithEvents txtAngle As System.Windows.Forms.TextBox
-    Friend WithEvents Cbx_Fabrication_Types As System.Windows.Forms.ComboBox
-    Friend WithEvents Txt_Outer_Diameter As System.Windows.Forms.TextBox
-    Friend WithEvents txtSpanReleased As System.Windows.Forms.TextBox
-    Friend WithEvents Pipe_List_Coordinates As System.Windows.Forms.ListView
-    Friend WithEvents Txt_Max_Bending As System.Windows.Forms.Label
-    Friend WithEvents txtSpanL As System.Windows.Forms.Label
-    Friend WithEvents txtTDP As System.Windows.Forms.Label
-    Friend WithEvents Txt_Tension As System.Windows.Forms.Label
-    Friend WithEvents Txt_Min_X_Coordinate As System.Windows.Forms.TextBox
-    Friend WithEvents Txt_Min_Y_Coordinate As System.Windows.Forms.TextBox
-    Friend WithEvents Txt_Max_X_Coordinate As System.Windows.Forms.TextBox
-    Friend WithEvents Txt_Max_Y_Coordinate As System.Windows.Forms.TextBox
-    Friend WithEvents Drawing As System.Windows.Forms.TabPage
-    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
-    Friend WithEvents Txt_Corrosion_Allowance As System.Windows.Forms.TextBox
-    Friend WithEvents ComboBox4 As System.Windows.Forms.ComboBox
-    Friend WithEvents ComboBox3 As System.Windows.Forms.ComboBox
-    Friend WithEvents ComboBox5 As System.Windows.Forms.ComboBox
-    Friend WithEvents Text_Working_Length As System.Windows.Forms.TextBox
-    Friend WithEvents Text_Life_Pipe As System.Windows.Forms.TextBox
-    Friend WithEvents ListView1 As System.Windows.Forms.ListView
-    Friend WithEvents Txt_Modulus_Conc As System.Windows.Forms.TextBox
-    Friend WithEvents Text_Anchor As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox12 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox15 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox16 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox14 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox13 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox17 As System.Windows.Forms.TextBox
-    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
-    Friend WithEvents Chart2 As System.Windows.Forms.DataVisualization.Charting.Chart
 
     ''' <summary>
     ''' Builds the J-lay profile in 10 m steps, filling the table and Chart2, and stops once the
@@ -292,6 +238,7 @@ Partial Public Class Subsea_Pipeline_Design
         Dim bt As Single = 0
         Dim increase As Single = 5
         a = 0
+        ListView1.Items.Clear()
         Do
             a = a + 1
 
@@ -299,19 +246,19 @@ Partial Public Class Subsea_Pipeline_Design
             ListView1.Items.Add(a)
 
             ' Add the subitems to the ListView row 
-            ListView1.Items(a).SubItems.Add(bt / 1000)
+            ListView1.Items(a - 1).SubItems.Add(bt / 1000)
             ' This tests dtho from the previous pass, or the full-load value on the first. Once it
             ' exceeds half the length it is no longer updated, so every later row reads Break.
             If dtho > (Text_Working_Length.Text / 2) Then
-                ListView1.Items(a).SubItems.Add("Break")
-                ListView1.Items(a).SubItems.Add("Break")
+                ListView1.Items(a - 1).SubItems.Add("Break")
+                ListView1.Items(a - 1).SubItems.Add("Break")
             Else
                 ' Deflection grows linearly with load, stepped by 100 up to the full anchor force.
                 dtho = bt / (EIS + EIC)
-                ListView1.Items(a).SubItems.Add(Format(dtho, "0.00"))
+                ListView1.Items(a - 1).SubItems.Add(Format(dtho, "0.00"))
                 ' The last angle computed here is the one the X-axis profile below uses.
                 Angle = Asin(dtho / (Text_Working_Length.Text / 2)) * 180 / 3.141592654
-                ListView1.Items(a).SubItems.Add(Format(Angle, "0.00"))
+                ListView1.Items(a - 1).SubItems.Add(Format(Angle, "0.00"))
             End If
             bt = bt + 100
         Loop Until bt > Text_Anchor.Text * 1000 * 9.8067

@@ -2,8 +2,6 @@ Namespace PRIDALIN
 Partial Class Subsea_Pipeline_Design
     Inherits System.Windows.Forms.Form
 
-    Public Shared Property CurrentDirectory As String
-
     ''' <summary>
     ''' Sets the scroll bar ranges once, before any click can assign a value. Assigning a Value
     ''' outside Minimum..Maximum throws, so these ranges must stay wide enough for the defaults set

@@ -172,7 +172,7 @@ Partial Public Class Subsea_Pipeline_Design
         ' centre to.
         If CheckGuide.Checked = True Then
             Dim Pen1 As New Pen(Color.White, 0.1)
-            obj = New MainAxes
+            obj = New AIS.MainAxes
             obj.XAxes(g, Pen1, Picture_Piping.Width, Picture_Piping.Height / 2) 'x axis line
             obj.YAxes(g, Pen1, Picture_Piping.Width / 2, Picture_Piping.Height) 'y axis line
         End If
@@ -202,7 +202,7 @@ Partial Public Class Subsea_Pipeline_Design
                     Y1(stype, j1, iT) = GridZoom * XYZskala * Point1.y(t, stype, j1, iT)
                     Z1(stype, j1, iT) = GridZoom * XYZskala * Point1.z(t, stype, j1, iT)
 
-                    obj = New Math
+                    obj = New AIS.Math
                     obj.MatrixBuild(XRotate, YRotate, ZRotate) 'Matrix Build utk Htg Rotation Matrix
                     RotPoint = RotatePoint(X1(stype, j1, iT), Y1(stype, j1, iT), Z1(stype, j1, iT)) 'Htg Rotation Point
 

@@ -30,7 +30,7 @@ Partial Public Class Subsea_Pipeline_Design
                     y(layer, i, j) = (GridZoom * XYZskala * (1 - Point1.y(t, layer, i, j)))
                     z(layer, i, j) = (GridZoom * XYZskala * Point1.z(t, layer, i, j))
 
-                    obj = New Math
+                    obj = New AIS.Math
                     obj.MatrixBuild(XRotate, YRotate, ZRotate)
 
                     RotPoint = RotatePoint(x(layer, i, j), y(layer, i, j), z(layer, i, j))
@@ -136,7 +136,7 @@ Partial Public Class Subsea_Pipeline_Design
                     y(layer, i, j) = (GridZoom * XYZskala * Point1.y(t, layer, i, j))
                     z(layer, i, j) = (GridZoom * XYZskala * Point1.z(t, layer, i, j))
 
-                    obj = New Math
+                    obj = New AIS.Math
                     obj.MatrixBuild(XRotate, YRotate, ZRotate)
 
                     RotPoint = RotatePoint(x(layer, i, j), y(layer, i, j), z(layer, i, j))

@@ -51,7 +51,7 @@ Partial Public Class Subsea_Pipeline_Design
                     ' Concrete_St scales it directly.
                     Yv(W, L, C) = (GridZoom * XYZskala) * (1 - Point1.y(t, W, L, C))
                     Z(W, L, C) = (GridZoom * XYZskala) * Point1.z(t, W, L, C)
-                    obj = New Math
+                    obj = New AIS.Math
 
                     obj.MatrixBuild(XRotate, YRotate, ZRotate)
 
@@ -217,7 +217,7 @@ Partial Public Class Subsea_Pipeline_Design
                     ' The y value is scaled without being flipped, unlike in Inner_Pt.
                     Yv(W, L, C) = (GridZoom * XYZskala) * Point1.y(t, W, L, C)
                     Z(W, L, C) = (GridZoom * XYZskala) * Point1.z(t, W, L, C)
-                    obj = New Math
+                    obj = New AIS.Math
 
                     obj.MatrixBuild(XRotate, YRotate, ZRotate)
 

@@ -27,7 +27,7 @@ Partial Public Class Subsea_Pipeline_Design
                     YTemp(i, j, k) = GridZoom * XYZskala * (1 - FOC.Point1.y(t, i, j, k))
                     ZTemp(i, j, k) = GridZoom * XYZskala * FOC.Point1.z(t, i, j, k)
                     'Rotate matrix
-                    obj = New Math
+                    obj = New AIS.Math
                     ' RotatePoint reads FOC.RM, so the matrix has to be built before each call.
                     obj.MatrixBuild(XRotate, YRotate, ZRotate)
                     'rotate and slide the drawing
@@ -209,7 +209,8 @@ Partial Public Class Subsea_Pipeline_Design
             If Txt_Roundness.Text = "" Then Pipe_Roundness = 0.03 Else Pipe_Roundness = Txt_Roundness.Text
             Dim ay As Single = 0
             ' Thickness is tried in whole steps from 0 upward. The loop always runs at least once,
-            ' and it stops at the first value for which both pressure checks pass.
+            ' and it stops at the first value for which both pressure checks pass; past half the
+            ' diameter it gives up with the input message.
             Do
                 Initial_Pipe_Thickness = ay
                 ' Corrosion over the design years is added, then the tolerance is applied. For
@@ -222,6 +223,7 @@ Partial Public Class Subsea_Pipeline_Design
                 Design_Pressure()
                 Collapse_Pressure()
                 ay = ay + 1
+                If ay > Eff_Out_Diameter / 2 Then Throw New ArgumentOutOfRangeException("Initial_Pipe_Thickness")
             Loop While Not (External_Pressure < Collapse_Pipe And Internal_Pressure < Design_Pres)
             ' Initial_Pipe_Thickness holds the passing value, because ay is only incremented after
             ' it is copied.

@@ -78,7 +78,7 @@ Partial Public Class Subsea_Pipeline_Design
         WOC = 3.141592654 * Sea_Water_density * 9.8067 * ((Outer_Diameter / 2) ^ 2 - (Inner_Diameter / 2) ^ 2)
         WCC = 3.141592654 * Sea_Water_density * 9.8067 * ((Coat_Diameter / 2) ^ 2 - (Outer_Diameter / 2) ^ 2)
         WSC = 3.141592654 * Sea_Water_density * 9.8067 * ((Conc_Diameter / 2) ^ 2 - (Coat_Diameter / 2) ^ 2)
-        Buoyancy = WPW + WOC + WCC + WSC + Buoyancy
+        Buoyancy = WPW + WOC + WCC + WSC
         Txt_Buoyancy.Text = Buoyancy
 
 
@@ -145,8 +145,8 @@ Partial Public Class Subsea_Pipeline_Design
         If Internal_Pressure < Design_Pres Then
             ' The images are loaded from the current working directory, not the program folder. A
             ' missing file throws FileNotFoundException.
-            Picture_Burst.Image = Image.FromFile(Directory.GetCurrentDirectory() & "\Accept.PNG")
-        Else : Picture_Burst.Image = Image.FromFile(Directory.GetCurrentDirectory() & "\Cancel.PNG")
+            Picture_Burst.Image = Image.FromFile(Path.Combine(Directory.GetCurrentDirectory(), "Accept.PNG"))
+        Else : Picture_Burst.Image = Image.FromFile(Path.Combine(Directory.GetCurrentDirectory(), "Cancel.PNG"))
         End If
 
 
@@ -195,8 +195,8 @@ Partial Public Class Subsea_Pipeline_Design
         Txt_External_Pressure.Text = Format(External_Pressure, "0.00")
 
         If External_Pressure < Collapse_Pipe Then
-            Picture_Collapse.Image = Image.FromFile(Directory.GetCurrentDirectory() & "\Accept.PNG")
-        Else : Picture_Collapse.Image = Image.FromFile(Directory.GetCurrentDirectory() & "\Cancel.PNG")
+            Picture_Collapse.Image = Image.FromFile(Path.Combine(Directory.GetCurrentDirectory(), "Accept.PNG"))
+        Else : Picture_Collapse.Image = Image.FromFile(Path.Combine(Directory.GetCurrentDirectory(), "Cancel.PNG"))
         End If
 
     End Sub
@@ -231,9 +231,9 @@ Partial Public Class Subsea_Pipeline_Design
 
         'Allow Hoop Stress
         If Prof_Hoop < Allow_Hoop_Stress Then
-            PictureHoop.Image = Image.FromFile(Directory.GetCurrentDirectory() & "\Accept.PNG")
+            PictureHoop.Image = Image.FromFile(Path.Combine(Directory.GetCurrentDirectory(), "Accept.PNG"))
         ElseIf Prof_Hoop > Allow_Hoop_Stress Then
-            PictureHoop.Image = Image.FromFile(Directory.GetCurrentDirectory() & "\Cancel.PNG")
+            PictureHoop.Image = Image.FromFile(Path.Combine(Directory.GetCurrentDirectory(), "Cancel.PNG"))
         End If
 
         Prof_Torsi = Internal_Pressure * (Eff_Out_Diameter / (4 * Initial_Pipe_Thickness))
@@ -260,9 +260,9 @@ Partial Public Class Subsea_Pipeline_Design
         Txt_Longitudinal_Stress.Text = Format(Axial_Long_Stress, "0.00")
 
         If Axial_Long_Stress < Allow_Long_Stress Then
-            PictureLong.Image = Image.FromFile(Directory.GetCurrentDirectory() & "\Accept.PNG")
+            PictureLong.Image = Image.FromFile(Path.Combine(Directory.GetCurrentDirectory(), "Accept.PNG"))
         ElseIf Axial_Long_Stress > Allow_Long_Stress Then
-            PictureLong.Image = Image.FromFile(Directory.GetCurrentDirectory() & "\Cancel.PNG")
+            PictureLong.Image = Image.FromFile(Path.Combine(Directory.GetCurrentDirectory(), "Cancel.PNG"))
         End If
 
 
@@ -277,9 +277,9 @@ Partial Public Class Subsea_Pipeline_Design
         Txt_Allow_Equivalent_Stress.Text = Format(Allow_Equiv_Stress, "0.00")
 
         If Sigma_Equiv < Allow_Equiv_Stress Then
-            PictureEquiv.Image = Image.FromFile(Directory.GetCurrentDirectory() & "\Accept.PNG")
+            PictureEquiv.Image = Image.FromFile(Path.Combine(Directory.GetCurrentDirectory(), "Accept.PNG"))
         ElseIf Sigma_Equiv > Allow_Equiv_Stress Then
-            PictureEquiv.Image = Image.FromFile(Directory.GetCurrentDirectory() & "\Cancel.PNG")
+            PictureEquiv.Image = Image.FromFile(Path.Combine(Directory.GetCurrentDirectory(), "Cancel.PNG"))
         End If
 
         ' gaya aksial

@@ -123,11 +123,8 @@ Partial Public Class Subsea_Pipeline_Design
         Txt_N_Freq.Text = Format(naturalfreq, "0.00")
 
         For i = 0 To 0
-            a = a + 1
+            a = ListView2.Items.Count
             ListView2.Items.Add(i)
-            ' Items(a) must already exist. a starts at 0 and is raised before the row is read, so
-            ' ListView2 needs a row at index 0 before the first call, and rows must be added only
-            ' here.
             ListView2.Items(a).SubItems.Add(axialRestraint)
             ListView2.Items(a).SubItems.Add(feffd)
             ListView2.Items(a).SubItems.Add((axialRestraint))
@@ -190,8 +187,8 @@ Partial Public Class Subsea_Pipeline_Design
         critical_cross_span = Math.Sqrt(
             endCondition * (Eff_Out_Diameter / 1000) * crossflow / (2 * 3.141592654 * currentVelocity) _
             * Math.Sqrt(
-                      (0.04908738521875 * (Math.Pow((Eff_Out_Diameter / 1000), 2) _
-                       - Math.Pow((KINEMATIC_VISCOSITY / 1000), 2)) * Modulus_Young _
+                      (0.04908738521875 * (Math.Pow((Eff_Out_Diameter / 1000), 4) _
+                       - Math.Pow((KINEMATIC_VISCOSITY / 1000), 4)) * Modulus_Young _
                       / (effectivemass))))
 
         Txt_Critical_Cross_Span.Text = Format(critical_cross_span, "0.00")
@@ -214,8 +211,8 @@ Partial Public Class Subsea_Pipeline_Design
         critical_In_line_Span = Math.Sqrt(
                 endCondition * (Eff_Out_Diameter / 1000) * boundary / (2 * 3.141592654 * currentVelocity) _
                 * Math.Sqrt(
-                          (0.04908738521875 * (Math.Pow((Eff_Out_Diameter / 1000), 2) _
-                           - Math.Pow((KINEMATIC_VISCOSITY / 1000), 2)) * Modulus_Young _
+                          (0.04908738521875 * (Math.Pow((Eff_Out_Diameter / 1000), 4) _
+                           - Math.Pow((KINEMATIC_VISCOSITY / 1000), 4)) * Modulus_Young _
                           / (effectivemass))))
 
         Txt_Critical_In_Line_Cross_Span.Text = Format(critical_In_line_Span, "0.00")
@@ -337,7 +334,7 @@ Partial Public Class Subsea_Pipeline_Design
     Function InertiaMoment()
 
         Dim inertia As Double
-        inertia = (0.04908738521875) * ((((Eff_Out_Diameter) / 1000) ^ 2) - (((Eff_In_Diameter) / 1000) ^ 2))
+        inertia = (0.04908738521875) * ((((Eff_Out_Diameter) / 1000) ^ 4) - (((Eff_In_Diameter) / 1000) ^ 4))
         Return inertia
     End Function
     Sub distanceNoMovement()

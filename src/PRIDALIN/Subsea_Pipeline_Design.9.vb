@@ -431,25 +431,25 @@ Partial Public Class Subsea_Pipeline_Design
         ' The picture follows the status text. Image.FromFile throws if Accept.PNG or Cancel.PNG
         ' is not in the current working directory.
         If Txt_Inlet_Load_Disp_Control.Text = "Pass" Then
-            Picture_Inlet.Image = System.Drawing.Image.FromFile(System.IO.Directory.GetCurrentDirectory() + "\Accept.PNG")
+            Picture_Inlet.Image = System.Drawing.Image.FromFile(System.IO.Path.Combine(System.IO.Directory.GetCurrentDirectory(), "Accept.PNG"))
         End If
 
         If Txt_Outlet_Load_Disp_Control.Text = "Pass" Then
-            PictureOutlet.Image = System.Drawing.Image.FromFile(System.IO.Directory.GetCurrentDirectory() + "\Accept.PNG")
+            PictureOutlet.Image = System.Drawing.Image.FromFile(System.IO.Path.Combine(System.IO.Directory.GetCurrentDirectory(), "Accept.PNG"))
         End If
         If Txt_Inlet_Load_Disp_Control.Text = "Fail" Then
-            Picture_Inlet.Image = System.Drawing.Image.FromFile(System.IO.Directory.GetCurrentDirectory() + "\Cancel.PNG")
+            Picture_Inlet.Image = System.Drawing.Image.FromFile(System.IO.Path.Combine(System.IO.Directory.GetCurrentDirectory(), "Cancel.PNG"))
         End If
 
         If Txt_Outlet_Load_Disp_Control.Text = "Fail" Then
-            PictureOutlet.Image = System.Drawing.Image.FromFile(System.IO.Directory.GetCurrentDirectory() + "\Cancel.PNG")
+            PictureOutlet.Image = System.Drawing.Image.FromFile(System.IO.Path.Combine(System.IO.Directory.GetCurrentDirectory(), "Cancel.PNG"))
         End If
         If Txt_Inlet_Load_Disp_Control.Text = "Burst" Then
-            Picture_Inlet.Image = System.Drawing.Image.FromFile(System.IO.Directory.GetCurrentDirectory() + "\Cancel.PNG")
+            Picture_Inlet.Image = System.Drawing.Image.FromFile(System.IO.Path.Combine(System.IO.Directory.GetCurrentDirectory(), "Cancel.PNG"))
         End If
 
         If Txt_Outlet_Load_Disp_Control.Text = "Burst" Then
-            PictureOutlet.Image = System.Drawing.Image.FromFile(System.IO.Directory.GetCurrentDirectory() + "\Cancel.PNG")
+            PictureOutlet.Image = System.Drawing.Image.FromFile(System.IO.Path.Combine(System.IO.Directory.GetCurrentDirectory(), "Cancel.PNG"))
         End If
 
         Dim PSF, SSF As Double
