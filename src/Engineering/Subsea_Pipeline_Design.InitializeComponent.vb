@@ -2728,7 +2728,7 @@ Partial Class Subsea_Pipeline_Design
         Me.Label103.Name = "Label103"
         Me.Label103.Size = New System.Drawing.Size(170, 13)
         Me.Label103.TabIndex = 222
-        Me.Label103.Text = "Overall length (m)"
+        Me.Label103.Text = "Overall length"
         '
         'Txt_Over_All
         '
