@@ -1,0 +1,108 @@
+Imports System.Globalization
+Imports System.Threading
+Imports PRIDALIN
+
+<Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
+
+' The engineering form's jobs, driven through its own controls: the simulation, and the slips mended in it.
+Public Class SimulationTests
+
+    ' The inputs are written with a decimal point.
+    Private Shared Function OpenForm() As Subsea_Pipeline_Design
+        Thread.CurrentThread.CurrentCulture = CultureInfo.InvariantCulture
+        ' The pass/fail pictures are read from the current directory, where the build puts them.
+        IO.Directory.SetCurrentDirectory(AppDomain.CurrentDomain.BaseDirectory)
+        Dim form As New Subsea_Pipeline_Design()
+        form.Show()
+        form.Cbx_Material_Grade.SelectedItem = "X65"
+        form.ComboBox1.SelectedItem = "Oil and gas pipelines, liquid hydrocarbon piping and risers"
+        form.ComboBox4.SelectedItem = "Medium"
+        form.ComboBox3.SelectedItem = "Pressure Containment"
+        form.ComboBox5.SelectedItem = "ULS/ALS"
+        form.Cbx_Fabrication_Types.SelectedItem = "Seamless"
+        form.Cbx_Types.SelectedItem = "Rigid"
+        form.Cbx_Method.SelectedItem = "DNV"
+        form.Txt_SW_Density.Text = "1025"
+        form.Txt_W_Depth.Text = "100"
+        form.Txt_Ope_Pressure.Text = "10"
+        form.Txt_Inlet_Temp.Text = "80"
+        form.Txt_Ambient_Temp.Text = "20"
+        form.Txt_Outer_Diameter.Text = "323.9"
+        form.Txt_Design_Year.Text = "20"
+        form.Txt_life_pipe.Text = "20"
+        form.Txt_Coat_Density.Text = "1300"
+        form.Txt_Coat_Thick.Text = "5"
+        form.Txt_Conc_Density.Text = "3040"
+        form.Txt_Conc_Thick.Text = "50"
+        form.Txt_Content_Density.Text = "800"
+        form.Txt_Condition.SelectedItem = "Operating"
+        form.Cbx_Soil_Density.SelectedItem = "Silt loam or bulk"
+        form.Txt_Burial_Depth.Text = "1"
+        form.Txt_Arrestor_Thickness.Text = "20"
+        form.Txt_Arrestor_Length.Text = "5"
+        form.Txt_Span_Length.Text = "30"
+        form.Cbx_Soil_Stiff.SelectedItem = "Clay Firm"
+        form.ComboBox9.SelectedItem = "Unrestrained"
+        form.Txt_Boundary.SelectedItem = "Pinned"
+        form.Txt_Current_Velocity.Text = "0.5"
+        form.Txt_Damping_Log.Text = "0.125"
+        form.Txt_Out_Temp.Text = "40"
+        form.Txt_Install_Temp.Text = "20"
+        form.Txt_Over_All.Text = "5000"
+        form.Cbx_Temp_Graph.SelectedItem = "UNIFORM"
+        Return form
+    End Function
+
+    ' A button only clicks while its tab is showing.
+    Private Shared Sub Click(form As Subsea_Pipeline_Design, page As TabPage, button As Button)
+        form.TabControl1.SelectedTab = page
+        Application.DoEvents()
+        button.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub Simulation_fills_the_wall_thickness_and_the_expansion()
+        Using form = OpenForm()
+            Click(form, form.Properties, form.Btn_Simulation)
+
+            Dim thickness As Double
+            Assert.True(Double.TryParse(form.Txt_Selected_Wall_Thickness.Text, NumberStyles.Float, CultureInfo.InvariantCulture, thickness), form.Txt_Selected_Wall_Thickness.Text)
+            Assert.True(thickness > 0)
+            Assert.NotEqual("", form.Txt_DTRatio.Text)
+            Assert.NotEqual("", form.Txt_Pipe_Case.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub A_second_simulation_gives_the_same_buoyancy_and_one_more_span_row()
+        Using form = OpenForm()
+            Click(form, form.Properties, form.Btn_Simulation)
+            Dim buoyancy As String = form.Txt_Buoyancy.Text
+            Click(form, form.Properties, form.Btn_Simulation)
+
+            Assert.NotEqual("", buoyancy)
+            Assert.Equal(buoyancy, form.Txt_Buoyancy.Text)
+            Assert.Equal(2, form.ListView2.Items.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Anchor_pull_fills_its_table_and_chart()
+        Using form = OpenForm()
+            Click(form, form.Properties, form.Btn_Simulation)
+            form.Txt_Modulus_Conc.Text = "30000"
+            form.Text_Life_Pipe.Text = "20"
+            form.Text_Working_Length.Text = "100"
+            form.Text_Anchor.Text = "1"
+            Click(form, form.Pull_Analysis, form.Button1)
+            Dim rows As Integer = form.ListView1.Items.Count
+            Click(form, form.Pull_Analysis, form.Button1)
+
+            Assert.True(rows > 0)
+            Assert.Equal(rows, form.ListView1.Items.Count)
+            Assert.Equal("0.00", form.ListView1.Items(0).SubItems(2).Text)
+            Assert.True(form.Chart1.Series("Deflection").Points.Count > 0)
+        End Using
+    End Sub
+
+End Class
