@@ -44,18 +44,18 @@ Partial Public Class ctlBestellung
       K_rchlnd.Text = dbget2("BKLND")
       K_PRL = dbget2("BKPRL")
       K_WAE = dbget2("BKWAE")
-      K_kdwdatvon.Text = dbget2("BKKDWDATV")
-      K_kdwdatbis.Text = dbget2("BKKDWDATB")
+      K_kdwdatvon.Value = CDate(dbget2("BKKDWDATV"))
+      K_kdwdatbis.Value = CDate(dbget2("BKKDWDATB"))
       ' Flag columns hold "J" for yes. Any other value, including blank, reads as unchecked.
       cbxNachlif.Checked = (dbget2("BKKZNACHLIF") = "J")
 
       ' Date.MinValue marks a missing delivery date. The entry date is then shown as a default
       ' with the checkbox cleared.
       If dbget2("BKAUSLIFDAT") <> Date.MinValue Then
-        K_auslifdat.Text = dbget2("BKAUSLIFDAT")
+        K_auslifdat.Value = CDate(dbget2("BKAUSLIFDAT"))
         cbxAuslifdat.CheckState = CheckState.Checked
       Else
-        K_auslifdat.Text = dbget2("BKERFDAT")
+        K_auslifdat.Value = CDate(dbget2("BKERFDAT"))
         cbxAuslifdat.CheckState = CheckState.Unchecked
       End If
 
@@ -72,11 +72,11 @@ Partial Public Class ctlBestellung
       K_gAuslieferung.Checked = (dbget2("BKGESCHLKZ") = "J")
 
       If dbget2("BKVALUTADAT") <> Date.MinValue Then
-        K_valdat.Text = dbget2("BKVALUTADAT")
+        K_valdat.Value = CDate(dbget2("BKVALUTADAT"))
         cbxValdat.Checked = True
         K_valdat.Enabled = True
       Else
-        K_valdat.Text = dbget2("BKERFDAT")
+        K_valdat.Value = CDate(dbget2("BKERFDAT"))
         cbxValdat.Checked = False
         K_valdat.Enabled = False
       End If

@@ -282,7 +282,12 @@ Partial Public Class ctlBestellung
         If ART <> 0 Then
             For Each Gruppe As TreeNode In tvwArtikel.Nodes
                 For Each node As TreeNode In Gruppe.Nodes
-                    If CInt(node.Tag) = ART Then tvwArtikel.SelectedNode = node : Exit Sub
+                    If CInt(node.Tag) = ART Then
+                        tvwArtikel.SelectedNode = node
+                        ' A tree without a window handle (its tab not shown yet) raises no AfterSelect.
+                        If P_ART.Text <> ART.ToString Then tvwArtikel_AfterSelect(tvwArtikel, New TreeViewEventArgs(node, TreeViewAction.Unknown))
+                        Exit Sub
+                    End If
                 Next
             Next
         End If

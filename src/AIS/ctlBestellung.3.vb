@@ -144,7 +144,7 @@ Partial Public Class ctlBestellung
 
             ' The stored index must lie within the seven entries added above (0 to 6).
             cbxBSTSort.SelectedIndex = AnwendungsSettings.cbxBSTSort
-            K_auslifdat.Text = Now
+            K_auslifdat.Value = Now
 
             'Allfill
             Select Case VWModus
