@@ -206,7 +206,7 @@ Partial Public Class ctlBestellung
 
         Try
             ' An unreadable date shows its message, but the title is still built without the date.
-            Dim LiefDtm As Date = CDate(K_kdwdatvon.Text)
+            Dim LiefDtm As Date = K_kdwdatvon.Value
             Titeltext &= " " & LiefDtm.ToString("d.M.")
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.SystemModal)
