@@ -360,10 +360,7 @@ Partial Public Class ctlBestellung
     Public Sub AnzeigeElementeOptimieren()
         Dim y As Integer = fgAuf.Top + fgAuf.Height + 5
         btnLBSofort.Top = y : btnLBTermin.Top = y : btnLBUpdate.Top = y
-        If Not PicResize Then pbxBild.Left = System.Math.Max(fgAuf.Left + fgAuf.Width + 10, SplitContainer.Panel2.ClientSize.Width - pbxBild.Width - 5)
-        For Each b As Control In New Control() {btn360, btnSerie, btnUp, btnDown, btnRotate}
-            b.Left = pbxBild.Left + (b.Left - btn360.Left)
-        Next
+        If Not PicResize Then pbxBild.Left = fgAuf.Left + fgAuf.Width + 10
         Dim x As Integer = pbxBild.Left
         For Each b As Control In New Control() {btn360, btnSerie, btnUp, btnDown, btnRotate}
             b.Left = x : b.Top = pbxBild.Top + pbxBild.Height + 5 : x += b.Width + 4

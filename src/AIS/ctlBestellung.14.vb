@@ -40,6 +40,10 @@ Partial Public Class ctlBestellung
     Public Sub Closing()
         If Ext360 IsNot Nothing Then Ext360.Close()
         If ExtSERIE IsNot Nothing Then ExtSERIE.Close()
+        ' The focus leaves the control first: Mono fails to move it on while the host removes
+        ' the tab that holds it.
+        Dim f As Form = FindForm()
+        If f IsNot Nothing AndAlso ContainsFocus Then f.ActiveControl = Nothing
         RaiseEvent end_ctlBST(CtlNr)
     End Sub
 

@@ -535,6 +535,7 @@ Partial Class ctlBestellung
         '
         Me.K_rchnam.AutoSize = False
         Me.K_rchnam.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.K_rchnam.UseMnemonic = False
         Me.K_rchnam.Location = New System.Drawing.Point(150, 210)
         Me.K_rchnam.Name = "K_rchnam"
         Me.K_rchnam.Size = New System.Drawing.Size(350, 17)
@@ -544,6 +545,7 @@ Partial Class ctlBestellung
         '
         Me.K_rchnam2.AutoSize = False
         Me.K_rchnam2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.K_rchnam2.UseMnemonic = False
         Me.K_rchnam2.Location = New System.Drawing.Point(150, 228)
         Me.K_rchnam2.Name = "K_rchnam2"
         Me.K_rchnam2.Size = New System.Drawing.Size(350, 17)
@@ -553,6 +555,7 @@ Partial Class ctlBestellung
         '
         Me.K_rchnam3.AutoSize = False
         Me.K_rchnam3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.K_rchnam3.UseMnemonic = False
         Me.K_rchnam3.Location = New System.Drawing.Point(150, 246)
         Me.K_rchnam3.Name = "K_rchnam3"
         Me.K_rchnam3.Size = New System.Drawing.Size(350, 17)
@@ -562,6 +565,7 @@ Partial Class ctlBestellung
         '
         Me.K_rchstr.AutoSize = False
         Me.K_rchstr.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.K_rchstr.UseMnemonic = False
         Me.K_rchstr.Location = New System.Drawing.Point(150, 264)
         Me.K_rchstr.Name = "K_rchstr"
         Me.K_rchstr.Size = New System.Drawing.Size(350, 17)
@@ -571,6 +575,7 @@ Partial Class ctlBestellung
         '
         Me.K_rchlnd.AutoSize = False
         Me.K_rchlnd.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.K_rchlnd.UseMnemonic = False
         Me.K_rchlnd.Location = New System.Drawing.Point(150, 282)
         Me.K_rchlnd.Name = "K_rchlnd"
         Me.K_rchlnd.Size = New System.Drawing.Size(30, 17)
@@ -580,6 +585,7 @@ Partial Class ctlBestellung
         '
         Me.K_rchplz.AutoSize = False
         Me.K_rchplz.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.K_rchplz.UseMnemonic = False
         Me.K_rchplz.Location = New System.Drawing.Point(185, 282)
         Me.K_rchplz.Name = "K_rchplz"
         Me.K_rchplz.Size = New System.Drawing.Size(60, 17)
@@ -589,6 +595,7 @@ Partial Class ctlBestellung
         '
         Me.K_rchort.AutoSize = False
         Me.K_rchort.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.K_rchort.UseMnemonic = False
         Me.K_rchort.Location = New System.Drawing.Point(250, 282)
         Me.K_rchort.Name = "K_rchort"
         Me.K_rchort.Size = New System.Drawing.Size(250, 17)
@@ -606,6 +613,7 @@ Partial Class ctlBestellung
         '
         Me.K_VSA_Nam.AutoSize = False
         Me.K_VSA_Nam.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.K_VSA_Nam.UseMnemonic = False
         Me.K_VSA_Nam.Location = New System.Drawing.Point(650, 210)
         Me.K_VSA_Nam.Name = "K_VSA_Nam"
         Me.K_VSA_Nam.Size = New System.Drawing.Size(300, 17)
@@ -615,6 +623,7 @@ Partial Class ctlBestellung
         '
         Me.K_VSA_Nam2.AutoSize = False
         Me.K_VSA_Nam2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.K_VSA_Nam2.UseMnemonic = False
         Me.K_VSA_Nam2.Location = New System.Drawing.Point(650, 228)
         Me.K_VSA_Nam2.Name = "K_VSA_Nam2"
         Me.K_VSA_Nam2.Size = New System.Drawing.Size(300, 17)
@@ -624,6 +633,7 @@ Partial Class ctlBestellung
         '
         Me.K_VSA_Nam3.AutoSize = False
         Me.K_VSA_Nam3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.K_VSA_Nam3.UseMnemonic = False
         Me.K_VSA_Nam3.Location = New System.Drawing.Point(650, 246)
         Me.K_VSA_Nam3.Name = "K_VSA_Nam3"
         Me.K_VSA_Nam3.Size = New System.Drawing.Size(300, 17)
@@ -633,6 +643,7 @@ Partial Class ctlBestellung
         '
         Me.K_VSA_Str.AutoSize = False
         Me.K_VSA_Str.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.K_VSA_Str.UseMnemonic = False
         Me.K_VSA_Str.Location = New System.Drawing.Point(650, 264)
         Me.K_VSA_Str.Name = "K_VSA_Str"
         Me.K_VSA_Str.Size = New System.Drawing.Size(300, 17)
@@ -642,6 +653,7 @@ Partial Class ctlBestellung
         '
         Me.K_VSA_Lnd.AutoSize = False
         Me.K_VSA_Lnd.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.K_VSA_Lnd.UseMnemonic = False
         Me.K_VSA_Lnd.Location = New System.Drawing.Point(650, 282)
         Me.K_VSA_Lnd.Name = "K_VSA_Lnd"
         Me.K_VSA_Lnd.Size = New System.Drawing.Size(30, 17)
@@ -651,6 +663,7 @@ Partial Class ctlBestellung
         '
         Me.K_VSA_Plz.AutoSize = False
         Me.K_VSA_Plz.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.K_VSA_Plz.UseMnemonic = False
         Me.K_VSA_Plz.Location = New System.Drawing.Point(685, 282)
         Me.K_VSA_Plz.Name = "K_VSA_Plz"
         Me.K_VSA_Plz.Size = New System.Drawing.Size(60, 17)
@@ -660,6 +673,7 @@ Partial Class ctlBestellung
         '
         Me.K_VSA_Ort.AutoSize = False
         Me.K_VSA_Ort.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.K_VSA_Ort.UseMnemonic = False
         Me.K_VSA_Ort.Location = New System.Drawing.Point(750, 282)
         Me.K_VSA_Ort.Name = "K_VSA_Ort"
         Me.K_VSA_Ort.Size = New System.Drawing.Size(200, 17)
@@ -677,6 +691,7 @@ Partial Class ctlBestellung
         '
         Me.K_Ansprech.AutoSize = False
         Me.K_Ansprech.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.K_Ansprech.UseMnemonic = False
         Me.K_Ansprech.Location = New System.Drawing.Point(150, 310)
         Me.K_Ansprech.Name = "K_Ansprech"
         Me.K_Ansprech.Size = New System.Drawing.Size(350, 17)
@@ -694,6 +709,7 @@ Partial Class ctlBestellung
         '
         Me.K_Tel.AutoSize = False
         Me.K_Tel.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.K_Tel.UseMnemonic = False
         Me.K_Tel.Location = New System.Drawing.Point(150, 330)
         Me.K_Tel.Name = "K_Tel"
         Me.K_Tel.Size = New System.Drawing.Size(350, 17)
@@ -711,6 +727,7 @@ Partial Class ctlBestellung
         '
         Me.K_VBN.AutoSize = False
         Me.K_VBN.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold)
+        Me.K_VBN.UseMnemonic = False
         Me.K_VBN.Location = New System.Drawing.Point(150, 350)
         Me.K_VBN.Name = "K_VBN"
         Me.K_VBN.Size = New System.Drawing.Size(350, 17)
@@ -889,11 +906,11 @@ Partial Class ctlBestellung
         Me.SplitContainer.Panel2.Controls.Add(Me.PanelPosKopf)
         Me.SplitContainer.Dock = System.Windows.Forms.DockStyle.Fill
         Me.SplitContainer.FixedPanel = System.Windows.Forms.FixedPanel.Panel1
-        Me.SplitContainer.SplitterDistance = 265
         Me.SplitContainer.Location = New System.Drawing.Point(3, 3)
         Me.SplitContainer.Name = "SplitContainer"
         Me.SplitContainer.Size = New System.Drawing.Size(1266, 725)
         Me.SplitContainer.TabIndex = 0
+        Me.SplitContainer.SplitterDistance = 265
         '
         'btnArtikelsuche
         '
