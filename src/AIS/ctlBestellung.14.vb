@@ -40,10 +40,10 @@ Partial Public Class ctlBestellung
     Public Sub Closing()
         If Ext360 IsNot Nothing Then Ext360.Close()
         If ExtSERIE IsNot Nothing Then ExtSERIE.Close()
-        ' The focus leaves the control first: Mono fails to move it on while the host removes
-        ' the tab that holds it.
-        Dim f As Form = FindForm()
-        If f IsNot Nothing AndAlso ContainsFocus Then f.ActiveControl = Nothing
+        ' The focus moves to the host's tab control first: Mono fails to move it on while the
+        ' host removes the tab that holds it.
+        Dim Wirt As Control = If(Parent Is Nothing, Nothing, Parent.Parent)
+        If Wirt IsNot Nothing AndAlso Wirt.CanSelect Then Wirt.Select()
         RaiseEvent end_ctlBST(CtlNr)
     End Sub
 
