@@ -812,6 +812,94 @@ Public Module AISUtils
         End Try
     End Sub
 
+    ''' <summary>The shown columns of a grid as tab-separated text in the clipboard: all rows or the focused one.</summary>
+    Public Sub CopyDXGridToClipboard(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal AlleZeilen As Boolean)
+        Dim view As DevExpress.XtraGrid.Views.Grid.GridView = grid.MainView
+        If view Is Nothing Then Exit Sub
+        Dim spalten As New List(Of DevExpress.XtraGrid.Columns.GridColumn)
+        For Each col As DevExpress.XtraGrid.Columns.GridColumn In view.Columns
+            If col.Visible Then spalten.Add(col)
+        Next
+        spalten = spalten.OrderBy(Function(c) c.VisibleIndex).ToList
+        Dim sb As New Text.StringBuilder
+        sb.AppendLine(String.Join(vbTab, spalten.Select(Function(c) If(c.Caption <> "", c.Caption, c.FieldName))))
+        For i As Integer = 0 To view.RowCount - 1
+            If Not AlleZeilen AndAlso i <> view.FocusedRowHandle Then Continue For
+            sb.AppendLine(String.Join(vbTab, spalten.Select(Function(c) Convert.ToString(view.GetRowCellValue(i, c)))))
+        Next
+        Clipboard.SetText(sb.ToString)
+    End Sub
+
+    ''' <summary>Exports the grid to an Excel file in the transfer folder and opens it.</summary>
+    Public Sub CopyDXGridToExcel(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal Titel As String)
+        Try
+            Dim datei As String = Excel_Datei(Titel)
+            grid.ExportToXlsx(datei)
+            start_Process(datei, Nothing)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, sprache("Fehler"))
+        End Try
+    End Sub
+
+    Private Function Excel_Datei(ByVal Titel As String) As String
+        Dim name As String = If(Titel, "").Trim
+        For Each c As Char In IO.Path.GetInvalidFileNameChars
+            name = name.Replace(c, "_"c)
+        Next
+        If name = "" Then name = "Export"
+        Dim ordner As String = nativ(_PfadTransfer)
+        IO.Directory.CreateDirectory(ordner)
+        Return IO.Path.Combine(ordner, name & ".xlsx")
+    End Function
+
+    ''' <summary>
+    ''' Runs the query and writes its rows to an Excel file in the transfer folder, then opens it.
+    ''' Formats look like "COLUMN={0:n0} €" (a number with n0/n2 and a unit).
+    ''' </summary>
+    Public Sub ExcelAusgabe(ByVal sql As String, ByVal Formate() As String, ByVal Titel As String)
+        Try
+            Dim t As New DataTable
+            Using da As New SqlClient.SqlDataAdapter(sql, _connect)
+                da.SelectCommand.CommandTimeout = 300
+                da.Fill(t)
+            End Using
+            Dim datei As String = Excel_Datei(Titel)
+            Using wb As New ClosedXML.Excel.XLWorkbook
+                Dim ws = wb.Worksheets.Add(If(Titel.Length > 31, Titel.Substring(0, 31), Titel))
+                ws.Cell(1, 1).InsertTable(t)
+                For Each f As String In Formate
+                    Dim m = Text.RegularExpressions.Regex.Match(f, "^(\w+)=\{0:n(\d)\}\s*(.*)$")
+                    If Not m.Success OrElse Not t.Columns.Contains(m.Groups(1).Value) Then Continue For
+                    Dim nf As String = "#,##0" & If(m.Groups(2).Value = "0", "", "." & New String("0"c, CInt(m.Groups(2).Value)))
+                    If m.Groups(3).Value <> "" Then nf &= " """ & m.Groups(3).Value & """"
+                    ws.Column(t.Columns(m.Groups(1).Value).Ordinal + 1).Style.NumberFormat.Format = nf
+                Next
+                ws.Columns.AdjustToContents()
+                wb.SaveAs(datei)
+            End Using
+            start_Process(datei, Nothing)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, sprache("Fehler"))
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Tracking address of a parcel; "" when the carrier has none. The addresses come from
+    ''' Tracking.txt in the resource folder, one "carrier=address" a line with {0} parcel number,
+    ''' {1} country and {2} post code.
+    ''' </summary>
+    Public Function get_Trackinglink(ByVal Versandart As Integer, ByVal PaketNr As String, ByVal Land As String, ByVal Plz As String) As String
+        Dim datei As String = nativ(_PfadResourcen & "Tracking.txt")
+        If Not IO.File.Exists(datei) Then Return ""
+        For Each zeile As String In IO.File.ReadAllLines(datei)
+            Dim i As Integer = zeile.IndexOf("="c)
+            If i > 0 AndAlso Val(zeile.Substring(0, i)) = Versandart Then
+                Return String.Format(zeile.Substring(i + 1).Trim, Uri.EscapeDataString(PaketNr), Uri.EscapeDataString(Land), Uri.EscapeDataString(Plz))
+            End If
+        Next
+        Return ""
+    End Function
+
     ''' <summary>True when the program runs under a debugger.</summary>
     Public Function Check_Development() As Boolean
         Return Debugger.IsAttached
@@ -900,8 +988,8 @@ Public Module AISUtils
         End Try
     End Function
 
-    ''' <summary>Downloads a data file of the environment from the update server (FTP, user's login).</summary>
-    Public Function get_aisdata(ByVal Datei As String, ByVal Zielordner As String, ByVal Serverordner As String) As Boolean
+    ' Downloads Serverordner/Datei from the FTP server into Zielordner with the user's login.
+    Private Function ftp_get(ByVal Datei As String, ByVal Zielordner As String, ByVal Serverordner As String) As Boolean
         Try
             IO.Directory.CreateDirectory(nativ(Zielordner))
             Dim req As Net.FtpWebRequest = CType(Net.WebRequest.Create("ftp://" & FTPHost("") & "/" & Serverordner.Replace("\", "/") & Datei), Net.FtpWebRequest)
@@ -910,7 +998,7 @@ Public Module AISUtils
             req.UseBinary = True
             Using resp As Net.FtpWebResponse = CType(req.GetResponse, Net.FtpWebResponse),
                   s As IO.Stream = resp.GetResponseStream,
-                  f As IO.FileStream = IO.File.Create(nativ(Zielordner & Datei))
+                  f As IO.FileStream = IO.File.Create(IO.Path.Combine(nativ(Zielordner), Datei))
                 s.CopyTo(f)
             End Using
             Return True
@@ -918,6 +1006,26 @@ Public Module AISUtils
             Return False
         End Try
     End Function
+
+    ''' <summary>Downloads a data file of the environment from the update server (FTP, user's login).</summary>
+    Public Function get_aisdata(ByVal Datei As String, ByVal Zielordner As String, ByVal Serverordner As String) As Boolean
+        Return ftp_get(Datei, Zielordner, Serverordner)
+    End Function
+
+    ''' <summary>Downloads a price-list PDF (season folder on the server) into the local folder.</summary>
+    Public Sub get_Preisliste(ByVal Datei As String, ByVal Zielordner As String, ByVal Saisonordner As String)
+        ftp_get(Datei, Zielordner, "Pricelist/" & Saisonordner)
+    End Sub
+
+    ''' <summary>Fetches the invoice PDF from the archive (a folder per year) into the local folder and opens it.</summary>
+    Public Sub get_aisInvoice(ByVal KDN As Integer, ByVal RCHART As Integer, ByVal RCH As Integer, ByVal RCHDAT As Date, ByVal Zielordner As String, ByVal p As String)
+        Dim datei As String = RCHART.ToString & "_" & RCH.ToString & ".pdf"
+        If ftp_get(datei, Zielordner, "Invoice/" & RCHDAT.Year.ToString & "/") Then
+            start_Process(IO.Path.Combine(nativ(Zielordner), datei), Nothing)
+        Else
+            MsgBox(String.Format(sprache("Rechnung {0} nicht gefunden"), RCH), MsgBoxStyle.Information, sprache("Hinweis"))
+        End If
+    End Sub
 
     ''' <summary>Creates the tables the program itself writes when the new database lacks them.</summary>
     Public Sub init_AISzusatz()
