@@ -567,6 +567,23 @@ Public Module AISUtils
         End Try
     End Function
 
+    ''' <summary>
+    ''' True when no price list can be determined for the customer: neither the customer's product
+    ''' area (KUNDEN_PBR) nor the price-list reference of the country names one.
+    ''' </summary>
+    Public Function get_Preisliste(ByVal FIR As Integer, ByVal KDN As Integer, ByVal PBR As Integer, ByVal LND As String) As Boolean
+        Try
+            Dim v As Object = Abfrage("select max(KPPRL) from KUNDEN_PBR where KPFIR=@FIR and KPKDN=@KDN and KPPBR=@PBR",
+                                      Par("@FIR", SqlDbType.Int, FIR), Par("@KDN", SqlDbType.Int, KDN), Par("@PBR", SqlDbType.Int, PBR))
+            If v IsNot Nothing AndAlso Not IsDBNull(v) Then Return False
+            v = Abfrage("select count(*) from PREISLISTENREFERENZ where PRFIR=@FIR and PRPBR=@PBR and PRLND=@LND",
+                        Par("@FIR", SqlDbType.Int, FIR), Par("@PBR", SqlDbType.Int, PBR), Par("@LND", SqlDbType.VarChar, If(LND, "").Trim))
+            Return CInt(v) = 0
+        Catch
+            Return True
+        End Try
+    End Function
+
     ''' <summary>Price list and representative of the customer's other product area (template for a new one).</summary>
     Public Function get_PRL_VTR(ByVal KDN As Integer, ByVal PBR As Integer) As Tuple(Of Integer, Integer)
         Try
@@ -851,6 +868,122 @@ Public Module AISUtils
         IO.Directory.CreateDirectory(ordner)
         Return IO.Path.Combine(ordner, name & ".xlsx")
     End Function
+
+    ' The display columns of a TrueDBGrid (late bound: the grid is passed as Object).
+    Private Function TGridSpalten(ByVal grid As Object) As List(Of Object)
+        Dim l As New List(Of Object)
+        Dim dc As Object = grid.Splits(0).DisplayColumns
+        For i As Integer = 0 To dc.Count - 1
+            l.Add(dc(i))
+        Next
+        Return l
+    End Function
+
+    ' Captions and cell texts of the visible columns of a TrueDBGrid.
+    Private Function TGridDaten(ByVal grid As Object) As List(Of String())
+        Dim spalten = TGridSpalten(grid).Where(Function(c) CBool(c.Visible)).ToList
+        Dim l As New List(Of String())
+        l.Add(spalten.Select(Function(c) CStr(c.DataColumn.Caption)).ToArray)
+        For r As Integer = 0 To grid.Splits(0).Rows.Count - 1
+            Dim zeile As Integer = r
+            l.Add(spalten.Select(Function(c) Convert.ToString(grid.Item(zeile, CStr(c.DataColumn.DataField)))).ToArray)
+        Next
+        Return l
+    End Function
+
+    ''' <summary>The visible columns of a TrueDBGrid as tab-separated text in the clipboard.</summary>
+    Public Sub CopyTGridToClipboard(ByVal grid As Object)
+        Clipboard.SetText(String.Join(vbCrLf, TGridDaten(grid).Select(Function(z) String.Join(vbTab, z))))
+    End Sub
+
+    ''' <summary>The visible columns of a TrueDBGrid as an Excel file in the transfer folder, then opened.</summary>
+    Public Sub CopyTGridToExcel(ByVal grid As Object, ByVal Titel As String)
+        Try
+            Dim datei As String = Excel_Datei(Titel)
+            Using wb As New ClosedXML.Excel.XLWorkbook
+                Dim ws = wb.Worksheets.Add(If(Titel.Length > 31, Titel.Substring(0, 31), Titel))
+                Dim daten = TGridDaten(grid)
+                For r As Integer = 0 To daten.Count - 1
+                    For c As Integer = 0 To daten(r).Length - 1
+                        Dim z As Decimal
+                        If r > 0 AndAlso Decimal.TryParse(daten(r)(c), z) Then ws.Cell(r + 1, c + 1).Value = z Else ws.Cell(r + 1, c + 1).Value = daten(r)(c)
+                    Next
+                Next
+                ws.Row(1).Style.Font.Bold = True
+                ws.Columns.AdjustToContents()
+                wb.SaveAs(datei)
+            End Using
+            start_Process(datei, Nothing)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, sprache("Fehler"))
+        End Try
+    End Sub
+
+    ''' <summary>All cells of a FlexGrid as tab-separated text in the clipboard.</summary>
+    Public Sub CopyFGridToClipboard(ByVal grid As Object)
+        Dim sb As New Text.StringBuilder
+        For r As Integer = 0 To grid.Rows.Count - 1
+            Dim zellen As New List(Of String)
+            For c As Integer = 0 To grid.Cols.Count - 1
+                zellen.Add(Convert.ToString(grid.Item(r, c)))
+            Next
+            sb.AppendLine(String.Join(vbTab, zellen))
+        Next
+        Clipboard.SetText(sb.ToString)
+    End Sub
+
+    ' Column widths of each TrueDBGrid as the designer made them (for setOrigLayoutToGrid).
+    Private TGridOriginal As New Dictionary(Of String, Dictionary(Of String, Integer))
+
+    ''' <summary>Applies the widths stored in the layout file (GridColumns) to a TrueDBGrid.</summary>
+    Public Sub setLayoutToGrid(ByVal grid As Object)
+        Dim name As String = CStr(grid.Name)
+        Dim orig As New Dictionary(Of String, Integer)
+        For Each c In TGridSpalten(grid)
+            orig(CStr(c.DataColumn.DataField)) = CInt(c.Width)
+        Next
+        TGridOriginal(name) = orig
+        For Each row As dsLayout.GridColumnsRow In dsLayoutDaten.GridColumns.Select("Gridname = '" & name.Replace("'", "''") & "'")
+            For Each c In TGridSpalten(grid)
+                If CStr(c.DataColumn.DataField) = row.ColumnName AndAlso row.Width > 0 Then c.Width = row.Width
+            Next
+        Next
+    End Sub
+
+    ''' <summary>Stores the column widths of a TrueDBGrid in the layout file (GridColumns).</summary>
+    Public Sub getLayoutFromGrid(ByVal grid As Object)
+        Dim name As String = CStr(grid.Name)
+        For Each row As dsLayout.GridColumnsRow In dsLayoutDaten.GridColumns.Select("Gridname = '" & name.Replace("'", "''") & "'")
+            row.Delete()
+        Next
+        Dim i As Integer = 0
+        For Each c In TGridSpalten(grid)
+            dsLayoutDaten.GridColumns.AddGridColumnsRow(name, i, CStr(c.DataColumn.DataField), 0, CInt(c.Width))
+            i += 1
+        Next
+        dsLayoutDaten.GridColumns.AcceptChanges()
+    End Sub
+
+    ''' <summary>Gives a TrueDBGrid back its designer widths and forgets the stored ones.</summary>
+    Public Sub setOrigLayoutToGrid(ByVal grid As Object)
+        Dim name As String = CStr(grid.Name)
+        If TGridOriginal.ContainsKey(name) Then
+            For Each c In TGridSpalten(grid)
+                If TGridOriginal(name).ContainsKey(CStr(c.DataColumn.DataField)) Then c.Width = TGridOriginal(name)(CStr(c.DataColumn.DataField))
+            Next
+        End If
+        For Each row As dsLayout.GridColumnsRow In dsLayoutDaten.GridColumns.Select("Gridname = '" & name.Replace("'", "''") & "'")
+            row.Delete()
+        Next
+        dsLayoutDaten.GridColumns.AcceptChanges()
+    End Sub
+
+    ''' <summary>Empties the filter bar of a TrueDBGrid (every column's filter text).</summary>
+    Public Sub setGridFilterText(ByVal grid As Object)
+        For i As Integer = 0 To grid.Columns.Count - 1
+            grid.Columns(i).FilterText = ""
+        Next
+    End Sub
 
     ''' <summary>
     ''' Runs the query and writes its rows to an Excel file in the transfer folder, then opens it.
