@@ -214,6 +214,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Private ReadOnly _unbound As New Dictionary(Of GridColumn, DataTable)
         Private ReadOnly _unboundValues As New Dictionary(Of GridColumn, Dictionary(Of DataRow, Object))
         Private _boundList As IBindingList
+        Private _checkValidated As Boolean
+        Private ReadOnly _summaries As New Dictionary(Of GridColumn, String)
         Private ReadOnly _images As New Dictionary(Of Byte(), Image)
 
         Public ReadOnly Property Columns As GridColumnCollection
@@ -294,11 +296,11 @@ Namespace DevExpress.XtraGrid.Views.Grid
             AddHandler g.CellValueNeeded, AddressOf Rows_CellValueNeeded
             AddHandler g.CellPainting, AddressOf Rows_CellPainting
             AddHandler g.CellParsing, AddressOf Rows_CellParsing
-            AddHandler g.CellContentClick, AddressOf Rows_CellContentClick
-            AddHandler g.CurrentCellDirtyStateChanged, Sub()
-                                                           If TypeOf g.CurrentCell Is DataGridViewCheckBoxCell Then g.CommitEdit(DataGridViewDataErrorContexts.Commit)
-                                                       End Sub
+            AddHandler g.CellClick, AddressOf Rows_CellClick
+            AddHandler g.CurrentCellDirtyStateChanged, AddressOf Rows_CurrentCellDirtyStateChanged
+            AddHandler g.CellValueChanged, AddressOf Rows_CellValueChanged
             AddHandler g.DataError, Sub(s, e) e.ThrowException = False
+            AddHandler g.RowsAdded, Sub(s, e) SetRowHeights(e.RowIndex, e.RowCount)
             AddHandler g.ColumnDisplayIndexChanged, Sub() ReadUserOrder()
             AddHandler g.ColumnWidthChanged, Sub() SyncFilterRow()
             AddHandler g.Scroll, Sub()
@@ -497,6 +499,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
 
         Friend Sub ColumnChanged(col As GridColumn, structural As Boolean)
+            _summaries.Clear()
             If _initializing OrElse _grid Is Nothing Then Return
             If structural Then BuildCells() Else SyncColumns()
         End Sub
@@ -537,32 +540,47 @@ Namespace DevExpress.XtraGrid.Views.Grid
         Friend Sub LayoutChanged()
             Dim g = Rows
             If g Is Nothing OrElse _initializing Then Return
-            Dim minimum = g.Font.Height + 7
-            Dim height = If(_rowHeight > 0, Math.Max(_rowHeight, minimum), minimum)
-            g.RowTemplate.Height = height
-            If OptionsView.RowAutoHeight AndAlso _rowHeight <= 0 Then
-                g.AutoResizeRows(DataGridViewAutoSizeRowsMode.AllCells)
-            Else
-                For i = 0 To g.Rows.Count - 1
-                    Dim h = height
-                    If CalcRowHeightEvent IsNot Nothing Then
-                        Dim e As New RowHeightEventArgs(i, h)
-                        RaiseEvent CalcRowHeight(Me, e)
-                        h = Math.Max(e.RowHeight, 2)
-                    End If
-                    g.Rows(i).Height = h
-                Next
-            End If
+            g.RowTemplate.Height = BaseRowHeight()
+            SetRowHeights(0, g.Rows.Count)
+            _summaries.Clear()
             _grid.Footer.Invalidate()
             RaiseEvent Layout(Me, EventArgs.Empty)
+        End Sub
+
+        ''' <summary>RowHeight, but at least the height of a line of text.</summary>
+        Private Function BaseRowHeight() As Integer
+            Dim minimum = Rows.Font.Height + 7
+            Return If(_rowHeight > 0, Math.Max(_rowHeight, minimum), minimum)
+        End Function
+
+        ''' <summary>Heights of <paramref name="count"/> rows from <paramref name="first"/>, each asked of CalcRowHeight.</summary>
+        Private Sub SetRowHeights(first As Integer, count As Integer)
+            Dim g = Rows
+            Dim height = BaseRowHeight()
+            For i = first To Math.Min(first + count, g.Rows.Count) - 1
+                If OptionsView.RowAutoHeight AndAlso _rowHeight <= 0 Then
+                    g.AutoResizeRow(i, DataGridViewAutoSizeRowMode.AllCells)
+                    Continue For
+                End If
+                Dim h = height
+                If CalcRowHeightEvent IsNot Nothing Then
+                    Dim e As New RowHeightEventArgs(i, h)
+                    RaiseEvent CalcRowHeight(Me, e)
+                    h = Math.Max(e.RowHeight, 2)
+                End If
+                If g.Rows(i).Height <> h Then g.Rows(i).Height = h
+            Next
         End Sub
 
         Private Sub ListChanged(e As ListChangedEventArgs)
             For Each cache In _unboundValues.Values
                 cache.Clear()
             Next
-            If e.ListChangedType = ListChangedType.Reset Then _images.Clear()
-            If e.ListChangedType = ListChangedType.Reset OrElse e.ListChangedType = ListChangedType.ItemAdded Then LayoutChanged()
+            If e.ListChangedType = ListChangedType.Reset Then
+                _images.Clear()
+                If Rows IsNot Nothing AndAlso Not Appearance.Empty.BackColor.IsEmpty Then Rows.BackgroundColor = Appearance.Empty.BackColor
+            End If
+            _summaries.Clear()
             If _grid IsNot Nothing Then _grid.Footer.Invalidate()
             CheckFocusChanged()
         End Sub
@@ -735,15 +753,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return info
         End Function
 
-        ''' <summary>Raises PopupMenuShowing for a right click in the rows; False when a handler forbids the menu.</summary>
-        Friend Function AllowMenu(rowsPoint As Point) As Boolean
-            Dim hit = CalcHitInfo(_grid.PointToClient(Rows.PointToScreen(rowsPoint)))
-            Dim kind = If(hit.InColumnPanel, GridMenuType.Column, If(hit.InRow, GridMenuType.Row, GridMenuType.User))
-            Dim e As New PopupMenuShowingEventArgs(kind, hit)
-            RaiseEvent PopupMenuShowing(Me, e)
-            Return e.Allow
-        End Function
-
 #End Region
 
 #Region "Cell display and editing"
@@ -825,13 +834,32 @@ Namespace DevExpress.XtraGrid.Views.Grid
             e.Handled = True
         End Sub
 
-        ''' <summary>ValidatingEditor with the edited value (DBNull for an empty text) before it is stored.</summary>
+        ''' <summary>A ticked or cleared check box is validated (ValidatingEditor) and stored at once.</summary>
+        Private Sub Rows_CurrentCellDirtyStateChanged(sender As Object, e As EventArgs)
+            Dim g = Rows
+            If Not TypeOf g.CurrentCell Is DataGridViewCheckBoxCell OrElse Not g.IsCurrentCellDirty Then Return
+            Dim value As Object = g.CurrentCell.EditedFormattedValue
+            If TypeOf value Is CheckState Then value = (DirectCast(value, CheckState) = CheckState.Checked)
+            RaiseEvent ValidatingEditor(Me, New BaseContainerValidateEditorEventArgs(value))
+            _checkValidated = True
+            g.CommitEdit(DataGridViewDataErrorContexts.Commit)
+        End Sub
+
+        ''' <summary>A check box whose new value arrived without an edit (Mono sets it directly) is validated now.</summary>
+        Private Sub Rows_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs)
+            If e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse Not TypeOf Rows.Columns(e.ColumnIndex) Is DataGridViewCheckBoxColumn Then Return
+            If _checkValidated Then
+                _checkValidated = False
+                Return
+            End If
+            RaiseEvent ValidatingEditor(Me, New BaseContainerValidateEditorEventArgs(Rows(e.ColumnIndex, e.RowIndex).Value))
+        End Sub
+
+        ''' <summary>ValidatingEditor with the edited text's value (DBNull for an empty text) before it is stored.</summary>
         Private Sub Rows_CellParsing(sender As Object, e As DataGridViewCellParsingEventArgs)
-            If ValidatingEditorEvent Is Nothing Then Return
+            If ValidatingEditorEvent Is Nothing OrElse TypeOf Rows.Columns(e.ColumnIndex) Is DataGridViewCheckBoxColumn Then Return
             Dim value As Object = e.Value
-            If TypeOf value Is CheckState Then
-                value = (DirectCast(value, CheckState) = CheckState.Checked)
-            ElseIf TypeOf value Is String AndAlso CStr(value) = "" Then
+            If TypeOf value Is String AndAlso CStr(value) = "" Then
                 value = DBNull.Value
             ElseIf TypeOf value Is String AndAlso e.DesiredType IsNot Nothing AndAlso e.DesiredType IsNot GetType(String) Then
                 Try
@@ -848,7 +876,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
 
         ''' <summary>A click on a link or button cell raises the editor's OpenLink or ButtonClick.</summary>
-        Private Sub Rows_CellContentClick(sender As Object, e As DataGridViewCellEventArgs)
+        Private Sub Rows_CellClick(sender As Object, e As DataGridViewCellEventArgs)
             Dim col = ColumnAt(e.ColumnIndex)
             If col Is Nothing OrElse e.RowIndex < 0 Then Return
             If TypeOf col.ColumnEdit Is RepositoryItemHyperLinkEdit Then
@@ -971,7 +999,17 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return Enumerable.Range(0, n).Select(Function(i) If(fieldName = col.FieldName, GetRowCellValue(i, col), GetRowCellValue(i, fieldName)))
         End Function
 
+        ''' <summary>The footer text of a column, computed once per change of the rows.</summary>
         Private Function SummaryText(col As GridColumn) As String
+            Dim text As String = Nothing
+            If Not _summaries.TryGetValue(col, text) Then
+                text = ComputeSummaryText(col)
+                _summaries(col) = text
+            End If
+            Return text
+        End Function
+
+        Private Function ComputeSummaryText(col As GridColumn) As String
             Dim texts As New List(Of String)
             For Each item In col.Summary
                 If item.SummaryType = SummaryItemType.None Then Continue For
