@@ -872,16 +872,15 @@ Public Module AISUtils
     ' The display columns of a TrueDBGrid (late bound: the grid is passed as Object).
     Private Function TGridSpalten(ByVal grid As Object) As List(Of Object)
         Dim l As New List(Of Object)
-        Dim dc As Object = grid.Splits(0).DisplayColumns
-        For i As Integer = 0 To dc.Count - 1
-            l.Add(dc(i))
+        For i As Integer = 0 To grid.Columns.Count - 1
+            l.Add(grid.Splits(0).DisplayColumns(i))
         Next
         Return l
     End Function
 
-    ' Captions and cell texts of the visible columns of a TrueDBGrid.
+    ' Captions and cell texts of the columns of a TrueDBGrid.
     Private Function TGridDaten(ByVal grid As Object) As List(Of String())
-        Dim spalten = TGridSpalten(grid).Where(Function(c) CBool(c.Visible)).ToList
+        Dim spalten = TGridSpalten(grid)
         Dim l As New List(Of String())
         l.Add(spalten.Select(Function(c) CStr(c.DataColumn.Caption)).ToArray)
         For r As Integer = 0 To grid.Splits(0).Rows.Count - 1
@@ -891,12 +890,12 @@ Public Module AISUtils
         Return l
     End Function
 
-    ''' <summary>The visible columns of a TrueDBGrid as tab-separated text in the clipboard.</summary>
+    ''' <summary>The columns of a TrueDBGrid as tab-separated text in the clipboard.</summary>
     Public Sub CopyTGridToClipboard(ByVal grid As Object)
         Clipboard.SetText(String.Join(vbCrLf, TGridDaten(grid).Select(Function(z) String.Join(vbTab, z))))
     End Sub
 
-    ''' <summary>The visible columns of a TrueDBGrid as an Excel file in the transfer folder, then opened.</summary>
+    ''' <summary>The columns of a TrueDBGrid as an Excel file in the transfer folder, then opened.</summary>
     Public Sub CopyTGridToExcel(ByVal grid As Object, ByVal Titel As String)
         Try
             Dim datei As String = Excel_Datei(Titel)
