@@ -1077,7 +1077,8 @@ Public Module AISUtils
             saveIni()
             Return True
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Critical, "DB_Backup")
+            ' The callers report the failure.
+            Debug.WriteLine(ex.Message)
             Return False
         End Try
     End Function
