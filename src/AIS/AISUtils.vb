@@ -162,6 +162,12 @@ Public Module AISUtils
                 End Try
             Next
             saveIni()
+        Else
+            ' Settings missing in the file get the values of a new row.
+            Dim neu As dsINI.AnwendungRow = neue_Anwendung()
+            For Each col As DataColumn In dsIniDaten.Anwendung.Columns
+                If IsDBNull(AnwendungsSettings(col)) Then AnwendungsSettings(col) = neu(col)
+            Next
         End If
 
         With AnwendungsSettings
