@@ -534,6 +534,7 @@ CREATE TABLE SAISON2 (
     SASAI int,
     SABEZ varchar(40),
     SASAIKZ varchar(2),
+    SAAKTRAB int,
     PRIMARY KEY (SASAI)
 )
 GO

@@ -247,7 +247,7 @@ Partial Public Class frmAnmeldung
         '    verfügbare Umgebungen in combo box einfügen
         cbxUmgebung.Items.Clear()
         If System.Security.Principal.WindowsIdentity.GetCurrent.Name <> Nothing Then
-            If System.Security.Principal.WindowsIdentity.GetCurrent.Name.Substring(0, 6) = "WELLAREL\" Then
+            If System.Security.Principal.WindowsIdentity.GetCurrent.Name.StartsWith("WELLAREL\") Then
                 cbxUmgebung.Items.Add("ntserver02.example")
             End If
         Else
