@@ -168,6 +168,16 @@ Namespace C1.Win.C1TrueDBGrid
         End Sub
 
         Public ReadOnly Property DataColumn As C1DataColumn
+
+        ''' <summary>The width of the column shown (0 while the grid is not bound).</summary>
+        Public Property Width As Integer
+            Get
+                Return If(DataColumn.GridColumn Is Nothing, 0, DataColumn.GridColumn.Width)
+            End Get
+            Set(value As Integer)
+                If DataColumn.GridColumn IsNot Nothing AndAlso value > 0 Then DataColumn.GridColumn.Width = value
+            End Set
+        End Property
     End Class
 
     Public Class SplitRowCollection
