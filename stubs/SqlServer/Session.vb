@@ -318,20 +318,23 @@ Public Class Session
                     Query(t, w, inProc, True)
                 End If
             Case "backup", "restore"
-                ' BACKUP DATABASE x TO DISK = 'file' / RESTORE DATABASE x FROM DISK = 'file'
-                Dim name = t(2).Text
-                Dim fileTok = t.FirstOrDefault(Function(x) x.Kind = "s"c)
-                If fileTok Is Nothing Then Throw New TSqlException(102, "Incorrect syntax near '" & t(t.Count - 1).Text & "'.")
+                ' BACKUP DATABASE x TO DISK = 'file' [WITH INIT, FORMAT, NAME = ..., ...] / RESTORE DATABASE x FROM DISK = 'file' [WITH ...];
+                ' name and file may be variables or parameters; the options are accepted (each backup replaces the file)
+                If t.Count < 7 OrElse Not t(1).Is("database") OrElse Not t(3).Is(If(first = "backup", "to", "from")) OrElse Not t(4).Is("disk") OrElse Not t(5).Is("=") Then
+                    Throw New TSqlException(102, "Incorrect syntax near '" & If(t.Count > 1, t(Math.Min(t.Count - 1, 3)).Text, first) & "'.")
+                End If
+                If t.Count > 7 AndAlso Not t(7).Is("with", ",") Then Throw New TSqlException(102, "Incorrect syntax near '" & t(7).Text & "'.")
+                Dim name = ValueOfToken(t(2)), file = ValueOfToken(t(6))
                 If first = "backup" Then
                     If Not Exists(name) Then Throw New TSqlException(911, "Database '" & name & "' does not exist. Make sure that the name is entered correctly.")
-                    If File.Exists(fileTok.Text) Then File.Delete(fileTok.Text)
+                    If IO.File.Exists(file) Then IO.File.Delete(file)
                     Dim other As New Session(DataDir)
                     other.Open(name)
-                    other.Sql("VACUUM INTO $v", Path.GetFullPath(fileTok.Text))
+                    other.Sql("VACUUM INTO $v", Path.GetFullPath(file))
                     other.Close()
                     w.Error(3014, 0, "BACKUP DATABASE successfully processed.", info:=True)
                 Else
-                    Attach(name, fileTok.Text, True)
+                    Attach(name, file, True)
                 End If
                 w.Done(DoneToken(inProc), 0, 0, 0)
             Case "begin"
@@ -358,6 +361,14 @@ Public Class Session
                 Query(t, w, inProc, False)
         End Select
     End Sub
+
+    ''' <summary>A name, a text or a variable's value (BACKUP/RESTORE operands).</summary>
+    Private Function ValueOfToken(k As Token) As String
+        If k.Kind <> "v"c Then Return k.Text
+        Dim v As Var = Nothing
+        If Not vars.TryGetValue(k.Text, v) Then Throw New TSqlException(137, "Must declare the scalar variable """ & k.Text & """.")
+        Return Values.ToText(v.Value)
+    End Function
 
     ''' <summary>SELECT @a = expr, @b = expr [FROM ...]: the last row sets the variables.</summary>
     Private Sub SelectAssign(t As List(Of Token))
