@@ -430,7 +430,7 @@ Public Class Session
                 Dim types As New List(Of ColType)
                 For i = 0 To n - 1
                     Dim name = r.GetName(i)
-                    If Regex.IsMatch(name, "[()'+*/|]| COLLATE ") Then name = ""
+                    If Regex.IsMatch(name, "[()'+*/|]| COLLATE |^-?[\d.]+$|^(?i:null$|case )") Then name = ""
                     names.Add(name)
                     Dim ct As ColType = Nothing
                     If inferred IsNot Nothing AndAlso inferred.Count = n Then ct = inferred(i)
