@@ -330,8 +330,13 @@ Public Class Session
                     If IO.File.Exists(file) Then IO.File.Delete(file)
                     Dim other As New Session(DataDir)
                     other.Open(name)
-                    other.Sql("VACUUM INTO $v", Path.GetFullPath(file))
-                    other.Close()
+                    Try
+                        other.Sql("VACUUM INTO $v", Path.GetFullPath(file))
+                    Catch ex As SqliteException
+                        Throw New TSqlException(3201, "Cannot open backup device '" & file & "'. Operating system error 3(The system cannot find the path specified.).")
+                    Finally
+                        other.Close()
+                    End Try
                     w.Error(3014, 0, "BACKUP DATABASE successfully processed.", info:=True)
                 Else
                     Attach(name, file, True)
