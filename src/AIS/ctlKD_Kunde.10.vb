@@ -53,6 +53,8 @@ Partial Public Class ctlKD_Kunde
         End Select
 
         set_Titel(KDN.ToString & " " & rowKunde.KDNAM)
+        ' init hides the page until a customer is loaded.
+        Me.Visible = True
     End Sub
 
     ''' <summary>
