@@ -9,7 +9,7 @@ Public Delegate Sub chg_TitelEventHandler(ByVal Titel As String, ByVal CtlNr As 
 Public Delegate Sub end_ctlBSTEventHandler(ByVal CtlNr As Integer)
 Public Delegate Sub aktualisieren_BestellungenEventHandler(ByVal CtlNr As Integer)
 
-Public Module AISUtils
+Partial Public Module AISUtils
 
 #Region "Sitzung und Benutzer"
     Public _AISVersion As String = ""

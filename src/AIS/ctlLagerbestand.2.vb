@@ -16,6 +16,7 @@ Partial Public Class ctlLagerbestand
         sqlcmd.Connection = AISUtils._sqlcon
         datenadapter = New SqlClient.SqlDataAdapter
         datenadapter.SelectCommand = sqlcmd
+        dsKunden = New AIS.dsKunden
 
         AISUtils.setLayoutToGrid(Me.dgBestand)
         ' The data date must be read before set_sprache, because the title built there includes

@@ -131,8 +131,8 @@ Namespace AIS
         ''' </summary>
         Public Sub btnFilterReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFilterReset.Click
 
-            For Each tab In Me.C1Ribbon1.Tabs
-                For Each group In tab.Groups
+            For Each tab As RibbonTab In Me.C1Ribbon1.Tabs
+                For Each group As RibbonGroup In tab.Groups
 
                     Call clear_RibbonGroup(group)
                 Next

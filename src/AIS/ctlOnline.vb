@@ -77,19 +77,19 @@ Public Class ctlOnline
             ' A tab loads its catalog only the first time it is shown. A tab that already has a
             ' URL keeps the season it was loaded with.
             If WebView1.Url = "" Then _
-                WebView1.Url = "http://www.catalogs.example/onlinekataloge/" + Val(cbxSAI.Text).ToString + "/Elrolor/"
+                WebView1.Url = get_URLOnlineKataloge() + Val(cbxSAI.Text).ToString + "/Elrolor/"
         ElseIf XtraTabControl1.SelectedTabPage.Name = XtraTabPage2.Name Then
             If WebView2.Url = "" Then _
-                WebView2.Url = "http://www.catalogs.example/onlinekataloge/" + Val(cbxSAI.Text).ToString + "/Solrinia/"
+                WebView2.Url = get_URLOnlineKataloge() + Val(cbxSAI.Text).ToString + "/Solrinia/"
         ElseIf XtraTabControl1.SelectedTabPage.Name = XtraTabPage3.Name Then
             If WebView3.Url = "" Then _
-                WebView3.Url = "http://www.catalogs.example/onlinekataloge/" + Val(cbxSAI.Text).ToString + "/Olympia/"
+                WebView3.Url = get_URLOnlineKataloge() + Val(cbxSAI.Text).ToString + "/Olympia/"
         ElseIf XtraTabControl1.SelectedTabPage.Name = XtraTabPage5.Name Then
             If WebView5.Url = "" Then _
-                WebView5.Url = "http://www.catalogs.example/onlinekataloge/" + Val(cbxSAI.Text).ToString + "/Wavebreaker/"
+                WebView5.Url = get_URLOnlineKataloge() + Val(cbxSAI.Text).ToString + "/Wavebreaker/"
         ElseIf XtraTabControl1.SelectedTabPage.Name = XtraTabPage6.Name Then
             If WebView6.Url = "" Then _
-                WebView6.Url = "http://www.catalogs.example/onlinekataloge/" + Val(cbxSAI.Text).ToString + "/Solrinia/CUYL/"
+                WebView6.Url = get_URLOnlineKataloge() + Val(cbxSAI.Text).ToString + "/Solrinia/CUYL/"
         End If
 
     End Sub
@@ -100,15 +100,15 @@ Public Class ctlOnline
             ' Only the visible tab follows a season change. Val reads the leading season number of
             ' the item text, e.g. "61 - Trend" gives 61; with no selection the text is empty and
             ' Val gives 0.
-            WebView1.Url = "http://www.catalogs.example/onlinekataloge/" + Val(cbxSAI.Text).ToString + "/Elrolor/"
+            WebView1.Url = get_URLOnlineKataloge() + Val(cbxSAI.Text).ToString + "/Elrolor/"
         ElseIf XtraTabControl1.SelectedTabPage.Name = XtraTabPage2.Name Then
-            WebView2.Url = "http://www.catalogs.example/onlinekataloge/" + Val(cbxSAI.Text).ToString + "/Solrinia/"
+            WebView2.Url = get_URLOnlineKataloge() + Val(cbxSAI.Text).ToString + "/Solrinia/"
         ElseIf XtraTabControl1.SelectedTabPage.Name = XtraTabPage3.Name Then
-            WebView3.Url = "http://www.catalogs.example/onlinekataloge/" + Val(cbxSAI.Text).ToString + "/Olympia/"
+            WebView3.Url = get_URLOnlineKataloge() + Val(cbxSAI.Text).ToString + "/Olympia/"
         ElseIf XtraTabControl1.SelectedTabPage.Name = XtraTabPage5.Name Then
-            WebView5.Url = "http://www.catalogs.example/onlinekataloge/" + Val(cbxSAI.Text).ToString + "/Wavebreaker/"
+            WebView5.Url = get_URLOnlineKataloge() + Val(cbxSAI.Text).ToString + "/Wavebreaker/"
         ElseIf XtraTabControl1.SelectedTabPage.Name = XtraTabPage6.Name Then
-            WebView6.Url = "http://www.catalogs.example/onlinekataloge/" + Val(cbxSAI.Text).ToString + "/Solrinia/CUYL/"
+            WebView6.Url = get_URLOnlineKataloge() + Val(cbxSAI.Text).ToString + "/Solrinia/CUYL/"
         End If
 
     End Sub
