@@ -1,0 +1,117 @@
+' Stock, commissions and the representative picker on the seeded database AIS212 (SQL Server stand-in on
+' 127.0.0.1, see .ci/test). Message boxes are closed by a watchdog and fail the test instead of blocking it.
+Public Class StockAndCommissionTests
+
+    Private Shared ReadOnly Verbindung As String = Verbinden()
+
+    Private Shared Function Verbinden() As String
+        AIS.AISUtils.loadIni()
+        AIS.AISUtils.loadLayout()
+        AIS.AISUtils._AISUmgebung = "AIS212"
+        Return AIS.AISUtils.DBConnect("Open", "AIS212")
+    End Function
+
+    ''' <summary>A Friend control or component of a form or user control, by its name.</summary>
+    Private Shared Function Teil(ByVal obj As Object, ByVal name As String) As Object
+        Dim t As Type = obj.GetType()
+        Dim flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic
+        Dim eigenschaft = t.GetProperty(name, flags)
+        If eigenschaft IsNot Nothing Then Return eigenschaft.GetValue(obj)
+        Return t.GetField(name, flags).GetValue(obj)
+    End Function
+
+    ''' <summary>Runs the action with the control shown on a form; every message box that opens meanwhile is closed and returned.</summary>
+    Private Shared Function Ausfuehren(ByVal ctl As Control, ByVal action As Action) As List(Of String)
+        Dim meldungen As New List(Of String)
+        Dim frm As New Form With {.Size = New Size(1200, 900)}
+        frm.Controls.Add(ctl)
+        frm.Show()
+        Dim wache As New Timer With {.Interval = 300}
+        AddHandler wache.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
+                                       If f IsNot frm AndAlso f.Modal Then
+                                           meldungen.Add(f.Text & ": " & String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text)))
+                                           f.Close()
+                                       End If
+                                   Next
+                               End Sub
+        wache.Start()
+        Try
+            action()
+            Application.DoEvents()
+        Finally
+            wache.Stop()
+            frm.Close()
+        End Try
+        Return meldungen
+    End Function
+
+    <Fact>
+    Public Sub StockBrandFilterNarrowsTheList()
+        Assert.DoesNotContain(">", Verbindung.Substring(0, 1))
+        Dim ctl As New AIS.ctlLagerbestand
+        Dim grid As C1.Win.C1TrueDBGrid.C1TrueDBGrid = CType(Teil(ctl, "dgBestand"), C1.Win.C1TrueDBGrid.C1TrueDBGrid)
+        Dim alle, gefiltert As Integer
+        Dim meldungen = Ausfuehren(ctl, Sub()
+                                            ctl.init()
+                                            ctl.Visible = True
+                                            ctl.btnFilterReset_Click(Nothing, EventArgs.Empty)
+                                            alle = grid.Splits(0).Rows.Count
+                                            Dim btnSM = Teil(ctl, "btnSM")
+                                            btnSM.Pressed = True
+                                            ctl.grpMarke_Button_Click(btnSM, EventArgs.Empty)
+                                            gefiltert = grid.Splits(0).Rows.Count
+                                        End Sub)
+        Assert.Empty(meldungen)
+        Assert.True(gefiltert > 0, "the brand shows no stock")
+        Assert.True(gefiltert < alle, "the brand filter did not narrow " & alle.ToString & " rows")
+    End Sub
+
+    <Fact>
+    Public Sub CommissionStatementPrintWritesItsLines()
+        Assert.DoesNotContain(">", Verbindung.Substring(0, 1))
+        AIS.AISUtils.AnwendungsSettings.SubAgents = True
+        AIS.AISUtils.AnwendungsSettings.SubCommission = 5
+        Dim pdf As String = IO.Path.Combine(My.Computer.FileSystem.SpecialDirectories.Temp, "SubCommission.pdf")
+        If IO.File.Exists(pdf) Then IO.File.Delete(pdf)
+        Dim ctl As New AIS.ctlProvision
+        Dim ds As DataSet = CType(Teil(ctl, "DsAIS1"), DataSet)
+        Dim belege As New List(Of String)
+        Dim meldungen = Ausfuehren(ctl, Sub()
+                                            ctl.init()
+                                            ctl.Visible = True
+                                            ' The statement of the month with sub-agent lines (June 2026 in the seed).
+                                            Dim kopf As DataRow = ds.Tables("ProvKopf").Select("PKABRDAT = #2026-06-30#")(0)
+                                            ctl.fill_ProvPos(AIS.AISUtils._FIR, CInt(kopf("VPVTR")), CDate(kopf("PKABRDAT")))
+                                            For Each r As DataRow In ds.Tables("ProvPos").Rows
+                                                belege.Add(r("PPBELNR").ToString)
+                                            Next
+                                            ctl.print("SubCommission.lst", CDate(kopf("PKABRDAT")), 0)
+                                        End Sub)
+        Assert.Empty(meldungen)
+        Assert.NotEmpty(belege)
+        Assert.True(IO.File.Exists(pdf), pdf & " was not written")
+        Dim inhalt As String = IO.File.ReadAllText(pdf, System.Text.Encoding.GetEncoding(1252))
+        For Each beleg In belege
+            Assert.Contains("VPBELNR=" & beleg & ";", inhalt)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub RepresentativePickerReturnsTheChosenRepresentative()
+        Assert.DoesNotContain(">", Verbindung.Substring(0, 1))
+        Dim frm As New AIS.frmVertretersuche
+        frm.Show()
+        Application.DoEvents()
+        Dim ds As DataSet = CType(Teil(frm, "DsAIS1"), DataSet)
+        Assert.True(ds.Tables("Vertreter").Rows.Count > 1, "the picker lists fewer than two representatives")
+        ' Focus the second row, as a click on it does, then double-click the grid.
+        Dim zeilen As DataGridView = CType(Teil(frm, "dgVertreter"), Control).Controls.OfType(Of DataGridView).First(Function(g) g.ColumnHeadersVisible)
+        zeilen.CurrentCell = zeilen.Rows(1).Cells(zeilen.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Visible).Index)
+        Dim erwartet As Integer = CInt(ds.Tables("Vertreter").Rows(1)("VTVTR"))
+        frm.dgVertreter_DoubleClick(Nothing, EventArgs.Empty)
+        Assert.Equal(DialogResult.OK, frm.DialogResult)
+        Assert.Equal(erwartet, frm.VTR)
+    End Sub
+
+End Class
