@@ -11,15 +11,6 @@ Public Class StockAndCommissionTests
         Return AIS.AISUtils.DBConnect("Open", "AIS212")
     End Function
 
-    ''' <summary>A Friend control or component of a form or user control, by its name.</summary>
-    Private Shared Function Teil(ByVal obj As Object, ByVal name As String) As Object
-        Dim t As Type = obj.GetType()
-        Dim flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic
-        Dim eigenschaft = t.GetProperty(name, flags)
-        If eigenschaft IsNot Nothing Then Return eigenschaft.GetValue(obj)
-        Return t.GetField(name, flags).GetValue(obj)
-    End Function
-
     ''' <summary>Runs the action with the control shown on a form; every message box that opens meanwhile is closed and returned.</summary>
     Private Shared Function Ausfuehren(ByVal ctl As Control, ByVal action As Action) As List(Of String)
         Dim meldungen As New List(Of String)
@@ -50,16 +41,15 @@ Public Class StockAndCommissionTests
     Public Sub StockBrandFilterNarrowsTheList()
         Assert.DoesNotContain(">", Verbindung.Substring(0, 1))
         Dim ctl As New AIS.ctlLagerbestand
-        Dim grid As C1.Win.C1TrueDBGrid.C1TrueDBGrid = CType(Teil(ctl, "dgBestand"), C1.Win.C1TrueDBGrid.C1TrueDBGrid)
+        Dim grid As C1.Win.C1TrueDBGrid.C1TrueDBGrid = ctl.dgBestand
         Dim alle, gefiltert As Integer
         Dim meldungen = Ausfuehren(ctl, Sub()
                                             ctl.init()
                                             ctl.Visible = True
                                             ctl.btnFilterReset_Click(Nothing, EventArgs.Empty)
                                             alle = grid.Splits(0).Rows.Count
-                                            Dim btnSM = Teil(ctl, "btnSM")
-                                            btnSM.Pressed = True
-                                            ctl.grpMarke_Button_Click(btnSM, EventArgs.Empty)
+                                            ctl.btnSM.Pressed = True
+                                            ctl.grpMarke_Button_Click(ctl.btnSM, EventArgs.Empty)
                                             gefiltert = grid.Splits(0).Rows.Count
                                         End Sub)
         Assert.Empty(meldungen)
@@ -75,7 +65,7 @@ Public Class StockAndCommissionTests
         Dim pdf As String = IO.Path.Combine(My.Computer.FileSystem.SpecialDirectories.Temp, "SubCommission.pdf")
         If IO.File.Exists(pdf) Then IO.File.Delete(pdf)
         Dim ctl As New AIS.ctlProvision
-        Dim ds As DataSet = CType(Teil(ctl, "DsAIS1"), DataSet)
+        Dim ds As DataSet = ctl.DsAIS1
         Dim belege As New List(Of String)
         Dim meldungen = Ausfuehren(ctl, Sub()
                                             ctl.init()
@@ -103,10 +93,10 @@ Public Class StockAndCommissionTests
         Dim frm As New AIS.frmVertretersuche
         frm.Show()
         Application.DoEvents()
-        Dim ds As DataSet = CType(Teil(frm, "DsAIS1"), DataSet)
+        Dim ds As DataSet = frm.DsAIS1
         Assert.True(ds.Tables("Vertreter").Rows.Count > 1, "the picker lists fewer than two representatives")
         ' Focus the second row, as a click on it does, then double-click the grid.
-        Dim zeilen As DataGridView = CType(Teil(frm, "dgVertreter"), Control).Controls.OfType(Of DataGridView).First(Function(g) g.ColumnHeadersVisible)
+        Dim zeilen As DataGridView = frm.dgVertreter.Controls.OfType(Of DataGridView).First(Function(g) g.ColumnHeadersVisible)
         zeilen.CurrentCell = zeilen.Rows(1).Cells(zeilen.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.Visible).Index)
         Dim erwartet As Integer = CInt(ds.Tables("Vertreter").Rows(1)("VTVTR"))
         frm.dgVertreter_DoubleClick(Nothing, EventArgs.Empty)
