@@ -49,6 +49,12 @@ Partial Public Class ctlBestellungVW
         ' Dieser Aufruf ist für den Designer erforderlich.
         InitializeComponent()
 
+        ' The data sets the lists and prints are bound to.
+        dsErfasst = New dsBestellung
+        dsVerarbeitet = New dsBestellung
+        dsBestellinfo = New dsBestellInfo
+        dsKunden = New dsKunden
+
     End Sub
 
 #End Region
