@@ -282,7 +282,7 @@ Module mDrucken
 
             ' FromFile throws if the logo file is absent. This happens before the Try, so the
             ' error reaches the caller.
-            .Variables.Add("logo", Drawing.Image.FromFile(My.Application.Info.DirectoryPath & "\Logo-1.jpg"))
+            .Variables.Add("logo", Drawing.Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Logo-1.jpg")))
 
             reader.Close()
 
@@ -858,7 +858,7 @@ order by 1, BPART, BPFARBE, BPGROTAB
 
             ' The logo is chosen per firm: firm 2 loads Logo-2.jpg. As in the order print, a
             ' missing file throws outside the Try.
-            .Variables.Add("logo", Drawing.Image.FromFile(My.Application.Info.DirectoryPath & "\Logo-" & parm_FIR.ToString & ".jpg"))
+            .Variables.Add("logo", Drawing.Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, "Logo-" & parm_FIR.ToString & ".jpg")))
             .Variables.Add("_Vertreter", _VTR)
             .Variables.Add("_Benutzer", _Benutzer)
 
