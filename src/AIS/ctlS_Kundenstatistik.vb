@@ -77,15 +77,15 @@ Partial Public Class ctlS_Kundenstatistik
 
     ''' <summary>
     ''' Declared with Dim and without WithEvents, this field is Private and no Handles clause can
-    ''' bind to its events; it stays Nothing until something assigns it.
+    ''' bind to its events.
     ''' </summary>
-    Dim ds As dsKunden
+    Dim ds As New dsKunden
 
     ''' <summary>
     ''' Markers in this overlay are drawn only once the overlay is in MainMap.Overlays. Clearing the
     ''' overlay's markers removes all of them from the map at once.
     ''' </summary>
-    Dim layer As GMapOverlay
+    Dim layer As New GMapOverlay("Kunden")
     ''' <summary>
     ''' This holds a single marker reference and is Nothing until one is stored, so any code reading
     ''' it must handle Nothing.
@@ -94,7 +94,7 @@ Partial Public Class ctlS_Kundenstatistik
     ''' <summary>
     ''' Dictionary für die Sortenstatistik (Text wie im Control.header Text)
     ''' </summary>
-    Public dicSAI5 As Dictionary(Of String, String)
+    Public dicSAI5 As New Dictionary(Of String, String)
 
     ''' <summary>
     ''' RaiseEvent on this event does nothing when no handler is attached, so the control still
