@@ -162,6 +162,12 @@ Public Module AISUtils
                 End Try
             Next
             saveIni()
+        Else
+            ' Settings missing in the file get the values of a new row.
+            Dim neu As dsINI.AnwendungRow = neue_Anwendung()
+            For Each col As DataColumn In dsIniDaten.Anwendung.Columns
+                If IsDBNull(AnwendungsSettings(col)) Then AnwendungsSettings(col) = neu(col)
+            Next
         End If
 
         With AnwendungsSettings
@@ -567,6 +573,23 @@ Public Module AISUtils
         End Try
     End Function
 
+    ''' <summary>
+    ''' True when no price list can be determined for the customer: neither the customer's product
+    ''' area (KUNDEN_PBR) nor the price-list reference of the country names one.
+    ''' </summary>
+    Public Function get_Preisliste(ByVal FIR As Integer, ByVal KDN As Integer, ByVal PBR As Integer, ByVal LND As String) As Boolean
+        Try
+            Dim v As Object = Abfrage("select max(KPPRL) from KUNDEN_PBR where KPFIR=@FIR and KPKDN=@KDN and KPPBR=@PBR",
+                                      Par("@FIR", SqlDbType.Int, FIR), Par("@KDN", SqlDbType.Int, KDN), Par("@PBR", SqlDbType.Int, PBR))
+            If v IsNot Nothing AndAlso Not IsDBNull(v) Then Return False
+            v = Abfrage("select count(*) from PREISLISTENREFERENZ where PRFIR=@FIR and PRPBR=@PBR and PRLND=@LND",
+                        Par("@FIR", SqlDbType.Int, FIR), Par("@PBR", SqlDbType.Int, PBR), Par("@LND", SqlDbType.VarChar, If(LND, "").Trim))
+            Return CInt(v) = 0
+        Catch
+            Return True
+        End Try
+    End Function
+
     ''' <summary>Price list and representative of the customer's other product area (template for a new one).</summary>
     Public Function get_PRL_VTR(ByVal KDN As Integer, ByVal PBR As Integer) As Tuple(Of Integer, Integer)
         Try
@@ -812,6 +835,209 @@ Public Module AISUtils
         End Try
     End Sub
 
+    ''' <summary>The shown columns of a grid as tab-separated text in the clipboard: all rows or the focused one.</summary>
+    Public Sub CopyDXGridToClipboard(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal AlleZeilen As Boolean)
+        Dim view As DevExpress.XtraGrid.Views.Grid.GridView = grid.MainView
+        If view Is Nothing Then Exit Sub
+        Dim spalten As New List(Of DevExpress.XtraGrid.Columns.GridColumn)
+        For Each col As DevExpress.XtraGrid.Columns.GridColumn In view.Columns
+            If col.Visible Then spalten.Add(col)
+        Next
+        spalten = spalten.OrderBy(Function(c) c.VisibleIndex).ToList
+        Dim sb As New Text.StringBuilder
+        sb.AppendLine(String.Join(vbTab, spalten.Select(Function(c) If(c.Caption <> "", c.Caption, c.FieldName))))
+        For i As Integer = 0 To view.RowCount - 1
+            If Not AlleZeilen AndAlso i <> view.FocusedRowHandle Then Continue For
+            sb.AppendLine(String.Join(vbTab, spalten.Select(Function(c) Convert.ToString(view.GetRowCellValue(i, c)))))
+        Next
+        Clipboard.SetText(sb.ToString)
+    End Sub
+
+    ''' <summary>Exports the grid to an Excel file in the transfer folder and opens it.</summary>
+    Public Sub CopyDXGridToExcel(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal Titel As String)
+        Try
+            Dim datei As String = Excel_Datei(Titel)
+            grid.ExportToXlsx(datei)
+            start_Process(datei, Nothing)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, sprache("Fehler"))
+        End Try
+    End Sub
+
+    Private Function Excel_Datei(ByVal Titel As String) As String
+        Dim name As String = If(Titel, "").Trim
+        For Each c As Char In IO.Path.GetInvalidFileNameChars
+            name = name.Replace(c, "_"c)
+        Next
+        If name = "" Then name = "Export"
+        Dim ordner As String = nativ(_PfadTransfer)
+        IO.Directory.CreateDirectory(ordner)
+        Return IO.Path.Combine(ordner, name & ".xlsx")
+    End Function
+
+    ' The display columns of a TrueDBGrid (late bound: the grid is passed as Object).
+    Private Function TGridSpalten(ByVal grid As Object) As List(Of Object)
+        Dim l As New List(Of Object)
+        For i As Integer = 0 To grid.Columns.Count - 1
+            l.Add(grid.Splits(0).DisplayColumns(i))
+        Next
+        Return l
+    End Function
+
+    ' Captions and cell texts of the columns of a TrueDBGrid.
+    Private Function TGridDaten(ByVal grid As Object) As List(Of String())
+        Dim spalten = TGridSpalten(grid)
+        Dim l As New List(Of String())
+        l.Add(spalten.Select(Function(c) CStr(c.DataColumn.Caption)).ToArray)
+        For r As Integer = 0 To grid.Splits(0).Rows.Count - 1
+            Dim zeile As Integer = r
+            l.Add(spalten.Select(Function(c) Convert.ToString(grid.Item(zeile, CStr(c.DataColumn.DataField)))).ToArray)
+        Next
+        Return l
+    End Function
+
+    ''' <summary>The columns of a TrueDBGrid as tab-separated text in the clipboard.</summary>
+    Public Sub CopyTGridToClipboard(ByVal grid As Object)
+        Clipboard.SetText(String.Join(vbCrLf, TGridDaten(grid).Select(Function(z) String.Join(vbTab, z))))
+    End Sub
+
+    ''' <summary>The columns of a TrueDBGrid as an Excel file in the transfer folder, then opened.</summary>
+    Public Sub CopyTGridToExcel(ByVal grid As Object, ByVal Titel As String)
+        Try
+            Dim datei As String = Excel_Datei(Titel)
+            Using wb As New ClosedXML.Excel.XLWorkbook
+                Dim ws = wb.Worksheets.Add(If(Titel.Length > 31, Titel.Substring(0, 31), Titel))
+                Dim daten = TGridDaten(grid)
+                For r As Integer = 0 To daten.Count - 1
+                    For c As Integer = 0 To daten(r).Length - 1
+                        Dim z As Decimal
+                        If r > 0 AndAlso Decimal.TryParse(daten(r)(c), z) Then ws.Cell(r + 1, c + 1).Value = z Else ws.Cell(r + 1, c + 1).Value = daten(r)(c)
+                    Next
+                Next
+                ws.Row(1).Style.Font.Bold = True
+                ws.Columns.AdjustToContents()
+                wb.SaveAs(datei)
+            End Using
+            start_Process(datei, Nothing)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, sprache("Fehler"))
+        End Try
+    End Sub
+
+    ''' <summary>All cells of a FlexGrid as tab-separated text in the clipboard.</summary>
+    Public Sub CopyFGridToClipboard(ByVal grid As Object)
+        Dim sb As New Text.StringBuilder
+        For r As Integer = 0 To grid.Rows.Count - 1
+            Dim zellen As New List(Of String)
+            For c As Integer = 0 To grid.Cols.Count - 1
+                zellen.Add(Convert.ToString(grid.Item(r, c)))
+            Next
+            sb.AppendLine(String.Join(vbTab, zellen))
+        Next
+        Clipboard.SetText(sb.ToString)
+    End Sub
+
+    ' Column widths of each TrueDBGrid as the designer made them (for setOrigLayoutToGrid).
+    Private TGridOriginal As New Dictionary(Of String, Dictionary(Of String, Integer))
+
+    ''' <summary>Applies the widths stored in the layout file (GridColumns) to a TrueDBGrid.</summary>
+    Public Sub setLayoutToGrid(ByVal grid As Object)
+        Dim name As String = CStr(grid.Name)
+        Dim orig As New Dictionary(Of String, Integer)
+        For Each c In TGridSpalten(grid)
+            orig(CStr(c.DataColumn.DataField)) = CInt(c.Width)
+        Next
+        TGridOriginal(name) = orig
+        For Each row As dsLayout.GridColumnsRow In dsLayoutDaten.GridColumns.Select("Gridname = '" & name.Replace("'", "''") & "'")
+            For Each c In TGridSpalten(grid)
+                If CStr(c.DataColumn.DataField) = row.ColumnName AndAlso row.Width > 0 Then c.Width = row.Width
+            Next
+        Next
+    End Sub
+
+    ''' <summary>Stores the column widths of a TrueDBGrid in the layout file (GridColumns).</summary>
+    Public Sub getLayoutFromGrid(ByVal grid As Object)
+        Dim name As String = CStr(grid.Name)
+        For Each row As dsLayout.GridColumnsRow In dsLayoutDaten.GridColumns.Select("Gridname = '" & name.Replace("'", "''") & "'")
+            row.Delete()
+        Next
+        Dim i As Integer = 0
+        For Each c In TGridSpalten(grid)
+            dsLayoutDaten.GridColumns.AddGridColumnsRow(name, i, CStr(c.DataColumn.DataField), 0, CInt(c.Width))
+            i += 1
+        Next
+        dsLayoutDaten.GridColumns.AcceptChanges()
+    End Sub
+
+    ''' <summary>Gives a TrueDBGrid back its designer widths and forgets the stored ones.</summary>
+    Public Sub setOrigLayoutToGrid(ByVal grid As Object)
+        Dim name As String = CStr(grid.Name)
+        If TGridOriginal.ContainsKey(name) Then
+            For Each c In TGridSpalten(grid)
+                If TGridOriginal(name).ContainsKey(CStr(c.DataColumn.DataField)) Then c.Width = TGridOriginal(name)(CStr(c.DataColumn.DataField))
+            Next
+        End If
+        For Each row As dsLayout.GridColumnsRow In dsLayoutDaten.GridColumns.Select("Gridname = '" & name.Replace("'", "''") & "'")
+            row.Delete()
+        Next
+        dsLayoutDaten.GridColumns.AcceptChanges()
+    End Sub
+
+    ''' <summary>Empties the filter bar of a TrueDBGrid (every column's filter text).</summary>
+    Public Sub setGridFilterText(ByVal grid As Object)
+        For i As Integer = 0 To grid.Columns.Count - 1
+            grid.Columns(i).FilterText = ""
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Runs the query and writes its rows to an Excel file in the transfer folder, then opens it.
+    ''' Formats look like "COLUMN={0:n0} €" (a number with n0/n2 and a unit).
+    ''' </summary>
+    Public Sub ExcelAusgabe(ByVal sql As String, ByVal Formate() As String, ByVal Titel As String)
+        Try
+            Dim t As New DataTable
+            Using da As New SqlClient.SqlDataAdapter(sql, _connect)
+                da.SelectCommand.CommandTimeout = 300
+                da.Fill(t)
+            End Using
+            Dim datei As String = Excel_Datei(Titel)
+            Using wb As New ClosedXML.Excel.XLWorkbook
+                Dim ws = wb.Worksheets.Add(If(Titel.Length > 31, Titel.Substring(0, 31), Titel))
+                ws.Cell(1, 1).InsertTable(t)
+                For Each f As String In Formate
+                    Dim m = Text.RegularExpressions.Regex.Match(f, "^(\w+)=\{0:n(\d)\}\s*(.*)$")
+                    If Not m.Success OrElse Not t.Columns.Contains(m.Groups(1).Value) Then Continue For
+                    Dim nf As String = "#,##0" & If(m.Groups(2).Value = "0", "", "." & New String("0"c, CInt(m.Groups(2).Value)))
+                    If m.Groups(3).Value <> "" Then nf &= " """ & m.Groups(3).Value & """"
+                    ws.Column(t.Columns(m.Groups(1).Value).Ordinal + 1).Style.NumberFormat.Format = nf
+                Next
+                ws.Columns.AdjustToContents()
+                wb.SaveAs(datei)
+            End Using
+            start_Process(datei, Nothing)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, sprache("Fehler"))
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Tracking address of a parcel; "" when the carrier has none. The addresses come from
+    ''' Tracking.txt in the resource folder, one "carrier=address" a line with {0} parcel number,
+    ''' {1} country and {2} post code.
+    ''' </summary>
+    Public Function get_Trackinglink(ByVal Versandart As Integer, ByVal PaketNr As String, ByVal Land As String, ByVal Plz As String) As String
+        Dim datei As String = nativ(_PfadResourcen & "Tracking.txt")
+        If Not IO.File.Exists(datei) Then Return ""
+        For Each zeile As String In IO.File.ReadAllLines(datei)
+            Dim i As Integer = zeile.IndexOf("="c)
+            If i > 0 AndAlso Val(zeile.Substring(0, i)) = Versandart Then
+                Return String.Format(zeile.Substring(i + 1).Trim, Uri.EscapeDataString(PaketNr), Uri.EscapeDataString(Land), Uri.EscapeDataString(Plz))
+            End If
+        Next
+        Return ""
+    End Function
+
     ''' <summary>True when the program runs under a debugger.</summary>
     Public Function Check_Development() As Boolean
         Return Debugger.IsAttached
@@ -857,7 +1083,8 @@ Public Module AISUtils
             saveIni()
             Return True
         Catch ex As Exception
-            MsgBox(ex.Message, MsgBoxStyle.Critical, "DB_Backup")
+            ' The callers report the failure.
+            Debug.WriteLine(ex.Message)
             Return False
         End Try
     End Function
@@ -900,8 +1127,8 @@ Public Module AISUtils
         End Try
     End Function
 
-    ''' <summary>Downloads a data file of the environment from the update server (FTP, user's login).</summary>
-    Public Function get_aisdata(ByVal Datei As String, ByVal Zielordner As String, ByVal Serverordner As String) As Boolean
+    ' Downloads Serverordner/Datei from the FTP server into Zielordner with the user's login.
+    Private Function ftp_get(ByVal Datei As String, ByVal Zielordner As String, ByVal Serverordner As String) As Boolean
         Try
             IO.Directory.CreateDirectory(nativ(Zielordner))
             Dim req As Net.FtpWebRequest = CType(Net.WebRequest.Create("ftp://" & FTPHost("") & "/" & Serverordner.Replace("\", "/") & Datei), Net.FtpWebRequest)
@@ -910,7 +1137,7 @@ Public Module AISUtils
             req.UseBinary = True
             Using resp As Net.FtpWebResponse = CType(req.GetResponse, Net.FtpWebResponse),
                   s As IO.Stream = resp.GetResponseStream,
-                  f As IO.FileStream = IO.File.Create(nativ(Zielordner & Datei))
+                  f As IO.FileStream = IO.File.Create(IO.Path.Combine(nativ(Zielordner), Datei))
                 s.CopyTo(f)
             End Using
             Return True
@@ -918,6 +1145,26 @@ Public Module AISUtils
             Return False
         End Try
     End Function
+
+    ''' <summary>Downloads a data file of the environment from the update server (FTP, user's login).</summary>
+    Public Function get_aisdata(ByVal Datei As String, ByVal Zielordner As String, ByVal Serverordner As String) As Boolean
+        Return ftp_get(Datei, Zielordner, Serverordner)
+    End Function
+
+    ''' <summary>Downloads a price-list PDF (season folder on the server) into the local folder.</summary>
+    Public Sub get_Preisliste(ByVal Datei As String, ByVal Zielordner As String, ByVal Saisonordner As String)
+        ftp_get(Datei, Zielordner, "Pricelist/" & Saisonordner)
+    End Sub
+
+    ''' <summary>Fetches the invoice PDF from the archive (a folder per year) into the local folder and opens it.</summary>
+    Public Sub get_aisInvoice(ByVal KDN As Integer, ByVal RCHART As Integer, ByVal RCH As Integer, ByVal RCHDAT As Date, ByVal Zielordner As String, ByVal p As String)
+        Dim datei As String = RCHART.ToString & "_" & RCH.ToString & ".pdf"
+        If ftp_get(datei, Zielordner, "Invoice/" & RCHDAT.Year.ToString & "/") Then
+            start_Process(IO.Path.Combine(nativ(Zielordner), datei), Nothing)
+        Else
+            MsgBox(String.Format(sprache("Rechnung {0} nicht gefunden"), RCH), MsgBoxStyle.Information, sprache("Hinweis"))
+        End If
+    End Sub
 
     ''' <summary>Creates the tables the program itself writes when the new database lacks them.</summary>
     Public Sub init_AISzusatz()

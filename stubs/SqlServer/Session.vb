@@ -87,9 +87,10 @@ Public Class Session
         If Not Database.Equals(LoginDatabase, StringComparison.OrdinalIgnoreCase) Then Open(LoginDatabase)
     End Sub
 
-    Private Sub Sql(text As String)
+    Private Sub Sql(text As String, Optional value As Object = Nothing)
         Using cmd = conn.CreateCommand()
             cmd.CommandText = text
+            If value IsNot Nothing Then cmd.Parameters.AddWithValue("$v", value)
             cmd.ExecuteNonQuery()
         End Using
     End Sub
@@ -202,6 +203,8 @@ Public Class Session
             If m.Success Then num = 515 : msg = "Cannot insert the value NULL into column '" & m.Groups(2).Value & "', table '" & Database & ".dbo." & m.Groups(1).Value & "'; column does not allow nulls. INSERT fails."
             m = Regex.Match(msg, "(?:table|view|index) ""?(\w+)""? already exists")
             If m.Success Then num = 2714 : msg = "There is already an object named '" & m.Groups(1).Value & "' in the database."
+            m = Regex.Match(msg, "no such (view|index): ([\w$#]+)")
+            If m.Success Then num = 3701 : msg = "Cannot drop the " & m.Groups(1).Value & " '" & m.Groups(2).Value & "', because it does not exist or you do not have permission."
             m = Regex.Match(msg, "ambiguous column name: ([\w$#.]+)")
             If m.Success Then num = 209 : msg = "Ambiguous column name '" & m.Groups(1).Value.Split("."c).Last() & "'."
             m = Regex.Match(msg, "no such function: (\w+)")
@@ -247,6 +250,8 @@ Public Class Session
     End Function
 
     Private Sub Execute(t As List(Of Token), w As TdsWriter, inProc As Boolean)
+        ' CREATE OR ALTER x is ALTER x (which creates when missing)
+        If t.Count > 3 AndAlso t(0).Is("create") AndAlso t(1).Is("or") AndAlso t(2).Is("alter") Then t = t.Skip(2).ToList()
         Dim first = t(0).Text.ToLowerInvariant()
         Dim second = If(t.Count > 1, t(1).Text.ToLowerInvariant(), "")
         Select Case first
@@ -288,7 +293,7 @@ Public Class Session
                 ElseIf first = "alter" Then
                     Return
                 Else
-                    Query(t, w, inProc, True)
+                    Query(t, w, inProc, Not second.Equals("view"))
                 End If
             Case "drop"
                 If second = "database" Then
@@ -322,7 +327,7 @@ Public Class Session
                     If File.Exists(fileTok.Text) Then File.Delete(fileTok.Text)
                     Dim other As New Session(DataDir)
                     other.Open(name)
-                    other.Sql("VACUUM INTO '" & Path.GetFullPath(fileTok.Text).Replace("'", "''") & "'")
+                    other.Sql("VACUUM INTO $v", Path.GetFullPath(fileTok.Text))
                     other.Close()
                     w.Error(3014, 0, "BACKUP DATABASE successfully processed.", info:=True)
                 Else
