@@ -638,7 +638,7 @@ CREATE TABLE VERTRETER (
 )
 GO
 
--- Commissions per settlement date (VPABRDAT) and document. VPBELPRVPR is the rate x 100.
+-- Commissions per settlement date (VPABRDAT) and document. VPBELPRVPR is the rate in percent.
 CREATE TABLE VERTRETERPROVISION (
     VPFIR int,
     VPVTR int,

@@ -116,6 +116,7 @@ Partial Public Module AISUtils
         If Not t.Columns.Contains("pathSQL") Then t.Columns.Add("pathSQL", GetType(String)).DefaultValue = ""
         If Not t.Columns.Contains("FTPServer") Then t.Columns.Add("FTPServer", GetType(String)).DefaultValue = "127.0.0.1"
         If Not t.Columns.Contains("showStaat") Then t.Columns.Add("showStaat", GetType(Boolean)).DefaultValue = False
+        If Not t.Columns.Contains("URLOnlineKataloge") Then t.Columns.Add("URLOnlineKataloge", GetType(String)).DefaultValue = ""
     End Sub
 
     Private Function ini_Wert(ByVal Spalte As String) As Object
@@ -139,6 +140,7 @@ Partial Public Module AISUtils
         row.pathTransfer = IO.Path.Combine(basis, "Transfer") & s
         row.pathBackup = IO.Path.Combine(basis, "Backup") & s
         row.pathDownload = IO.Path.Combine(basis, "Download") & s
+        row.pathCDHWinner = IO.Path.Combine(basis, "CDH") & s
         row("pathSQL") = IO.Path.Combine(basis, "SQL") & s
         Return row
     End Function
@@ -986,7 +988,7 @@ Partial Public Module AISUtils
     ''' <summary>Empties the filter bar of a TrueDBGrid (every column's filter text).</summary>
     Public Sub setGridFilterText(ByVal grid As Object)
         For i As Integer = 0 To grid.Columns.Count - 1
-            grid.Columns(i).FilterText = ""
+            grid.Columns.Item(i).FilterText = ""
         Next
     End Sub
 
