@@ -91,7 +91,7 @@ GO
 CREATE TABLE KUNDENFIBUOP (
     OPFIR int,
     OPPKNR int,
-    OPBUKR varchar(4),
+    OPBUKR varchar(2),
     OPBLNR decimal(10,0),
     OPXTSC varchar(4),
     OPYRCH datetime,
