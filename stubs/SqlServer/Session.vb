@@ -26,6 +26,7 @@ Public Class Session
     Public Database As String = "master"
     Public LoginDatabase As String = "master"
     Public LastRowCount As Long
+    Public Descriptor As Long           ' transaction descriptor of the connection (ENVCHANGE begin/commit/rollback)
     Public ReadOnly Errors As New List(Of String)
     Private conn As SqliteConnection
     Private vars As New Dictionary(Of String, Var)(StringComparer.OrdinalIgnoreCase)

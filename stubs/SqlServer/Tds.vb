@@ -366,10 +366,9 @@ Public Class TdsReader
                 R.ReadInt32()
                 If t <> &H22 Then R.ReadBytes(5)
                 typeName = If(t = &H22, "image", "ntext")
-                Dim ptr = R.ReadByte()
-                If ptr = 0 Then Return DBNull.Value
-                R.ReadBytes(ptr + 8)
-                Dim b = R.ReadBytes(R.ReadInt32())
+                Dim n = R.ReadInt32()            ' an RPC parameter has no text pointer, only the length
+                If n = -1 Then Return DBNull.Value
+                Dim b = R.ReadBytes(n)
                 Return If(t = &H22, CObj(b), If(t = &H63, Encoding.Unicode.GetString(b), Latin.GetString(b)))
         End Select
         Throw New NotSupportedException("parameter type 0x" & t.ToString("X2"))
