@@ -127,8 +127,12 @@ Public Class frmAIS
         End If
     End Sub
 
-    Public Sub Modul_Titel(Titel As String, CtlNr As Integer) Handles Kundenstamm.chg_Titel, Lagerbestand.chg_Titel
-        set_TabTitel(CType(If(CObj(Kundenstamm) IsNot Nothing AndAlso Kundenstamm.Titel = Titel, Kundenstamm, Lagerbestand), Control), Titel)
+    Public Sub Kundenstamm_Titel(Titel As String, CtlNr As Integer) Handles Kundenstamm.chg_Titel
+        set_TabTitel(Kundenstamm, Titel)
+    End Sub
+
+    Public Sub Lagerbestand_Titel(Titel As String, CtlNr As Integer) Handles Lagerbestand.chg_Titel
+        set_TabTitel(Lagerbestand, Titel)
     End Sub
 
     Public Sub btnLagerbestand_Click(sender As Object, e As EventArgs) Handles btnLagerbestand.Click
