@@ -27,6 +27,21 @@ Public Class LoginTests
     End Sub
 
     <Fact>
+    Public Sub CustomerJumpFromAModuleOpensTheCustomersTab()
+        Anmelden("demo", "demo")
+        Dim haupt As AIS.frmAIS = CType(AIS.AISUtils.frmAIS, AIS.frmAIS)
+        Try
+            ' What the statistics, commissions and order entry raise on a double click.
+            haupt.AIS_Modulwechsel("Kundenstamm", 1010203, "tabAllgemein")
+            Dim kd As AIS.ctlKD = haupt.tabModule.SelectedTab.Controls.OfType(Of AIS.ctlKD).Single
+            Assert.Equal(1010203, CInt(kd.TabPane1.SelectedPage.Tag))
+            Assert.Equal("1010203", kd.TabPane1.SelectedPage.Text)
+        Finally
+            haupt.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub WrongPasswordIsRefusedWithItsMessage()
         Using frm As AIS.frmAnmeldung = Anmelden("demo", "falsch")
             Assert.Equal(0, AIS.AISUtils._AISUSR)
