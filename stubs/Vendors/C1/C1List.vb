@@ -96,7 +96,7 @@ Namespace C1.Win.C1List
                 Dim rowView = TryCast(Items(e.Index), DataRowView)
                 Dim line = If(rowView Is Nothing, GetItemText(Items(e.Index)),
                               String.Join("   ", rowView.Row.ItemArray.Select(Function(v) Convert.ToString(v))))
-                TextRenderer.DrawText(e.Graphics, line, e.Font, e.Bounds, e.ForeColor, TextFormatFlags.Left Or TextFormatFlags.VerticalCenter)
+                TextRenderer.DrawText(e.Graphics, line, e.Font, e.Bounds, e.ForeColor, TextFormatFlags.Left Or TextFormatFlags.VerticalCenter Or TextFormatFlags.NoPrefix)
             End If
             e.DrawFocusRectangle()
             MyBase.OnDrawItem(e)

@@ -335,6 +335,12 @@ Namespace C1.Win.C1TrueDBGrid
             ApplyFilterAndSort()
         End Sub
 
+        ''' <summary>Text cells show their text as it is (see CellTextPainter).</summary>
+        Protected Overrides Sub OnCellPainting(ByVal e As DataGridViewCellPaintingEventArgs)
+            MyBase.OnCellPainting(e)
+            If Not e.Handled Then CellTextPainter.PaintTextCell(Me, e)
+        End Sub
+
         Protected Overrides Sub OnDataBindingComplete(ByVal e As DataGridViewBindingCompleteEventArgs)
             MyBase.OnDataBindingComplete(e)
             SyncColumns()

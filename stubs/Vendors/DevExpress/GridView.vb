@@ -307,6 +307,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                                      grid.Footer.Invalidate()
                                      If grid.FilterRow.Visible Then grid.FilterRow.HorizontalScrollingOffset = g.HorizontalScrollingOffset
                                  End Sub
+            AddHandler AppearanceObject.DefaultFontChanged, AddressOf DefaultFontChanged
             AddHandler grid.Footer.Paint, AddressOf Footer_Paint
             AddHandler grid.Footer.MouseUp, AddressOf Footer_MouseUp
             AddHandler grid.FilterRow.CellValueChanged, AddressOf FilterRow_CellValueChanged
@@ -314,6 +315,17 @@ Namespace DevExpress.XtraGrid.Views.Grid
                                                                  RemoveHandler e.Control.TextChanged, AddressOf FilterEditor_TextChanged
                                                                  AddHandler e.Control.TextChanged, AddressOf FilterEditor_TextChanged
                                                              End Sub
+        End Sub
+
+        ''' <summary>The appearance font of the cells changed: the rows take its height and are painted anew.</summary>
+        Private Sub DefaultFontChanged(sender As Object, e As EventArgs)
+            LayoutChanged()
+            If Rows IsNot Nothing Then Rows.Invalidate()
+        End Sub
+
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing Then RemoveHandler AppearanceObject.DefaultFontChanged, AddressOf DefaultFontChanged
+            MyBase.Dispose(disposing)
         End Sub
 
         ''' <summary>Called by the GridControl when its rows were bound anew.</summary>
@@ -547,9 +559,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
             RaiseEvent Layout(Me, EventArgs.Empty)
         End Sub
 
-        ''' <summary>RowHeight, but at least the height of a line of text.</summary>
+        ''' <summary>RowHeight, but at least the height of a line of text in the grid's font or the cells' (the appearance font).</summary>
         Private Function BaseRowHeight() As Integer
-            Dim minimum = Rows.Font.Height + 7
+            Dim minimum = Math.Max(Rows.Font.Height, AppearanceObject.DefaultFont.Height) + 7
             Return If(_rowHeight > 0, Math.Max(_rowHeight, minimum), minimum)
         End Function
 
@@ -813,9 +825,16 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Return img
         End Function
 
-        ''' <summary>CustomDrawCell: the handler's colours are used and its drawing is put over the cell.</summary>
+        ''' <summary>
+        ''' CustomDrawCell: the handler's colours are used and its drawing is put over the cell. Text cells are
+        ''' painted by CellTextPainter, so that their text shows as it is.
+        ''' </summary>
         Private Sub Rows_CellPainting(sender As Object, e As DataGridViewCellPaintingEventArgs)
-            If CustomDrawCellEvent Is Nothing OrElse e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
+            If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
+            If CustomDrawCellEvent Is Nothing Then
+                CellTextPainter.PaintTextCell(Rows, e)
+                Return
+            End If
             Dim b = e.CellBounds
             If b.Width <= 0 OrElse b.Height <= 0 Then Return
             Dim app As New AppearanceObject With {.BackColor = e.CellStyle.BackColor, .ForeColor = e.CellStyle.ForeColor}
@@ -828,7 +847,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                     e.CellStyle.BackColor = app.BackColor
                     e.CellStyle.ForeColor = app.ForeColor
                 End If
-                e.Paint(e.ClipBounds, DataGridViewPaintParts.All)
+                If Not CellTextPainter.PaintTextCell(Rows, e) Then e.Paint(e.ClipBounds, DataGridViewPaintParts.All)
                 e.Graphics.DrawImage(overlay, b.X, b.Y)
             End Using
             e.Handled = True
@@ -1028,7 +1047,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 Dim r = g.GetColumnDisplayRectangle(dc.Index, False)
                 If r.Width <= 0 Then Continue For
                 Dim box As New Rectangle(r.X + 2, 0, r.Width - 4, _grid.Footer.Height)
-                Dim flags = TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis Or TextFormatFlags.SingleLine
+                Dim flags = TextFormatFlags.VerticalCenter Or TextFormatFlags.EndEllipsis Or TextFormatFlags.SingleLine Or TextFormatFlags.NoPrefix
                 If dc.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight OrElse FieldType(col.FieldName) IsNot GetType(String) Then flags = flags Or TextFormatFlags.Right
                 If dc.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter Then flags = (flags And Not TextFormatFlags.Right) Or TextFormatFlags.HorizontalCenter
                 TextRenderer.DrawText(e.Graphics, SummaryText(col), _grid.Footer.Font, box, SystemColors.ControlText, flags)

@@ -73,8 +73,12 @@ Namespace DevExpress.Utils
             End Get
             Set(value As Font)
                 _defaultFont = If(value, Control.DefaultFont)
+                RaiseEvent DefaultFontChanged(Nothing, EventArgs.Empty)
             End Set
         End Property
+
+        ''' <summary>Raised when DefaultFont was set, so that the stand-in grids resize and repaint their rows.</summary>
+        Friend Shared Event DefaultFontChanged As EventHandler
 
         Public Property BackColor As Color = Color.Empty
         Public Property BackColor2 As Color = Color.Empty
