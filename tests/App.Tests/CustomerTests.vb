@@ -1,0 +1,65 @@
+' Customer master (issue 14): the customer module on the seeded database AIS212 of the SQL Server stand-in
+' (started as in .ci/test). The ini is written fresh into a temporary folder, so the program's defaults apply.
+Imports AIS
+
+Public Class CustomerTests
+
+    Private Shared Sub Anmelden()
+        Environment.SetEnvironmentVariable("AIS_INIPATH", IO.Path.Combine(IO.Path.GetTempPath(), "ais_customer_tests"))
+        IO.Directory.CreateDirectory(Environment.GetEnvironmentVariable("AIS_INIPATH"))
+        If AISUtils._sqlcon.State = ConnectionState.Open Then Exit Sub
+        AISUtils.loadIni()
+        Dim r As String = AISUtils.DBConnect("Open", "AIS212")
+        Assert.False(r.StartsWith(">"), r)
+    End Sub
+
+    Private Shared Function Finde(Of T As Control)(ByVal wurzel As Control, ByVal name As String) As T
+        Dim c = wurzel.Controls.Find(name, True)
+        Assert.NotEmpty(c)
+        Return DirectCast(c(0), T)
+    End Function
+
+    Private Shared Function Zeilen(ByVal grid As DevExpress.XtraGrid.GridControl) As Integer
+        Return DirectCast(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView).RowCount
+    End Function
+
+    <Fact>
+    Public Sub Seeded_customer_opens_with_header_and_invoice_rows()
+        Anmelden()
+        Using f As New Form With {.Size = New Size(1280, 900)}, kd As New ctlKD
+            f.Controls.Add(kd)
+            f.Show()
+            kd.init()
+            kd.fill(1010203, "tabAllgemein")
+            Dim kunde As Control = kd.Controls.Find("txtKDNAM", True)(0)
+            Do Until TypeOf kunde Is ctlKD_Kunde
+                kunde = kunde.Parent
+            Loop
+            Assert.Equal("Modehaus Sonnenschein", Finde(Of TextBox)(kunde, "txtKDNAM").Text)
+            Assert.Equal("DE 80331 München", Finde(Of TextBox)(kunde, "txtKDLndPlzOrt").Text)
+
+            ' The invoice tab lists the customer's six seeded invoices (LJ, VJ and HJ).
+            DirectCast(kunde, ctlKD_Kunde).selectTab("tabRechnung")
+            Application.DoEvents()
+            Assert.Equal(6, Zeilen(Finde(Of DevExpress.XtraGrid.GridControl)(kunde, "dgRechKopf")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Search_without_match_gives_an_empty_list()
+        Anmelden()
+        Using f As New Form With {.Size = New Size(1280, 900)}, liste As New ctlKD_Liste
+            f.Controls.Add(liste)
+            f.Show()
+            liste.init()
+            Dim grid = Finde(Of DevExpress.XtraGrid.GridControl)(liste, "dgKunden")
+            Dim view = DirectCast(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView)
+            Assert.Equal(6, view.RowCount)
+            view.ShowFindPanel()
+            view.FindFilterText = "Gibt es nicht"
+            Application.DoEvents()
+            Assert.Equal(0, view.RowCount)
+        End Using
+    End Sub
+
+End Class
