@@ -62,4 +62,24 @@ Public Class CustomerTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Changed_data_sheet_is_saved_and_read_back()
+        Anmelden()
+        Dim ERFDAT As Date
+        Using blatt As New frmKundendatenblatt With {.parmUSR = 17, .parmFIR = 1, .parmKDN = 1020304, .parmPBR = 2, .VWModus = "CHG"}
+            blatt.Show()
+            Assert.Equal("Bademoden Meerblick", Finde(Of TextBox)(blatt, "txtRCHNAM").Text)
+            Finde(Of TextBox)(blatt, "txtRCHNAM").Text = "Bademoden Meerblick Nord"
+            Finde(Of Button)(blatt, "btnSpeichern").PerformClick()
+            Assert.Equal(DialogResult.OK, blatt.DialogResult)
+            ERFDAT = blatt.parmERFDAT
+        End Using
+        ' The saved sheet opens again under its key (user, firm, customer, area, capture time).
+        Using blatt As New frmKundendatenblatt With {.parmUSR = 17, .parmFIR = 1, .parmKDN = 1020304, .parmPBR = 2, .parmERFDAT = ERFDAT, .VWModus = "DSP2"}
+            blatt.Show()
+            Assert.Equal("Bademoden Meerblick Nord", Finde(Of TextBox)(blatt, "txtRCHNAM").Text)
+            Assert.Equal("Strandallee 7", Finde(Of TextBox)(blatt, "txtRCHStrasse").Text)
+        End Using
+    End Sub
+
 End Class
