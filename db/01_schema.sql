@@ -91,7 +91,7 @@ GO
 CREATE TABLE KUNDENFIBUOP (
     OPFIR int,
     OPPKNR int,
-    OPBUKR varchar(4),
+    OPBUKR varchar(2),
     OPBLNR decimal(10,0),
     OPXTSC varchar(4),
     OPYRCH datetime,
@@ -534,6 +534,7 @@ CREATE TABLE SAISON2 (
     SASAI int,
     SABEZ varchar(40),
     SASAIKZ varchar(2),
+    SAAKTRAB int,
     PRIMARY KEY (SASAI)
 )
 GO
@@ -637,7 +638,7 @@ CREATE TABLE VERTRETER (
 )
 GO
 
--- Commissions per settlement date (VPABRDAT) and document. VPBELPRVPR is the rate x 100.
+-- Commissions per settlement date (VPABRDAT) and document. VPBELPRVPR is the rate in percent.
 CREATE TABLE VERTRETERPROVISION (
     VPFIR int,
     VPVTR int,
