@@ -149,8 +149,6 @@ order by KPPBR
             If dgKundentext.Cols(c).Name = "KTVRGDAT" Then colDatum = c
             If dgKundentext.Cols(c).Name = "KTTEXT" Then colText = c
         Next
-        If colDatum < 0 Then colDatum = dgKundentext.Cols.Count - 2
-        If colText < 0 Then colText = dgKundentext.Cols.Count - 1
         dgKundentext.Rows.Count = dgKundentext.Rows.Fixed + dsKD.Kundentext.Count
         For i As Integer = 0 To dsKD.Kundentext.Count - 1
             Dim r As Integer = dgKundentext.Rows.Fixed + i
