@@ -86,6 +86,19 @@ order by KPPBR
         Else
             rowKunde = dsKD.Kunde(0)
         End If
+        ' NULL from the left joins becomes the type's empty value, as Dbget gives it, so the
+        ' printout can read every column.
+        For Each col As DataColumn In dsKD.Kunde.Columns
+            If rowKunde.IsNull(col) Then
+                If col.DataType Is GetType(String) Then
+                    rowKunde(col) = ""
+                ElseIf col.DataType Is GetType(Date) Then
+                    rowKunde(col) = Date.MinValue
+                Else
+                    rowKunde(col) = Convert.ChangeType(0, col.DataType)
+                End If
+            End If
+        Next
 
         txtKDNAM.Text = Text_von(rowKunde, "KDNAM")
         txtKDNAM2.Text = Text_von(rowKunde, "KDNAM2")
@@ -127,9 +140,9 @@ order by KPPBR
         C1SuperTooltip3.SetToolTip(btnKDNInfo, Note_Tooltip)
     End Sub
 
-    ''' <summary>A column of the customer row as text ("" for NULL), optionally formatted.</summary>
+    ''' <summary>A column of the customer row as text ("" for NULL or no date), optionally formatted.</summary>
     Private Function Text_von(ByVal row As DataRow, ByVal Spalte As String, Optional ByVal Format As String = "") As String
-        If row.IsNull(Spalte) Then Return ""
+        If row.IsNull(Spalte) OrElse Date.MinValue.Equals(row(Spalte)) Then Return ""
         If Format = "" Then Return row(Spalte).ToString.TrimEnd
         Return CType(row(Spalte), IFormattable).ToString(Format, Nothing)
     End Function
