@@ -117,6 +117,8 @@ Partial Public Module AISUtils
         If Not t.Columns.Contains("FTPServer") Then t.Columns.Add("FTPServer", GetType(String)).DefaultValue = "127.0.0.1"
         If Not t.Columns.Contains("showStaat") Then t.Columns.Add("showStaat", GetType(Boolean)).DefaultValue = False
         If Not t.Columns.Contains("URLOnlineKataloge") Then t.Columns.Add("URLOnlineKataloge", GetType(String)).DefaultValue = ""
+        If Not t.Columns.Contains("KartenURL") Then t.Columns.Add("KartenURL", GetType(String)).DefaultValue = ""
+        If Not t.Columns.Contains("B2BURL") Then t.Columns.Add("B2BURL", GetType(String)).DefaultValue = ""
     End Sub
 
     Private Function ini_Wert(ByVal Spalte As String) As Object
