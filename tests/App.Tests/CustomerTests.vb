@@ -5,7 +5,7 @@ Imports AIS
 Public Class CustomerTests
 
     Private Shared Sub Anmelden()
-        Environment.SetEnvironmentVariable("AIS_INIPATH", IO.Path.Combine(IO.Path.GetTempPath(), "ais_customer_tests"))
+        Environment.SetEnvironmentVariable("AIS_INIPATH", IO.Path.Combine(IO.Path.GetTempPath(), "ais_customer_tests_" & Process.GetCurrentProcess.Id.ToString))
         IO.Directory.CreateDirectory(Environment.GetEnvironmentVariable("AIS_INIPATH"))
         If AISUtils._sqlcon.State = ConnectionState.Open Then Exit Sub
         AISUtils.loadIni()
