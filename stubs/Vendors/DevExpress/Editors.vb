@@ -125,6 +125,24 @@ Namespace DevExpress.XtraEditors
             If Appearance.Options.UseTextOptions Then TextAlign = AppearanceApplier.ContentAlignment(Appearance)
             MyBase.OnCreateControl()
         End Sub
+
+        ''' <summary>
+        ''' Draws the text itself, cut at the label's edges: Mono's Label draws no line that does not fit
+        ''' whole, so a label lower than its font's line would stay blank.
+        ''' </summary>
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            If String.IsNullOrEmpty(Text) Then Return
+            Dim flags = TextFormatFlags.WordBreak Or If(UseMnemonic, TextFormatFlags.Default, TextFormatFlags.NoPrefix)
+            Dim align = TextAlign.ToString()
+            flags = flags Or If(align.StartsWith("Top"), TextFormatFlags.Top, If(align.StartsWith("Bottom"), TextFormatFlags.Bottom, TextFormatFlags.VerticalCenter))
+            If align.EndsWith("Center") Then flags = flags Or TextFormatFlags.HorizontalCenter
+            If align.EndsWith("Right") Then flags = flags Or TextFormatFlags.Right
+            ' A label lower than one line gets a box one line high around its middle; the paint area cuts it.
+            Dim bounds = ClientRectangle
+            Dim lineHeight = TextRenderer.MeasureText(e.Graphics, "Ag", Font).Height
+            If bounds.Height < lineHeight Then bounds = New Rectangle(bounds.X, bounds.Y + (bounds.Height - lineHeight) \ 2, bounds.Width, lineHeight)
+            TextRenderer.DrawText(e.Graphics, Text, Font, bounds, If(Enabled, ForeColor, SystemColors.GrayText), flags)
+        End Sub
     End Class
 
     ''' <summary>An image box; Properties.SizeMode decides how the image is fitted.</summary>
