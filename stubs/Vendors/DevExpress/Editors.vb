@@ -137,8 +137,8 @@ Namespace DevExpress.XtraEditors
             flags = flags Or If(align.StartsWith("Top"), TextFormatFlags.Top, If(align.StartsWith("Bottom"), TextFormatFlags.Bottom, TextFormatFlags.VerticalCenter))
             If align.EndsWith("Center") Then flags = flags Or TextFormatFlags.HorizontalCenter
             If align.EndsWith("Right") Then flags = flags Or TextFormatFlags.Right
-            ' A label lower than one line gets a box one line high around its middle; the paint area cuts it.
-            Dim bounds = ClientRectangle
+            ' A box lower than one line becomes one line high around its middle; the paint area cuts it.
+            Dim bounds As New Rectangle(Padding.Left, Padding.Top, ClientSize.Width - Padding.Horizontal, ClientSize.Height - Padding.Vertical)
             Dim lineHeight = TextRenderer.MeasureText(e.Graphics, "Ag", Font).Height
             If bounds.Height < lineHeight Then bounds = New Rectangle(bounds.X, bounds.Y + (bounds.Height - lineHeight) \ 2, bounds.Width, lineHeight)
             TextRenderer.DrawText(e.Graphics, Text, Font, bounds, If(Enabled, ForeColor, SystemColors.GrayText), flags)
