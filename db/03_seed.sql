@@ -1293,7 +1293,17 @@ GO
 INSERT INTO AIS_laminate (item, dsca, vdor, vdpn, dwar, cons, dctk, dfil, wlog, czbc, hal3, cutk, cutr, mafr, loca, mafa, csig, iub1, iub3, iub4, iub5, iu2f) VALUES
 ('LAM-0001', 'FR-4 laminate 1.55 mm 1/1 oz', 'Kinboard Laminates', 'KB-6160', '1245', '7628x8', '1.55', '1041', 'Y', 'N', 'N', '35', 'RTF', 'Kinboard', 'WH1-A01', 'FR4', 'A', 'Y', 'Y', '', '', ''),
 ('LAM-0002', 'High-Tg laminate 0.8 mm 1/1 oz', 'Kinboard Laminates', 'KB-6165', '1245', '2116x4', '0.80', '1041', 'N', 'N', 'Y', '35', 'HTE', 'Kinboard', 'WH1-A02', 'HTG', 'A', 'Y', '', 'Y', '', ''),
-('LAM-0003', 'Halogen-free laminate 0.2 mm H/H oz', 'Eastern Board Co.', 'EB-150HF', '1245', '1080x2', '0.20', '1041', 'N', 'Y', 'Y', '18', 'RTF', 'Eastern Board', 'WH1-A03', 'HF', 'B', '', '', '', 'Y', 'Y')
+('LAM-0003', 'Halogen-free laminate 0.2 mm H/H oz', 'Eastern Board Co.', 'EB-150HF', '1245', '1080x2', '0.20', '1041', 'N', 'Y', 'Y', '18', 'RTF', 'Eastern Board', 'WH1-A03', 'HF', 'B', '', '', '', 'Y', 'Y'),
+('LAM-0004', 'FR-4 laminate 0.10 mm 1/1 oz', 'Eastern Board Co.', 'EB-144', '1245', '2116x2', '0.10', '1041', 'N', 'N', 'N', '35', 'RTF', 'Eastern Board', 'WH1-B04', 'FR4', 'B', 'Y', '', '', '', ''),
+('LAM-0005', 'FR-4 laminate 0.13 mm 1/1 oz', 'Eastern Board Co.', 'EB-145', '1245', '2116x3', '0.13', '1041', 'N', 'N', 'N', '35', 'RTF', 'Eastern Board', 'WH1-B05', 'FR4', 'B', 'Y', '', '', '', ''),
+('LAM-0006', 'FR-4 laminate 0.25 mm 1/1 oz', 'Eastern Board Co.', 'EB-146', '1245', '2116x4', '0.25', '1041', 'N', 'N', 'N', '35', 'RTF', 'Eastern Board', 'WH1-B06', 'FR4', 'B', 'Y', '', '', '', ''),
+('LAM-0007', 'FR-4 laminate 0.36 mm 1/1 oz', 'Eastern Board Co.', 'EB-147', '1245', '2116x5', '0.36', '1041', 'N', 'N', 'N', '35', 'RTF', 'Eastern Board', 'WH1-B07', 'FR4', 'B', 'Y', '', '', '', ''),
+('LAM-0008', 'FR-4 laminate 0.51 mm 1/1 oz', 'Eastern Board Co.', 'EB-148', '1245', '2116x2', '0.51', '1041', 'N', 'N', 'N', '35', 'RTF', 'Eastern Board', 'WH1-B08', 'FR4', 'B', 'Y', '', '', '', ''),
+('LAM-0009', 'FR-4 laminate 0.71 mm 1/1 oz', 'Eastern Board Co.', 'EB-149', '1245', '2116x3', '0.71', '1041', 'N', 'N', 'N', '35', 'RTF', 'Eastern Board', 'WH1-B09', 'FR4', 'B', 'Y', '', '', '', ''),
+('LAM-0010', 'FR-4 laminate 1.00 mm 1/1 oz', 'Eastern Board Co.', 'EB-150', '1245', '2116x4', '1.00', '1041', 'N', 'N', 'N', '35', 'RTF', 'Eastern Board', 'WH1-B10', 'FR4', 'B', 'Y', '', '', '', ''),
+('LAM-0011', 'FR-4 laminate 1.20 mm 1/1 oz', 'Eastern Board Co.', 'EB-151', '1245', '2116x5', '1.20', '1041', 'N', 'N', 'N', '35', 'RTF', 'Eastern Board', 'WH1-B11', 'FR4', 'B', 'Y', '', '', '', ''),
+('LAM-0012', 'FR-4 laminate 1.60 mm 1/1 oz', 'Eastern Board Co.', 'EB-152', '1245', '2116x2', '1.60', '1041', 'N', 'N', 'N', '35', 'RTF', 'Eastern Board', 'WH1-B12', 'FR4', 'B', 'Y', '', '', '', ''),
+('LAM-0013', 'FR-4 laminate 2.00 mm 1/1 oz', 'Eastern Board Co.', 'EB-153', '1245', '2116x3', '2.00', '1041', 'N', 'N', 'N', '35', 'RTF', 'Eastern Board', 'WH1-B13', 'FR4', 'B', 'Y', '', '', '', '')
 GO
 
 -- AIS_prepreg
