@@ -7,11 +7,7 @@ Partial Public Module AISUtils
     ''' server's address.
     ''' </summary>
     Public Function get_URLOnlineKataloge() As String
-        Dim url As String = "http://www.catalogs.example/onlinekataloge/"
-        If dsIniDaten.Anwendung.Columns.Contains("URLOnlineKataloge") Then
-            Dim v As Object = AnwendungsSettings("URLOnlineKataloge")
-            If Not IsDBNull(v) AndAlso CStr(v).Trim <> "" Then url = CStr(v).Trim
-        End If
+        Dim url As String = ini_Text("URLOnlineKataloge", "http://www.catalogs.example/onlinekataloge/")
         If Not url.EndsWith("/") Then url &= "/"
         Return url
     End Function

@@ -127,6 +127,12 @@ Partial Public Module AISUtils
         Return v
     End Function
 
+    ''' <summary>A text setting of the ini (an address, say); Vorgabe where it is empty.</summary>
+    Public Function ini_Text(ByVal Spalte As String, ByVal Vorgabe As String) As String
+        Dim v As String = CStr(ini_Wert(Spalte)).Trim
+        Return If(v = "", Vorgabe, v)
+    End Function
+
     ' A new Anwendung row with folders beside the program and the local SQL Server.
     Private Function neue_Anwendung() As dsINI.AnwendungRow
         ini_Zusatzspalten()

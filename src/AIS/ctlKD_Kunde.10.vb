@@ -221,20 +221,12 @@ order by AKBESTDAT desc
     ''' </summary>
     Function get_KartenLink(ByVal STR As String, ByVal PLZ As String, ByVal ORT As String, ByVal LND As String) As String
         Dim Adresse As String = String.Join(", ", {STR, (If(PLZ, "") & " " & If(ORT, "")).Trim, LND}.Where(Function(t) Not String.IsNullOrWhiteSpace(t)))
-        Return String.Format(Einstellung("KartenURL", "https://www.google.com/maps/search/?api=1&query={0}"), Uri.EscapeDataString(Adresse))
+        Return String.Format(ini_Text("KartenURL", "https://www.google.com/maps/search/?api=1&query={0}"), Uri.EscapeDataString(Adresse))
     End Function
 
     ''' <summary>The customer's page in the B2B shop: the ini setting B2BURL with {0} for the customer number.</summary>
     Function get_B2BLink(ByVal KDN As Integer) As String
-        Return String.Format(Einstellung("B2BURL", "http://127.0.0.1/B2B/?KDN={0}"), KDN)
-    End Function
-
-    ''' <summary>A text setting of the ini's Anwendung row; the default when it is not set.</summary>
-    Private Function Einstellung(ByVal Spalte As String, ByVal Vorgabe As String) As String
-        Dim t As DataTable = AnwendungsSettings.Table
-        If Not t.Columns.Contains(Spalte) Then t.Columns.Add(Spalte, GetType(String))
-        If AnwendungsSettings.IsNull(Spalte) OrElse CStr(AnwendungsSettings(Spalte)).Trim = "" Then Return Vorgabe
-        Return CStr(AnwendungsSettings(Spalte)).Trim
+        Return String.Format(ini_Text("B2BURL", "http://127.0.0.1/B2B/?KDN={0}"), KDN)
     End Function
 
 End Class
