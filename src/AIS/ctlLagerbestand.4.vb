@@ -147,7 +147,8 @@ Namespace AIS
                                                                                     grpPBR.DialogLauncherClick, grpOptik.DialogLauncherClick, grpLIT.DialogLauncherClick,
                                                                                     grpKunde.DialogLauncherClick, grpHose.DialogLauncherClick, grpHoehe.DialogLauncherClick,
                                                                                     grpDirekt.DialogLauncherClick, grpCUP.DialogLauncherClick, grpCOL.DialogLauncherClick,
-                                                                                    grpBuegel.DialogLauncherClick, grpTraeger.DialogLauncherClick, grpRuecken.DialogLauncherClick
+                                                                                    grpBuegel.DialogLauncherClick, grpTraeger.DialogLauncherClick, grpRuecken.DialogLauncherClick,
+                                                                                    grpSAI.DialogLauncherClick, grpSIZ.DialogLauncherClick
 
             ' The dialog launcher works as a per-group reset here. sender is passed as a
             ' RibbonGroup, so every group listed in Handles must be a RibbonGroup.
@@ -211,9 +212,9 @@ Namespace AIS
             If listValue.Count > 0 Then
                 ' Selected options are ORed, so with NOS and Main pressed this becomes "(ARNOS=1
                 ' or ARMAC=1)".
-                grpPBR.Tag = "(" & String.Join(" or ", listValue) & ")"
+                grpSAI.Tag = "(" & String.Join(" or ", listValue) & ")"
             Else
-                grpPBR.Tag = Nothing
+                grpSAI.Tag = Nothing
             End If
 
             fill_LagerListe()
