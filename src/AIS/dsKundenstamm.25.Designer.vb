@@ -260,6 +260,10 @@ Partial Public Class dsKundenstamm
 
         Private columnKDAKTDAT As Global.System.Data.DataColumn
 
+        Private columnKDNAM2 As Global.System.Data.DataColumn
+
+        Private columnKDNAM3 As Global.System.Data.DataColumn
+
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>
         Public Sub New()
             MyBase.New()

@@ -75,6 +75,8 @@ Partial Public Class dsKundenstamm
             Me.columnKPAISUSR1 = MyBase.Columns("KPAISUSR1")
             Me.columnKPAISUSR2 = MyBase.Columns("KPAISUSR2")
             Me.columnKDAKTDAT = MyBase.Columns("KDAKTDAT")
+            Me.columnKDNAM2 = MyBase.Columns("KDNAM2")
+            Me.columnKDNAM3 = MyBase.Columns("KDNAM3")
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -120,6 +122,10 @@ Partial Public Class dsKundenstamm
             MyBase.Columns.Add(Me.columnKPAISUSR2)
             Me.columnKDAKTDAT = New Global.System.Data.DataColumn("KDAKTDAT", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnKDAKTDAT)
+            Me.columnKDNAM2 = New Global.System.Data.DataColumn("KDNAM2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKDNAM2)
+            Me.columnKDNAM3 = New Global.System.Data.DataColumn("KDNAM3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnKDNAM3)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
