@@ -453,6 +453,7 @@ Public Module Rewriter
             If SameFuncs.Contains(name) Then
                 Dim ct = Infer(t, m, a + 2, argEnd, ctx)
                 If ct IsNot Nothing AndAlso name = "sum" AndAlso ct.Kind <> "nvarchar" AndAlso (ct.Kind = "tinyint" OrElse ct.Kind = "smallint" OrElse ct.Kind = "bit") Then Return New ColType("int")
+                If ct IsNot Nothing AndAlso (name = "sum" OrElse name = "avg") AndAlso ct.Kind = "decimal" Then Return New ColType("decimal", ct.Scale)
                 If ct Is Nothing AndAlso (name = "ifnull" OrElse name = "coalesce" OrElse name = "isnull") AndAlso argEnd < m(a + 1) Then
                     Return Infer(t, m, argEnd + 1, m(a + 1), ctx)
                 End If
@@ -472,7 +473,7 @@ Public Module Rewriter
                 If jj > s Then
                     Dim ct = Infer(t, m, s, jj, ctx)
                     If ct Is Nothing Then Return Nothing
-                    If result Is Nothing OrElse Rank(ct) > Rank(result) Then result = ct
+                    If result Is Nothing OrElse Rank(ct) > Rank(result) Then result = If(ct.Kind = "decimal", New ColType("decimal", ct.Scale), ct)
                     If jj < b AndAlso t(jj).Is("/") AndAlso ct.Kind = "decimal" Then result = New ColType("decimal", Math.Max(ct.Scale, 6))
                 End If
                 s = jj + 1

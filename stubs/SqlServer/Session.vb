@@ -434,6 +434,7 @@ Public Class Session
                 End While
                 Dim names As New List(Of String)
                 Dim types As New List(Of ColType)
+                Dim origin As Data.DataTable = Nothing
                 For i = 0 To n - 1
                     Dim name = r.GetName(i)
                     If Regex.IsMatch(name, "[()'+*/|]| COLLATE |^-?[\d.]+$|^(?i:null$|case )") Then name = ""
@@ -446,7 +447,14 @@ Public Class Session
                         Catch ex As Exception
                         End Try
                     End If
-                    If ct Is Nothing AndAlso declared(i) IsNot Nothing AndAlso Not {"INTEGER", "REAL", "TEXT", "BLOB"}.Contains(declared(i)) Then ct = ColType.FromName(declared(i))
+                    If ct Is Nothing AndAlso declared(i) IsNot Nothing AndAlso Not {"INTEGER", "REAL", "TEXT", "BLOB"}.Contains(declared(i)) Then
+                        ct = ColType.FromName(declared(i))
+                        ' the reader names the declared type without "(p,s)": a decimal takes them from its table's column
+                        If ct IsNot Nothing AndAlso ct.Kind = "decimal" Then
+                            If origin Is Nothing Then origin = r.GetSchemaTable()
+                            ct = If(ColumnType(Values.ToText(origin.Rows(i)("BaseColumnName"))), ct)
+                        End If
+                    End If
                     If ct Is Nothing Then ct = FromValues(rows, i)
                     ' widen where the values need it
                     Dim c = i

@@ -7,6 +7,7 @@ Imports System.Text
 Public Class ColType
     Public Kind As String          ' int bigint smallint tinyint bit float real decimal datetime nvarchar varbinary
     Public Scale As Integer
+    Public Precision As Integer = 38 ' decimal: the declared precision; 38 for sums and arithmetic
     Public Max As Boolean          ' nvarchar(max)/varbinary(max): sent as PLP
     Public Sub New(kind As String, Optional scale As Integer = 0)
         Me.Kind = kind : Me.Scale = scale
@@ -27,7 +28,7 @@ Public Class ColType
             Case "float", "double" : Return New ColType("float")
             Case "real" : Return New ColType("real")
             Case "decimal", "numeric", "dec"
-                Return New ColType("decimal", If(m.Groups(3).Success, CInt(m.Groups(3).Value), 0))
+                Return New ColType("decimal", If(m.Groups(3).Success, CInt(m.Groups(3).Value), 0)) With {.Precision = If(m.Groups(2).Success, CInt(m.Groups(2).Value), 18)}
             Case "money", "smallmoney" : Return New ColType("decimal", 4)
             Case "datetime", "smalldatetime", "datetime2", "date", "datetimeoffset" : Return New ColType("datetime")
             Case "char", "varchar", "nchar", "nvarchar", "text", "ntext", "sysname", "uniqueidentifier", "time", "xml", "string"
@@ -168,7 +169,7 @@ Public Class TdsWriter
             Case "bit" : W.Write(CByte(&H68)) : W.Write(CByte(1))
             Case "float" : W.Write(CByte(&H6D)) : W.Write(CByte(8))
             Case "real" : W.Write(CByte(&H6D)) : W.Write(CByte(4))
-            Case "decimal" : W.Write(CByte(&H6A)) : W.Write(CByte(17)) : W.Write(CByte(38)) : W.Write(CByte(c.Scale))
+            Case "decimal" : W.Write(CByte(&H6A)) : W.Write(CByte(17)) : W.Write(CByte(c.Precision)) : W.Write(CByte(c.Scale))
             Case "datetime" : W.Write(CByte(&H6F)) : W.Write(CByte(8))
             Case "varbinary" : W.Write(CByte(&HA5)) : W.Write(If(c.Max, &HFFFFUS, 8000US))
             Case Else : W.Write(CByte(&HE7)) : W.Write(If(c.Max, &HFFFFUS, 8000US)) : W.Write(Collation)
