@@ -76,7 +76,12 @@ Public Class StockAndTrackingTests
         Dim ctl As New AIS.ctlS_Lieferungen
         Dim view = ctl.vwS_Lieferungen
         Dim links As New List(Of Tuple(Of DataRow, String))
-        Dim meldungen = Ausfuehren(ctl, Sub()
+        ' The resource folder beside the program (the ini's default; the test runs from a shadow copy).
+        Dim vorher As String = AIS.AISUtils._PfadResourcen
+        AIS.AISUtils._PfadResourcen = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Resourcen") & IO.Path.DirectorySeparatorChar
+        Dim meldungen As List(Of String)
+        Try
+            meldungen = Ausfuehren(ctl, Sub()
                                             ctl.init()
                                             ctl.Visible = True
                                             Application.DoEvents()
@@ -86,6 +91,9 @@ Public Class StockAndTrackingTests
                                                 links.Add(Tuple.Create(r, AIS.AISUtils.get_Trackinglink(r("PAVAN"), r("PAPAK"), r("PALND"), r("PAPLZ"))))
                                             Next
                                         End Sub)
+        Finally
+            AIS.AISUtils._PfadResourcen = vorher
+        End Try
         Assert.Empty(meldungen)
         Assert.NotEmpty(links)
         For Each l In links
