@@ -154,10 +154,9 @@ Partial Public Class Subsea_Pipeline_Design
     End Sub
 
     ''' <summary>
-    ''' This reads ComboBox4 only when ComboBox3 changes, so the class must be chosen before the
-    ''' limit state. Unmatched text keeps the old value.
+    ''' Runs when either ComboBox3 or ComboBox4 changes. Unmatched text keeps the old value.
     ''' </summary>
-    Private Sub ComboBox3_SelectedValueChanged(sender As Object, e As EventArgs) Handles ComboBox3.SelectedValueChanged
+    Private Sub ComboBox3_SelectedValueChanged(sender As Object, e As EventArgs) Handles ComboBox3.SelectedValueChanged, ComboBox4.SelectedValueChanged
         If ComboBox3.Text = "Pressure Containment" Then
             If ComboBox4.Text = "Low" Then
                 Safety_Factors = 1.046

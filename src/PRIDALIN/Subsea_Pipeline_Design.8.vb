@@ -349,7 +349,8 @@ Partial Public Class Subsea_Pipeline_Design
     End Sub
     Private Sub Cbx_Temp_Graph_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cbx_Temp_Graph.SelectedIndexChanged
 
-        ' Only LINEAR and UNIFORM set the outlet temperature; EXPONENTIAL changes lambda alone.
+        ' Only LINEAR and UNIFORM set the outlet temperature; EXPONENTIAL puts a lambda in its box,
+        ' which End_Expan reads.
         If Cbx_Temp_Graph.Text = "EXPONENTIAL" Then
             Txt_Lambda.Text = 0.1
         ElseIf Cbx_Temp_Graph.Text = "LINEAR" Then
@@ -363,9 +364,6 @@ Partial Public Class Subsea_Pipeline_Design
         End If
 
         Txt_Lambda.Visible = True
-        ' Parses whatever lambda the box holds, even when the choice matched none of the three
-        ' options.
-        LAMBDA = Txt_Lambda.Text
 
     End Sub
 

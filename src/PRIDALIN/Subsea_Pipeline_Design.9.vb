@@ -17,10 +17,9 @@ Partial Public Class Subsea_Pipeline_Design
         ' MPa to Pa. The pressure, stress and modulus inputs below get the same ×1e6 scaling.
         Dim Internal_Press As Double = Internal_Pressure * 1000000.0
 
-        ' Converts the field from millimetres to metres in place, so each call expects it to hold
-        ' millimetres on entry.
-        Eff_Out_Diameter = Eff_Out_Diameter / 1000
-        Initial_Pipe_Thickness = Selected_Wall_Thickness / 1000
+        ' Metres, in locals: the fields keep their millimetres for InertiaMoment and the Installation.
+        Dim Eff_Out_Diameter As Single = Me.Eff_Out_Diameter / 1000
+        Dim Initial_Pipe_Thickness As Single = Selected_Wall_Thickness / 1000
         Dim Eff_in_Diameter As Single = Eff_Out_Diameter - (2 * Initial_Pipe_Thickness)
         Dim Outer_Cross_Section_Area As Single = 3.141592654 * ((Eff_Out_Diameter / 2) ^ 2)
         Dim Inner_Cross_Section_Area As Single = 3.141592654 * ((Eff_in_Diameter / 2) ^ 2)
@@ -112,6 +111,7 @@ Partial Public Class Subsea_Pipeline_Design
         ' images and safety factor below are still recomputed from the boxes.
         If Cbx_Temp_Graph.Text = "EXPONENTIAL" Then
 
+            LAMBDA = Txt_Lambda.Text
             Long_Pressure_Stress = 0
             ' Fixed-point iteration for the inlet anchor length L, the distance at which soil
             ' friction μ·W·L balances the end force F plus the thermal force E·A·α·ΔT·e^(-L/λ). It

@@ -60,6 +60,39 @@ Public Class SimulationTests
         button.PerformClick()
     End Sub
 
+    ' Runs the job on a thread of its own, whose forms it makes; a message box that comes up meanwhile is closed
+    ' and returned. A job still running after the given seconds is aborted and fails instead of hanging the suite.
+    Private Shared Function Bounded(seconds As Integer, job As Action) As List(Of String)
+        Dim boxes As New List(Of String)
+        Dim failure As Exception = Nothing
+        Dim worker As New Thread(Sub()
+                                     Dim closer As New Windows.Forms.Timer With {.Interval = 200}
+                                     AddHandler closer.Tick, Sub()
+                                                                 For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
+                                                                     boxes.Add(f.Text)
+                                                                     f.Close()
+                                                                 Next
+                                                             End Sub
+                                     closer.Start()
+                                     Try
+                                         job()
+                                     Catch ex As Exception
+                                         failure = ex
+                                     Finally
+                                         closer.Stop()
+                                     End Try
+                                 End Sub)
+        worker.SetApartmentState(ApartmentState.STA)
+        worker.Start()
+        If Not worker.Join(seconds * 1000) Then
+            worker.Abort()
+            worker.Join(5000)
+            Assert.Fail("still running after " & seconds & " s")
+        End If
+        If failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
+        Return boxes
+    End Function
+
     <Fact>
     Public Sub Simulation_fills_the_wall_thickness_and_the_expansion()
         Using form = OpenForm()
@@ -102,6 +135,64 @@ Public Class SimulationTests
             Assert.Equal(rows, form.ListView1.Items.Count)
             Assert.Equal("0.00", form.ListView1.Items(0).SubItems(2).Text)
             Assert.True(form.Chart1.Series("Deflection").Points.Count > 0)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Installation_after_a_simulation_gives_bending_and_strain_in_one_unit()
+        Dim bending As New List(Of Double)
+        Dim strain As New List(Of Double)
+        Dim boxes = Bounded(60, Sub()
+                                    Using form = OpenForm()
+                                        Click(form, form.Properties, form.Btn_Simulation)
+                                        form.txtSpanReleased.Text = "300"
+                                        form.txtAngle.Text = "85"
+                                        form.txtHorizontalForce.Text = "200000"
+                                        form.Txt_Min_X_Coordinate.Text = "0"
+                                        form.Txt_Max_X_Coordinate.Text = "300"
+                                        form.Txt_Max_Y_Coordinate.Text = "0"
+                                        Click(form, form.Pipe_Installation, form.Btn_Installation)
+                                        For Each row As ListViewItem In form.Pipe_List_Coordinates.Items
+                                            bending.Add(Double.Parse(row.SubItems(5).Text, CultureInfo.InvariantCulture))
+                                            strain.Add(Double.Parse(row.SubItems(6).Text, CultureInfo.InvariantCulture))
+                                        Next
+                                    End Using
+                                End Sub)
+
+        Assert.Empty(boxes)
+        Assert.True(bending.Count > 1)
+        ' The angle flattens along the pipe: EI (I in m^4 from the diameters in mm) times a negative change.
+        Assert.True(bending.Skip(1).All(Function(b) b < 0), String.Join(" ", bending))
+        ' Tension over E times the area in mm^2 is a strain, far below 1.
+        Assert.True(strain.All(Function(x) System.Math.Abs(x) < 1), String.Join(" ", strain))
+    End Sub
+
+    <Fact>
+    Public Sub Exponential_profile_takes_the_lambda_typed_in_its_box()
+        Using form = OpenForm()
+            ' UNIFORM put the inlet temperature into the outlet box; the decaying profile is cooler at the outlet.
+            form.Cbx_Temp_Graph.SelectedItem = "EXPONENTIAL"
+            form.Txt_Out_Temp.Text = "40"
+            form.Txt_Lambda.Text = "1000"
+            Click(form, form.Properties, form.Btn_Simulation)
+
+            For Each box In {form.Txt_Inlet_Expansion, form.Txt_Outlet_Expansion, form.Txt_Inlet_Design_Strain, form.Txt_Outet_Design_Strain}
+                Dim value As Double
+                Assert.True(Double.TryParse(box.Text, NumberStyles.Float, CultureInfo.InvariantCulture, value) AndAlso Not Double.IsNaN(value) AndAlso Not Double.IsInfinity(value), box.Name & ": " & box.Text)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Safety_class_can_be_chosen_after_its_limit_state()
+        Using form = OpenForm()
+            ' Top to bottom as the form lays them out: "Safety class for", then "Safety class".
+            form.ComboBox3.SelectedItem = "Others"
+            form.ComboBox4.SelectedItem = "High"
+            Click(form, form.Properties, form.Btn_Simulation)
+
+            ' DNV: 1025 * 9.8067 * 100 / 10^6 MPa times 1.26 (Others, High) times 1.15 (ULS/ALS).
+            Assert.Equal("1.46", form.Txt_External_Pressure.Text)
         End Using
     End Sub
 
