@@ -65,8 +65,8 @@ Public Class ctlKD
         Next
         Dim ctlKD_Kunde As New ctlKD_Kunde
         ctlKD_Kunde.init()
-        ctlKD_Kunde.fill(KDNR)
         ctlKD_Kunde.selectTab(Tab)
+        ctlKD_Kunde.fill(KDNR)
         ctlKD_Kunde.Dock = DockStyle.Fill
 
         ' The customer control sits directly on its page, so its parent is the page to remove.
