@@ -88,6 +88,9 @@ Public Class frmAIS
         For Each ctl In Bestellungen.ToArray
             If ctl.CtlNr = CtlNr Then
                 Bestellungen.Remove(ctl)
+                ' The first other tab is selected before the order's tab goes, as Windows does on removing the
+                ' selected tab; Mono would leave the tab that moves into its place hidden.
+                If tabModule.SelectedTab Is ctl.Parent Then tabModule.SelectedTab = tabModule.TabPages.Cast(Of TabPage).FirstOrDefault(Function(tp) tp IsNot ctl.Parent)
                 If ctl.Parent IsNot Nothing Then tabModule.TabPages.Remove(CType(ctl.Parent, TabPage))
                 ctl.Dispose()
             End If
