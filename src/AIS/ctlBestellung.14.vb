@@ -187,6 +187,8 @@ Partial Public Class ctlBestellung
                     End If
                 Next
                 trn.Commit()
+                ' The last customer for "letzter Kunde": the customer number, -1 for a new customer's data sheet.
+                AnwendungsSettings.KDN = If(KDN = 0, -1, KDN)
             Catch
                 trn.Rollback()
                 Throw
