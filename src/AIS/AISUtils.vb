@@ -217,6 +217,8 @@ Partial Public Module AISUtils
                     .Password = _Kennwort
                 End If
                 If _LastBackup > .LastBackup Then .LastBackup = _LastBackup
+                .VTR = _VTR
+                .Language = _SPR
             End With
             dsIniDaten.WriteXml(IniDatei)
         Catch ex As Exception
