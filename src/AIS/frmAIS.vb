@@ -20,6 +20,7 @@ Public Class frmAIS
     Public Sub frmAIS_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Icon = My.Resources.Resources.AIS
         set_Titel()
+        set_sprache()
 
         ' Program rights from [USER].USBERPGM: "*all" or the list of the module buttons' tags.
         For Each item As ToolStripItem In tsModule.Items
@@ -31,6 +32,24 @@ Public Class frmAIS
         Dim Rechte As String = Trim(_Berechtigung)
         Return Rechte = "" OrElse Rechte.ToLower.Contains("*all") OrElse Rechte.ToUpper.Contains(Modul.ToUpper)
     End Function
+
+    ''' <summary>The captions of the toolbar in the chosen language.</summary>
+    Public Sub set_sprache()
+        btnSprache.Text = sprache("Sprache")
+        btnBestellung.Text = sprache("Neue Bestellung")
+        btnBestellungVW.Text = sprache("Bestellverwaltung")
+        btnKundenstamm.Text = sprache("Kundenstamm")
+        btnLagerbestand.Text = sprache("Lagerbestand")
+        btnStatistik.Text = sprache("Statistiken")
+        btnProvision.Text = sprache("Provision")
+        btnOnline.Text = sprache("Online-Kataloge")
+        btnAuftragskontrolle.Text = sprache("Auftragskontrolle")
+        btnVertretersuche.Text = sprache("Vertretersuche")
+        btnBildschirm.Text = sprache("Kundenbildschirm")
+        btnFarbe.Text = sprache("Farbe")
+        btnInfo.Text = sprache("Info")
+        btnEnde.Text = sprache("Beenden")
+    End Sub
 
     Private Sub set_Titel()
         Me.Text = "AIS " & _AISVersion & " - " & _AISUmgebung & " (" & _AISStatus & ") - " & _Benutzername
@@ -195,6 +214,7 @@ Public Class frmAIS
 
     Public Sub Sprache_Click(sender As Object, e As EventArgs) Handles btnDE.Click, btnEN.Click, btnFR.Click, btnIT.Click, btnNL.Click, btnES.Click, btnDK.Click, btnSE.Click, btnFI.Click, btnPL.Click, btnCZ.Click
         _SPR = CType(sender, ToolStripItem).Tag.ToString
+        set_sprache()
         For Each ctl In Module_Liste()
             CallByName(ctl, If(TypeOf ctl Is ctlBestellung, "Set_sprache", "set_sprache"), CallType.Method)
         Next
