@@ -123,7 +123,7 @@ Partial Class frmAnmeldung
         Me.lblStatus.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Italic, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblStatus.Location = New System.Drawing.Point(1, 561)
         Me.lblStatus.Name = "lblStatus"
-        Me.lblStatus.Size = New System.Drawing.Size(255, 15)
+        Me.lblStatus.Size = New System.Drawing.Size(255, 17)
         Me.lblStatus.TabIndex = 17
         Me.lblStatus.Text = "Status"
         '
