@@ -69,6 +69,7 @@ Partial Class frmBild360
         Me.Controls.Add(Me.lblART)
         Me.Controls.Add(Me.WebControl1)
         Me.Name = "frmBild360"
+        Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "360 Grad"
         Me.ResumeLayout(False)

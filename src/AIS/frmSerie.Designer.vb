@@ -162,6 +162,7 @@ Partial Class frmSerie
         Me.IconOptions.ShowIcon = False
         Me.Location = New System.Drawing.Point(-2168, -8)
         Me.Name = "frmSerie"
+        Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         CType(Me.LayoutControl1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.LayoutControl1.ResumeLayout(False)
