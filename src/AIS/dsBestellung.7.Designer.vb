@@ -263,10 +263,10 @@ Partial Public Class dsBestellung
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "17.0.0.0")>  _
-        Public Property MAR() As Boolean
+        Public Property MAR() As Integer
             Get
                 Try 
-                    Return CType(Me(Me.tableARTKOPF.MARColumn),Boolean)
+                    Return CType(Me(Me.tableARTKOPF.MARColumn),Integer)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("Der Wert für Spalte MAR in Tabelle ARTKOPF ist DBNull.", e)
                 End Try

@@ -134,7 +134,7 @@ Partial Public Class dsBestellung
             MyBase.Columns.Add(Me.columnsai)
             Me.columnkol = New Global.System.Data.DataColumn("kol", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnkol)
-            Me.columnMAR = New Global.System.Data.DataColumn("MAR", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnMAR = New Global.System.Data.DataColumn("MAR", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMAR)
             Me.columnpbr = New Global.System.Data.DataColumn("pbr", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnpbr)
@@ -290,7 +290,7 @@ Partial Public Class dsBestellung
             Me.columnfir.AllowDBNull = false
             Me.columnsai.AllowDBNull = false
             Me.columnkol.AllowDBNull = false
-            Me.columnMAR.DefaultValue = false
+            Me.columnMAR.DefaultValue = CType(0,Integer)
             Me.columnpbr.AllowDBNull = false
             Me.columnart.AllowDBNull = false
             Me.columnvar.AllowDBNull = false
