@@ -142,7 +142,7 @@ Partial Public Class ctlBestellung
     ''' the list prices of the customer's price list.
     ''' </summary>
     Public Sub Add_ArtPOS()
-        Dim farben As New DataTable, groessen As New DataTable
+        Dim farben As New DataTable, groessen As New DataTable, tabellen As New DataTable
         Dim Preis As Decimal = 0
         Using con As New SqlConnection(_connect)
             con.Open()
@@ -155,6 +155,8 @@ Partial Public Class ctlBestellung
             Call New SqlDataAdapter(cmd).Fill(farben)
             cmd.CommandText = "select AGCUP,AGGROESSE01,AGGROESSE02,AGGROESSE03,AGGROESSE04,AGGROESSE05,AGGROESSE06,AGGROESSE07,AGGROESSE08,AGGROESSE09,AGGROESSE10,AGGROESSE11,AGGROESSE12,AGGROESSE13,AGGROESSE14,AGGROESSE15 from ARTIKELGROESSE where AGSAI=@SAI and AGFIR=@FIR and AGPBR=@PBR and AGART=@ART and AGVAR=@VAR order by AGCUP"
             Call New SqlDataAdapter(cmd).Fill(groessen)
+            cmd.CommandText = "select GTGROTAB,GTGROESS01,GTGROESS02,GTGROESS03,GTGROESS04,GTGROESS05,GTGROESS06,GTGROESS07,GTGROESS08,GTGROESS09,GTGROESS10,GTGROESS11,GTGROESS12,GTGROESS13,GTGROESS14,GTGROESS15 from GROESSENTABELLE where GTFIR=@FIR and GTPBR=@PBR order by GTGROTAB"
+            Call New SqlDataAdapter(cmd).Fill(tabellen)
             ' The list price of the customer's price list, else of the list its country refers to.
             cmd.CommandText = "select PLLP01 from PREISLISTE_AIS where PLSAI=@SAI and PLFIR=@FIR and PLPBR=@PBR and PLART=@ART and PLVAR=@VAR and PLLND=@LND and PLWAE=@WAE and PLPRL=@PRL"
             cmd.Parameters.Add("@LND", SqlDbType.VarChar).Value = K_rchlnd.Text.Trim
@@ -171,9 +173,12 @@ Partial Public Class ctlBestellung
         If groessen.Rows.Count = 0 Then groessen.Rows.Add(groessen.NewRow)
 
         For Each f As DataRow In farben.Rows
-            Dim GroTab As Integer = 0
             For Each g As DataRow In groessen.Rows
-                GroTab += 1
+                ' The size table whose labels are the article's sizes with this cup (75 and B: 75B).
+                Dim GroTab As Integer = 0
+                For Each t As DataRow In tabellen.Rows
+                    If Enumerable.Range(1, 15).All(Function(i) g.IsNull(i) OrElse g(i).ToString.Trim = "" OrElse t(i).ToString.Trim = g(i).ToString.Trim & g("AGCUP").ToString.Trim) Then GroTab = CInt(t("GTGROTAB")) : Exit For
+                Next
                 Dim r As dsBestellung.ARTPOSRow = dsBestellung.ARTPOS.NewARTPOSRow
                 r.fir = FIR : r.sai = SAI : r.kol = KOL : r.pbr = PBR : r.art = ART : r.var = VAR
                 r.farbe = CInt(f("AFFARBE"))
