@@ -230,7 +230,12 @@ GO
 
 -- PREISLISTENREFERENZ
 INSERT INTO PREISLISTENREFERENZ (PRFIR, PRPBR, PRLND, PRWAE, PRPRL, PRREFLND, PRREFPRL) VALUES
-(1, 1, 'AT', 'EUR', 1, 'DE', 1)
+(1, 1, 'AT', 'EUR', 1, 'DE', 1),
+(1, 2, 'AT', 'EUR', 1, 'DE', 1),
+(1, 1, 'DE', 'EUR', 1, 'DE', 1),
+(1, 2, 'DE', 'EUR', 1, 'DE', 1),
+(1, 1, 'CH', 'CHF', 2, 'CH', 2),
+(1, 2, 'CH', 'CHF', 2, 'CH', 2)
 GO
 
 -- ARTIKEL
