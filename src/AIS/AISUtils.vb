@@ -95,7 +95,7 @@ Partial Public Module AISUtils
     End Function
 
     ' Paths from the ini are written with "\"; on a system with another separator they are mapped.
-    Private Function nativ(ByVal Pfad As String) As String
+    Friend Function nativ(ByVal Pfad As String) As String
         If Pfad Is Nothing Then Return ""
         If IO.Path.DirectorySeparatorChar = "\"c Then Return Pfad
         Return Pfad.Replace("\"c, IO.Path.DirectorySeparatorChar)

@@ -44,7 +44,7 @@ Partial Public Class ctlBestellung
         For Each r As DataRow In t.Rows
             Dim Bild As String = Pfad & r("ARART").ToString & _BildTyp
             If File.Exists(Bild) Then
-                Using img As Image = Image.FromFile(Bild)
+                Using img As Image = Image.FromFile(nativ(Bild))
                     imlArtikel.Images.Add(img)
                 End Using
             Else

@@ -387,7 +387,7 @@ Partial Public Class ctlBestellung
         Dim myBild As String = _PfadBilder & SAI.ToString & "\" & PBR.ToString & "\" & ART.ToString & _BildTyp
         ' Image.FromFile keeps the file open while the image is in use. A missing file shows the
         ' NoFoto resource instead.
-        If File.Exists(myBild) Then pbxBild.Image = Image.FromFile(myBild) Else pbxBild.Image = My.Resources.NoFoto
+        If File.Exists(myBild) Then pbxBild.Image = Image.FromFile(nativ(myBild)) Else pbxBild.Image = My.Resources.NoFoto
 
         AnzeigeElementeOptimieren()
 

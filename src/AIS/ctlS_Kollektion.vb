@@ -397,7 +397,7 @@ Public Class ctlS_Kollektion
         ' Artikelbild laden
         Dim Bildname As String = _PfadBilder + sai.ToString + "\" + pbr.ToString + "\" + art.ToString + _BildTyp
         If IO.File.Exists(Bildname) Then
-            pbxBild.Image = Image.FromFile(Bildname)
+            pbxBild.Image = Image.FromFile(nativ(Bildname))
         Else
             pbxBild.Image = My.Resources.NoFoto
         End If

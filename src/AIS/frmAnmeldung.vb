@@ -33,7 +33,7 @@ Partial Public Class frmAnmeldung
             End If
         End If
         If AISUtils.LayoutSettings.Anmeldebild <> "" Then
-            If My.Computer.FileSystem.FileExists(AISUtils._PfadBilder & AISUtils.LayoutSettings.Anmeldebild) Then Me.BackgroundImage = Image.FromFile(AISUtils._PfadBilder & AISUtils.LayoutSettings.Anmeldebild)
+            If My.Computer.FileSystem.FileExists(AISUtils._PfadBilder & AISUtils.LayoutSettings.Anmeldebild) Then Me.BackgroundImage = Image.FromFile(AISUtils.nativ(AISUtils._PfadBilder & AISUtils.LayoutSettings.Anmeldebild))
         End If
         Me.BackgroundImageLayout = ImageLayout.Zoom
         Me.Opacity = 100
@@ -316,7 +316,7 @@ Partial Public Class frmAnmeldung
                 AnmeldebildNr = 0
             End If
 
-            Anmeldebild1 = Image.FromFile(AISUtils._PfadBilder & Anmeldebild(AnmeldebildNr))
+            Anmeldebild1 = Image.FromFile(AISUtils.nativ(AISUtils._PfadBilder & Anmeldebild(AnmeldebildNr)))
             If Anmeldebild1.Height / Anmeldebild1.Width > 1.2 Then
                 If Anmeldebild1.Height / Anmeldebild1.Width < 1.8 Then
                     'passendes Challenge Format

@@ -17,7 +17,7 @@ Public Class frmBild
 
         Try
             ' A missing or unreadable file leaves the picture empty.
-            Me.PictureBox.Image = System.Drawing.Image.FromFile(_PfadBilder + BildSAI.ToString + "\" + BildPBR.ToString + "\" + BildART.ToString + _BildTyp)
+            Me.PictureBox.Image = System.Drawing.Image.FromFile(nativ(_PfadBilder + BildSAI.ToString + "\" + BildPBR.ToString + "\" + BildART.ToString + _BildTyp))
 
         Catch
         End Try

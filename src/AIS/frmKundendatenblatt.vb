@@ -41,7 +41,7 @@ Public Class frmKundendatenblatt
         ' The logo is looked up per firm in the program folder; firm 5 gives "Logo-5.gif".
         PFAD = My.Application.Info.DirectoryPath & "\Logo-" & parmFIR.ToString & ".gif"
         If IO.File.Exists(PFAD) Then
-            pbxLogo.Image = Image.FromFile(PFAD)
+            pbxLogo.Image = Image.FromFile(nativ(PFAD))
             pbxLogo.SizeMode = PictureBoxSizeMode.Zoom
         Else
             pbxLogo.Enabled = False

@@ -137,7 +137,7 @@ Public Class frmSerie
 
         Dim bild As Image
         If My.Computer.FileSystem.FileExists(AISUtils._PfadBilder & SAI.ToString() & "\" & PBR.ToString() & "\" & ART.ToString() & ".jpg") Then
-            bild = Image.FromFile(AISUtils._PfadBilder & SAI.ToString() & "\" & PBR.ToString() & "\" & ART.ToString() & ".jpg")
+            bild = Image.FromFile(AISUtils.nativ(AISUtils._PfadBilder & SAI.ToString() & "\" & PBR.ToString() & "\" & ART.ToString() & ".jpg"))
         Else
             bild = My.Resources.NoFoto
         End If
