@@ -272,7 +272,7 @@ where KPFIR=@FIR and KPPBR=@PBR and KPKDN=@KDN
         Try
             ' Opens the label text with the shell, so the default browser handles URLs. Any
             ' failure, including empty text, ends in the message box.
-            Process.Start(sender.text.ToString)
+            start_Process(sender.text.ToString, Nothing)
         Catch ex As Exception
             MsgBox("Fehler aufgetreten beim Öffnen des Internet-Browsers!", MsgBoxStyle.Critical Or MsgBoxStyle.SystemModal, sprache("Fehler"))
         End Try

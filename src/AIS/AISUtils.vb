@@ -830,8 +830,8 @@ Partial Public Module AISUtils
             If Environment.OSVersion.Platform = PlatformID.Unix Then
                 If Datei.ToLower = "explorer.exe" Then
                     Process.Start("xdg-open", nativ(Argumente))
-                ElseIf Datei.Contains("://") OrElse IO.File.Exists(nativ(Datei)) Then
-                    Process.Start("xdg-open", nativ(Datei))
+                ElseIf Datei.Contains("://") OrElse Datei.ToLower.StartsWith("mailto:") OrElse Datei.ToLower.StartsWith("www.") OrElse IO.File.Exists(nativ(Datei)) Then
+                    Process.Start("xdg-open", """" & nativ(Datei).Replace("""", "\""") & """")
                 Else
                     Process.Start(Datei, Argumente)
                 End If

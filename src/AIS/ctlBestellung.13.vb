@@ -327,7 +327,7 @@ Partial Public Class ctlBestellung
         Dim Adresse As String = CType(sender, LinkLabel).Text.Trim
         If Adresse = "" Then Exit Sub
         Try
-            Process.Start("mailto:" & Adresse)
+            start_Process("mailto:" & Adresse, Nothing)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.SystemModal, sprache("Fehler"))
         End Try

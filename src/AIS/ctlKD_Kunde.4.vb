@@ -186,9 +186,9 @@ Partial Public Class ctlKD_Kunde
         If sender.text.ToString.TrimEnd = "" Then Exit Sub
 
         Try
-            ' Process.Start hands the mailto link to the default mail handler. If no handler
-            ' exists, the exception is caught and shown.
-            System.Diagnostics.Process.Start("mailto:" + sender.text.ToString)
+            ' start_Process hands the mailto link to the default mail handler and shows any error
+            ' itself.
+            start_Process("mailto:" + sender.text.ToString, Nothing)
         Catch ex As Exception
             MsgBox("Fehler beim Öffnen des Standard-Mailprogrammes aufgetreten!" & vbCrLf & ex.Message, MsgBoxStyle.Critical, sprache("Fehler"))
         End Try
@@ -278,8 +278,8 @@ Partial Public Class ctlKD_Kunde
         Try
             ' Account deletion is requested by mail with the customer number, name and location in
             ' the subject. Nothing is deleted here.
-            System.Diagnostics.Process.Start("mailto:" & "stammdaten@company.example?subject=Löschauftrag Kundenkonto " + KDN.ToString + " " + _
-                                             txtKDNAM.Text + "," + txtKDLndPlzOrt.Text)
+            start_Process("mailto:" & "stammdaten@company.example?subject=Löschauftrag Kundenkonto " + KDN.ToString + " " + _
+                                             txtKDNAM.Text + "," + txtKDLndPlzOrt.Text, Nothing)
         Catch ex As Exception
             MsgBox("Fehler beim Öffnen des Standard-Mailprogrammes aufgetreten!" & vbCrLf & ex.Message, MsgBoxStyle.Critical, sprache("Fehler"))
         End Try

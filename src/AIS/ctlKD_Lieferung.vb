@@ -101,7 +101,7 @@ order by PATIM desc, PALSN
         ' An empty link means the shipping method offers no tracking.
         If Trackinglink <> "" Then
             Try
-                Process.Start(Trackinglink)
+                start_Process(Trackinglink, Nothing)
             Catch ex As Exception
                 MsgBox("Fehler beim Öffnen des Internet-Browsers aufgetreten!" & vbCrLf & ex.Message, MsgBoxStyle.Critical, "Fehler")
             End Try

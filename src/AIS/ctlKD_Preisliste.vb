@@ -145,7 +145,7 @@ order by PLSAI desc,PLMAR
                 Dim Url As String = row
                 Me.Cursor = Windows.Forms.Cursors.AppStarting
                 Try
-                    Process.Start(Url)
+                    start_Process(Url, Nothing)
                 Catch ex As Exception
                     MsgBox("Fehler beim Öffnen des Internet-Browsers aufgetreten!" + Environment.NewLine + ex.Message, MsgBoxStyle.Critical, Sprache("Fehler"))
                 End Try

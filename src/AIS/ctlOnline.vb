@@ -132,7 +132,7 @@ Public Class ctlOnline
         Try
             ' An empty URL, from a tab never shown, raises an exception that ends in the message
             ' box.
-            Process.Start(webLnk)
+            start_Process(webLnk, Nothing)
         Catch ex As Exception
             MsgBox("Fehler beim Öffnen des Internet-Browsers aufgetreten!" & vbNewLine & ex.Message, MsgBoxStyle.Critical, sprache("Fehler"))
         End Try
@@ -143,11 +143,11 @@ Public Class ctlOnline
 
         Try
             Dim targetUri As Uri = Nothing
-            ' Only absolute http or https targets reach Process.Start; any other target is dropped
+            ' Only absolute http or https targets reach start_Process; any other target is dropped
             ' silently.
             If Uri.TryCreate(e.TargetUrl, UriKind.Absolute, targetUri) AndAlso _
                (targetUri.Scheme = Uri.UriSchemeHttp OrElse targetUri.Scheme = Uri.UriSchemeHttps) Then
-                Process.Start(e.TargetUrl)
+                start_Process(e.TargetUrl, Nothing)
             End If
         Catch ex As Exception
             MsgBox("Fehler beim Öffnen des Internet-Browsers aufgetreten!" & vbNewLine & ex.Message, MsgBoxStyle.Critical, sprache("Fehler"))

@@ -102,7 +102,7 @@ order by PATIM desc
         strTrackingLink = get_Trackinglink(intCarrier, strPaketnr, strLand, strPlz)
         If strTrackingLink <> "" Then
             Try
-                Process.Start(strTrackingLink)
+                start_Process(strTrackingLink, Nothing)
             Catch ex As Exception
                 MsgBox("Fehler beim Öffnen des Internet-Browsers aufgetreten!" & ControlChars.CrLf & ex.Message, MsgBoxStyle.Critical, "Fehler")
             End Try

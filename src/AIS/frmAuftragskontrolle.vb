@@ -105,7 +105,7 @@ order by APKDWDATB,AKBESTDAT,AKKDN,APAUF,AKKDAUFNR
         End If
 
         Try
-            Process.Start("mailto:export@shop.example?subject=Ausliefer-Informationen" & mailtext)
+            start_Process("mailto:export@shop.example?subject=Ausliefer-Informationen" & mailtext, Nothing)
         Catch ex As Exception
             MsgBox("Fehler beim Öffnen des Standard-Mailprogrammes aufgetreten!" & vbCrLf & ex.Message, MsgBoxStyle.SystemModal + MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, sprache("Fehler"))
         End Try
@@ -114,10 +114,10 @@ order by APKDWDATB,AKBESTDAT,AKKDN,APAUF,AKKDAUFNR
 
     Sub btnExcel_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnExcel.ItemClick
         Try
-            ' The relative path puts the file in the current working directory. Process.Start then
+            ' The relative path puts the file in the current working directory. start_Process then
             ' opens it with the program associated with .xlsx.
             dgAuftragskontrolle.ExportToXlsx("Auftragskontrolle.xlsx")
-            Process.Start("Auftragskontrolle.xlsx")
+            start_Process("Auftragskontrolle.xlsx", Nothing)
         Catch ex As Exception
             MsgBox("Fehler beim Öffnen der Exceldatei" & vbCrLf & ex.Message, MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Fehler")
         End Try
@@ -125,7 +125,7 @@ order by APKDWDATB,AKBESTDAT,AKKDN,APAUF,AKKDAUFNR
 
     Sub btnMail_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnMail.ItemClick
         Try
-            Process.Start("mailto:ais@shop.example?subject=AIS-Info")
+            start_Process("mailto:ais@shop.example?subject=AIS-Info", Nothing)
         Catch ex As Exception
             MsgBox("Fehler beim Öffnen des Standard-Mailprogrammes aufgetreten!" & vbCrLf & ex.Message, MsgBoxStyle.SystemModal + MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, sprache("Fehler"))
         End Try
@@ -137,7 +137,7 @@ order by APKDWDATB,AKBESTDAT,AKKDN,APAUF,AKKDAUFNR
         Dim r As dsAIS.AuftragskontrolleRow = vwAuftragskontrolle.GetDataRow(hInfo.RowHandle)
         If hInfo.Column IsNot Nothing AndAlso r IsNot Nothing AndAlso hInfo.Column.FieldName = colKDKP1EMAIL.FieldName AndAlso Not r.IsKDKP1EMAILNull AndAlso r.KDKP1EMAIL <> "" Then
             Try
-                Process.Start("mailto:" & r.KDKP1EMAIL & "?subject= ")
+                start_Process("mailto:" & r.KDKP1EMAIL & "?subject= ", Nothing)
             Catch ex As Exception
                 MsgBox("Fehler beim Öffnen des Standard-Mailprogrammes aufgetreten!" & vbCrLf & ex.Message, MsgBoxStyle.SystemModal + MsgBoxStyle.OkOnly + MsgBoxStyle.Critical, sprache("Fehler"))
             End Try

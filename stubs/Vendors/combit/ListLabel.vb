@@ -338,10 +338,14 @@ Namespace combit.Reporting
             Return IO.Path.Combine(folder, fileName)
         End Function
 
-        ''' <summary>Opens a file or mail link with the desktop's handler; where the machine has none, the file stays written.</summary>
+        ''' <summary>Opens a file or mail link with the desktop's handler (xdg-open on Unix, as Mono's shell start reaches none); where the machine has none, the file stays written.</summary>
         Private Shared Sub StartShell(ByVal target As String)
             Try
-                Process.Start(target)
+                If Environment.OSVersion.Platform = PlatformID.Unix Then
+                    Process.Start("xdg-open", """" & target.Replace("""", "\""") & """")
+                Else
+                    Process.Start(target)
+                End If
             Catch ex As Exception
                 Trace.WriteLine("List & Label stand-in: could not open " & target & ": " & ex.Message)
             End Try
