@@ -45,7 +45,7 @@ Partial Public Class ctlBestellung
             Dim Bild As String = Pfad & r("ARART").ToString & _BildTyp
             If File.Exists(Bild) Then
                 Using img As Image = Image.FromFile(nativ(Bild))
-                    imlArtikel.Images.Add(img)
+                    imlArtikel.Images.Add(New Bitmap(img))
                 End Using
             Else
                 imlArtikel.Images.Add(My.Resources.NoFoto)
