@@ -95,7 +95,7 @@ Partial Public Module AISUtils
     End Function
 
     ' Paths from the ini are written with "\"; on a system with another separator they are mapped.
-    Private Function nativ(ByVal Pfad As String) As String
+    Friend Function nativ(ByVal Pfad As String) As String
         If Pfad Is Nothing Then Return ""
         If IO.Path.DirectorySeparatorChar = "\"c Then Return Pfad
         Return Pfad.Replace("\"c, IO.Path.DirectorySeparatorChar)
@@ -832,8 +832,8 @@ Partial Public Module AISUtils
             If Environment.OSVersion.Platform = PlatformID.Unix Then
                 If Datei.ToLower = "explorer.exe" Then
                     Process.Start("xdg-open", nativ(Argumente))
-                ElseIf Datei.Contains("://") OrElse IO.File.Exists(nativ(Datei)) Then
-                    Process.Start("xdg-open", nativ(Datei))
+                ElseIf Datei.Contains("://") OrElse Datei.ToLower.StartsWith("mailto:") OrElse Datei.ToLower.StartsWith("www.") OrElse IO.File.Exists(nativ(Datei)) Then
+                    Process.Start("xdg-open", """" & nativ(Datei).Replace("""", "\""") & """")
                 Else
                     Process.Start(Datei, Argumente)
                 End If

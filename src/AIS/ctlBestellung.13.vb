@@ -44,8 +44,8 @@ Partial Public Class ctlBestellung
         For Each r As DataRow In t.Rows
             Dim Bild As String = Pfad & r("ARART").ToString & _BildTyp
             If File.Exists(Bild) Then
-                Using img As Image = Image.FromFile(Bild)
-                    imlArtikel.Images.Add(img)
+                Using img As Image = Image.FromFile(nativ(Bild))
+                    imlArtikel.Images.Add(New Bitmap(img))
                 End Using
             Else
                 imlArtikel.Images.Add(My.Resources.NoFoto)
@@ -327,7 +327,7 @@ Partial Public Class ctlBestellung
         Dim Adresse As String = CType(sender, LinkLabel).Text.Trim
         If Adresse = "" Then Exit Sub
         Try
-            Process.Start("mailto:" & Adresse)
+            start_Process("mailto:" & Adresse, Nothing)
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.SystemModal, sprache("Fehler"))
         End Try
