@@ -323,7 +323,9 @@ Namespace C1.Win.C1TrueDBGrid
             End If
             If Not holdFields Then Columns.Clear()
             If table IsNot Nothing Then
+                If _view IsNot Nothing Then RemoveHandler _view.ListChanged, AddressOf ViewListChanged
                 _view = New DataView(table)
+                AddHandler _view.ListChanged, AddressOf ViewListChanged
                 MyBase.DataMember = ""
                 MyBase.DataSource = _view
             Else
@@ -333,6 +335,14 @@ Namespace C1.Win.C1TrueDBGrid
             End If
             SyncColumns()
             ApplyFilterAndSort()
+        End Sub
+
+        ''' <summary>
+        ''' Drops a cell edit still open when the view is reset (its table cleared, its filter changed). It is heard
+        ''' before the DataGridView hears of the reset, which in Mono would keep the edited cell as a stale current cell.
+        ''' </summary>
+        Private Sub ViewListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
+            If e.ListChangedType = System.ComponentModel.ListChangedType.Reset AndAlso IsCurrentCellInEditMode Then CancelEdit()
         End Sub
 
         ''' <summary>Text cells show their text as it is (see CellTextPainter).</summary>
