@@ -78,6 +78,8 @@ Namespace C1.Win.C1TrueDBGrid
         Friend ReadOnly Property Owner As C1TrueDBGrid
         ''' <summary>The DataGridView column showing this data column while the grid is bound.</summary>
         Friend Property GridColumn As DataGridViewColumn
+        ''' <summary>A width set while the grid is not bound, given to the grid column when it is.</summary>
+        Friend Property Width As Integer
 
         Public Property DataField As String
 
@@ -169,13 +171,14 @@ Namespace C1.Win.C1TrueDBGrid
 
         Public ReadOnly Property DataColumn As C1DataColumn
 
-        ''' <summary>The width of the column shown (0 while the grid is not bound).</summary>
+        ''' <summary>The width of the column shown; while the grid is not bound, the width kept for it.</summary>
         Public Property Width As Integer
             Get
-                Return If(DataColumn.GridColumn Is Nothing, 0, DataColumn.GridColumn.Width)
+                Return If(DataColumn.GridColumn Is Nothing, DataColumn.Width, DataColumn.GridColumn.Width)
             End Get
             Set(value As Integer)
-                If DataColumn.GridColumn IsNot Nothing AndAlso value > 0 Then DataColumn.GridColumn.Width = value
+                If value <= 0 Then Return
+                If DataColumn.GridColumn Is Nothing Then DataColumn.Width = value Else DataColumn.GridColumn.Width = value
             End Set
         End Property
     End Class
@@ -363,6 +366,7 @@ Namespace C1.Win.C1TrueDBGrid
                 Dim field = If(String.IsNullOrEmpty(gridColumn.DataPropertyName), gridColumn.Name, gridColumn.DataPropertyName)
                 Dim column = Columns.Find(field)
                 If column Is Nothing Then column = New C1DataColumn(Me, field)
+                If column.GridColumn Is Nothing AndAlso column.Width > 0 Then gridColumn.Width = column.Width
                 column.GridColumn = gridColumn
                 gridColumn.HeaderText = column.Caption
                 bound.Add(column)
