@@ -66,8 +66,15 @@ Namespace DevExpress.XtraBars.Navigation
             Next
         End Sub
 
+        ''' <summary>
+        ''' Removes the page. A selected page first hands the selection to the page before it (after it, when it is
+        ''' the first): Mono's TabControl would otherwise read its selected tab past the end while the page goes.
+        ''' </summary>
         Public Sub Remove(ByVal page As NavigationPageBase)
-            If page IsNot Nothing Then _pane.TabPages.Remove(page)
+            If page Is Nothing Then Return
+            Dim index As Integer = _pane.TabPages.IndexOf(page)
+            If index >= 0 AndAlso index = _pane.SelectedIndex AndAlso _pane.TabPages.Count > 1 Then _pane.SelectedIndex = If(index > 0, index - 1, 1)
+            _pane.TabPages.Remove(page)
         End Sub
 
         Public Function GetEnumerator() As IEnumerator(Of NavigationPageBase) Implements IEnumerable(Of NavigationPageBase).GetEnumerator
