@@ -864,9 +864,14 @@ Namespace DevExpress.XtraGrid.Views.Grid
             g.CommitEdit(DataGridViewDataErrorContexts.Commit)
         End Sub
 
-        ''' <summary>A check box whose new value arrived without an edit (Mono sets it directly) is validated now.</summary>
+        ''' <summary>
+        ''' Validated now: a check box whose new value arrived without an edit (Mono sets it directly), and the value an
+        ''' edit of another cell (a text, a date) stores, as Mono raises no CellParsing.
+        ''' </summary>
         Private Sub Rows_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs)
-            If e.RowIndex < 0 OrElse e.ColumnIndex < 0 OrElse Not TypeOf Rows.Columns(e.ColumnIndex) Is DataGridViewCheckBoxColumn Then Return
+            If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
+            If Not TypeOf Rows.Columns(e.ColumnIndex) Is DataGridViewCheckBoxColumn AndAlso
+               Not (Rows.IsCurrentCellInEditMode AndAlso Rows.CurrentCellAddress = New Point(e.ColumnIndex, e.RowIndex)) Then Return
             If _checkValidated Then
                 _checkValidated = False
                 Return
