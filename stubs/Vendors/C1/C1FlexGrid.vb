@@ -389,6 +389,8 @@ Namespace C1.Win.C1FlexGrid
         Private _lastMouse As Point = New Point(-1, -1)
         Private _borderStyle As Util.BaseControls.BorderStyleEnum = Util.BaseControls.BorderStyleEnum.Fixed3D
         Private _columnInfo As String
+        Private _holdEdit As Boolean
+        Private _keyHandled As Boolean
 
         ''' <summary>Raised whenever a cell's value changes, set by code or typed.</summary>
         Public Event CellChanged As RowColEventHandler
@@ -673,7 +675,7 @@ Namespace C1.Win.C1FlexGrid
 
         ''' <summary>
         ''' A press on a scrollable cell makes it the current cell before MouseDown is raised; a press on a fixed
-        ''' cell leaves the current cell where it was.
+        ''' cell leaves the current cell where it was. A single click starts no editor, a double click does.
         ''' </summary>
         Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
             _lastMouse = e.Location
@@ -683,7 +685,12 @@ Namespace C1.Win.C1FlexGrid
                 CurrentCell = GridCell(hit.RowIndex, hit.ColumnIndex)
                 before = CurrentCell
             End If
-            MyBase.OnMouseDown(e)
+            _holdEdit = e.Clicks < 2
+            Try
+                MyBase.OnMouseDown(e)
+            Finally
+                _holdEdit = False
+            End Try
             If CurrentCell IsNot before AndAlso CurrentCell IsNot Nothing AndAlso IsFixed(CurrentCell.RowIndex, CurrentCell.ColumnIndex) AndAlso
                before IsNot Nothing Then
                 CurrentCell = before
@@ -704,7 +711,37 @@ Namespace C1.Win.C1FlexGrid
             Return MyBase.ProcessDialogKey(keyData)
         End Function
 
+        ''' <summary>
+        ''' A key pressed on a cell not being edited is offered to KeyDown first; only a key KeyDown leaves unhandled
+        ''' starts the editor (Mono's DataGridView starts it before KeyDown is raised, and again on the key's release).
+        ''' </summary>
+        Protected Overrides Function ProcessKeyEventArgs(ByRef m As Message) As Boolean
+            Const WM_KEYDOWN As Integer = &H100
+            If CurrentCell Is Nothing OrElse IsCurrentCellInEditMode Then Return MyBase.ProcessKeyEventArgs(m)
+            _keyHandled = False
+            _holdEdit = True
+            Dim result As Boolean
+            Try
+                result = MyBase.ProcessKeyEventArgs(m)
+            Finally
+                _holdEdit = False
+            End Try
+            Dim key As New KeyEventArgs(CType(m.WParam.ToInt32(), Keys) Or ModifierKeys)
+            If m.Msg = WM_KEYDOWN AndAlso Not _keyHandled AndAlso CurrentCell IsNot Nothing AndAlso Not IsCurrentCellInEditMode AndAlso
+               CurrentCell.KeyEntersEditMode(key) Then BeginEdit(True)
+            Return result
+        End Function
+
+        ''' <summary>Starts no editor while a single click or a key not yet offered to KeyDown is processed.</summary>
+        Public Overrides Function BeginEdit(ByVal selectAll As Boolean) As Boolean
+            If _holdEdit Then Return False
+            Return MyBase.BeginEdit(selectAll)
+        End Function
+
+        ''' <summary>Called once KeyDown is raised: notes whether KeyDown handled the key; F2 may start the editor from here.</summary>
         Protected Overrides Function ProcessDataGridViewKey(ByVal e As KeyEventArgs) As Boolean
+            _keyHandled = e.Handled
+            _holdEdit = False
             If (e.KeyData = Keys.Enter AndAlso KeyActionEnter = KeyActionEnum.MoveAcross) OrElse
                (e.KeyData = Keys.Tab AndAlso KeyActionTab = KeyActionEnum.MoveAcross) Then
                 If MoveAcross() Then Return True
