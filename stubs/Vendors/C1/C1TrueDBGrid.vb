@@ -78,8 +78,11 @@ Namespace C1.Win.C1TrueDBGrid
         Friend ReadOnly Property Owner As C1TrueDBGrid
         ''' <summary>The DataGridView column showing this data column while the grid is bound.</summary>
         Friend Property GridColumn As DataGridViewColumn
-        ''' <summary>A width set while the grid is not bound, given to the grid column when it is.</summary>
-        Friend Property Width As Integer
+        ''' <summary>
+        ''' The width while the grid is not bound, given to the grid column when it is: a new DataGridView column's
+        ''' width (100) until one is set.
+        ''' </summary>
+        Friend Property Width As Integer = 100
 
         Public Property DataField As String
 
