@@ -369,7 +369,7 @@ Namespace C1.Win.C1TrueDBGrid
                 Dim field = If(String.IsNullOrEmpty(gridColumn.DataPropertyName), gridColumn.Name, gridColumn.DataPropertyName)
                 Dim column = Columns.Find(field)
                 If column Is Nothing Then column = New C1DataColumn(Me, field)
-                If column.GridColumn Is Nothing AndAlso column.Width > 0 Then gridColumn.Width = column.Width
+                If column.GridColumn Is Nothing Then gridColumn.Width = column.Width
                 column.GridColumn = gridColumn
                 gridColumn.HeaderText = column.Caption
                 bound.Add(column)
