@@ -78,6 +78,11 @@ Namespace C1.Win.C1TrueDBGrid
         Friend ReadOnly Property Owner As C1TrueDBGrid
         ''' <summary>The DataGridView column showing this data column while the grid is bound.</summary>
         Friend Property GridColumn As DataGridViewColumn
+        ''' <summary>
+        ''' The width while the grid is not bound, given to the grid column when it is: a new DataGridView column's
+        ''' width (100) until one is set.
+        ''' </summary>
+        Friend Property Width As Integer = 100
 
         Public Property DataField As String
 
@@ -169,13 +174,14 @@ Namespace C1.Win.C1TrueDBGrid
 
         Public ReadOnly Property DataColumn As C1DataColumn
 
-        ''' <summary>The width of the column shown (0 while the grid is not bound).</summary>
+        ''' <summary>The width of the column shown; while the grid is not bound, the width kept for it.</summary>
         Public Property Width As Integer
             Get
-                Return If(DataColumn.GridColumn Is Nothing, 0, DataColumn.GridColumn.Width)
+                Return If(DataColumn.GridColumn Is Nothing, DataColumn.Width, DataColumn.GridColumn.Width)
             End Get
             Set(value As Integer)
-                If DataColumn.GridColumn IsNot Nothing AndAlso value > 0 Then DataColumn.GridColumn.Width = value
+                If value <= 0 Then Return
+                If DataColumn.GridColumn Is Nothing Then DataColumn.Width = value Else DataColumn.GridColumn.Width = value
             End Set
         End Property
     End Class
@@ -323,7 +329,9 @@ Namespace C1.Win.C1TrueDBGrid
             End If
             If Not holdFields Then Columns.Clear()
             If table IsNot Nothing Then
+                If _view IsNot Nothing Then RemoveHandler _view.ListChanged, AddressOf ViewListChanged
                 _view = New DataView(table)
+                AddHandler _view.ListChanged, AddressOf ViewListChanged
                 MyBase.DataMember = ""
                 MyBase.DataSource = _view
             Else
@@ -333,6 +341,14 @@ Namespace C1.Win.C1TrueDBGrid
             End If
             SyncColumns()
             ApplyFilterAndSort()
+        End Sub
+
+        ''' <summary>
+        ''' Drops a cell edit still open when the view is reset (its table cleared, its filter changed). It is heard
+        ''' before the DataGridView hears of the reset, which in Mono would keep the edited cell as a stale current cell.
+        ''' </summary>
+        Private Sub ViewListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
+            If e.ListChangedType = System.ComponentModel.ListChangedType.Reset AndAlso IsCurrentCellInEditMode Then CancelEdit()
         End Sub
 
         ''' <summary>Text cells show their text as it is (see CellTextPainter).</summary>
@@ -353,6 +369,7 @@ Namespace C1.Win.C1TrueDBGrid
                 Dim field = If(String.IsNullOrEmpty(gridColumn.DataPropertyName), gridColumn.Name, gridColumn.DataPropertyName)
                 Dim column = Columns.Find(field)
                 If column Is Nothing Then column = New C1DataColumn(Me, field)
+                If column.GridColumn Is Nothing Then gridColumn.Width = column.Width
                 column.GridColumn = gridColumn
                 gridColumn.HeaderText = column.Caption
                 bound.Add(column)
