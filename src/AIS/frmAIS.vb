@@ -228,6 +228,7 @@ Public Class frmAIS
     ''' <summary>Saves the modules' and the grids' layouts on exit.</summary>
     Public Sub frmAIS_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         timerScreenShot.Stop()
+        If ScreenShot IsNot Nothing Then ScreenShot.Close()
         For Each ctl As Object In {Kundenstamm, Lagerbestand, Statistik, Provision, Online}
             If ctl IsNot Nothing Then ctl.finish()
         Next
