@@ -52,6 +52,16 @@ Public Class ctlProvision
         fill_ProvisionsKopf()
 
     End Sub
+
+    Private bolFirstLoad As Boolean = True
+
+    Public Sub ctlProvision_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
+        If Me.Visible AndAlso bolFirstLoad Then
+            bolFirstLoad = False
+            AISUtils.DxGridLayout.SetLayoutToGridDX(vwProvKopf)
+            AISUtils.DxGridLayout.SetLayoutToGridDX(vwProvPos)
+        End If
+    End Sub
     Public Sub set_sprache()
         Titel = spracheinstellungen.sprache("Provisionsabrechnung")
 

@@ -87,6 +87,15 @@ Partial Public Class ctlS_Kundenstatistik
         ' The list is filled last, after captions, filters and sub-agent buttons exist.
         Fill_Liste()
     End Sub
+
+    Private bolFirstLoad As Boolean = True
+
+    Public Sub ctlS_Kundenstatistik_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
+        If Me.Visible AndAlso bolFirstLoad Then
+            bolFirstLoad = False
+            AISUtils.DxGridLayout.SetLayoutToGridDX(vwKundenliste)
+        End If
+    End Sub
     Sub set_sprache()
         pagSuche.Text = Spracheinstellungen.sprache("Suche")
         pagFilter.Text = Spracheinstellungen.sprache("Filter")

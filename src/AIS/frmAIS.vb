@@ -232,6 +232,8 @@ Public Class frmAIS
         For Each ctl As Object In {Kundenstamm, Lagerbestand, Statistik, Provision, Online}
             If ctl IsNot Nothing Then ctl.finish()
         Next
+        DxGridLayout.GetLayoutALLGridDX(Me)
+        DxGridLayout.GetLayoutALLSplitter(Me)
         DxGridLayout.SaveLayout()
         SaveLayout()
         saveIni()
