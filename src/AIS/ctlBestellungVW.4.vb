@@ -11,6 +11,15 @@ Partial Public Class ctlBestellungVW
         btnHeute.Text = sprache("Heute")
         cbxDesign.Visible = _LLDesigner
         fill_Bestellungen()
+        For Each grid In {dgErfasst, dgVerarbeitet, dgAISKunden, dgDirektauftraege}
+            setLayoutToGrid(grid)
+        Next
+    End Sub
+
+    Public Sub finish()
+        For Each grid In {dgErfasst, dgVerarbeitet, dgAISKunden, dgDirektauftraege}
+            getLayoutFromGrid(grid)
+        Next
     End Sub
 
 #Region "Auswahl"

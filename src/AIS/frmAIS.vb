@@ -229,7 +229,7 @@ Public Class frmAIS
     Public Sub frmAIS_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         timerScreenShot.Stop()
         If ScreenShot IsNot Nothing Then ScreenShot.Close()
-        For Each ctl As Object In {Kundenstamm, Lagerbestand, Statistik, Provision, Online}
+        For Each ctl As Object In {BestellungVW, Kundenstamm, Lagerbestand, Statistik, Provision, Online}
             If ctl IsNot Nothing Then ctl.finish()
         Next
         DxGridLayout.GetLayoutALLGridDX(Me)
