@@ -4,6 +4,8 @@
 Public Class LoginTests
 
     Private Shared Function Anmelden(ByVal Benutzer As String, ByVal Kennwort As String) As AIS.frmAnmeldung
+        ' Each login is a start of the program, which reads the grid layout file once into a new store.
+        AIS.AISUtils.DxGridLayout = New AIS.clsDXGridLayout
         Dim frm As New AIS.frmAnmeldung
         frm.Show()
         ' The last backup is recent, so the 14-day backup question does not come up.
