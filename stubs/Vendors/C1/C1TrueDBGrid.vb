@@ -317,7 +317,7 @@ Namespace C1.Win.C1TrueDBGrid
 
         ''' <summary>
         ''' Binds the grid to a table of a data set (or to a table or view). The grid shows the table's columns;
-        ''' captions, filters and sorting already set on columns of the same field are kept.
+        ''' captions, widths, filters and sorting already set on columns of the same field are kept.
         ''' </summary>
         Public Sub SetDataBinding(ByVal dataSource As Object, ByVal dataMember As String, ByVal holdFields As Boolean)
             Dim table As DataTable = Nothing
@@ -369,7 +369,7 @@ Namespace C1.Win.C1TrueDBGrid
                 Dim field = If(String.IsNullOrEmpty(gridColumn.DataPropertyName), gridColumn.Name, gridColumn.DataPropertyName)
                 Dim column = Columns.Find(field)
                 If column Is Nothing Then column = New C1DataColumn(Me, field)
-                If column.GridColumn Is Nothing Then gridColumn.Width = column.Width
+                If column.GridColumn IsNot gridColumn Then gridColumn.Width = If(column.GridColumn Is Nothing, column.Width, column.GridColumn.Width)
                 column.GridColumn = gridColumn
                 gridColumn.HeaderText = column.Caption
                 bound.Add(column)
@@ -676,9 +676,33 @@ Namespace C1.Win.C1TrueDBGrid
         Public Property LinesPerRow As Integer = 1
         Public Property MaintainRowCurrency As Boolean
         Public Property MarqueeStyle As MarqueeEnum = MarqueeEnum.HighlightRow
-        Public Property PropBag As String
         Public Property UseCompatibleTextRendering As Boolean
         Public Property VisualStyle As VisualStyle
+
+        Private _propBag As String
+
+        ''' <summary>
+        ''' The designer's column layout, in a plain format of this stand-in: an XML list of columns,
+        ''' &lt;Columns&gt;&lt;Column DataField="..." Caption="..." Width="..."/&gt;...&lt;/Columns&gt; (Caption and Width may be left
+        ''' out). Setting it creates those columns with their captions and widths, as the captions and widths set
+        ''' before the grid is bound; none when it is empty.
+        ''' </summary>
+        Public Property PropBag As String
+            Get
+                Return _propBag
+            End Get
+            Set(value As String)
+                _propBag = value
+                If String.IsNullOrEmpty(value) Then Return
+                Dim layout As New System.Xml.XmlDocument()
+                layout.LoadXml(value)
+                For Each element As System.Xml.XmlElement In layout.SelectNodes("/Columns/Column")
+                    Dim column = Columns(element.GetAttribute("DataField"))
+                    If element.HasAttribute("Caption") Then column.Caption = element.GetAttribute("Caption")
+                    If element.HasAttribute("Width") Then Splits(0).DisplayColumns(Columns.IndexOf(column)).Width = CInt(element.GetAttribute("Width"))
+                Next
+            End Set
+        End Property
 
         Protected Overrides Sub Dispose(ByVal disposing As Boolean)
             If disposing Then _tip.Dispose()
