@@ -1,6 +1,7 @@
 ' Jobs that rest on the stand-in grids and tabs of stubs/Vendors under Mono (issue 24), on the seeded database
 ' AIS212 of the SQL Server stand-in (started as in .ci/test): deleting an order while a cell of the list is being
-' edited, closing the only customer tab, a date entered in the overdue-order review, clicks on a size cell.
+' edited, closing the only customer tab, a column width of the stock list, a date entered in the overdue-order
+' review, clicks on a size cell.
 Imports AIS
 
 Public Class StandInGridTests
@@ -99,6 +100,41 @@ Public Class StandInGridTests
             Assert.Same(pane.Pages(0), pane.SelectedTab)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Stock_column_width_kept_to_the_next_start_and_restored()
+        Verbinden()
+        Dim designer As Integer
+        ' The user lists the stock, widens "Bezeichnung", lists again and ends the program (finish keeps the layout).
+        Using f As New Form With {.Size = New Size(1280, 900)}, ctl As New ctlLagerbestand
+            f.Controls.Add(ctl)
+            f.Show()
+            ctl.init()
+            ctl.Visible = True
+            ctl.btnFilterReset_Click(Nothing, EventArgs.Empty)
+            designer = Spalte(ctl, "ARBEZ").Width
+            Spalte(ctl, "ARBEZ").Width = designer + 150
+            ctl.btnFilterReset_Click(Nothing, EventArgs.Empty)
+            ctl.finish()
+        End Using
+        ' At the next start the widened width is there; the grid menu's restore puts back the designer's width.
+        Using f As New Form With {.Size = New Size(1280, 900)}, ctl As New ctlLagerbestand
+            f.Controls.Add(ctl)
+            f.Show()
+            ctl.init()
+            ctl.Visible = True
+            ctl.btnFilterReset_Click(Nothing, EventArgs.Empty)
+            Assert.Equal(designer + 150, Spalte(ctl, "ARBEZ").Width)
+            ctl.dgBestand.Focus()
+            ctl.menLayoutReset_Click(Nothing, EventArgs.Empty)
+            Assert.Equal(designer, Spalte(ctl, "ARBEZ").Width)
+        End Using
+    End Sub
+
+    ''' <summary>The column of the stock list showing the field, as the user sees and drags it.</summary>
+    Private Shared Function Spalte(ByVal ctl As ctlLagerbestand, ByVal feld As String) As DataGridViewColumn
+        Return DirectCast(ctl.dgBestand, DataGridView).Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = feld)
+    End Function
 
     <Fact>
     Public Sub Date_entered_in_the_review_clears_delete()
