@@ -80,4 +80,98 @@ Public Class OrderEntryTests
         End Using
     End Sub
 
+    Private Shared Function Positionen(ByVal BST As Integer, ByVal sql As String) As DataTable
+        Dim t As New DataTable
+        Using cmd As New SqlClient.SqlCommand(sql, AIS.AISUtils._sqlcon)
+            cmd.Parameters.AddWithValue("@BST", BST)
+            Call New SqlClient.SqlDataAdapter(cmd).Fill(t)
+        End Using
+        Return t
+    End Function
+
+    <Fact>
+    Public Sub BrandLinkShowsTheBrandOfTheArticle()
+        Verbinden()
+        Using f As New Form With {.Size = New Size(1280, 800)}
+            Dim ctl As AIS.ctlBestellung = neue_Bestellung(f)
+            ctl.fill_KDN(1010203)
+            Finde(Of TabControl)(ctl, "tabBestellung").SelectedIndex = 1
+            ctl.uebernehmen_Artikel({43050})
+            ' 43050 is of brand 3 (Olympia).
+            Dim lnk = Finde(Of LinkLabel)(ctl, "lnkMAR")
+            Assert.Equal("Olympia", lnk.Text)
+            Assert.Equal("ARMAR=3 ", lnk.Tag)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SizesWithCupsAreSavedAsTyped()
+        Verbinden()
+        Using f As New Form With {.Size = New Size(1280, 800)}
+            Dim ctl As AIS.ctlBestellung = neue_Bestellung(f)
+            ctl.fill_KDN(1010203)
+            Finde(Of TabControl)(ctl, "tabBestellung").SelectedIndex = 1
+            ctl.uebernehmen_Artikel({43050})
+            ' Rows 5-schwarz B, 5-schwarz C, 310-koralle B, 310-koralle C; columns 5 and 6 are the sizes 75 and 80.
+            Dim fg = Finde(Of C1.Win.C1FlexGrid.C1FlexGrid)(ctl, "fgAuf")
+            fg(2, 5) = 4
+            fg(5, 6) = 2
+            Assert.Equal("", ctl.pruefen_Bestellung())
+            Dim BST As Integer = ctl.speichern_Bestellung()
+
+            ' The size labels as the size distribution and the print read them.
+            Dim t = Positionen(BST, "select BPFARBE, BPMNG02, BPMNG03, GTGROESS02, GTGROESS03 from BSTPOS left join GROESSENTABELLE on BPFIR=GTFIR and BPPBR=GTPBR and BPGROTAB=GTGROTAB " &
+                                    "where BPUSR=17 and BPFIR=1 and BPBST=@BST order by BPPOS")
+            Assert.Equal(2, t.Rows.Count)
+            Assert.Equal(5, CInt(t.Rows(0)("BPFARBE")))
+            Assert.Equal(4, CInt(t.Rows(0)("BPMNG02")))
+            Assert.Equal("75B", t.Rows(0)("GTGROESS02").ToString.Trim)
+            Assert.Equal(310, CInt(t.Rows(1)("BPFARBE")))
+            Assert.Equal(2, CInt(t.Rows(1)("BPMNG03")))
+            Assert.Equal("80C", t.Rows(1)("GTGROESS03").ToString.Trim)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OrderOfANewGermanCustomerIsSaved()
+        Verbinden()
+        Dim Meldungen As New List(Of String)
+        Using f As New Form With {.Size = New Size(1280, 800)}, wache As New Timer With {.Interval = 200}
+            ' The data sheet of the new customer is filled in and saved; every other dialog is noted by its title and closed.
+            AddHandler wache.Tick, Sub()
+                                       For Each d As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList
+                                           If TypeOf d Is AIS.frmKundendatenblatt Then
+                                               Finde(Of TextBox)(d, "txtRCHNAM").Text = "Bademoden Neu"
+                                               Finde(Of TextBox)(d, "txtRCHStrasse").Text = "Seestraße 1"
+                                               Finde(Of ComboBox)(d, "cbxRCHLand").Text = "DE"
+                                               Finde(Of TextBox)(d, "txtRCHPLZ").Text = "24103"
+                                               Finde(Of TextBox)(d, "txtRCHOrt").Text = "Kiel"
+                                               Finde(Of Button)(d, "btnSpeichern").PerformClick()
+                                           Else
+                                               Meldungen.Add(d.Text)
+                                               d.Close()
+                                           End If
+                                       Next
+                                   End Sub
+            wache.Start()
+            Dim ctl As AIS.ctlBestellung = neue_Bestellung(f)
+            ctl.btnKundeNEU_Click(Nothing, EventArgs.Empty)
+            Finde(Of TabControl)(ctl, "tabBestellung").SelectedIndex = 1
+            ctl.uebernehmen_Artikel({41020})
+            Finde(Of C1.Win.C1FlexGrid.C1FlexGrid)(ctl, "fgAuf")(2, 5) = 2
+            Assert.Equal("", ctl.pruefen_Bestellung())
+            Dim BST As Integer = ctl.speichern_Bestellung()
+            wache.Stop()
+
+            ' No "no valid price list" message (MSG010, MSG011).
+            Assert.DoesNotContain("Fehler", Meldungen)
+            Dim t = Positionen(BST, "select BKKDN, BKLND, BKPRL, BKWAE, BKKZNEUKDN from BSTKOPF where BKUSR=17 and BKFIR=1 and BKBST=@BST")
+            Assert.Equal(0, CInt(t.Rows(0)("BKKDN")))
+            Assert.Equal("DE", t.Rows(0)("BKLND").ToString.Trim)
+            Assert.Equal(1, CInt(t.Rows(0)("BKPRL")))
+            Assert.Equal("EUR", t.Rows(0)("BKWAE").ToString.Trim)
+            Assert.Equal("J", t.Rows(0)("BKKZNEUKDN").ToString.Trim)
+        End Using
+    End Sub
+
 End Class
