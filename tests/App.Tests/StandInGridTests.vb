@@ -1,7 +1,7 @@
 ' Jobs that rest on the stand-in grids and tabs of stubs/Vendors under Mono (issue 24), on the seeded database
 ' AIS212 of the SQL Server stand-in (started as in .ci/test): deleting an order while a cell of the list is being
-' edited, closing the only customer tab, a column width of the stock list, a date entered in the overdue-order
-' review, clicks on a size cell.
+' edited, closing the only customer tab, a column width of the stock list, a date entered in and one emptied from
+' the overdue-order review (issue 33), clicks on a size cell.
 Imports AIS
 
 Public Class StandInGridTests
@@ -155,6 +155,27 @@ Public Class StandInGridTests
             Assert.True(dgv.EndEdit())
             Assert.Equal(New Date(2027, 2, 1), CDate(zeile("LIFAB")))
             Assert.False(CBool(zeile("LIFDEL")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Date_emptied_in_the_review_keeps_deliver()
+        Verbinden()
+        Using frm As New frmAuftragskontrolle
+            frm.init()
+            frm.Show()
+            Application.DoEvents()
+            Dim grid = Finde(Of DevExpress.XtraGrid.GridControl)(frm, "dgAuftragskontrolle")
+            Dim zeile As DataRow = DirectCast(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView).GetDataRow(0)
+            zeile("LIFOK") = True
+            ' The user empties the "Liefern AB" cell of the first row and leaves it.
+            Dim dgv = Nachfahren(grid).OfType(Of DataGridView).First(Function(g) g.Columns.Cast(Of DataGridViewColumn).Any(Function(c) c.DataPropertyName = "LIFAB"))
+            dgv.CurrentCell = dgv(dgv.Columns.Cast(Of DataGridViewColumn).First(Function(c) c.DataPropertyName = "LIFAB").Index, 0)
+            Assert.True(dgv.BeginEdit(True))
+            dgv.EditingControl.Text = ""
+            Assert.True(dgv.EndEdit())
+            Assert.True(IsDBNull(zeile("LIFAB")))
+            Assert.True(CBool(zeile("LIFOK")))
         End Using
     End Sub
 

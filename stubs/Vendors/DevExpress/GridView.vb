@@ -866,7 +866,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         ''' <summary>
         ''' Validated now: a check box whose new value arrived without an edit (Mono sets it directly), and the value an
-        ''' edit of another cell (a text, a date) stores, as Mono raises no CellParsing.
+        ''' edit of another cell (a text, a date) stores, as Mono raises no CellParsing. An emptied cell of another type
+        ''' than text stores DBNull instead of its converter's default (a date 01/01/0001), which raises this again.
         ''' </summary>
         Private Sub Rows_CellValueChanged(sender As Object, e As DataGridViewCellEventArgs)
             If e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
@@ -876,7 +877,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 _checkValidated = False
                 Return
             End If
-            RaiseEvent ValidatingEditor(Me, New BaseContainerValidateEditorEventArgs(Rows(e.ColumnIndex, e.RowIndex).Value))
+            Dim cell = Rows(e.ColumnIndex, e.RowIndex)
+            If "".Equals(cell.EditedFormattedValue) AndAlso Not TypeOf cell.Value Is String AndAlso Not IsDBNull(cell.Value) Then cell.Value = DBNull.Value : Return
+            RaiseEvent ValidatingEditor(Me, New BaseContainerValidateEditorEventArgs(cell.Value))
         End Sub
 
         ''' <summary>ValidatingEditor with the edited text's value (DBNull for an empty text) before it is stored.</summary>
