@@ -71,6 +71,29 @@ Public Class StockAndTrackingTests
     End Sub
 
     <Fact>
+    Public Sub StockListShowsAndCopiesTheDesignersColumnsInItsOrder()
+        Assert.DoesNotContain(">", Verbindung.Substring(0, 1))
+        Dim ctl As New AIS.ctlLagerbestand
+        Dim grid As C1.Win.C1TrueDBGrid.C1TrueDBGrid = ctl.dgBestand
+        Dim gezeigt As List(Of String), kopiert As String()
+        Dim meldungen = Ausfuehren(ctl, Sub()
+                                            ctl.init()
+                                            ctl.Visible = True
+                                            ctl.btnSaiMain.Pressed = True
+                                            ctl.grpSAI_Button_Click(ctl.btnSaiMain, EventArgs.Empty)
+                                            gezeigt = DirectCast(grid, DataGridView).Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).Select(Function(c) c.HeaderText).ToList
+                                            grid.Focus()
+                                            ctl.menKopieren_Click(Nothing, EventArgs.Empty)
+                                            kopiert = Clipboard.GetText.Split({vbCrLf}, StringSplitOptions.None)(0).Split(vbTab)
+                                        End Sub)
+        Assert.Empty(meldungen)
+        ' The columns of dgBestand.PropBag, in its order; the typed table's unfilled ABTERMINNG/ABSFREIEMNG are not shown.
+        Dim designer = {"ABFIR", "ABSAI", "ABPBR", "Produktgruppe", "Artikel", "Bezeichnung", "Name", "Farbe", "Größe", "Cup", "Seite", "ARKATLINK", "Sofort", "Termin", "Liefertermin", "ABAKTDAT"}
+        Assert.Equal(designer, gezeigt)
+        Assert.Equal(designer, kopiert)
+    End Sub
+
+    <Fact>
     Public Sub EverySeededParcelHasATrackingAddress()
         Assert.DoesNotContain(">", Verbindung.Substring(0, 1))
         Dim ctl As New AIS.ctlS_Lieferungen

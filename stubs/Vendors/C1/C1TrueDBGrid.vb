@@ -316,8 +316,9 @@ Namespace C1.Win.C1TrueDBGrid
         End Property
 
         ''' <summary>
-        ''' Binds the grid to a table of a data set (or to a table or view). The grid shows the table's columns;
-        ''' captions, widths, filters and sorting already set on columns of the same field are kept.
+        ''' Binds the grid to a table of a data set (or to a table or view). The grid shows the table's columns, or with
+        ''' holdFields the designer's columns (PropBag) alone and in their order when there are any; captions, widths,
+        ''' filters and sorting already set on columns of the same field are kept.
         ''' </summary>
         Public Sub SetDataBinding(ByVal dataSource As Object, ByVal dataMember As String, ByVal holdFields As Boolean)
             Dim table As DataTable = Nothing
@@ -328,6 +329,12 @@ Namespace C1.Win.C1TrueDBGrid
                 table = DirectCast(dataSource, DataTable)
             End If
             If Not holdFields Then Columns.Clear()
+            AutoGenerateColumns = Not holdFields OrElse String.IsNullOrEmpty(PropBag)
+            If Not AutoGenerateColumns Then
+                For Each column In Columns.Where(Function(c) c.GridColumn Is Nothing)
+                    MyBase.Columns.Add(New DataGridViewTextBoxColumn With {.Name = column.DataField, .DataPropertyName = column.DataField})
+                Next
+            End If
             If table IsNot Nothing Then
                 If _view IsNot Nothing Then RemoveHandler _view.ListChanged, AddressOf ViewListChanged
                 _view = New DataView(table)
