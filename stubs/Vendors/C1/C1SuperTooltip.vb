@@ -1,6 +1,9 @@
 ' Stand-in for ComponentOne C1.Win.C1SuperTooltip (the vendor's library can't be had here): only the members
-' the program uses, written from its callers. The tooltip texts are shown by a plain WinForms ToolTip.
+' the program uses, written from its callers. Plain tooltip texts are shown by a plain WinForms ToolTip, HTML
+' texts by an owner-drawn one in their plainest form: the text without tags, a line per <br /> and per table row,
+' the cells side by side, and the picture of an <img> below at its width.
 Imports System.ComponentModel
+Imports System.Text.RegularExpressions
 
 Namespace C1.Win.C1SuperTooltip
 
@@ -28,12 +31,20 @@ Namespace C1.Win.C1SuperTooltip
         Inherits Component
 
         Private ReadOnly _tip As New ToolTip()
+        Private ReadOnly _html As New ToolTip() With {.OwnerDraw = True}
         Private ReadOnly _texts As New Dictionary(Of Control, String)
+        Private _lines As String()()     ' the shown HTML text: its lines, each split into its table cells
+        Private _columns As Integer()    ' the width of each cell column
+        Private _picture As Image
+        Private Const Pad As Integer = 4
 
         Public Sub New()
+            AddHandler _html.Popup, AddressOf Html_Popup
+            AddHandler _html.Draw, AddressOf Html_Draw
         End Sub
 
         Public Sub New(ByVal container As IContainer)
+            Me.New()
             If container IsNot Nothing Then container.Add(Me)
         End Sub
 
@@ -45,7 +56,72 @@ Namespace C1.Win.C1SuperTooltip
             Else
                 _texts(control) = text
             End If
-            _tip.SetToolTip(control, text)
+            Dim html As Boolean = text IsNot Nothing AndAlso Regex.IsMatch(text, "<(b|br|img|table|tr|td)\b", RegexOptions.IgnoreCase)
+            If html AndAlso text = _html.GetToolTip(control) Then Return
+            If html OrElse _html.GetToolTip(control) <> "" Then
+                ' Mono resizes a shown tip to a new text without a Popup: hidden, it shows anew at its size
+                _html.Hide(control)
+                _html.SetToolTip(control, If(html, text, Nothing))
+            End If
+            _tip.SetToolTip(control, If(html, Nothing, text))
+        End Sub
+
+        ''' <summary>Reads the HTML text: its lines and cells, the picture at its width; sizes the tip to them.</summary>
+        Private Sub Html_Popup(ByVal sender As Object, ByVal e As PopupEventArgs)
+            Dim text As String = _html.GetToolTip(e.AssociatedControl)
+            If _picture IsNot Nothing Then _picture.Dispose()
+            _picture = Nothing
+            Dim img As Match = Regex.Match(text, "<img[^>]*src=['""]([^'""]*)['""][^>]*>", RegexOptions.IgnoreCase)
+            If img.Success Then
+                Dim src As String = img.Groups(1).Value
+                Try
+                    If src.StartsWith("file:", StringComparison.OrdinalIgnoreCase) Then src = New Uri(src).LocalPath
+                    ' GDI+ under Mono doesn't see MONO_IOMAP: the path must be a native one
+                    Using pic As Image = Image.FromFile(src.Replace("\"c, IO.Path.DirectorySeparatorChar))
+                        Dim given As Match = Regex.Match(img.Value, "width=['""]?(\d+)", RegexOptions.IgnoreCase)
+                        Dim w As Integer = If(given.Success, CInt(given.Groups(1).Value), pic.Width)
+                        _picture = New Bitmap(pic, w, Math.Max(1, CInt(pic.Height * w / pic.Width)))
+                    End Using
+                Catch
+                End Try
+            End If
+            text = Regex.Replace(text, "<br\s*/?>|</tr>", vbLf, RegexOptions.IgnoreCase)
+            text = Regex.Replace(text, "</td>", vbTab, RegexOptions.IgnoreCase)
+            text = Net.WebUtility.HtmlDecode(Regex.Replace(text, "<[^>]*>", "")).TrimEnd(vbLf(0))
+            _lines = If(text = "", New String()() {}, text.Split(vbLf(0)).Select(Function(l) l.TrimEnd(vbTab(0)).Split(vbTab(0))).ToArray())
+            _columns = New Integer(_lines.Select(Function(l) l.Length).DefaultIfEmpty(0).Max() - 1) {}
+            Dim font As Font = If(Me.Font, Control.DefaultFont)
+            Dim width As Integer = 0
+            For Each line As String() In _lines
+                For i As Integer = 0 To line.Length - 1
+                    Dim w As Integer = TextRenderer.MeasureText(line(i), font).Width
+                    If line.Length = 1 Then width = Math.Max(width, w) Else _columns(i) = Math.Max(_columns(i), w + Pad)
+                Next
+            Next
+            width = Math.Max(width, _columns.Sum())
+            Dim height As Integer = _lines.Length * font.Height
+            If _picture IsNot Nothing Then
+                width = Math.Max(width, _picture.Width)
+                height += _picture.Height + If(height > 0, Pad, 0)
+            End If
+            e.ToolTipSize = New Size(width + 2 * Pad, height + 2 * Pad)
+            e.Cancel = _lines.Length = 0 AndAlso _picture Is Nothing
+        End Sub
+
+        Private Sub Html_Draw(ByVal sender As Object, ByVal e As DrawToolTipEventArgs)
+            e.DrawBackground()
+            e.DrawBorder()
+            Dim font As Font = If(Me.Font, Control.DefaultFont)
+            Dim y As Integer = Pad
+            For Each line As String() In _lines
+                Dim x As Integer = Pad
+                For i As Integer = 0 To line.Length - 1
+                    TextRenderer.DrawText(e.Graphics, line(i), font, New Point(x, y), SystemColors.InfoText)
+                    x += _columns(i)
+                Next
+                y += font.Height
+            Next
+            If _picture IsNot Nothing Then e.Graphics.DrawImage(_picture, Pad, If(y > Pad, y + Pad, Pad), _picture.Width, _picture.Height)
         End Sub
 
         Public Function GetToolTip(ByVal control As Control) As String
@@ -60,6 +136,7 @@ Namespace C1.Win.C1SuperTooltip
             End Get
             Set(value As Integer)
                 _tip.AutomaticDelay = value
+                _html.AutomaticDelay = value
             End Set
         End Property
 
@@ -69,6 +146,7 @@ Namespace C1.Win.C1SuperTooltip
             End Get
             Set(value As Integer)
                 _tip.AutoPopDelay = value
+                _html.AutoPopDelay = value
             End Set
         End Property
 
@@ -78,6 +156,7 @@ Namespace C1.Win.C1SuperTooltip
             End Get
             Set(value As Integer)
                 _tip.InitialDelay = value
+                _html.InitialDelay = value
             End Set
         End Property
 
@@ -101,7 +180,11 @@ Namespace C1.Win.C1SuperTooltip
         Public Property RoundedCorners As Boolean
 
         Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-            If disposing Then _tip.Dispose()
+            If disposing Then
+                _tip.Dispose()
+                _html.Dispose()
+                If _picture IsNot Nothing Then _picture.Dispose()
+            End If
             MyBase.Dispose(disposing)
         End Sub
     End Class
