@@ -45,6 +45,7 @@ Partial Class frmScreenShot
     Me.ControlBox = False
     Me.Controls.Add(Me.pbxScreen)
     Me.Name = "frmScreenShot"
+    Me.ShowInTaskbar = False
     Me.TopMost = True
     CType(Me.pbxScreen, System.ComponentModel.ISupportInitialize).EndInit()
     Me.ResumeLayout(False)

@@ -32,10 +32,12 @@ Public Class LayoutTests
     End Function
 
     <Fact>
-    Public Sub Exit_after_the_customer_screen_closes_every_window()
+    Public Sub Customer_screen_keeps_the_window_it_is_shown_in_and_exit_closes_every_window()
         Dim haupt = Programmstart()
         haupt.btnBildschirm_Click(Nothing, EventArgs.Empty)
         Assert.Contains(Application.OpenForms.Cast(Of Form), Function(f) TypeOf f Is frmScreenShot)
+        ' A window dropped while shown stays on top, empty, at the saved place under Mono, and the mirror gets a new one elsewhere (issue 33).
+        Assert.True(Application.OpenForms.OfType(Of frmScreenShot).Single.IsHandleCreated)
         haupt.btnEnde_Click(Nothing, EventArgs.Empty)
         ' The program ends after all forms are closed.
         Assert.DoesNotContain(Application.OpenForms.Cast(Of Form), Function(f) TypeOf f Is frmScreenShot)
