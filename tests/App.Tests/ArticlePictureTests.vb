@@ -6,13 +6,7 @@ Public Class ArticlePictureTests
 
     <Fact>
     Public Sub OrderEntryShowsTheArticlePicture()
-        AISUtils.loadIni()
-        AISUtils._SPR = "DE"
-        AISUtils._AISUSR = 17
-        AISUtils._FIR = 1
-        AISUtils._AISUmgebung = "AIS212"
-        Dim Ergebnis As String = AISUtils.DBConnect("Open", "AIS212")
-        Assert.False(Ergebnis.StartsWith(">"), Ergebnis)
+        OrderEntryTests.Verbinden()
 
         ' A picture of its own for article 41020 (season 67, brand 1) in the folder the ini names.
         Dim Saison As String = IO.Path.Combine(AISUtils._PfadBilder, "67")
@@ -26,10 +20,7 @@ Public Class ArticlePictureTests
         End Using
         Try
             Using f As New Form With {.Size = New Size(1280, 800)}
-                Dim ctl As New ctlBestellung With {.CtlNr = 1, .VWModus = "NEW", .parmUSR = 17, .parmFIR = 1}
-                f.Controls.Add(ctl)
-                f.Show()
-                ctl.Init()
+                Dim ctl As ctlBestellung = OrderEntryTests.neue_Bestellung(f)
                 ctl.fill_KDN(1010203)
                 CType(ctl.Controls.Find("tabBestellung", True)(0), TabControl).SelectedIndex = 1
                 ' Taking the article over selects it in the tree, which shows it with its picture.

@@ -7,13 +7,7 @@ Public Class LinkTests
 
     <Fact>
     Public Sub OrderEntryWebLinkReachesXdgOpen()
-        AISUtils.loadIni()
-        AISUtils._SPR = "DE"
-        AISUtils._AISUSR = 17
-        AISUtils._FIR = 1
-        AISUtils._AISUmgebung = "AIS212"
-        Dim Ergebnis As String = AISUtils.DBConnect("Open", "AIS212")
-        Assert.False(Ergebnis.StartsWith(">"), Ergebnis)
+        OrderEntryTests.Verbinden()
 
         Dim Ordner As String = IO.Path.Combine(IO.Path.GetTempPath(), "ais_link_tests_" & Process.GetCurrentProcess.Id.ToString)
         Dim Protokoll As String = IO.Path.Combine(Ordner, "xdg-open.log")
@@ -33,10 +27,7 @@ Public Class LinkTests
                                End Sub
         Try
             Using f As New Form With {.Size = New Size(1280, 800)}
-                Dim ctl As New ctlBestellung With {.CtlNr = 1, .VWModus = "NEW", .parmUSR = 17, .parmFIR = 1}
-                f.Controls.Add(ctl)
-                f.Show()
-                ctl.Init()
+                Dim ctl As ctlBestellung = OrderEntryTests.neue_Bestellung(f)
                 ' The seeded customer's web site has no scheme: www.sonnenschein.example.
                 ctl.fill_KDN(1010203)
                 Wache.Start()

@@ -3,7 +3,7 @@ Imports AIS
 ''' <summary>Order entry (ctlBestellung) against the SQL Server stand-in started by .ci/test (AIS212 from db/).</summary>
 Public Class OrderEntryTests
 
-    Private Shared Sub Verbinden()
+    Friend Shared Sub Verbinden()
         AISUtils.loadIni()
         AISUtils._SPR = "DE"
         AISUtils._AISUSR = 17
@@ -14,7 +14,7 @@ Public Class OrderEntryTests
     End Sub
 
     ''' <summary>A new order control on a form, initialised on the seeded season 67 and brand 1.</summary>
-    Private Shared Function neue_Bestellung(ByVal f As Form) As ctlBestellung
+    Friend Shared Function neue_Bestellung(ByVal f As Form) As ctlBestellung
         Dim ctl As New ctlBestellung With {.CtlNr = 1, .VWModus = "NEW", .parmUSR = 17, .parmFIR = 1}
         f.Controls.Add(ctl)
         f.Show()

@@ -4,7 +4,7 @@ Public Class StockAndCommissionTests
 
     Private Shared ReadOnly Verbindung As String = Verbinden()
 
-    Private Shared Function Verbinden() As String
+    Friend Shared Function Verbinden() As String
         AIS.AISUtils.loadIni()
         AIS.AISUtils.loadLayout()
         AIS.AISUtils._AISUmgebung = "AIS212"
@@ -12,7 +12,7 @@ Public Class StockAndCommissionTests
     End Function
 
     ''' <summary>Runs the action with the control shown on a form; every message box that opens meanwhile is closed and returned.</summary>
-    Private Shared Function Ausfuehren(ByVal ctl As Control, ByVal action As Action) As List(Of String)
+    Friend Shared Function Ausfuehren(ByVal ctl As Control, ByVal action As Action) As List(Of String)
         Dim meldungen As New List(Of String)
         Dim frm As New Form With {.Size = New Size(1200, 900)}
         frm.Controls.Add(ctl)

@@ -2,40 +2,7 @@
 ' Server stand-in on 127.0.0.1, see .ci/test). Message boxes are closed by a watchdog and fail the test instead.
 Public Class StockAndTrackingTests
 
-    Private Shared ReadOnly Verbindung As String = Verbinden()
-
-    Private Shared Function Verbinden() As String
-        AIS.AISUtils.loadIni()
-        AIS.AISUtils.loadLayout()
-        AIS.AISUtils._AISUmgebung = "AIS212"
-        Return AIS.AISUtils.DBConnect("Open", "AIS212")
-    End Function
-
-    ''' <summary>Runs the action with the control shown on a form; every message box that opens meanwhile is closed and returned.</summary>
-    Private Shared Function Ausfuehren(ByVal ctl As Control, ByVal action As Action) As List(Of String)
-        Dim meldungen As New List(Of String)
-        Dim frm As New Form With {.Size = New Size(1200, 900)}
-        frm.Controls.Add(ctl)
-        frm.Show()
-        Dim wache As New Timer With {.Interval = 300}
-        AddHandler wache.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList
-                                       If f IsNot frm AndAlso f.Modal Then
-                                           meldungen.Add(f.Text & ": " & String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text)))
-                                           f.Close()
-                                       End If
-                                   Next
-                               End Sub
-        wache.Start()
-        Try
-            action()
-            Application.DoEvents()
-        Finally
-            wache.Stop()
-            frm.Close()
-        End Try
-        Return meldungen
-    End Function
+    Private Shared ReadOnly Verbindung As String = StockAndCommissionTests.Verbinden()
 
     <Fact>
     Public Sub StockSeasonFilterKeepsTheBrandAndItsLaunchersReset()
@@ -44,23 +11,23 @@ Public Class StockAndTrackingTests
         Dim grid As C1.Win.C1TrueDBGrid.C1TrueDBGrid = ctl.dgBestand
         Dim artikel = Function() Enumerable.Range(0, grid.Splits(0).Rows.Count).Select(Function(i) grid(i, "ABSAI").ToString & "/" & grid(i, "ABART").ToString).Distinct.ToList
         Dim marke, mitNOS, nachSaison, nachGroesse As List(Of String)
-        Dim meldungen = Ausfuehren(ctl, Sub()
-                                            ctl.init()
-                                            ctl.Visible = True
-                                            ctl.btnFilterReset_Click(Nothing, EventArgs.Empty)
-                                            ctl.btnOL.Pressed = True
-                                            ctl.grpMarke_Button_Click(ctl.btnOL, EventArgs.Empty)
-                                            marke = artikel()
-                                            ctl.btnSaiNOS.Pressed = True
-                                            ctl.grpSAI_Button_Click(ctl.btnSaiNOS, EventArgs.Empty)
-                                            mitNOS = artikel()
-                                            ctl.grpSAI.PerformDialogLauncherClick()
-                                            nachSaison = artikel()
-                                            ctl.btnSiz34.Pressed = True
-                                            ctl.grpSIZ_Button_Click(ctl.btnSiz34, EventArgs.Empty)
-                                            ctl.grpSIZ.PerformDialogLauncherClick()
-                                            nachGroesse = artikel()
-                                        End Sub)
+        Dim meldungen = StockAndCommissionTests.Ausfuehren(ctl, Sub()
+                                                                    ctl.init()
+                                                                    ctl.Visible = True
+                                                                    ctl.btnFilterReset_Click(Nothing, EventArgs.Empty)
+                                                                    ctl.btnOL.Pressed = True
+                                                                    ctl.grpMarke_Button_Click(ctl.btnOL, EventArgs.Empty)
+                                                                    marke = artikel()
+                                                                    ctl.btnSaiNOS.Pressed = True
+                                                                    ctl.grpSAI_Button_Click(ctl.btnSaiNOS, EventArgs.Empty)
+                                                                    mitNOS = artikel()
+                                                                    ctl.grpSAI.PerformDialogLauncherClick()
+                                                                    nachSaison = artikel()
+                                                                    ctl.btnSiz34.Pressed = True
+                                                                    ctl.grpSIZ_Button_Click(ctl.btnSiz34, EventArgs.Empty)
+                                                                    ctl.grpSIZ.PerformDialogLauncherClick()
+                                                                    nachGroesse = artikel()
+                                                                End Sub)
         Assert.Empty(meldungen)
         Assert.NotEmpty(marke)
         ' Brand and season together: only articles of the brand stay.
@@ -76,16 +43,16 @@ Public Class StockAndTrackingTests
         Dim ctl As New AIS.ctlLagerbestand
         Dim grid As C1.Win.C1TrueDBGrid.C1TrueDBGrid = ctl.dgBestand
         Dim gezeigt As List(Of String), kopiert As String()
-        Dim meldungen = Ausfuehren(ctl, Sub()
-                                            ctl.init()
-                                            ctl.Visible = True
-                                            ctl.btnSaiMain.Pressed = True
-                                            ctl.grpSAI_Button_Click(ctl.btnSaiMain, EventArgs.Empty)
-                                            gezeigt = DirectCast(grid, DataGridView).Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).Select(Function(c) c.HeaderText).ToList
-                                            grid.Focus()
-                                            ctl.menKopieren_Click(Nothing, EventArgs.Empty)
-                                            kopiert = Clipboard.GetText.Split({vbCrLf}, StringSplitOptions.None)(0).Split(vbTab)
-                                        End Sub)
+        Dim meldungen = StockAndCommissionTests.Ausfuehren(ctl, Sub()
+                                                                    ctl.init()
+                                                                    ctl.Visible = True
+                                                                    ctl.btnSaiMain.Pressed = True
+                                                                    ctl.grpSAI_Button_Click(ctl.btnSaiMain, EventArgs.Empty)
+                                                                    gezeigt = DirectCast(grid, DataGridView).Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).Select(Function(c) c.HeaderText).ToList
+                                                                    grid.Focus()
+                                                                    ctl.menKopieren_Click(Nothing, EventArgs.Empty)
+                                                                    kopiert = Clipboard.GetText.Split({vbCrLf}, StringSplitOptions.None)(0).Split(vbTab)
+                                                                End Sub)
         Assert.Empty(meldungen)
         ' The columns of dgBestand.PropBag, in its order; the typed table's unfilled ABTERMINNG/ABSFREIEMNG are not shown.
         Dim designer = {"ABFIR", "ABSAI", "ABPBR", "Produktgruppe", "Artikel", "Bezeichnung", "Name", "Farbe", "Größe", "Cup", "Seite", "ARKATLINK", "Sofort", "Termin", "Liefertermin", "ABAKTDAT"}
@@ -104,16 +71,16 @@ Public Class StockAndTrackingTests
         AIS.AISUtils._PfadResourcen = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Resourcen") & IO.Path.DirectorySeparatorChar
         Dim meldungen As List(Of String)
         Try
-            meldungen = Ausfuehren(ctl, Sub()
-                                            ctl.init()
-                                            ctl.Visible = True
-                                            Application.DoEvents()
-                                            ' The values the double-click on a parcel hands to the tracking address.
-                                            For i = 0 To view.RowCount - 1
-                                                Dim r As DataRow = view.GetDataRow(i)
-                                                links.Add(Tuple.Create(r, AIS.AISUtils.get_Trackinglink(r("PAVAN"), r("PAPAK"), r("PALND"), r("PAPLZ"))))
-                                            Next
-                                        End Sub)
+            meldungen = StockAndCommissionTests.Ausfuehren(ctl, Sub()
+                                                                    ctl.init()
+                                                                    ctl.Visible = True
+                                                                    Application.DoEvents()
+                                                                    ' The values the double-click on a parcel hands to the tracking address.
+                                                                    For i = 0 To view.RowCount - 1
+                                                                        Dim r As DataRow = view.GetDataRow(i)
+                                                                        links.Add(Tuple.Create(r, AIS.AISUtils.get_Trackinglink(r("PAVAN"), r("PAPAK"), r("PALND"), r("PAPLZ"))))
+                                                                    Next
+                                                                End Sub)
         Finally
             AIS.AISUtils._PfadResourcen = vorher
         End Try
@@ -141,10 +108,10 @@ Public Class StockAndTrackingTests
         Dim datei As String = IO.Path.Combine(AIS.AISUtils._PfadTransfer, "Kunden.xlsx")
         If IO.File.Exists(datei) Then IO.File.Delete(datei)
         Dim ctl As New AIS.ctlKD_Liste
-        Dim meldungen = Ausfuehren(ctl, Sub()
-                                            ctl.init()
-                                            ctl.btnKunden_ItemClick(Nothing, Nothing)
-                                        End Sub)
+        Dim meldungen = StockAndCommissionTests.Ausfuehren(ctl, Sub()
+                                                                    ctl.init()
+                                                                    ctl.btnKunden_ItemClick(Nothing, Nothing)
+                                                                End Sub)
         Assert.Empty(meldungen)
         Assert.True(IO.File.Exists(datei), datei & " was not written")
         Using wb As New ClosedXML.Excel.XLWorkbook(datei)
