@@ -202,11 +202,11 @@ Public Class B_Spline
                         l = 0
                         ' This gathers point k from each line, forming a curve that runs across
                         ' the lines.
-                        For l1 = 0 To No_Lines(i, j) - 1
+                        For l1 = 0 To No_Lines(i, j)
                             l = l + 1
-                            PostX(l) = QY(l1, k)
-                            PostY(l) = QZ(l1, k)
-                            PostZ(l) = QZZ(l1, k)
+                            PostX(l) = QY(l1, k + 1)
+                            PostY(l) = QZ(l1, k + 1)
+                            PostZ(l) = QZZ(l1, k + 1)
                         Next l1
 
 
@@ -292,7 +292,7 @@ Public Class B_Spline
                     For k = 0 To No_Points(i, j, 0)
 
                         l = 0
-                        For l1 = 0 To No_Lines(i, j) - 1
+                        For l1 = 0 To No_Lines(i, j)
                             l = l + 1
                             PostX(l) = Point1.x(i, j, l1, k)
                             PostY(l) = Point1.y(i, j, l1, k)
@@ -435,7 +435,7 @@ Public Class B_Spline
     ''' df carries the end-condition values and c receives the coefficients, one row per interval 1
     ''' to n-1. The sizes checked are n &gt;= 2 and NC &gt;= n-1.
     ''' </summary>
-    Private Sub csplin(ByVal X, ByVal n, ByVal Y, ByVal df, ByVal iopt, ByVal c, ByVal NC, ByVal ill)
+    Private Sub csplin(ByVal X, ByVal n, ByVal Y, ByVal df, ByVal iopt, ByVal c, ByVal NC, ByRef ill)
         'THIS SUBROUTINE COMPUTES THE COEFFICIENTS C(I,1), C(I,2), C(I,3)
         '   OF A CUBIC SPLINE INTERPOLATING THE POINTS X(I), Y(I), I=1,...,N.
         'IOPT(1) AND IOPT(2) (1 TO 4) SELECT THE END CONDITIONS AT THE FIRST
@@ -594,7 +594,7 @@ Public Class B_Spline
 110:
         ill = 1
     End Sub
-    Private Sub isplin(ByVal X, ByVal n, ByVal Y, ByVal c, ByVal NC, ByVal V, ByVal m, ByVal f, ByVal ill)
+    Private Sub isplin(ByVal X, ByVal n, ByVal Y, ByVal c, ByVal NC, ByVal V, ByVal m, ByVal f, ByRef ill)
         '*************************************************************************
         '  SUBROUTINE ISPLIN
         '  THIS SUBROUTINE EVALUATES AN INTERPOLATING CUBIC SPLINE
