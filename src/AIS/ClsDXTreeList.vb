@@ -116,7 +116,7 @@ Public Class ClsDXTreeList
             ' Index3 is raised.
             TreeList.Nodes.Add("Alle").Tag = "ALL"
             Index3 += 1
-            reader = sqlcmd.ExecuteReader
+            reader = SelectCommand.ExecuteReader
             ' Rows must be ordered by LVL1, LVL2, LVL3, because a group node is only added when
             ' the value changes from the previous row; a group that reappears later would be added
             ' twice.
@@ -134,7 +134,7 @@ Public Class ClsDXTreeList
                 If reader.GetValue(reader.GetOrdinal("ANZLVL")) >= 2 Then
                     If reader.GetString(reader.GetOrdinal("LVL2")) <> node1 Then
                         node1 = Dbget("LVL2")
-                        Index2 += 1
+                        Index2 = TreeList.Nodes(Index3).Nodes.Count
                         node2 = "-1"
                         Index1 = -1
                         TreeList.Nodes(Index3).Nodes.Add(node1)
@@ -143,7 +143,7 @@ Public Class ClsDXTreeList
                 If reader.GetValue(reader.GetOrdinal("ANZLVL")) >= 3 Then
                     If reader.GetString(reader.GetOrdinal("LVL3")) <> node2 Then
                         node2 = Dbget("LVL3")
-                        Index1 += 1
+                        Index1 = TreeList.Nodes(Index3).Nodes(Index2).Nodes.Count
                         TreeList.Nodes(Index3).Nodes(Index2).Nodes.Add(node2)
                     End If
                 End If
