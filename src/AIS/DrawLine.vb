@@ -9,6 +9,8 @@ Public Class DrawLine
             g.DrawLine(Pen, s(I - 1), f(I - 1), s(I), f(I))
 
         Next
+        Pen.Dispose()
+        SolidBrush1.Dispose()
     End Sub
 
 End Class
