@@ -7,8 +7,8 @@ Public Class Email_Form
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         Try
-            Dim client As New SmtpClient
-            Dim email As New MailMessage
+            Using client As New SmtpClient
+            Dim email As MailMessage
 
             client.Credentials = New NetworkCredential("sender@mail.example", "YOUR_SMTP_PASSWORD")
 
@@ -18,6 +18,7 @@ Public Class Email_Form
             client.EnableSsl = True
 
             email = New MailMessage
+            Using email
 
             email.From = New MailAddress("sender@mail.example")
 
@@ -38,6 +39,8 @@ Public Class Email_Form
 
             client.Send(email)
             MsgBox("mail send")
+            End Using
+            End Using
 
         Catch ex As Exception
             ' Any failure, including a blank To, closes the form and discards the typed message.
