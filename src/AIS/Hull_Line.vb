@@ -60,6 +60,7 @@ Public Class Hull_Line
                 Next
             Next
         Next
+        Pen.Dispose()
     End Sub
     Private Sub LinePt(ByVal g, ByVal p, ByVal Collormax, ByVal Collormin, ByVal No_Section, ByVal No_Lines, ByVal No_Point, ByVal XRotate, ByVal YRotate, ByVal ZRotate, ByVal XYZskala, ByVal GridZoom, ByVal N)
         XRotate = (50 + XRotate + N) * 3.141592654 / 180
@@ -99,6 +100,7 @@ Public Class Hull_Line
                 Next
             Next
         Next
+        Pen.Dispose()
     End Sub
     ''' <summary>
     ''' Each coordinate is one row of RM applied to (X, Y, Z, 1), so column 3 adds a fixed offset.
