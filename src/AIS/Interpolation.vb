@@ -17,10 +17,10 @@ Public Class Interpolation
             Delta = (Beta * (Beta - 2.0) + 1.0 - 4.0 * Alpha * C1)
             If Delta < 0.0 Then EWN = 0.0#
         End If
-        If Alpha = 2 Then
+        If Alpha = 0 Then
             EWN = C1 / (1.0 - Beta)
         End If
-        If ((Alpha <> 1) And (Alpha <> 2) And (Alpha <> 3)) Then
+        If ((Alpha <> 1) And (Alpha <> 0) And (Alpha <> 3)) Then
             ' Takes the minus-sign root of Alpha*x^2 + (Beta-1)*x + C1 = 0, which is where the
             ' fitted parabola meets the line B1 = A1.
             EWN = (1.0 - Beta - (Beta * (Beta - 2.0) + 1.0 - 4.0 * Alpha * C1) ^ 0.5) / (2.0 * Alpha)
