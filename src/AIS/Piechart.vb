@@ -11,7 +11,9 @@ Public Class Piechart
 
         For i As Integer = 0 To Percents.Length - 1
             ' Percents scale to degrees by 3.6; with 25 then 75, the slices span 0–90 and 90–360.
-            Surface.FillPie(New SolidBrush(Colors(i)), New Rectangle(Location, Piesize), CSng(red * 360 / 100), CSng(Percents(i) * 360 / 100))
+            Using sliceBrush As New SolidBrush(Colors(i))
+                Surface.FillPie(sliceBrush, New Rectangle(Location, Piesize), CSng(red * 360 / 100), CSng(Percents(i) * 360 / 100))
+            End Using
             ' Running sum of earlier percents sets where the next slice starts.
             red += Percents(i)
         Next
