@@ -107,9 +107,8 @@ Public Class clsDXGridLayout
                     Row.Position = CType(ctlfr, DevExpress.XtraEditors.SplitContainerControl).SplitterPosition
                     dsDXGridLayout.Splitter.AddSplitterRow(Row)
                 End If
-            Else
-                GetLayoutALLSplitter(ctlfr)
             End If
+            GetLayoutALLSplitter(ctlfr)
         Next
     End Sub
 
