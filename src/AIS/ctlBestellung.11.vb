@@ -25,6 +25,7 @@ Partial Public Class ctlBestellung
     ''***********************************************************************************
     ''Auslesen Kopfdaten
     con.ConnectionString = _connect : con.Open()
+    Try
     cmd.Connection = con
 
     ' The header is keyed by user, company and order number. At most one row is read.
@@ -374,6 +375,10 @@ Partial Public Class ctlBestellung
     show_Artikel(SAI, FIR, PBR, KOL, ART, VAR)
     ' show_Artikel receives the keys of the last article read in the position loop.
     Return True
+    Finally
+      If reader2 IsNot Nothing Then reader2.Close()
+      con.Close()
+    End Try
   End Function
 
 End Class
