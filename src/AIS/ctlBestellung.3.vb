@@ -303,7 +303,9 @@ Partial Public Class ctlBestellung
 
     End Sub
     Public Sub K_KDN_DoubleClick(sender As Object, e As EventArgs) Handles K_KDN.DoubleClick
-        RaiseEvent show_AISModul("Kundenstamm", CInt(K_KDN.Text), "tabAllgemein")
+        If K_KDN.Text <> "" Then
+            RaiseEvent show_AISModul("Kundenstamm", CInt(K_KDN.Text), "tabAllgemein")
+        End If
     End Sub
 
     Public Sub SetFocus()
