@@ -249,7 +249,7 @@ Partial Public Class ctlBestellung
         If fgAuf.MouseCol >= 4 AndAlso fgAuf.MouseCol <= 18 Then
 
             ' A cell styled cs_an ignores mouse clicks.
-            If fgAuf.GetCellStyle(fgAuf.RowSel, fgAuf.ColSel).Name = cs_an.Name Then
+            If fgAuf.GetCellStyle(fgAuf.RowSel, fgAuf.ColSel) Is Nothing OrElse fgAuf.GetCellStyle(fgAuf.RowSel, fgAuf.ColSel).Name = cs_an.Name Then
                 Exit Sub
             Else
                 ' The left button adds Menge and the right button subtracts it. Other buttons
