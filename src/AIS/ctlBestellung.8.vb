@@ -54,7 +54,7 @@ Partial Public Class ctlBestellung
         fgAuf.BeginUpdate()
         fgAuf.AllowMerging = AllowMergingEnum.FixedOnly
         fgAuf.Rows(0).AllowMerging = True
-        Dim crgFix As CellRange = fgAuf.GetCellRange(0, 1, 0, fgAuf.Rows.Count - 1)
+        Dim crgFix As CellRange = fgAuf.GetCellRange(0, 1, 0, fgAuf.Cols.Count - 1)
         crgFix.StyleDisplay.TextAlign = TextAlignEnum.CenterCenter
         fgAuf.Cols(0).AllowMerging = True
         fgAuf.KeyActionEnter = KeyActionEnum.MoveAcross
@@ -292,8 +292,8 @@ Partial Public Class ctlBestellung
             fgAuf.Cols(I).Width = 40
             fgAuf.Cols(I).EditMask = "##0.00"
             fgAuf.Cols(I).Format = "##0.00"
-            ' Column 20 takes column 5's caption and column 34 takes column 19's caption.
-            fgAuf.Cols(I).Caption = fgAuf.Cols(I - 15).Caption
+            ' Column 20 takes column 4's caption and column 34 takes column 18's caption.
+            fgAuf.Cols(I).Caption = fgAuf.Cols(I - 16).Caption
             fgAuf.Cols(I).Visible = False
         Next I
 
