@@ -100,7 +100,7 @@ Partial Public Class ctlBestellung
                     If K_KDRCHEMAIL.Text.Trim = "" Then
                         If MsgBox(sprache("Kunde hat noch keine EMail für den PDF Rechnungsversand hinterlegt!" + vbCrLf + vbCrLf +
                                           "Ist die Rechnungsemail bekannt?"), _
-                                           MsgBoxStyle.SystemModal + MsgBoxStyle.YesNo + MsgBoxStyle.Critical + _
+                                           MsgBoxStyle.SystemModal + MsgBoxStyle.YesNo + _
                                            MsgBoxStyle.DefaultButton2 + MsgBoxStyle.Question, _
                                            sprache("Fehlende Rechnungsemail-Adresse!")) = vbYes Then
                             get_Rechnungsemail()
@@ -128,6 +128,7 @@ Partial Public Class ctlBestellung
         y.strRCHORT = K_rchort.Text
         y.init()
         y.ShowDialog()
+        y.Dispose()
 
     End Sub
     Public Sub btnBSTInfo_MouseEnter(sender As Object, e As EventArgs) Handles btnBSTInfo.MouseEnter, btnBSTInfo2.MouseEnter
@@ -189,6 +190,7 @@ Partial Public Class ctlBestellung
             End If
         Catch ex As Exception
             C1SuperTooltip1.SetToolTip(sender, "Fehler bei der Statistikermittlung aufgetreten!" & vbCrLf & vbCrLf & ex.Message)
+            Exit Sub
         Finally
             reader.Close()
         End Try
@@ -234,8 +236,10 @@ Partial Public Class ctlBestellung
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.SystemModal)
         Finally
-            altreader.Close()
-            altreader.Dispose()
+            If altreader IsNot Nothing Then
+                altreader.Close()
+                altreader.Dispose()
+            End If
             altCMD.Dispose()
         End Try
 
@@ -268,6 +272,7 @@ Partial Public Class ctlBestellung
         kalk_Bestellung(x.Bestellung_wrt, x.Bestellung_mng, 0)
         x.Bestellung_wae = K_WAE
         x.ShowDialog()
+        x.Dispose()
     End Sub
     ''' <summary>
     ''' P_ART = 0 totals all articles; here it hides the P_ART control. The value is the sum of
