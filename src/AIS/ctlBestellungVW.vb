@@ -86,8 +86,8 @@ Partial Public Class ctlBestellungVW
                                                   , CDate(dgErfasst(zwi, "BKERFDAT")) _
                                                   , CInt(dgErfasst(zwi, "BKAEW")) _
                                                   , CStr(dgErfasst(zwi, "BKKDN")) _
-                                                  , CStr(dgErfasst(zwi, "KDNAM")) _
-                                                  , CStr(dgErfasst(zwi, "KDORT")) _
+                                                  , If(IsDBNull(dgErfasst(zwi, "KDNAM")), " ", CStr(dgErfasst(zwi, "KDNAM"))) _
+                                                  , If(IsDBNull(dgErfasst(zwi, "KDORT")), " ", CStr(dgErfasst(zwi, "KDORT"))) _
                                                   , CDate(dgErfasst(zwi, "BKKDWDATV")) _
                                                   , CInt(dgErfasst(zwi, "BKMNG")) _
                                                   , CDec(dgErfasst(zwi, "BKWRT")) _
@@ -144,14 +144,14 @@ Partial Public Class ctlBestellungVW
         Dim zwiBKFIR As String
         pf_Pdf = "Bestellstatistik.pdf"
         ' A failed delete leaves the file in place, and the check below ends the report.
-        If My.Computer.FileSystem.FileExists(_PfadTransfer & pf_Pdf) Then
+        If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.Temp & "\" & pf_Pdf) Then
             Try
-                My.Computer.FileSystem.DeleteFile(_PfadTransfer & pf_Pdf)
+                My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.SpecialDirectories.Temp & "\" & pf_Pdf)
             Catch ex As Exception
 
             End Try
         End If
-        If My.Computer.FileSystem.FileExists(_PfadTransfer & pf_Pdf) Then
+        If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.Temp & "\" & pf_Pdf) Then
             MsgBox("PDF Bestellstatistik ist bereits geöffnet - bitte schliessen!" _
                    , MsgBoxStyle.Information, sprache("Fehler"))
             Exit Sub
@@ -222,6 +222,7 @@ Partial Public Class ctlBestellungVW
         ' Marks were cleared in the loop above, so the grid is repainted even on cancel.
         If DialogResult = System.Windows.Forms.DialogResult.Cancel Then
             dgErfasst.Refresh()
+            dgVerarbeitet.Refresh()
             Exit Sub
         End If
 
