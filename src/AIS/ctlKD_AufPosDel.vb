@@ -91,7 +91,6 @@ order by ADDELDAT desc,ADAUFKEY
         If _SPR <> "DE" Then
             For Each lig As dsKundenstamm.KD_AufPosDelRow In DsKundenstamm1.KD_AufPosDel
                 If Not lig.IsPGBEZNull Then lig.PGBEZ = sprache(lig.PGBEZ.Trim)
-                If Not lig.IsPGBEZNull Then lig.PGBEZ = sprache(lig.PGBEZ.Trim)
             Next
         End If
 
@@ -121,6 +120,7 @@ order by ADAUFKEY
 
         ' Refreshes the pictures even when the focused row handle does not change after the
         ' reload. With no rows the handler exits at once.
+        DsKundenstamm1.BildPos.Clear()
         vwAufPosDel_FocusedRowChanged(dgAufPosDel, Nothing)
         dgAufPosDel.Focus()
     End Sub
@@ -154,9 +154,10 @@ order by ADAUFKEY
         DsKundenstamm1.BildPos.Clear()
         Dim Bildpos As String
         ' Builds one picture row for each size line of the focused position. Lines are matched by
-        ' ADAUF and ADPOS only.
+        ' ADAUF and ADPOS, then by order key and season.
         For Each Lig2 As DataRow In KD_AufPosDel2.Select(String.Format("ADAUF={0} and ADPOS={1}", Lig.ADAUF, Lig.ADPOS))
             Dim ligsigl As dsKundenstamm.KD_AufPosDelRow = Lig2
+            If ligsigl.ADAUFKEY <> Lig.ADAUFKEY OrElse ligsigl.ADSAI <> Lig.ADSAI Then Continue For
             Bildpos = ""
             ' Descriptive fields come from the summed row. Size, cup and deleted quantity come
             ' from the single size line.
@@ -186,10 +187,11 @@ order by ADAUFKEY
         If dgBildPos.DataMember = Nothing Then Exit Function
         If vwBildPos.RowCount = 0 Then Exit Function
         Using ms As New System.IO.MemoryStream(CType(vwBildPos.GetRowCellValue(0, colIMAGE), Byte()))
-            Dim bmpLogo As Image = Image.FromStream(ms)
-            If bmpLogo IsNot Nothing Then
-                GetRatio = bmpLogo.Height / bmpLogo.Width
-            End If
+            Using bmpLogo As Image = Image.FromStream(ms)
+                If bmpLogo IsNot Nothing Then
+                    GetRatio = bmpLogo.Height / bmpLogo.Width
+                End If
+            End Using
         End Using
     End Function
 End Class
