@@ -147,6 +147,7 @@ Public Class ctlKD_CDH
             If readerCDH IsNot Nothing Then
                 readerCDH.Close()
             End If
+            MsgBox(ex.Message)
         End Try
         ' The contact list is cleared first, so a failed query leaves it empty rather than showing
         ' the previous customer's contacts.
@@ -165,7 +166,9 @@ Public Class ctlKD_CDH
             Loop
             readerCDH.Close()
         Catch ex As Exception
-
+            If readerCDH IsNot Nothing Then
+                readerCDH.Close()
+            End If
         End Try
 
 
