@@ -66,6 +66,8 @@ Partial Public Class ctlKD_Kunde
                 End While
             Catch
                 ' If the seasons cannot be read, nothing else is filled.
+                dicSaisonRow.Clear()
+                dgKD_Uebersicht.EndUpdate()
                 Exit Sub
             Finally
                 reader.Close()
