@@ -79,7 +79,7 @@ Partial Public Class ctlKD_Kunde
             reader.Close()
         End Try
 
-        ToolTipText += "<tr><td colspan='8'><hr></td><tr>"
+        ToolTipText += "<tr><td colspan='8'><hr></td></tr>"
         ToolTipText += "<tr>" +
                              "<td><b>Total</b></td>" +
                              "<td colspan='5'>&nbsp;</td>" +
@@ -158,7 +158,7 @@ Partial Public Class ctlKD_Kunde
 
         If ShowCalc = False Then ToolTipText = ToolTipText.Replace(sprache("Mahninfo"), "")
 
-        ToolTipText += "<tr><td colspan='8'><hr></td><tr>"
+        ToolTipText += "<tr><td colspan='8'><hr></td></tr>"
         ToolTipText += "<tr>" +
                             "<td><b>Total</b></td>" +
                             "<td colspan='4'>&nbsp;</td>" +
