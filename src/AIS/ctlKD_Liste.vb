@@ -284,10 +284,10 @@ where ARMAC=1 and ARPGR<@PGR_Werbung
 
     Public Sub btnSAI_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles btnSAI_Main.CheckedChanged, btnSAI_no_Main.CheckedChanged
         Dim FilterList As New List(Of String)
-        ' The date in the Saison group is built into the SQL as an unpadded 'yyyy-M-d' literal.
-        ' For example, 5 March 2024 becomes '2024-3-5'.
+        ' The date in the Saison group is built into the SQL as an ISO 'yyyy-MM-ddThh:mm:ss' literal.
+        ' For example, 5 March 2024 becomes '2024-03-05T00:00:00'.
         Dim akbestdat As Date = CDate(datMAIN_Start.EditValue)
-        Dim dat As String = "'" & akbestdat.Year.ToString & "-" & akbestdat.Month.ToString & "-" & akbestdat.Day.ToString & "'"
+        Dim dat As String = "'" & akbestdat.ToString("yyyy-MM-ddT00:00:00", System.Globalization.CultureInfo.InvariantCulture) & "'"
         If btnSAI_Main.Checked Then FilterList.Add($"KDKDN in (select distinct AKKDN from LJAufKopf where AKBESTDAT>={dat})")
         ' Here the customer must have some LJ order but none dated on or after the start date.
         If btnSAI_no_Main.Checked Then FilterList.Add($"KDKDN in (select distinct AKKDN from LJAufKopf) and KDKDN not in (select distinct AKKDN from LJAufKopf where AKBESTDAT>={dat})")
@@ -372,7 +372,6 @@ where ARMAC=1 and ARPGR<@PGR_Werbung
         ' The customer matches with any LJ, VJ or HJ invoice position in one of the listed product
         ' groups.
         If btnS_WKZ.Checked Then FilterList.Add("KDKDN in (select distinct RKKDN from LJRECHKOPF join LJRECHPOS on RKRCHKEY=RPRCHKEY where RPPGR In (981, 982, 983, 984, 996) union select distinct RKKDN from VJRECHKOPF join VJRECHPOS on RKRCHKEY=RPRCHKEY where RPPGR in (981, 982, 983, 984, 996) union select distinct RKKDN from HJRECHKOPF join HJRECHPOS on RKRCHKEY=RPRCHKEY where RPPGR in (981, 982, 983, 984, 996))")
-        If btnS_no_WWW.Checked Then FilterList.Add("KDKDN in (0)")
 
         Dim sqlfilter As String = ""
         If FilterList.Count > 0 Then
@@ -382,9 +381,9 @@ where ARMAC=1 and ARPGR<@PGR_Werbung
             rpgSonstiges.Tag = Nothing
         End If
         fill("")
-        ' Changing Mahnung or WKZ clears the grid's KDWWW filter, because that filter belongs to
-        ' the "≠ WWW" button.
-        vwKunden.Columns("KDWWW").ClearFilter()
+        ' Changing Mahnung or WKZ clears the grid's KDWWW filter unless the "≠ WWW" button is
+        ' checked, because that filter belongs to the "≠ WWW" button.
+        If Not btnS_no_WWW.Checked Then vwKunden.Columns("KDWWW").ClearFilter()
     End Sub
 
     Public Sub btnS_no_WWW_CheckedChanged(sender As Object, e As ItemClickEventArgs) Handles btnS_no_WWW.CheckedChanged
@@ -585,14 +584,14 @@ order by AP2SAI,AKKDN,AEEAN
         PDFName = "Kundenliste.pdf"
         ' An earlier Kundenliste.pdf is deleted first. If it still exists afterwards, deletion
         ' failed, for example because the file is open, and printing stops with a message.
-        If My.Computer.FileSystem.FileExists(_PfadTransfer & PDFName) Then
+        If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.Temp & "\" & PDFName) Then
             Try
-                My.Computer.FileSystem.DeleteFile(_PfadTransfer & PDFName)
+                My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.SpecialDirectories.Temp & "\" & PDFName)
             Catch ex As Exception
             End Try
         End If
 
-        If My.Computer.FileSystem.FileExists(_PfadTransfer & PDFName) Then
+        If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.Temp & "\" & PDFName) Then
             Dim ergebnis = MsgBox("PDF Bestellungen bereits geöffnet - bitte schliessen!", MsgBoxStyle.Information, sprache("Fehler"))
         Else
             Me.Cursor = Cursors.AppStarting
@@ -605,7 +604,7 @@ order by AP2SAI,AKKDN,AEEAN
             LL.DataSource = dsAIS.KDNDruck
             LL.Variables.Add("_Statistikname", sprache("Kundenliste"))
             LL.Variables.Add("_Firma", _FIRNAM)
-            LL.Variables.Add("_Stand", DsKundenstamm.KundenListe(0).KDAKTDAT)
+            If DsKundenstamm.KundenListe.Count > 0 Then LL.Variables.Add("_Stand", DsKundenstamm.KundenListe(0).KDAKTDAT)
             ' The user name is passed without its "DOMAIN\" prefix.
             LL.Variables.Add("_Benutzer", _Benutzername.Replace("DOMAIN\", ""))
             LL.Variables.Add("_Statistikname", sprache("Kundenliste"))
