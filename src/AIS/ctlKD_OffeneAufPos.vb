@@ -121,7 +121,6 @@ order by AKBESTDAT,AP2AUF,AKFIR,AP2PBR,MABEZ,AP2SAI,rtrim(AKKDAUFNR),cast(AP2POS
         If _SPR <> "DE" Then
             For Each row As dsKundenstamm.OffeneAufposRow In DsKundenstamm.OffeneAufpos
                 If Not row.IsPGBEZNull Then row.PGBEZ = Spracheinstellungen.sprache(row.PGBEZ.Trim)
-                If Not row.IsPGBEZNull Then row.PGBEZ = Spracheinstellungen.sprache(row.PGBEZ.Trim)
             Next
         End If
         ' BildPos laden
@@ -155,6 +154,7 @@ order by AP2AUF,cast(AP2POS/100 as integer)
         End Try
         ' Loads pictures for whichever row is focused after the refill; the handler reads neither
         ' argument.
+        DsKundenstamm.BildPos.Clear()
         vwOffeneAufPos_FocusedRowChanged(dgOffeneAufPos, Nothing)
 
         dgOffeneAufPos.Focus()
@@ -226,11 +226,12 @@ order by AP2AUF,cast(AP2POS/100 as integer)
         If vwBildPos.RowCount = 0 Then Return fileBildRatio
         ' Only the first row's picture sets the ratio, so all rows share one column width.
         Using ms As New MemoryStream(DirectCast(vwBildPos.GetRowCellValue(0, colIMAGE), Byte()))
-            Dim img As Image = Image.FromStream(ms)
-            If img IsNot Nothing Then
-                ' A picture 300 high and 200 wide gives 1.5.
-                fileBildRatio = CType(img.Height / img.Width, Decimal)
-            End If
+            Using img As Image = Image.FromStream(ms)
+                If img IsNot Nothing Then
+                    ' A picture 300 high and 200 wide gives 1.5.
+                    fileBildRatio = CType(img.Height / img.Width, Decimal)
+                End If
+            End Using
         End Using
         Return fileBildRatio
     End Function
