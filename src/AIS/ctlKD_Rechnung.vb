@@ -200,19 +200,19 @@ Public Class ctlKD_Rechnung
             If Not dicKDAUFNR.ContainsKey(drPos.RPRCHKEY) Then dicKDAUFNR.Add(drPos.RPRCHKEY, "")
             If Not dicART.ContainsKey(drPos.RPRCHKEY) Then dicART.Add(drPos.RPRCHKEY, "")
 
-            If Not dicMARKE(drPos.RPRCHKEY).Contains(dicMAR(drPos.ARMAR)) Then dicMARKE(drPos.RPRCHKEY) += dicMAR(drPos.ARMAR) + ","
+            If Not ("," + dicMARKE(drPos.RPRCHKEY)).Contains("," + dicMAR(drPos.ARMAR) + ",") Then dicMARKE(drPos.RPRCHKEY) += dicMAR(drPos.ARMAR) + ","
 
             ' Order numbers of zero or below are not listed.
             If (drPos.RPAUF > 0) Then
-                If Not dicAUF(drPos.RPRCHKEY).Contains(drPos.RPAUF.ToString) Then dicAUF(drPos.RPRCHKEY) += drPos.RPAUF.ToString + ","
+                If Not ("," + dicAUF(drPos.RPRCHKEY)).Contains("," + drPos.RPAUF.ToString + ",") Then dicAUF(drPos.RPRCHKEY) += drPos.RPAUF.ToString + ","
             End If
 
 
             If Not drPos.IsAKKDAUFNRNull Then
-                If Not dicKDAUFNR(drPos.RPRCHKEY).Contains(drPos.AKKDAUFNR.ToString) Then dicKDAUFNR(drPos.RPRCHKEY) += drPos.AKKDAUFNR.ToString + ","
+                If drPos.AKKDAUFNR <> "" AndAlso Not ("," + dicKDAUFNR(drPos.RPRCHKEY)).Contains("," + drPos.AKKDAUFNR.ToString + ",") Then dicKDAUFNR(drPos.RPRCHKEY) += drPos.AKKDAUFNR.ToString + ","
             End If
 
-            If Not dicART(drPos.RPRCHKEY).Contains(drPos.RPART.ToString) Then dicART(drPos.RPRCHKEY) += drPos.RPART.ToString + ","
+            If Not ("," + dicART(drPos.RPRCHKEY)).Contains("," + drPos.RPART.ToString + ",") Then dicART(drPos.RPRCHKEY) += drPos.RPART.ToString + ","
 
         Next
 
@@ -248,6 +248,7 @@ Public Class ctlKD_Rechnung
 
         ' The focused handle may be unchanged after a refill, so the handler is called directly to
         ' rebuild the picture list for the current row.
+        DsKundenstamm.BildPos.Clear()
         vwRechKopf_FocusedRowChanged(dgRechKopf, Nothing)
         dgRechKopf.Focus()
     End Sub
@@ -554,6 +555,7 @@ Public Class ctlKD_Rechnung
                         ' VB's "/" divides the integer sizes as Double, so the ratio is not
                         ' truncated. For example, a picture 200 wide and 300 high gives 1.5.
                         Ratio = bmp.Height / bmp.Width
+                        bmp.Dispose()
                     End If
                 End Using
                 Return Ratio
