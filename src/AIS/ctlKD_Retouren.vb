@@ -140,6 +140,7 @@ Public Class ctlKD_Retouren
 
         ' The grid may not raise FocusedRowChanged after a refill, so the picture pane is loaded
         ' here for the row that already has focus. With no rows the handler returns at once.
+        Me.DsKundenstamm.BildPos.Clear()
         vwRetouren_FocusedRowChanged(dgKD_Retouren, Nothing)
         Me.dgKD_Retouren.Focus()
     End Sub
@@ -226,6 +227,7 @@ Public Class ctlKD_Retouren
             If Not bmResult Is Nothing Then
                 ' For example, a 300x400 image gives 400 / 300 = 1.33.
                 Ratio = CDec(bmResult.Height / bmResult.Width)
+                bmResult.Dispose()
             End If
         End Using
 
