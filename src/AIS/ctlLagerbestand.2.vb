@@ -105,7 +105,7 @@ Partial Public Class ctlLagerbestand
         btnColYellow.Text = Spracheinstellungen.sprache("Gelb")
         btnColYellow.ToolTip = Spracheinstellungen.sprache("gelb") & "," & Spracheinstellungen.sprache("orange") & "," & Spracheinstellungen.sprache("gold")
         btnColBrown.Text = Spracheinstellungen.sprache("Braun")
-        btnColBrown.ToolTip = Spracheinstellungen.sprache("brown") & "," & Spracheinstellungen.sprache("beige") & "," & Spracheinstellungen.sprache("natur")
+        btnColBrown.ToolTip = Spracheinstellungen.sprache("braun") & "," & Spracheinstellungen.sprache("beige") & "," & Spracheinstellungen.sprache("natur")
         btnColRed.Text = Spracheinstellungen.sprache("Rot")
         btnColRed.ToolTip = Spracheinstellungen.sprache("rot") & "," & Spracheinstellungen.sprache("orange") & "," & Spracheinstellungen.sprache("rosa") & "," & Spracheinstellungen.sprache("pink") & "," & Spracheinstellungen.sprache("lila")
         btnColGreen.Text = Spracheinstellungen.sprache("Grün")
