@@ -94,8 +94,8 @@ Partial Public Class ctlLagerbestand
         For Each rowBestand In dsKunden.Bestand
             ' Each season and article pair yields one image, whatever the number of colors and
             ' sizes.
-            If Not ArtKey_Liste.Contains(rowBestand.ABSAI.ToString & rowBestand.ABART.ToString) Then
-                ArtKey_Liste.Add(rowBestand.ABSAI.ToString & rowBestand.ABART.ToString)
+            If Not ArtKey_Liste.Contains(rowBestand.ABSAI.ToString & "|" & rowBestand.ABART.ToString) Then
+                ArtKey_Liste.Add(rowBestand.ABSAI.ToString & "|" & rowBestand.ABART.ToString)
                 _artikelbild = _PfadBilder & rowBestand.ABSAI.ToString & "\" & rowBestand.ABPBR.ToString & "\"
                 ' _pr is both the image index and the item index, so images and items must be
                 ' added in step.
@@ -176,7 +176,7 @@ Partial Public Class ctlLagerbestand
 
         Catch ex As Exception
         Finally
-            reader.Close()
+            If Not reader Is Nothing Then reader.Close()
         End Try
     End Sub
 
@@ -198,7 +198,7 @@ Partial Public Class ctlLagerbestand
 
         Catch ex As Exception
         Finally
-            reader.Close()
+            If Not reader Is Nothing Then reader.Close()
         End Try
     End Sub
 
