@@ -279,7 +279,7 @@ Public Class ctlProvision
         ' Only lines with a sub-agent are read. A nonzero UVTR narrows them to that sub-agent. The
         ' three zero columns are filled in the loop below.
         sql = String.Format(vbNewLine &
-            "select VPABRDAT,VPAKTDAT,VPFIR,VPVTR,VTNAM,VTSTR,VTLND,VTPLZ,VTORT,VTUSTPRZ,VTUID,VPKDN,isnull(KDNAM,' ') as KDNAM,isnull(KDLND,' ') as KDLND,isnull(KDPLZ,' ') as KDPLZ,isnull(KDORT,' ') as KDORT,VPBELDAT,VPBELNR,VPBELEUR,VPBELPRVPR,VPPRVEUR,VPPRVEUR/100*VTUSTKEY as VPPRVEURUST,VPPRVEUR+(VPPRVEUR/100*VTUSTPRZ) as VPPRVEURBRUTTO,VPBELWHR,VPPRVWHR,VPPRVWHRBZ,isnull(KPAISUSR1, 0) as KPAISUSR1,USANREDE, 0 as KPAISUSRPRZ, 0 as KPAISUSRPRVEUR, 0 as KPAISUSRPRVWHR " & vbNewLine &
+            "select VPABRDAT,VPAKTDAT,VPFIR,VPVTR,VTNAM,VTSTR,VTLND,VTPLZ,VTORT,VTUSTPRZ,VTUID,VPKDN,isnull(KDNAM,' ') as KDNAM,isnull(KDLND,' ') as KDLND,isnull(KDPLZ,' ') as KDPLZ,isnull(KDORT,' ') as KDORT,VPBELDAT,VPBELNR,VPBELEUR,VPBELPRVPR,VPPRVEUR,VPPRVEUR/100*VTUSTPRZ as VPPRVEURUST,VPPRVEUR+(VPPRVEUR/100*VTUSTPRZ) as VPPRVEURBRUTTO,VPBELWHR,VPPRVWHR,VPPRVWHRBZ,isnull(KPAISUSR1, 0) as KPAISUSR1,USANREDE, 0 as KPAISUSRPRZ, 0 as KPAISUSRPRVEUR, 0 as KPAISUSRPRVWHR " & vbNewLine &
             "from VertreterProvision " & vbNewLine &
             "left join Vertreter on VPFIR=VTFIR and VPVTR=VTVTR " & vbNewLine &
             "left join Kunden on VPKDN=KDKDN " & vbNewLine &
@@ -329,7 +329,7 @@ Public Class ctlProvision
             ' appended to the same report.
             If UVTR = 0 Then
                 sql = vbNewLine &
-                    "select VPABRDAT,VPAKTDAT,VPFIR,VPVTR,VTNAM,VTSTR,VTLND,VTPLZ,VTORT,VTUSTPRZ,VTUID,VPKDN,isnull(KDNAM,' ') as KDNAM,isnull(KDLND,' ') as KDLND,isnull(KDPLZ,' ') as KDPLZ,isnull(KDORT,' ') as KDORT,VPBELDAT,VPBELNR,VPBELEUR,VPBELPRVPR,VPPRVEUR,VPPRVEUR/100*VTUSTKEY as VPPRVEURUST,VPPRVEUR+(VPPRVEUR/100*VTUSTPRZ) as VPPRVEURBRUTTO,VPBELWHR,VPPRVWHR,VPPRVWHRBZ,isnull(KPAISUSR1, 0) as KPAISUSR1,USANREDE, 0 as KPAISUSRPRZ, 0 as KPAISUSRPRVEUR, 0 as KPAISUSRPRVWHR " & vbNewLine &
+                    "select VPABRDAT,VPAKTDAT,VPFIR,VPVTR,VTNAM,VTSTR,VTLND,VTPLZ,VTORT,VTUSTPRZ,VTUID,VPKDN,isnull(KDNAM,' ') as KDNAM,isnull(KDLND,' ') as KDLND,isnull(KDPLZ,' ') as KDPLZ,isnull(KDORT,' ') as KDORT,VPBELDAT,VPBELNR,VPBELEUR,VPBELPRVPR,VPPRVEUR,VPPRVEUR/100*VTUSTPRZ as VPPRVEURUST,VPPRVEUR+(VPPRVEUR/100*VTUSTPRZ) as VPPRVEURBRUTTO,VPBELWHR,VPPRVWHR,VPPRVWHRBZ,isnull(KPAISUSR1, 0) as KPAISUSR1,USANREDE, 0 as KPAISUSRPRZ, 0 as KPAISUSRPRVEUR, 0 as KPAISUSRPRVWHR " & vbNewLine &
                     "from VertreterProvision " & vbNewLine &
                     "left join Vertreter on VPFIR=VTFIR and VPVTR=VTVTR " & vbNewLine &
                     "left join Kunden on VPKDN=KDKDN " & vbNewLine &
@@ -500,7 +500,9 @@ Public Class ctlProvision
     Public Event show_AISModul(Modul As String, Nr As Integer, Tab As String)
     Public Sub dgProvPos_Click(sender As Object, e As EventArgs) Handles dgProvPos.DoubleClick
 
-        Dim KDN As Integer = CInt(vwProvPos.GetDataRow(vwProvPos.FocusedRowHandle).Item("PPKDN"))
+        Dim dr As DataRow = vwProvPos.GetDataRow(vwProvPos.FocusedRowHandle)
+        If dr Is Nothing Then Exit Sub
+        Dim KDN As Integer = CInt(dr.Item("PPKDN"))
         ' A customer number of 0 opens nothing.
         If KDN <> 0 Then
 
