@@ -226,7 +226,7 @@ sJoin, cdn, sJoin, cdn, sJoin, cdn, sJoin, cdn, sJoin, cdn)
         layer.Markers.Clear()
 
         ' The view's rows are used, not the table's, so the map follows the grid filter.
-        Dim rows As Int32 = vwKundenliste.RowCount
+        Dim rows As Int32 = vwKundenliste.DataRowCount
         For idx As Int32 = 0 To rows - 1
             Dim ro As DataRow = vwKundenliste.GetDataRow(idx)
             ' Customers missing either coordinate get no marker.

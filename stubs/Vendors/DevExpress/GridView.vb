@@ -644,6 +644,13 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End Get
         End Property
 
+        ''' <summary>The data rows (handles 0 to DataRowCount - 1); the stand-in has no group rows, so it equals RowCount.</summary>
+        Public ReadOnly Property DataRowCount As Integer
+            Get
+                Return RowCount
+            End Get
+        End Property
+
         Private Function IsValidHandle(rowHandle As Integer) As Boolean
             Return rowHandle >= 0 AndAlso rowHandle < RowCount
         End Function
