@@ -222,7 +222,7 @@ where AKFIR=1 and AKKDN=@KDN "
     Function GetMarker(color As String) As GMarkerGoogleType
         Select Case color
             Case "black"
-                Return GMarkerGoogleType.white_small
+                Return GMarkerGoogleType.black_small
             Case "red"
                 Return GMarkerGoogleType.red_dot
             Case "purple"
@@ -237,7 +237,9 @@ where AKFIR=1 and AKKDN=@KDN "
     End Function
 
     Public Sub vwKundenliste_DoubleClick(sender As Object, e As EventArgs) Handles vwKundenliste.DoubleClick
-        Dim kdn As Integer = vwKundenliste.GetDataRow(vwKundenliste.FocusedRowHandle)("KDKDN")
+        Dim ro As DataRow = vwKundenliste.GetDataRow(vwKundenliste.FocusedRowHandle)
+        If ro Is Nothing Then Exit Sub
+        Dim kdn As Integer = ro("KDKDN")
 
         ' 0 means no customer number, so no master record is opened.
         If kdn <> 0 Then

@@ -476,6 +476,7 @@ Namespace GMap.NET.WindowsForms.Markers
         red_dot
         purple_dot
         orange_small
+        black_small
         white_small
         red_small
     End Enum
@@ -494,6 +495,7 @@ Namespace GMap.NET.WindowsForms.Markers
                 Case name.StartsWith("purple") : FillColor = Color.MediumPurple
                 Case name.StartsWith("orange") : FillColor = Color.Orange
                 Case name.StartsWith("white") : FillColor = Color.White
+                Case name.StartsWith("black") : FillColor = Color.Black
                 Case Else : FillColor = Color.Red
             End Select
         End Sub
