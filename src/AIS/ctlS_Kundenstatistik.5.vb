@@ -100,10 +100,10 @@ order by AKBESTDAT desc,AWBEZ ", AISUtils.getSaiKZ(SAI), AISUtils.getSaiKZ(SAI))
             SQLreader = SQLcmd.ExecuteReader
             While SQLreader.Read
 
-                If Not SQLreader.IsDBNull(SQLreader.GetOrdinal("AKBESTDAT")) Then _date = SQLreader.GetDateTime(SQLreader.GetOrdinal("AKBESTDAT"))
+                If Not SQLreader.IsDBNull(SQLreader.GetOrdinal("AKBESTDAT")) Then _date = SQLreader.GetDateTime(SQLreader.GetOrdinal("AKBESTDAT")) Else _date = Nothing
                 ' Only the first 6 characters are kept, so the replace turns only a value that
                 ' starts with "Kunden" into "Direkt".
-                If Not SQLreader.IsDBNull(SQLreader.GetOrdinal("AWBEZ")) Then _QELLE = Strings.Left(SQLreader.GetValue(SQLreader.GetOrdinal("AWBEZ")), 6).Replace("Kunden", "Direkt")
+                If Not SQLreader.IsDBNull(SQLreader.GetOrdinal("AWBEZ")) Then _QELLE = Strings.Left(SQLreader.GetValue(SQLreader.GetOrdinal("AWBEZ")), 6).Replace("Kunden", "Direkt") Else _QELLE = ""
                 If Not SQLreader.IsDBNull(SQLreader.GetOrdinal("AKWAEKZ")) Then _Waehrung = SQLreader.GetString(SQLreader.GetOrdinal("AKWAEKZ"))
 
 
@@ -144,8 +144,8 @@ order by AKBESTDAT desc,AWBEZ ", AISUtils.getSaiKZ(SAI), AISUtils.getSaiKZ(SAI))
             ' far.
             XtraMessageBox.Show(ex.Message)
         Finally
-            SQLreader.Close()
-            SQLreader.Dispose()
+            If SQLreader IsNot Nothing Then SQLreader.Close()
+            If SQLreader IsNot Nothing Then SQLreader.Dispose()
             SQLcmd.Dispose()
         End Try
 
