@@ -484,8 +484,8 @@ Partial Class ctlS_Kundenstatistik
         SuperToolTip66.Items.Add(ToolTipTitleItem67)
         btnCOL_White.SuperTip = SuperToolTip66
         btnCOL_White.Tag = "ATLATL in (select ATLATL from ATFTBL join FARTBL on ATFTBL.FIMFIM=FARTBL.FIMFIM and A" &
-    "TFTBL.FARFAR=FARTBL.FARFAR where ATLATL in (@ATLATL) and FARBEZ like '%weiss%' or" &
-    " FARBEZ like '%beige%')"
+    "TFTBL.FARFAR=FARTBL.FARFAR where ATLATL in (@ATLATL) and (FARBEZ like '%weiss%' or" &
+    " FARBEZ like '%beige%'))"
         btnCOL_Brown.Id = 15
         btnCOL_Brown.ImageOptions.Image = My.Resources.Resources.btnBrown
         btnCOL_Brown.Name = "btnCOL_Brown"
@@ -496,8 +496,8 @@ Partial Class ctlS_Kundenstatistik
         SuperToolTip67.Items.Add(ToolTipTitleItem68)
         btnCOL_Brown.SuperTip = SuperToolTip67
         btnCOL_Brown.Tag = "ATLATL in (select ATLATL from ATFTBL join FARTBL on ATFTBL.FIMFIM=FARTBL.FIMFIM and A" &
-    "TFTBL.FARFAR=FARTBL.FARFAR where ATLATL in (@ATLATL) and FARBEZ like '%braun%'  o" &
-    "r FARBEZ like '%natur%')"
+    "TFTBL.FARFAR=FARTBL.FARFAR where ATLATL in (@ATLATL) and (FARBEZ like '%braun%'  o" &
+    "r FARBEZ like '%natur%'))"
         btnCOL_Turquoise.Id = 16
         btnCOL_Turquoise.ImageOptions.Image = My.Resources.Resources.btnTurquise
         btnCOL_Turquoise.Name = "btnCOL_Turquoise"
