@@ -108,7 +108,7 @@ Partial Public Class dsAIS
             MyBase.Columns.Add(Me.columnPKPRVWAE)
             Me.columnPKBELWAEKZ = New Global.System.Data.DataColumn("PKBELWAEKZ", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPKBELWAEKZ)
-            Me.columnPKPRVWAE.Caption = "PKPRVEUR"
+            Me.columnPKPRVWAE.Caption = "PKPRVWAE"
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
