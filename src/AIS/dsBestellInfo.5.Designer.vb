@@ -180,7 +180,7 @@ Partial Public Class dsBestellInfo
             Me.columnZGRWAE = New Global.System.Data.DataColumn("ZGRWAE", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnZGRWAE)
             Me.columnMARMNG.Caption = "MARMNG "
-            Me.columnMARWRT.Caption = "PGRWRT"
+            Me.columnMARWRT.Caption = "MARWRT"
             Me.columnPGRMNG.Caption = "PGRMNG "
             Me.columnKDWMNG.Caption = "KDWMNG "
             Me.columnZGRMNG.Caption = "ZGRMNG "
