@@ -65,7 +65,7 @@ Partial Public Class dsKundenstamm
             Me.columnADDELDAT = New Global.System.Data.DataColumn("ADDELDAT", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnADDELDAT)
             Me.columnKDNAM.AllowDBNull = false
-            Me.columnDELMNG_SON.Caption = "DELMNG_EDI"
+            Me.columnDELMNG_SON.Caption = "DELMNG_SON"
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
