@@ -82,7 +82,7 @@ Partial Public Class dsKundenstamm
             MyBase.Columns.Add(Me.columnBPKDWDATV)
             Me.columnBPKDWDATB = New Global.System.Data.DataColumn("BPKDWDATB", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBPKDWDATB)
-            Me.columnBPKDWDATV.Caption = "BPKDWDATB"
+            Me.columnBPKDWDATV.Caption = "BPKDWDATV"
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
