@@ -29,9 +29,9 @@ Partial Public Class frmArtikelsuche
 
         If lstValue.Count > 0 Then
             strValue = "(" + String.Join(" or ", lstValue.ToArray) + ")"
-            grpRuecken.Tag = strValue
+            grpAlle.Tag = strValue
         Else
-            grpRuecken.Tag = Nothing
+            grpAlle.Tag = Nothing
         End If
 
         Call Fill_Artikel()
