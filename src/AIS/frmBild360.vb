@@ -24,10 +24,11 @@ Public Class frmBild360
     ''' Bounds and state saved here are restored in frmBild_Load.
     ''' </summary>
     Public Sub frmBild360_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
-        LayoutSettings().Ext360PosX = Me.Location.X
-        LayoutSettings().Ext360PosY = Me.Location.Y
-        LayoutSettings().Ext360Height = Me.Size.Height
-        LayoutSettings().Ext360Width = Me.Size.Width
+        Dim rcBounds As System.Drawing.Rectangle = If(Me.WindowState = System.Windows.Forms.FormWindowState.Normal, Me.Bounds, Me.RestoreBounds)
+        LayoutSettings().Ext360PosX = rcBounds.X
+        LayoutSettings().Ext360PosY = rcBounds.Y
+        LayoutSettings().Ext360Height = rcBounds.Height
+        LayoutSettings().Ext360Width = rcBounds.Width
         LayoutSettings().Ext360State = Me.WindowState
     End Sub
 
