@@ -23,13 +23,13 @@ Public Class frmInfo
 
     Sub btnRemote_Click(sender As Object, e As EventArgs) Handles btnRemote.Click
         Try
-            Dim proc As Process
-            proc = New Process
-            ' No path is given; if the file cannot be found, Start throws and the catch shows the
-            ' message.
-            proc.StartInfo.FileName = "TeamViewerQS_de-idXXXXXXXXXX.exe"
-            proc.StartInfo.WindowStyle = ProcessWindowStyle.Normal
-            proc.Start()
+            Using proc As New Process
+                ' No path is given; if the file cannot be found, Start throws and the catch shows the
+                ' message.
+                proc.StartInfo.FileName = "TeamViewerQS_de-idXXXXXXXXXX.exe"
+                proc.StartInfo.WindowStyle = ProcessWindowStyle.Normal
+                proc.Start()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, Sprache("Fehler"))
@@ -38,11 +38,11 @@ Public Class frmInfo
     End Sub
     Sub btnSysInfo_Click(sender As Object, e As EventArgs) Handles btnSysInfo.Click
         Try
-            Dim proc As Process
-            proc = New Process
-            proc.StartInfo.FileName = "msinfo32.exe"
-            proc.StartInfo.WindowStyle = ProcessWindowStyle.Normal
-            proc.Start()
+            Using proc As New Process
+                proc.StartInfo.FileName = "msinfo32.exe"
+                proc.StartInfo.WindowStyle = ProcessWindowStyle.Normal
+                proc.Start()
+            End Using
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, Sprache("Fehler"))
