@@ -25,10 +25,11 @@ Public Class frmSerie
         Me.WindowState = AISUtils.LayoutSettings.ExtSERState
     End Sub
     Public Sub frmSerie_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-        AISUtils.LayoutSettings.ExtSERPosX = Me.Location.X
-        AISUtils.LayoutSettings.ExtSERPosY = Me.Location.Y
-        AISUtils.LayoutSettings.ExtSERHeight = Me.Size.Height
-        AISUtils.LayoutSettings.ExtSERWidth = Me.Size.Width
+        Dim rcBounds As System.Drawing.Rectangle = If(Me.WindowState = System.Windows.Forms.FormWindowState.Normal, Me.Bounds, Me.RestoreBounds)
+        AISUtils.LayoutSettings.ExtSERPosX = rcBounds.X
+        AISUtils.LayoutSettings.ExtSERPosY = rcBounds.Y
+        AISUtils.LayoutSettings.ExtSERHeight = rcBounds.Height
+        AISUtils.LayoutSettings.ExtSERWidth = rcBounds.Width
         AISUtils.LayoutSettings.ExtSERState = Me.WindowState
     End Sub
 
@@ -249,6 +250,20 @@ Public Class frmSerie
         If lstSerien.Count = 0 Then Return intART
 
         Dim intIndex As Integer = lstSerien.IndexOf(intART)
+        If intIndex < 0 Then
+            Dim cmdSer As New SqlClient.SqlCommand("select min(ARART) from Artikel join Serie on ARSER=SESER where ARSAI=@ARSAI and ARPBR=@ARPBR and ARVAR=1 and ARPGR<910 and ARSPERRKZ<>'J' and SEBEZ=(select top 1 SEBEZ from Artikel join Serie on ARSER=SESER where ARSAI=@ARSAI and ARPBR=@ARPBR and ARART=@ARART and ARVAR=1) ", AISUtils._sqlcon)
+            cmdSer.Parameters.Add(New SqlClient.SqlParameter("@ARSAI", SqlDbType.Int)).Value = showSAI
+            cmdSer.Parameters.Add(New SqlClient.SqlParameter("@ARPBR", SqlDbType.Int)).Value = showPBR
+            cmdSer.Parameters.Add(New SqlClient.SqlParameter("@ARART", SqlDbType.Int)).Value = intART
+            Try
+                Dim objMin As Object = cmdSer.ExecuteScalar()
+                If objMin IsNot Nothing AndAlso Not IsDBNull(objMin) Then intIndex = lstSerien.IndexOf(CInt(objMin))
+            Catch ex As Exception
+                MsgBox(ex.Message, MsgBoxStyle.SystemModal)
+            Finally
+                cmdSer.Dispose()
+            End Try
+        End If
         Dim iData As Integer
         Dim intReturn As Integer = 0
         iData = intIndex
