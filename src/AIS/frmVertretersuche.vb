@@ -50,7 +50,9 @@ order by VTFIR,VTVTR
 
     Public Sub dgVertreter_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgVertreter.DoubleClick
         ' The number comes from the focused row, whichever part of the grid was double-clicked.
-        VTR = vwVertreter.GetDataRow(vwVertreter.FocusedRowHandle)("VTVTR")
+        Dim row As DataRow = vwVertreter.GetDataRow(vwVertreter.FocusedRowHandle)
+        If row Is Nothing Then Exit Sub
+        VTR = row("VTVTR")
 
         DialogResult = DialogResult.OK
 
