@@ -212,9 +212,9 @@ Public Class frmWartung
         If s <> DialogResult.OK Then Exit Sub
 
         archiv = OpenFileDialog1.FileName
-        ' Every ".zip" in the full path is replaced, including in folder names. Example:
+        ' Only the file extension is replaced, whatever its case. Example:
         ' "C:\AIS\Backup\AIS1.zip" becomes "C:\AIS\Backup\AIS1.bak".
-        zielpfad = OpenFileDialog1.FileName.Replace(".zip", ".bak")
+        zielpfad = Path.ChangeExtension(OpenFileDialog1.FileName, ".bak")
         ' If the user declines, the old file stays in place and ExpandFile still runs.
         If My.Computer.FileSystem.FileExists(zielpfad) = True Then
             If MsgBox("Die Zieldatei " & zielpfad & VbCrLf & "existiert bereits!" & VbCrLf & VbCrLf _
