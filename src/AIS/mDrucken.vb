@@ -97,7 +97,7 @@ Module mDrucken
             If parm_BST = 0 Then
                 sqlcmd.CommandText = "select TOP 1 BPBST, BPPOS from " & Datei & "pos " &
                                    "join Artikel on bpsai=arsai and bpfir=arfir and bppbr=arpbr and bpkol=arkol and bpart=arart and bpvar=arvar " &
-                                   "where BPUSR=@USR and BPFIR=@FIR order by BPPOS desc"
+                                   "where BPUSR=@USR and BPFIR=@FIR order by BPBST desc, BPPOS desc"
                 sqlcmd.Parameters.Clear()
                 sqlcmd.Parameters.Add(New SqlClient.SqlParameter("@USR", SqlDbType.Int)).Value = parm_USR
                 sqlcmd.Parameters.Add(New SqlClient.SqlParameter("@FIR", SqlDbType.Int)).Value = parm_FIR
@@ -105,9 +105,10 @@ Module mDrucken
                 If reader.Read = False Then
                     reader.Close()
                     MsgBox("Keine erfasste Bestellung vorhanden!")
+                    cn.Close()
                     Exit Sub
                 End If
-                ' BPBST of the highest position is read as Decimal and narrowed into the Integer
+                ' The highest BPBST is read as Decimal and narrowed into the Integer
                 ' parameter. Only positions with a matching article row qualify because of the
                 ' join.
                 parm_BST = reader.GetDecimal(0)
@@ -190,6 +191,7 @@ Module mDrucken
             If reader.Read = False Then
                 reader.Close()
                 MsgBox("Keine erfasste Bestellung vorhanden!")
+                cn.Close()
                 Exit Sub
             End If
 
@@ -697,6 +699,7 @@ order by 1, BPART, BPFARBE, BPGROTAB
                     If Modus = "Design" Then
                         .Core.LlDefineLayout(hPrint, "Design Bestellung", CType(2, LlProject), strFilenameProject)
                         reader.Close()
+                        cn.Close()
                         Exit Sub
                     End If
                 Loop While reader.Read()
@@ -722,6 +725,7 @@ order by 1, BPART, BPFARBE, BPGROTAB
             End Try
         End With
         reader.Close()
+        cn.Close()
     End Sub
 
     ''' <summary>
@@ -909,7 +913,8 @@ order by 1, BPART, BPFARBE, BPGROTAB
                     End If
                 End If
             Catch ex As Exception
-                ' Errors are not shown here. The job is only ended.
+                MsgBox(ex.Message)
+                ' The error is shown and a started job is ended.
                 If iPrintJobStarted Then
                     .Core.LlPrintEnd(0)
                 End If
