@@ -61,8 +61,9 @@ Partial Public Class Subsea_Pipeline_Design
 
                     If Check_Diam_out_surface.Checked Then
                         Dim Shade(0 To 2, 0 To 5) As Double
+                        Dim brush As System.Drawing.Drawing2D.PathGradientBrush = Nothing
                         Try
-                            Dim brush As New System.Drawing.Drawing2D.PathGradientBrush(PointsA)
+                            brush = New System.Drawing.Drawing2D.PathGradientBrush(PointsA)
                             Dim a As Double = (x(layer, i, j) + x(layer, i + 1, j) + x(layer, i + 1, j + 1) + x(layer, i, j + 1)) / 4
                             ' Each corner colour channel is its screen position scaled to 0..255
                             ' across the picture box. For example, x = 300 in a 600-wide box gives
@@ -98,21 +99,21 @@ Partial Public Class Subsea_Pipeline_Design
                             Dim Colors As Color() = {Color.FromArgb(0, Shade(2, 1), Shade(1, 1)), Color.FromArgb(0, Shade(2, 2), Shade(1, 2)), Color.FromArgb(0, Shade(2, 3), Shade(1, 3)), Color.FromArgb(0, Shade(2, 4), Shade(1, 4))}
                             brush.SurroundColors = Colors
                             Call g.FillPolygon(brush, PointsA)
-                            brush.Dispose()
                         Catch ex As Exception
                             ' Any failure while filling this cell nudges the Y-rotation scroll bar
-                            ' by one instead of propagating.
-                            HScrollBarYRotation.Value = HScrollBarYRotation.Value + 1
+                            ' by one, when below its maximum, instead of propagating.
+                            If HScrollBarYRotation.Value < HScrollBarYRotation.Maximum Then HScrollBarYRotation.Value = HScrollBarYRotation.Value + 1
                         Finally
-
+                            If brush IsNot Nothing Then brush.Dispose()
                         End Try
                     End If
 
                     If Check_Diam_out.Checked Then
                         ' The outline uses whatever colour the user picked, held as the text box's
                         ' back colour.
-                        Dim Pen As New Pen(Me.Txt_Diam_out.BackColor, 0.1)
-                        Call g.DrawPolygon(Pen, PointsA)
+                        Using Pen As New Pen(Me.Txt_Diam_out.BackColor, 0.1)
+                            Call g.DrawPolygon(Pen, PointsA)
+                        End Using
                     End If
 
                 Next
@@ -161,8 +162,9 @@ Partial Public Class Subsea_Pipeline_Design
 
                     If Check_Diam_in_surface.Checked Then
                         Dim Shade(0 To 2, 0 To 5) As Double
+                        Dim brush As System.Drawing.Drawing2D.PathGradientBrush = Nothing
                         Try
-                            Dim brush As New System.Drawing.Drawing2D.PathGradientBrush(PointsA)
+                            brush = New System.Drawing.Drawing2D.PathGradientBrush(PointsA)
                             Dim a As Double = (x(layer, i, j) + x(layer, i + 1, j) + x(layer, i + 1, j + 1) + x(layer, i, j + 1)) / 4
                             Shade(1, 5) = a / Width * 255
                             Shade(1, 1) = (x(layer, i, j) / Width) * 255
@@ -191,19 +193,19 @@ Partial Public Class Subsea_Pipeline_Design
                             Dim Colors As Color() = {Color.FromArgb(Shade(1, 1), Shade(2, 1), 0), Color.FromArgb(Shade(1, 2), Shade(2, 2), 0), Color.FromArgb(Shade(1, 3), Shade(2, 3), 0), Color.FromArgb(Shade(1, 4), Shade(2, 4), 0)}
                             brush.SurroundColors = Colors
                             Call g.FillPolygon(brush, PointsA)
-                            brush.Dispose()
                         Catch ex As Exception
                             ' Any failure while filling this cell nudges the Y-rotation scroll bar
-                            ' by one instead of propagating.
-                            HScrollBarYRotation.Value = HScrollBarYRotation.Value + 1
+                            ' by one, when below its maximum, instead of propagating.
+                            If HScrollBarYRotation.Value < HScrollBarYRotation.Maximum Then HScrollBarYRotation.Value = HScrollBarYRotation.Value + 1
                         Finally
-
+                            If brush IsNot Nothing Then brush.Dispose()
                         End Try
                     End If
 
                     If Check_Diam_in.Checked Then
-                        Dim Pen As New Pen(Me.Txt_Diam_in.BackColor, 0.1)
-                        Call g.DrawPolygon(Pen, PointsA)
+                        Using Pen As New Pen(Me.Txt_Diam_in.BackColor, 0.1)
+                            Call g.DrawPolygon(Pen, PointsA)
+                        End Using
                     End If
 
                 Next
