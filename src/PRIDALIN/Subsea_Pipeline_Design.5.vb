@@ -101,9 +101,10 @@ Partial Public Class Subsea_Pipeline_Design
                     If Check_Diam_in_surface.Checked = True Then ' OPTION TO DRAW SURROUNDING PIPING SURFACE
                         Dim P_Surround_Color(2, 5) As Double
 
+                        Dim ModeInsu_P_BrushS As Drawing2D.PathGradientBrush = Nothing
                         Try
 
-                            Dim ModeInsu_P_BrushS As Drawing2D.PathGradientBrush = New Drawing2D.PathGradientBrush(Section_Deck_Total)
+                            ModeInsu_P_BrushS = New Drawing2D.PathGradientBrush(Section_Deck_Total)
 
                             Dim SUM_RGB_P As Double
 
@@ -158,12 +159,13 @@ Partial Public Class Subsea_Pipeline_Design
                             ' Section_Deck_Total, so each colour lands on its own vertex.
                             ModeInsu_P_BrushS.SurroundColors = SurroundColors
                             g.FillPolygon(ModeInsu_P_BrushS, Section_Deck_Total) ' CODING TO DRAW THE SURROUNDING COUPONED FILLED PIPING IN A PAGE
-                            ModeInsu_P_BrushS.Dispose()
                         Catch ex As Exception
                             ' Any failure while building or filling this face skips its fill and
-                            ' steps the Y-rotation scroll bar value by one; the outline and the
-                            ' remaining faces are still drawn.
-                            HScrollBarYRotation.Value += 1
+                            ' steps the Y-rotation scroll bar value by one below its maximum; the
+                            ' outline and the remaining faces are still drawn.
+                            If HScrollBarYRotation.Value < HScrollBarYRotation.Maximum Then HScrollBarYRotation.Value += 1
+                        Finally
+                            If ModeInsu_P_BrushS IsNot Nothing Then ModeInsu_P_BrushS.Dispose()
                         End Try
                     End If
 
@@ -175,6 +177,7 @@ Partial Public Class Subsea_Pipeline_Design
                         ' The outline colour is taken from the text box's BackColor, with a pen
                         ' width of 0.1.
                         g.DrawPolygon(Dect_diam_in, Section_Deck_Total)
+                        Dect_diam_in.Dispose()
 
                     End If
                 Next 'next of down horizontal
@@ -260,9 +263,10 @@ Partial Public Class Subsea_Pipeline_Design
                         ' clamped to 0 to 255 before use, as in Inner_Pt.
                         Dim P_Surround_Color(2, 5) As Double
 
+                        Dim ModeInsu_P_BrushS As Drawing2D.PathGradientBrush = Nothing
                         Try
 
-                            Dim ModeInsu_P_BrushS As Drawing2D.PathGradientBrush = New Drawing2D.PathGradientBrush(Section_Deck_Total)
+                            ModeInsu_P_BrushS = New Drawing2D.PathGradientBrush(Section_Deck_Total)
 
                             Dim SUM_RGB_P As Double
 
@@ -306,11 +310,12 @@ Partial Public Class Subsea_Pipeline_Design
                                                             Color.FromArgb(P_Surround_Color(1, 4), P_Surround_Color(2, 4), 0)}
                             ModeInsu_P_BrushS.SurroundColors = SurroundColors
                             g.FillPolygon(ModeInsu_P_BrushS, Section_Deck_Total) ' CODING TO DRAW THE SURROUNDING COUPONED FILLED PIPING IN A PAGE
-                            ModeInsu_P_BrushS.Dispose()
                         Catch ex As Exception
                             ' A failed face is skipped and the Y-rotation scroll bar is stepped by
-                            ' one, as in Inner_Pt.
-                            HScrollBarYRotation.Value += 1
+                            ' one below its maximum, as in Inner_Pt.
+                            If HScrollBarYRotation.Value < HScrollBarYRotation.Maximum Then HScrollBarYRotation.Value += 1
+                        Finally
+                            If ModeInsu_P_BrushS IsNot Nothing Then ModeInsu_P_BrushS.Dispose()
                         End Try
                     End If
 
@@ -324,6 +329,7 @@ Partial Public Class Subsea_Pipeline_Design
                         '***************************************************************************************************************
                         Dim Dect_diam_conc As Pen = New Pen(Txt_Diam_conc.BackColor, 0.1)
                         g.DrawPolygon(Dect_diam_conc, Section_Deck_Total)
+                        Dect_diam_conc.Dispose()
 
                     End If
                 Next 'next of down horizontal
