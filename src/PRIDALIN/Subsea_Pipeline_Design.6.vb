@@ -55,8 +55,9 @@ Partial Public Class Subsea_Pipeline_Design
                     If Check_Cons_Surface.Checked = True Then
                         'Define Matrix
                         Dim RGB(2, 5) As Double
+                        Dim P5 As System.Drawing.Drawing2D.PathGradientBrush = Nothing
                         Try
-                            Dim P5 As New System.Drawing.Drawing2D.PathGradientBrush(PPoly)
+                            P5 = New System.Drawing.Drawing2D.PathGradientBrush(PPoly)
                             Dim Surface_Pressure As Double
                             ' Red follows the horizontal screen position. For example, a mean X of
                             ' 200 on a 400 px wide picture gives 127.5.
@@ -96,18 +97,19 @@ Partial Public Class Subsea_Pipeline_Design
                             Dim myColors() As Color = {Color.FromArgb(RGB(1, 1), RGB(2, 1), 0), Color.FromArgb(RGB(1, 2), RGB(2, 2), 0), Color.FromArgb(RGB(1, 3), RGB(2, 3), 0), Color.FromArgb(RGB(1, 4), RGB(2, 4), 0)}
                             P5.SurroundColors = (myColors)
                             g.FillPolygon(P5, PPoly)
-                            P5.Dispose()
                         Catch ex As Exception
                             ' A cell that fails is not filled, and the Y rotation is moved on by
-                            ' one step.
-                            HScrollBarYRotation.Value = HScrollBarYRotation.Value + 1
+                            ' one step below its maximum.
+                            If HScrollBarYRotation.Value < HScrollBarYRotation.Maximum Then HScrollBarYRotation.Value = HScrollBarYRotation.Value + 1
                         Finally
+                            If P5 IsNot Nothing Then P5.Dispose()
                         End Try
                     End If
                     'Draw line
                     If CheckConcrete.Checked = True Then
                         Dim P5 As New Pen(Txt_Diam_conc.BackColor, 0.1)
                         g.DrawPolygon(P5, PPoly)
+                        P5.Dispose()
                     End If
                 Next k
             Next j
