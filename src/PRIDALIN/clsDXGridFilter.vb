@@ -100,11 +100,11 @@ Public Class clsDXGridFilter
                         Else
                             If BarEditField.EditValue.Contains("*") And Not (BarEditField.EditValue.StartsWith("*") Or BarEditField.EditValue.EndsWith("*")) Then
                                 Dim pos As Integer = BarEditField.EditValue.IndexOf("*")
-                                lstGroupFilter.Add(Value + " Like '" + BarEditField.EditValue.Substring(0, pos) + "*'" + " and " + Value + " like '*" + BarEditField.EditValue.Substring(pos + 1) + "*'")
+                                lstGroupFilter.Add(Value + " Like '" + CStr(BarEditField.EditValue).Substring(0, pos).Replace("'", "''") + "*'" + " and " + Value + " like '*" + CStr(BarEditField.EditValue).Substring(pos + 1).Replace("'", "''") + "*'")
                             ElseIf BarEditField.EditValue.Contains("*") Then
-                                lstGroupFilter.Add(Value + " like '" + BarEditField.EditValue + "'")
+                                lstGroupFilter.Add(Value + " like '" + CStr(BarEditField.EditValue).Replace("'", "''") + "'")
                             Else
-                                lstGroupFilter.Add(Value + " like '*" + BarEditField.EditValue + "*'")
+                                lstGroupFilter.Add(Value + " like '*" + CStr(BarEditField.EditValue).Replace("'", "''") + "*'")
                             End If
                         End If
                     End If
@@ -143,7 +143,7 @@ Public Class clsDXGridFilter
         Dim primaryKeyValues As String = String.Join(",", listFilter)
 
         'Parameter aus Textfeldern auslesen
-        Dim barEditItems As Object = GetGroup(ctlFilter).ItemLinks.OfType(Of RibbonItemLinkInfo).Select(Function(x) x.ItemLink.Item).OfType(Of BarEditItem).FirstOrDefault()
+        Dim barEditItems As Object = GetGroup(ctlFilter).ItemLinks.OfType(Of BarItemLink).Select(Function(x) x.Item).OfType(Of BarEditItem).FirstOrDefault()
 
         'Schlüssel durch primaryKeyValues ersetzen
         strQuery = strQuery.Replace("@" & PrimaryKey, primaryKeyValues)
@@ -161,10 +161,13 @@ Public Class clsDXGridFilter
         listFilter.Clear()
         sqlcmd.CommandText = strQuery
         reader = sqlcmd.ExecuteReader
-        While reader.Read
-            listFilter.Add("'" & Trim(reader.GetValue(0)) & "'")
-        End While
-        reader.Close()
+        Try
+            While reader.Read
+                listFilter.Add("'" & Trim(reader.GetValue(0)) & "'")
+            End While
+        Finally
+            reader.Close()
+        End Try
 
         If listFilter.Count = 0 Then
             Return Me.PrimaryKey & " In (-1)"
@@ -207,6 +210,7 @@ Public Class clsDXGridFilter
             Next
         Next
         For Each k As BarItem In FilterControls.Where(Function(x) Me.GetGroup(x).Tag <> nocount)
+            If TypeOf k Is BarCheckItem AndAlso Not dicAnzahl.ContainsKey(k) AndAlso (k.Tag.ToString.EndsWith(checkedValue) OrElse k.Tag.ToString.EndsWith(uncheckedValue)) Then dicAnzahl.Add(k, 0)
             If Not k.Tag.ToString.EndsWith(checkedValue) AndAlso Not k.Tag.ToString.EndsWith(uncheckedValue) Then
                 If Not dicAnzahl.ContainsKey(k) Then dicAnzahl.Add(k, 0)
                 dicAnzahl(k) = dtAnzahl.Select(CStr(k.Tag)).Length
