@@ -18,6 +18,7 @@ Partial Public Class ctlBestellung
             BSTPos = 0
             Dim myConnection As New SqlConnection
             myConnection.ConnectionString = _connect
+            Try
             myConnection.Open()
             Dim mySqlCommand As New SqlCommand
             mySqlCommand.Connection = myConnection
@@ -42,6 +43,7 @@ Partial Public Class ctlBestellung
                 .Parameters.Add(New SqlParameter("@PBR", SqlDbType.Int)).Value = cbxPBR.Text.Substring(0, 1)
             End With
             reader2 = mySqlCommand.ExecuteReader
+            Try
             While reader2.Read
                 SAI = dbget2("ARSAI")
                 FIR = dbget2("ARFIR")
@@ -215,9 +217,13 @@ Partial Public Class ctlBestellung
                 ' This is set again for every row. With no rows it is never set.
                 K_aew.SelectedIndex = 2
             End While
-            reader2.Close()
-            myConnection.Close()
-            myConnection.Dispose()
+            Finally
+                reader2.Close()
+            End Try
+            Finally
+                myConnection.Close()
+                myConnection.Dispose()
+            End Try
             ' Shows the last row read. If the query returned nothing, the class fields still hold
             ' whatever values they had before this call.
             show_Artikel(SAI, FIR, PBR, KOL, ART, VAR)
