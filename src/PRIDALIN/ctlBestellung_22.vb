@@ -61,7 +61,7 @@ order by KVNAM,KVORT
         cbxLieferadresse.DisplayMember = "KVADR"
 
 
-        ' A failed query or a NULL column ends loading without a message. Rows read before it stay
+        ' A failed query or a NULL column ends loading and shows the error. Rows read before it stay
         ' in the list.
         Try
             reader = sqlcmd.ExecuteReader
@@ -77,7 +77,7 @@ order by KVNAM,KVORT
                 cbxLieferadresse.Items.Add(Adresse)
             End While
         Catch ex As Exception
-
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         Finally
             reader.Close()
         End Try
