@@ -72,8 +72,10 @@ Public Class ctlKD
         ' The customer control sits directly on its page, so its parent is the page to remove.
         ' Closing the last customer tab selects the list page.
         AddHandler ctlKD_Kunde.CloseTab, Sub(ctl, e)
-                                             Me.TabPane1.Pages.Remove(ctl.parent)
+                                             Dim pgClose As TabNavigationPage = ctl.parent
+                                             Me.TabPane1.Pages.Remove(pgClose)
                                              Me.TabPane1.SelectedPage = Me.TabPane1.Pages.Last
+                                             pgClose.Dispose()
                                          End Sub
         ' The page is read back through Pages.Last, so this relies on AddPage appending at the
         ' end. Count is read here before the page exists.
@@ -137,8 +139,8 @@ Public Class ctlKD
                 If Not String.IsNullOrEmpty(reader.GetString(reader.GetOrdinal("KPTELNR"))) Then
                     tiAnschrift.Text &= reader.GetString(reader.GetOrdinal("KPTELNR"))
                 End If
-                If Not String.IsNullOrEmpty(reader.GetString(reader.GetOrdinal("KDHVEMAIL"))) Then
-                    tiAnschrift.Text &= Environment.NewLine & reader.GetString(reader.GetOrdinal("KDHVEMAIL"))
+                If Not String.IsNullOrEmpty(reader("KDHVEMAIL").ToString) Then
+                    tiAnschrift.Text &= Environment.NewLine & reader("KDHVEMAIL").ToString
                 End If
                 If Not String.IsNullOrEmpty(reader.GetString(reader.GetOrdinal("KDWWW"))) Then
                     tiAnschrift.Text &= Environment.NewLine & reader.GetString(reader.GetOrdinal("KDWWW"))
