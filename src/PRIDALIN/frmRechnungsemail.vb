@@ -24,12 +24,11 @@ Public Class frmRechnungsemail
         Dim strmailVorschlag As String = ""
         Try
             If reader.Read Then
-                ' A NULL column makes GetString throw. The empty Catch then keeps whatever was
-                ' found so far and skips the remaining fallbacks. Otherwise the first non-blank of
+                ' A NULL column reads as blank. The first non-blank of
                 ' KDHVEMAIL, KDKP1EMAIL and KDKP2EMAIL wins.
-                strmailVorschlag = reader.GetString(reader.GetOrdinal("KDHVEMAIL")).Trim
-                If strmailVorschlag = "" Then strmailVorschlag = reader.GetString(reader.GetOrdinal("KDKP1EMAIL")).Trim
-                If strmailVorschlag = "" Then strmailVorschlag = reader.GetString(reader.GetOrdinal("KDKP2EMAIL")).Trim
+                strmailVorschlag = reader("KDHVEMAIL").ToString.Trim
+                If strmailVorschlag = "" Then strmailVorschlag = reader("KDKP1EMAIL").ToString.Trim
+                If strmailVorschlag = "" Then strmailVorschlag = reader("KDKP2EMAIL").ToString.Trim
             End If
         Catch
         Finally
@@ -142,12 +141,13 @@ Public Class frmRechnungsemail
         ' Clearing is needed because @KDN is added again, this time as Int.
         Me.sqlcmd.Parameters.Clear()
         Me.sqlcmd.Parameters.Add(New SqlClient.SqlParameter("@KDN", SqlDbType.Int)).Value = intKDN
-        ' The address is stored untrimmed, while BEMTXT2 holds the trimmed text.
-        Me.sqlcmd.Parameters.Add(New SqlClient.SqlParameter("@KDRCHEMAIL", SqlDbType.Char)).Value = txtRCHEMAIL.Text
-        ' Errors are swallowed here, and the dialog closes even if the address was not saved.
+        ' The address is stored trimmed, just like BEMTXT2.
+        Me.sqlcmd.Parameters.Add(New SqlClient.SqlParameter("@KDRCHEMAIL", SqlDbType.Char)).Value = txtRCHEMAIL.Text.Trim
+        ' Errors only show a message, and the dialog closes even if the address was not saved.
         Try
             Call Me.sqlcmd.ExecuteScalar()
         Catch ex As Exception
+            MsgBox("Fehler beim Speichern der Rechnungsemail aufgetreten!" & vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Critical, Spracheinstellungen.sprache("Fehler"))
         End Try
 
         ' DialogResult is never set, so ShowDialog returns Cancel here just as it does for the
