@@ -175,6 +175,7 @@ Partial Public Class Subsea_Pipeline_Design
             obj = New AIS.MainAxes
             obj.XAxes(g, Pen1, Picture_Piping.Width, Picture_Piping.Height / 2) 'x axis line
             obj.YAxes(g, Pen1, Picture_Piping.Width / 2, Picture_Piping.Height) 'y axis line
+            Pen1.Dispose()
         End If
     End Sub
 
@@ -236,7 +237,7 @@ Partial Public Class Subsea_Pipeline_Design
                     ' drawn on the same quad.
                     If Check_Diam_out_surface.Checked = True Then 'Picture_Piping which I call with i
                         Dim array(2, 5) As Double
-                        Dim Col_surface_out As Drawing2D.PathGradientBrush
+                        Dim Col_surface_out As Drawing2D.PathGradientBrush = Nothing
                         Dim Rx As Double
                         Try
                             Col_surface_out = New System.Drawing.Drawing2D.PathGradientBrush(points)
@@ -277,19 +278,18 @@ Partial Public Class Subsea_Pipeline_Design
                             Dim colors As Color() = {Color.FromArgb(0, array(2, 1), array(1, 1)), Color.FromArgb(0, array(2, 2), array(1, 2)), Color.FromArgb(0, array(2, 3), array(1, 3)), Color.FromArgb(0, array(2, 4), array(1, 4))}
                             Col_surface_out.SurroundColors = colors
                             g.FillPolygon(Col_surface_out, points)
-                            Col_surface_out.Dispose()
                         Catch ex As Exception
                             ' If building or filling this quad's gradient fails, the quad is left
-                            ' unfilled and the Y rotation is raised by one. If the scroll bar is
-                            ' already at its maximum, that assignment throws outside this Try.
-                            HScrollBarYRotation.Value = HScrollBarYRotation.Value + 1
+                            ' unfilled and the Y rotation is raised by one below its maximum.
+                            If HScrollBarYRotation.Value < HScrollBarYRotation.Maximum Then HScrollBarYRotation.Value = HScrollBarYRotation.Value + 1
                         Finally
-
+                            If Col_surface_out IsNot Nothing Then Col_surface_out.Dispose()
                         End Try
                     End If
                     If Check_Diam_out.Checked = True Then
                         Dim Pen1 As New Pen(Txt_Diam_out.BackColor, 0.1)
                         g.DrawPolygon(Pen1, points)
+                        Pen1.Dispose()
                     End If
                 Next
             Next
