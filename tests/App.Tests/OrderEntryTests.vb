@@ -174,4 +174,34 @@ Public Class OrderEntryTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub DoubleClickOnTheEmptyCustomerNumberOfANewOrderOpensNothing()
+        Verbinden()
+        Using f As New Form
+            Dim ctl As ctlBestellung = neue_Bestellung(f)
+            Dim geoeffnet As Boolean = False
+            AddHandler ctl.show_AISModul, Sub(Modul, Nr, Tab) geoeffnet = True
+            ctl.K_KDN_DoubleClick(Nothing, EventArgs.Empty)
+            Assert.False(geoeffnet)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ClickOnASizeCaptionOfAFreshlyLoadedArticleEntersNothing()
+        Verbinden()
+        Using f As New Form With {.Size = New Size(1280, 800)}
+            Dim ctl As ctlBestellung = neue_Bestellung(f)
+            ctl.fill_KDN(1010203)
+            Finde(Of TabControl)(ctl, "tabBestellung").SelectedIndex = 1
+            ctl.uebernehmen_Artikel({41020})
+            Dim fg = Finde(Of C1.Win.C1FlexGrid.C1FlexGrid)(ctl, "fgAuf")
+            Application.DoEvents()
+            ' A left press on the caption of size 38 (row 0), as the mouse gives it to the grid.
+            Dim zelle = fg.GetCellDisplayRectangle(5, 0, False)
+            GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
+                Invoke(fg, {New MouseEventArgs(MouseButtons.Left, 1, zelle.X + zelle.Width \ 2, zelle.Y + zelle.Height \ 2, 0)})
+            Assert.Equal(0, CInt(fg(2, 5)))
+        End Using
+    End Sub
+
 End Class
