@@ -273,7 +273,7 @@ Partial Public Class ctlKD_Kunde
             cmd.Dispose()
 
         End Try
-        ToolTipText += "<tr>" + "<td colspan='9'><hr></td><tr>"
+        ToolTipText += "<tr>" + "<td colspan='9'><hr></td></tr>"
         ' One label cell, six spacer columns and the two sums make up the nine header columns.
         ToolTipText += "<tr>" +
             "<td>" + "<b>" + "Total" + "</b></td>" +
