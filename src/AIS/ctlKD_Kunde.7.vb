@@ -60,7 +60,7 @@ Partial Public Class ctlKD_Kunde
             MsgBox(excpt.Message)
             reader.Close()
         End Try
-        ToolTipText = ToolTipText & "<tr><td colspan='9'><hr></td><tr>"
+        ToolTipText = ToolTipText & "<tr><td colspan='9'><hr></td></tr>"
         ToolTipText = ToolTipText _
             & "<tr><td><b>Total</b></td><td colspan='6'>&nbsp;</td>" _
             & "<td style='text-align:right;'>&nbsp; <b>" & Summe_MNG.ToString("##,###,##0 St.") & "</b> &nbsp;</td>" _
@@ -124,7 +124,7 @@ Partial Public Class ctlKD_Kunde
             MsgBox(excpt.Message)
             reader.Close()
         End Try
-        ToolTipText = ToolTipText & "<tr><td colspan='8'><hr></td><tr>"
+        ToolTipText = ToolTipText & "<tr><td colspan='8'><hr></td></tr>"
         ToolTipText = ToolTipText _
             & "<tr><td><b>Total</b></td><td colspan='5'>&nbsp;</td>" _
             & "<td style='text-align:right;'>&nbsp; <b>" & Summe_MNG.ToString("##,###,##0 St.") & "</b> &nbsp;</td>" _
@@ -192,7 +192,7 @@ Partial Public Class ctlKD_Kunde
             MsgBox(excpt.Message)
             reader.Close()
         End Try
-        ToolTipText = ToolTipText & "<tr><td colspan='9'><hr></td><tr>"
+        ToolTipText = ToolTipText & "<tr><td colspan='9'><hr></td></tr>"
         ToolTipText = ToolTipText _
             & "<tr><td><b>Total</b></td><td colspan='6'>&nbsp;</td>" _
             & "<td style='text-align:right;'>&nbsp; <b>" & Summe_MNG.ToString("##,###,##0 St.") & "</b> &nbsp;</td>" _
