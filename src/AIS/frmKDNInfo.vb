@@ -513,7 +513,7 @@ order by AKBESTDAT,isnull(ARMAR,APPBR),APKDWDATV
             cmd2.Dispose()
         End Try
 
-        s = s & "<tr><td colspan='9'><hr></td><tr><tr><td><b>Total</b></td><td colspan='6'>&nbsp;</td><td style='text-align:right;'>&nbsp; <b>" & total_menge.ToString("##,###,##0 St.") & "</b> &nbsp;</td><td style='text-align:right;'><b>" & total_wert.ToString("##,###,##0 ") & wae.Text & "</b></td></tr>"
+        s = s & "<tr><td colspan='9'><hr></td></tr><tr><td><b>Total</b></td><td colspan='6'>&nbsp;</td><td style='text-align:right;'>&nbsp; <b>" & total_menge.ToString("##,###,##0 St.") & "</b> &nbsp;</td><td style='text-align:right;'><b>" & total_wert.ToString("##,###,##0 ") & wae.Text & "</b></td></tr>"
 
 
 
@@ -585,7 +585,7 @@ order by AKAEW
             cmd2.Dispose()
         End Try
 
-        s = s & "<tr><td colspan='5'><hr></td><tr><tr><td><b>Total</b></td><td colspan='2'>&nbsp;</td><td style='text-align:right;'>&nbsp; <b>" & total_menge.ToString("##,###,##0 St.") & "</b> &nbsp;</td><td style='text-align:right;'><b>" & total_wert.ToString("##,###,##0 ") & wae.Text & "</b></td></tr>"
+        s = s & "<tr><td colspan='5'><hr></td></tr><tr><td><b>Total</b></td><td colspan='2'>&nbsp;</td><td style='text-align:right;'>&nbsp; <b>" & total_menge.ToString("##,###,##0 St.") & "</b> &nbsp;</td><td style='text-align:right;'><b>" & total_wert.ToString("##,###,##0 ") & wae.Text & "</b></td></tr>"
 
 
         If total_menge = 0 AndAlso total_wert = 0 Then
