@@ -18,14 +18,14 @@ Partial Public Class ctlKD_Kunde
 
         ' If the old PDF is still open, the delete fails silently and the file remains, so the
         ' second check below reports it to the user instead of overwriting it.
-        If My.Computer.FileSystem.FileExists(_PfadTransfer & _pdfDatei) Then
+        If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.Temp & "\" & _pdfDatei) Then
             Try
-                My.Computer.FileSystem.DeleteFile(_PfadTransfer & _pdfDatei)
+                My.Computer.FileSystem.DeleteFile(My.Computer.FileSystem.SpecialDirectories.Temp & "\" & _pdfDatei)
             Catch ex As Exception
             End Try
         End If
 
-        If My.Computer.FileSystem.FileExists(_PfadTransfer & _pdfDatei) Then
+        If My.Computer.FileSystem.FileExists(My.Computer.FileSystem.SpecialDirectories.Temp & "\" & _pdfDatei) Then
             MsgBox("PDF Kunde ist bereits geöffnet - bitte schliessen!", vbInformation, sprache("Fehler"))
             Exit Sub
         End If
