@@ -79,6 +79,36 @@ Public Class OrderManagementTests
     End Sub
 
     <Fact>
+    Public Sub List_print_takes_an_order_of_a_new_customer()
+        Dim Fenster As Form = Nothing
+        Dim vw = Bestellverwaltung(Fenster)
+        Try
+            ' An entered order of a new customer, whose number is not in KUNDEN yet: the list has no name or place for it.
+            Using con As New SqlClient.SqlConnection(AIS.AISUtils._connect)
+                con.Open()
+                Using cmd As New SqlClient.SqlCommand("insert into BSTKopf (BKUSR, BKFIR, BKBST, BKPBR, BKKDN, BKWAE, BKAEW, BKKDWDATV, BKKZNEUKDN, BKERFDAT, BKKZSTATUS) values (17, 1, 98, 1, 1999999, 'EUR', 1, @DAT, 'J', @DAT, 'E')", con)
+                    cmd.Parameters.AddWithValue("@DAT", Today)
+                    cmd.ExecuteNonQuery()
+                End Using
+            End Using
+            vw.fill_Bestellungen()
+            Dim Beginn As Date = Now.AddSeconds(-1)
+            vw.menDruckenListe_Click(Nothing, EventArgs.Empty)
+            Dim pdf As New IO.FileInfo(IO.Path.Combine(IO.Path.GetTempPath, "Bestellungen.pdf"))
+            Assert.True(pdf.Exists AndAlso pdf.LastWriteTime >= Beginn)
+            Assert.Contains("1999999", IO.File.ReadAllText(pdf.FullName, System.Text.Encoding.GetEncoding(1252)))
+        Finally
+            Using con As New SqlClient.SqlConnection(AIS.AISUtils._connect)
+                con.Open()
+                Using cmd As New SqlClient.SqlCommand("delete from BSTKopf where BKUSR=17 and BKFIR=1 and BKBST=98", con)
+                    cmd.ExecuteNonQuery()
+                End Using
+            End Using
+            Fenster.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Delete_removes_the_order()
         Dim Fenster As Form = Nothing
         Dim vw = Bestellverwaltung(Fenster)
