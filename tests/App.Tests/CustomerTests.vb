@@ -46,6 +46,20 @@ Public Class CustomerTests
     End Sub
 
     <Fact>
+    Public Sub Closed_customer_tab_is_released()
+        Anmelden()
+        Using f As New Form With {.Size = New Size(1280, 900)}, kd As New ctlKD
+            f.Controls.Add(kd)
+            f.Show()
+            kd.init()
+            kd.fill(1010203, "tabAllgemein")
+            Dim kunde As ctlKD_Kunde = kd.TabPane1.SelectedPage.Controls.OfType(Of ctlKD_Kunde).Single
+            kunde.btnEnde_Click(Nothing, EventArgs.Empty)
+            Assert.True(kunde.IsDisposed)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Search_without_match_gives_an_empty_list()
         Anmelden()
         Using f As New Form With {.Size = New Size(1280, 900)}, liste As New ctlKD_Liste
