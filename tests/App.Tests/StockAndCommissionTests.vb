@@ -88,6 +88,22 @@ Public Class StockAndCommissionTests
     End Sub
 
     <Fact>
+    Public Sub CommissionLinesDoubleClickOnAnEmptyGridOpensNothing()
+        Assert.DoesNotContain(">", Verbindung.Substring(0, 1))
+        Dim ctl As New AIS.ctlProvision
+        Dim geoeffnet As Boolean
+        AddHandler ctl.show_AISModul, Sub(m, n, t) geoeffnet = True
+        Dim meldungen = Ausfuehren(ctl, Sub()
+                                            ctl.init()
+                                            ctl.Visible = True
+                                            ctl.DsAIS1.Tables("ProvPos").Clear()
+                                            ctl.dgProvPos_Click(ctl.dgProvPos, EventArgs.Empty)
+                                        End Sub)
+        Assert.Empty(meldungen)
+        Assert.False(geoeffnet)
+    End Sub
+
+    <Fact>
     Public Sub RepresentativePickerReturnsTheChosenRepresentative()
         Assert.DoesNotContain(">", Verbindung.Substring(0, 1))
         Dim frm As New AIS.frmVertretersuche
