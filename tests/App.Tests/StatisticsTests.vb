@@ -76,6 +76,17 @@ Public Class StatisticsTests
         Assert.Equal(6, Statistik.vwKundenliste.RowCount)
     End Sub
 
+    <Fact>
+    Public Sub DoubleClickOnAnEmptyCustomerListOpensNothing()
+        Dim geoeffnet As Boolean
+        AddHandler Statistik.show_AISModul, Sub(m, n, t) geoeffnet = True
+        Statistik.btnWiederbesteller.Checked = True
+        Assert.Equal(0, Statistik.vwKundenliste.RowCount)
+        Statistik.vwKundenliste_DoubleClick(Statistik.vwKundenliste, EventArgs.Empty)
+        Assert.False(geoeffnet)
+        Assert.Empty(Dialoge)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         Waechter.Stop()
         Fenster.Close()
