@@ -77,4 +77,18 @@ Public Class SettingsTests
         Assert.Equal(23, AIS.AISUtils._VTR)
     End Sub
 
+    <Fact>
+    Public Sub Double_click_on_an_emptied_representative_list_picks_nobody()
+        Anmelden()
+        Using frm As New AIS.frmVertretersuche
+            frm.Show()
+            frm.vwVertreter.ShowFindPanel()
+            frm.vwVertreter.FindFilterText = "Gibt es nicht"
+            Application.DoEvents()
+            Assert.Equal(0, frm.vwVertreter.RowCount)
+            frm.dgVertreter_DoubleClick(Nothing, EventArgs.Empty)
+            Assert.Equal(0, frm.VTR)
+        End Using
+    End Sub
+
 End Class
