@@ -1,4 +1,4 @@
-' Article pictures (issue 23): the program builds picture paths with "\"; under Mono GDI+ must get them in the
+' Article pictures: the program builds picture paths with "\"; under Mono GDI+ must get them in the
 ' system's own form. Runs against the SQL Server stand-in started by .ci/test (AIS212 from db/).
 Imports AIS
 

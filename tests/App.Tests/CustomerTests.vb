@@ -1,4 +1,4 @@
-' Customer master (issue 14): the customer module on the seeded database AIS212 of the SQL Server stand-in
+' Customer master: the customer module on the seeded database AIS212 of the SQL Server stand-in
 ' (started as in .ci/test). The ini is written fresh into a temporary folder, so the program's defaults apply.
 Imports AIS
 

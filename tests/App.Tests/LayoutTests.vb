@@ -1,4 +1,4 @@
-' Exit and grid layouts (issue 27): the main window as the login form opens it on the seeded database AIS212 of
+' Exit and grid layouts: the main window as the login form opens it on the seeded database AIS212 of
 ' the SQL Server stand-in (started as in .ci/test). The ini and the layout files go to a fresh folder per run.
 Imports AIS
 
@@ -36,7 +36,7 @@ Public Class LayoutTests
         Dim haupt = Programmstart()
         haupt.btnBildschirm_Click(Nothing, EventArgs.Empty)
         Assert.Contains(Application.OpenForms.Cast(Of Form), Function(f) TypeOf f Is frmScreenShot)
-        ' A window dropped while shown stays on top, empty, at the saved place under Mono, and the mirror gets a new one elsewhere (issue 33).
+        ' A window dropped while shown stays on top, empty, at the saved place under Mono, and the mirror gets a new one elsewhere.
         Assert.True(Application.OpenForms.OfType(Of frmScreenShot).Single.IsHandleCreated)
         haupt.btnEnde_Click(Nothing, EventArgs.Empty)
         ' The program ends after all forms are closed.

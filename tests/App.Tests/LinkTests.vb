@@ -1,4 +1,4 @@
-' Links handed to the system (issue 22): under Mono they reach xdg-open through start_Process. An xdg-open of
+' Links handed to the system: under Mono they reach xdg-open through start_Process. An xdg-open of
 ' the test's own, first in PATH, writes down what it was given. Runs against the SQL Server stand-in started by
 ' .ci/test (AIS212 from db/); a message box that comes up is closed.
 Imports AIS

@@ -1,4 +1,4 @@
-' Settings the program keeps in AIS.ini (issue 26): the last customer of a saved order and the picked representative,
+' Settings the program keeps in AIS.ini: the last customer of a saved order and the picked representative,
 ' on the seeded database AIS212 of the SQL Server stand-in (started as in .ci/test). The ini is written into a fresh
 ' temporary folder per run, so the program's defaults apply.
 Public Class SettingsTests

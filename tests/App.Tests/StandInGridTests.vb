@@ -1,7 +1,7 @@
-' Jobs that rest on the stand-in grids and tabs of stubs/Vendors under Mono (issue 24), on the seeded database
+' Jobs that rest on the stand-in grids and tabs of stubs/Vendors under Mono, on the seeded database
 ' AIS212 of the SQL Server stand-in (started as in .ci/test): deleting an order while a cell of the list is being
 ' edited, closing the only customer tab, a column width of the stock list, a date entered in and one emptied from
-' the overdue-order review (issue 33), clicks on a size cell.
+' the overdue-order review, clicks on a size cell.
 Imports AIS
 
 Public Class StandInGridTests

@@ -1,4 +1,4 @@
-' Stock filters, parcel tracking addresses and the customer export (issue 29) on the seeded database AIS212 (SQL
+' Stock filters, parcel tracking addresses and the customer export on the seeded database AIS212 (SQL
 ' Server stand-in on 127.0.0.1, see .ci/test). Message boxes are closed by a watchdog and fail the test instead.
 Public Class StockAndTrackingTests
 
