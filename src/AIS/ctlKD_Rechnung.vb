@@ -381,7 +381,7 @@ Public Class ctlKD_Rechnung
         ' A negative handle means no data row is focused, for example when the auto-filter row is
         ' focused.
         If vwRechKopf.FocusedRowHandle < 0 Then Return
-        Dim DR As dsKundenstamm.RechkopfRow = CType(CType(CType(vwRechKopf.GetRow(vwRechKopf.FocusedRowHandle), DataRowView).Row, DataRow), dsKundenstamm.RechkopfRow)
+        Dim DR As dsKundenstamm.RechkopfRow = CType(CType(vwRechKopf.GetRow(vwRechKopf.FocusedRowHandle), DataRowView).Row, dsKundenstamm.RechkopfRow)
 
         ' The invoice archive only has documents from 2016 on. Older invoices get a notice instead
         ' of a lookup.
@@ -496,7 +496,7 @@ Public Class ctlKD_Rechnung
 
     Public Sub vwRechKopf_FocusedRowChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles vwRechKopf.FocusedRowChanged
         If vwRechKopf.FocusedRowHandle < 0 Then Return
-        Dim dr As dsKundenstamm.RechkopfRow = CType(CType(CType(vwRechKopf.GetRow(vwRechKopf.FocusedRowHandle), DataRowView).Row, DataRow), dsKundenstamm.RechkopfRow)
+        Dim dr As dsKundenstamm.RechkopfRow = CType(CType(vwRechKopf.GetRow(vwRechKopf.FocusedRowHandle), DataRowView).Row, dsKundenstamm.RechkopfRow)
         Dim RCHKEY As Integer = CInt(dr.RKRCHKEY)
 
         ' The picture grid is detached while BildPos is rebuilt. While detached, GetRatio returns
