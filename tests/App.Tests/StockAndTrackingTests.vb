@@ -96,15 +96,19 @@ Public Class StockAndTrackingTests
         Next
     End Sub
 
-    <Fact>
-    Public Sub CustomerExportKeepsTheDecimalsOfTheCoordinates()
-        Assert.DoesNotContain(">", Verbindung.Substring(0, 1))
-        ' The export opens the file with xdg-open: a silent one of the test's own stands first in PATH.
+    ' An export opens its file with xdg-open: a silent one of the test's own stands first in PATH.
+    Friend Shared Sub Stilles_xdg_open()
         Dim bin As String = IO.Path.Combine(IO.Path.GetTempPath(), "ais_export_tests_" & Process.GetCurrentProcess.Id.ToString)
         IO.Directory.CreateDirectory(bin)
         IO.File.WriteAllText(IO.Path.Combine(bin, "xdg-open"), "#!/bin/sh" & vbLf & "exit 0" & vbLf)
         Process.Start("chmod", "+x " & IO.Path.Combine(bin, "xdg-open")).WaitForExit()
         Environment.SetEnvironmentVariable("PATH", bin & IO.Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
+    End Sub
+
+    <Fact>
+    Public Sub CustomerExportKeepsTheDecimalsOfTheCoordinates()
+        Assert.DoesNotContain(">", Verbindung.Substring(0, 1))
+        Stilles_xdg_open()
         Dim datei As String = IO.Path.Combine(AIS.AISUtils._PfadTransfer, "Kunden.xlsx")
         If IO.File.Exists(datei) Then IO.File.Delete(datei)
         Dim ctl As New AIS.ctlKD_Liste
