@@ -144,8 +144,10 @@ order by AKBESTDAT desc,AWBEZ ", AISUtils.getSaiKZ(SAI), AISUtils.getSaiKZ(SAI))
             ' far.
             XtraMessageBox.Show(ex.Message)
         Finally
-            If SQLreader IsNot Nothing Then SQLreader.Close()
-            If SQLreader IsNot Nothing Then SQLreader.Dispose()
+            If SQLreader IsNot Nothing Then
+                SQLreader.Close()
+                SQLreader.Dispose()
+            End If
             SQLcmd.Dispose()
         End Try
 
