@@ -119,6 +119,8 @@ Partial Public Module AISUtils
         If Not t.Columns.Contains("URLOnlineKataloge") Then t.Columns.Add("URLOnlineKataloge", GetType(String)).DefaultValue = ""
         If Not t.Columns.Contains("KartenURL") Then t.Columns.Add("KartenURL", GetType(String)).DefaultValue = ""
         If Not t.Columns.Contains("B2BURL") Then t.Columns.Add("B2BURL", GetType(String)).DefaultValue = ""
+        If Not t.Columns.Contains("AdminUser") Then t.Columns.Add("AdminUser", GetType(String)).DefaultValue = ""
+        If Not t.Columns.Contains("AdminPassword") Then t.Columns.Add("AdminPassword", GetType(String)).DefaultValue = ""
     End Sub
 
     Private Function ini_Wert(ByVal Spalte As String) As Object

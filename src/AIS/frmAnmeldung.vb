@@ -86,7 +86,10 @@ Partial Public Class frmAnmeldung
         End If
 
         'Benutzer gegen Datenbank prüfen
-        If txtBenutzer.Text.ToUpper = "ADMINISTRATOR" And txtKennwort.Text.ToUpper = "ADMINKENNWORT" Then
+        '    Administrator aus der Ini (AdminUser/AdminPassword); leer = kein Administrator
+        Dim AdminUser As String = AISUtils.ini_Text("AdminUser", "")
+        Dim AdminPassword As String = AISUtils.ini_Text("AdminPassword", "")
+        If AdminUser <> "" And AdminPassword <> "" And txtBenutzer.Text.ToUpper = AdminUser.ToUpper And txtKennwort.Text.ToUpper = AdminPassword.ToUpper Then
             If System.Security.Principal.WindowsIdentity.GetCurrent.IsAuthenticated Then
 
                 AISUtils._AISUSR = 999

@@ -52,4 +52,12 @@ Public Class LoginTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AdministratorNameOfTheCodeIsRefused()
+        Using frm As AIS.frmAnmeldung = Anmelden("ADMINISTRATOR", "ADMINKENNWORT")
+            Assert.Equal(0, AIS.AISUtils._AISUSR)
+            Assert.Contains("Ungültige Zugangsdaten", frm.lblStatus.Text)
+        End Using
+    End Sub
+
 End Class
