@@ -170,7 +170,7 @@ Partial Public Class frmAnmeldung
         If AISUtils._PfadDownload <> "" And AISUtils._LastDataDownload <> "" Then
 
             If My.Computer.FileSystem.FileExists(AISUtils._PfadDownload & "UPDAIS" & AISUtils._AISGruppe.ToString & ".zip") Then
-                If AISUtils._LastDataDownload < My.Computer.FileSystem.GetFileInfo(AISUtils._PfadDownload & "UPDAIS" & AISUtils._AISGruppe.ToString & ".zip").LastWriteTime.ToString Then
+                If CDate(AISUtils._LastDataDownload) < My.Computer.FileSystem.GetFileInfo(AISUtils._PfadDownload & "UPDAIS" & AISUtils._AISGruppe.ToString & ".zip").LastWriteTime Then
                     If MsgBox("Es existiert ein neuer Datendownload vom " & My.Computer.FileSystem.GetFileInfo(AISUtils._PfadDownload & "UPDAIS" & AISUtils._AISGruppe.ToString & ".zip").LastWriteTime.ToString & " Uhr" & vbCrLf _
                               & "Sollen ihre Daten jetzt aktualisiert werden ?", MsgBoxStyle.YesNo, "Datenaktualisierung") = MsgBoxResult.Yes Then
                         Try

@@ -60,4 +60,37 @@ Public Class LoginTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub DownloadNewerThanTheLastOfAnotherMonthIsOffered()
+        Dim vorher As String = Environment.GetEnvironmentVariable("AIS_INIPATH")
+        Dim ordner As String = IO.Path.Combine(IO.Path.GetTempPath(), "ais_login_tests_" & Process.GetCurrentProcess.Id.ToString)
+        IO.Directory.CreateDirectory(ordner)
+        Environment.SetEnvironmentVariable("AIS_INIPATH", ordner)
+        Dim Titel As New List(Of String)
+        Dim wache As New Timer With {.Interval = 200}
+        AddHandler wache.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
+                                       Titel.Add(f.Text)
+                                       f.DialogResult = DialogResult.No
+                                   Next
+                               End Sub
+        Try
+            ' Last download in December, the update in the download folder from January.
+            AIS.AISUtils.loadIni()
+            AIS.AISUtils.AnwendungsSettings.pathDownload = ordner
+            AIS.AISUtils.AnwendungsSettings.LastDownload = New Date(2024, 12, 5)
+            AIS.AISUtils.saveIni()
+            IO.File.WriteAllText(IO.Path.Combine(ordner, "UPDAIS1.zip"), "")
+            IO.File.SetLastWriteTime(IO.Path.Combine(ordner, "UPDAIS1.zip"), New Date(2025, 1, 2))
+            wache.Start()
+            Anmelden("demo", "demo")
+            AIS.AISUtils.frmAIS.Close()
+            Assert.Contains("Datenaktualisierung", Titel)
+        Finally
+            wache.Stop()
+            Environment.SetEnvironmentVariable("AIS_INIPATH", vorher)
+            IO.Directory.Delete(ordner, True)
+        End Try
+    End Sub
+
 End Class
