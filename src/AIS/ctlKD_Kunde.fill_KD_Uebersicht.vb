@@ -203,11 +203,12 @@ Partial Public Class ctlKD_Kunde
         End Try
 
         ' RKRCHART 10 selects invoices. The Replace moves APPGR filters onto the invoice position
-        ' column RPPGR.
+        ' column RPPGR. An order-channel filter (AKAEW) leaves the invoice rows unfiltered, as in
+        ' their tooltips.
         sqlcmd.CommandText =
             "select RKRCHDAT,RPSAIKZ,sum(RPEUR) as RPEUR,sum(RPMNG) as RPMNG,sum(RPWAE) as RPWAE from LJRECHKOPF join LJRECHPOS on RKRCHKEY=RPRCHKEY " +
               IIf(Zusatzbedingung.Contains("and AR"), "join Artikel on RPARTKEY=ARARTKEY ", "") +
-              "where RKKDN=@KDN and RKRCHART=10 and RPPGR<@PGR_WERBUNG " + Zusatzbedingung.Replace("and AP", "and RP") +
+              "where RKKDN=@KDN and RKRCHART=10 and RPPGR<@PGR_WERBUNG " + IIf(Zusatzbedingung.Contains("AKAEW"), "", Zusatzbedingung.Replace("and AP", "and RP")) +
               "group by RKRCHDAT,RPSAIKZ " +
               "order by RKRCHDAT "
         sqlcmd.Parameters.Clear()
@@ -270,14 +271,14 @@ Partial Public Class ctlKD_Kunde
         sqlcmd.CommandText =
               "select RKRCHDAT,RPSAIKZ,sum(RPEUR) as RPEUR,sum(RPMNG) as RPMNG,sum(RPWAE) as RPWAE from VJRECHKOPF join VJRECHPOS on RKRCHKEY=RPRCHKEY " +
               IIf(Zusatzbedingung.Contains("and AR"), "join Artikel on RPARTKEY=ARARTKEY ", "") +
-              "where RKKDN=@KDN and RKRCHART=20 " + Zusatzbedingung.Replace("and AP", "and RP") +
+              "where RKKDN=@KDN and RKRCHART=20 " + IIf(Zusatzbedingung.Contains("AKAEW"), "", Zusatzbedingung.Replace("and AP", "and RP")) +
               "group by RKRCHDAT,RPSAIKZ " +
               "union all " +
               "select RKRCHDAT,RPSAIKZ,sum(RPEUR),sum(RPMNG),sum(RPWAE) " +
               "from LJRECHKOPF " +
               "join LJRECHPOS on RKRCHKEY=RPRCHKEY " +
               IIf(Zusatzbedingung.Contains("and AR"), "join Artikel on RPARTKEY=ARARTKEY ", "") +
-              "where RKKDN=@KDN and RKRCHART=20 " + Zusatzbedingung.Replace("and AP", "and RP") +
+              "where RKKDN=@KDN and RKRCHART=20 " + IIf(Zusatzbedingung.Contains("AKAEW"), "", Zusatzbedingung.Replace("and AP", "and RP")) +
               "group by RKRCHDAT,RPSAIKZ " +
              "order by RKRCHDAT "
         sqlcmd.Parameters.Clear()

@@ -96,4 +96,22 @@ Public Class CustomerTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Order_channel_button_keeps_the_delivery_and_credit_note_rows()
+        Anmelden()
+        Using f As New Form With {.Size = New Size(1280, 900)}, kd As New ctlKD
+            f.Controls.Add(kd)
+            f.Show()
+            kd.init()
+            kd.fill(1020304, "tabAllgemein")
+            Dim kunde As ctlKD_Kunde = kd.TabPane1.SelectedPage.Controls.OfType(Of ctlKD_Kunde).Single
+            Finde(Of RadioButton)(kunde, "radART_EDI").Checked = True
+            ' The order-channel buttons filter the order rows; the totals of the delivery row (9) and the
+            ' credit-note row (12) stay those of all invoices, as their tooltips list them.
+            Dim grid = Finde(Of C1.Win.C1FlexGrid.C1FlexGrid)(kunde, "dgKD_Uebersicht")
+            Assert.Equal(1007D, CDec(grid(9, 13)))
+            Assert.Equal(-59.8D, CDec(grid(12, 13)))
+        End Using
+    End Sub
+
 End Class
