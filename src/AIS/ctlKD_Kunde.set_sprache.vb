@@ -354,8 +354,9 @@ Partial Public Class ctlKD_Kunde
                 MsgBox(ex.Message)
             End Try
         Finally
-            ' The reader is closed in Finally whether the read worked or failed.
-            reader.Close()
+            ' The reader is closed in Finally whether the read worked or failed. A query that failed
+            ' before any reader was opened leaves it Nothing.
+            If reader IsNot Nothing Then reader.Close()
         End Try
 
         ' An existing note gives the "Info" caption and the note image. No note gives an empty
