@@ -812,8 +812,8 @@ Namespace AIS
             If btnBUEmit.Pressed Then
                 strValue &= "ARBUE=1 or "
             End If
-            If btnHSC.Pressed Then
-                strValue &= "ARHSC=1 or "
+            If btnIBU.Pressed Then
+                strValue &= "ARIBU=1 or "
             End If
 
             If strValue.Length > 0 Then

@@ -58,6 +58,26 @@ Public Class StockAndCommissionTests
     End Sub
 
     <Fact>
+    Public Sub StockInnerUnderwireButtonNarrowsTheList()
+        Assert.DoesNotContain(">", Verbindung.Substring(0, 1))
+        Dim ctl As New AIS.ctlLagerbestand
+        Dim grid As C1.Win.C1TrueDBGrid.C1TrueDBGrid = ctl.dgBestand
+        Dim alle, gefiltert As Integer
+        Dim meldungen = Ausfuehren(ctl, Sub()
+                                            ctl.init()
+                                            ctl.Visible = True
+                                            ctl.btnFilterReset_Click(Nothing, EventArgs.Empty)
+                                            alle = grid.Splits(0).Rows.Count
+                                            ctl.btnIBU.Pressed = True
+                                            ctl.grpBuegel_Button_Click(ctl.btnIBU, EventArgs.Empty)
+                                            gefiltert = grid.Splits(0).Rows.Count
+                                        End Sub)
+        Assert.Empty(meldungen)
+        ' No stocked article of the seed has an inner underwire.
+        Assert.True(gefiltert < alle, "the inner underwire button did not narrow " & alle.ToString & " rows")
+    End Sub
+
+    <Fact>
     Public Sub CommissionStatementPrintWritesItsLines()
         Assert.DoesNotContain(">", Verbindung.Substring(0, 1))
         AIS.AISUtils.AnwendungsSettings.SubAgents = True
