@@ -125,10 +125,11 @@ Public Class ctlProvision
             "from VertreterProvision " & vbNewLine &
             "where VPFIR=@FIR {0}" & vbNewLine &
             "group by VPVTR,VPABRDAT,VPPBR,VPBELWHRBZ " & vbNewLine &
-            "order by VPABRDAT desc,VPPBR " & vbNewLine, IIf(checkServer(), "and VPVTR=_VTR ", ""))
+            "order by VPABRDAT desc,VPPBR " & vbNewLine, IIf(checkServer(), "and VPVTR=@VTR ", ""))
 
         da = New SqlDataAdapter(sql, _sqlcon)
         da.SelectCommand.Parameters.Add(New SqlParameter("@FIR", SqlDbType.Int)).Value = _FIR
+        da.SelectCommand.Parameters.Add(New SqlParameter("@VTR", SqlDbType.Int)).Value = _VTR
 
         ' The table is cleared before Fill, so a reload replaces the rows instead of adding to
         ' them.

@@ -108,6 +108,22 @@ Public Class StockAndCommissionTests
     End Sub
 
     <Fact>
+    Public Sub CommissionHeadersLoadForTheAgentOnTheCompanyServer()
+        Assert.DoesNotContain(">", Verbindung.Substring(0, 1))
+        ' A server that is not this machine narrows the headers to the agent's own (checkServer).
+        Dim server As String = AIS.AISUtils.AnwendungsSettings.SQLServer
+        AIS.AISUtils.AnwendungsSettings.SQLServer = "aisserver,1433"
+        AIS.AISUtils._VTR = 17
+        Dim ctl As New AIS.ctlProvision
+        Try
+            Assert.Empty(Ausfuehren(ctl, Sub() ctl.init()))
+        Finally
+            AIS.AISUtils.AnwendungsSettings.SQLServer = server
+        End Try
+        Assert.NotEmpty(ctl.DsAIS1.Tables("ProvKopf").Rows)
+    End Sub
+
+    <Fact>
     Public Sub CommissionLinesDoubleClickOnAnEmptyGridOpensNothing()
         Assert.DoesNotContain(">", Verbindung.Substring(0, 1))
         Dim ctl As New AIS.ctlProvision
