@@ -347,7 +347,7 @@ Partial Public Class ctlBestellung
         If lnkKMV.Visible = True Then lnkKMV.Location = New Point(intX, intY) : intX += lnkKMV.Size.Width + 2
 
         lblSET.Visible = True
-        cbxSET.SelectedItem = "Set " & String.Format("Set {0:#}", dvkopf_art(c)("liefset"))
+        cbxSET.SelectedItem = String.Format("Set {0:#}", dvkopf_art(c)("liefset"))
         cbxSET.Visible = True
 
         P_ArtBSTTxt.Text = CType(dvkopf_art(c)("ArtBSTtxt"), String) : P_ArtBSTTxt.Visible = True
