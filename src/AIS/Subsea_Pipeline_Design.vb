@@ -45,9 +45,9 @@ Partial Public Class Subsea_Pipeline_Design
         ' is 0.0873 rad.
         AngleRadis = (90 - txtAngle.Text) / 180 * 3.141592654
         counter = 0
-        ' In this area formula the inner diameter is taken as Eff_Out_Diameter minus
+        ' In this area formula the inner diameter is taken as Eff_Out_Diameter minus two walls of
         ' Initial_Pipe_Thickness.
-        area = 3.141592654 * Eff_Out_Diameter ^ 2 / 4 - 3.141592654 * (Eff_Out_Diameter - Initial_Pipe_Thickness) ^ 2 / 4
+        area = 3.141592654 * Eff_Out_Diameter ^ 2 / 4 - 3.141592654 * (Eff_Out_Diameter - 2 * Initial_Pipe_Thickness) ^ 2 / 4
         Dim Len0y As Single = 0
         dtx = txtHorizontalForce.Text
         verticallow = 0
