@@ -14,8 +14,8 @@ Partial Public Class Subsea_Pipeline_Design
 
     ''' <summary>
     ''' Builds the J-lay profile in 10 m steps, filling the table and Chart2, and stops once the
-    ''' accumulated depth drops below -Water_Depth. The loop has no other exit, so each step must
-    ''' lower the depth.
+    ''' accumulated depth drops below -Water_Depth, or after a step that no longer lowers it (the
+    ''' pipe has turned past level, or its angle is NaN), as no later step would.
     ''' </summary>
     Private Sub Installation()
         Pipe_List_Coordinates.Items.Clear()
@@ -105,7 +105,7 @@ Partial Public Class Subsea_Pipeline_Design
             If radius < tower1 Then
                 radius = tower1
             End If
-        Loop Until moment < -Water_Depth
+        Loop Until moment < -Water_Depth Or Not dtz > 0
 
         ' itr has already been advanced one step past the last listed row. Bending is the value
         ' from the final step.

@@ -107,6 +107,28 @@ Public Class SimulationTests
     End Sub
 
     <Fact>
+    Public Sub Installation_without_horizontal_force_ends_where_the_pipe_stops_going_down()
+        Dim rows As Integer
+        Dim boxes = Bounded(30, Sub()
+                                    Using form = OpenForm()
+                                        Click(form, form.Properties, form.Btn_Simulation)
+                                        ' The 50 m hanging from the vessel end above the 100 m depth.
+                                        form.txtSpanReleased.Text = "50"
+                                        form.txtAngle.Text = "85"
+                                        form.txtHorizontalForce.Text = "0"
+                                        form.Txt_Min_X_Coordinate.Text = "0"
+                                        form.Txt_Max_X_Coordinate.Text = "300"
+                                        form.Txt_Max_Y_Coordinate.Text = "0"
+                                        Click(form, form.Pipe_Installation, form.Btn_Installation)
+                                        rows = form.Pipe_List_Coordinates.Items.Count
+                                    End Using
+                                End Sub)
+
+        Assert.Empty(boxes)
+        Assert.True(rows > 1)
+    End Sub
+
+    <Fact>
     Public Sub A_second_simulation_gives_the_same_buoyancy_and_one_more_span_row()
         Using form = OpenForm()
             Click(form, form.Properties, form.Btn_Simulation)
