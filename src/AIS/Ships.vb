@@ -1,12 +1,12 @@
 Namespace AIS
 Module Ships
     ''' <summary>
-    ''' MMSI is Single here but String in Detail, so copying between the two needs a conversion.
+    ''' MMSI is a String here, as in Detail, so copying between the two needs no conversion.
     ''' </summary>
     Public Structure Kapals
         Dim No As Integer
         Dim Name_Ship() As String
-        Dim MMSI() As Single
+        Dim MMSI() As String
         Dim IMO() As String
         Dim Call_Sign() As String
         Dim Type_Ship() As String
