@@ -29,6 +29,8 @@ Public Class Hull_Line
         Dim RZTJJTemp(No_Lines, 40) As Single
         Dim YZTJJTemp(No_Lines, 40) As Single
 
+        ' The points are those of the type that B_Spline resamples as the hull.
+        Dim Hull As Integer = Array.IndexOf(Type_Section, "Hull")
 
         Dim Pen As Pen
         Pen = New Pen(Color.Yellow, 0.1)
@@ -39,10 +41,16 @@ Public Class Hull_Line
             For J = 0 To No_Lines - 1
                 ' This pass includes No_Point(J) itself, so each line has No_Point(J)+1 points.
                 For K = 0 To No_Point(J)
+                    TJJ(I, J, K) = GridZoom * XYZskala * Point1.x(Hull, I, J, K)
+                    TJJSkala(I, J, K) = GridZoom * XYZskala * Point1.y(Hull, I, J, K)
+                    TJJZ(I, J, K) = GridZoom * XYZskala * Point1.z(Hull, I, J, K)
                     obj = New Math
                     obj.MatrixBuild(XRotate, YRotate, ZRotate)
                     RotPoint = RotatePoint(TJJ(I, J, K), TJJSkala(I, J, K), TJJZ(I, J, K))
 
+                    TJJ(I, J, K) = RotPoint.X
+                    TJJSkala(I, J, K) = RotPoint.Y
+                    TJJZ(I, J, K) = RotPoint.Z
                 Next
             Next
         Next
@@ -74,6 +82,8 @@ Public Class Hull_Line
         Dim RZTJJTemp(No_Lines, 40) As Single
         Dim YZTJJTemp(No_Lines, 40) As Single
 
+        ' The points are those of the type that B_Spline resamples as the hull.
+        Dim Hull As Integer = Array.IndexOf(Type_Section, "Hull")
 
         Dim Pen As Pen
         Pen = New Pen(Color.Yellow, 0.1)
@@ -82,10 +92,16 @@ Public Class Hull_Line
         For I = 0 To No_Section - 1
             For J = 0 To No_Lines - 1
                 For K = 0 To No_Point(J)
+                    TJJ(I, J, K) = GridZoom * XYZskala * Point1.x(Hull, I, J, K)
+                    TJJSkala(I, J, K) = GridZoom * XYZskala * Point1.y(Hull, I, J, K)
+                    TJJZ(I, J, K) = GridZoom * XYZskala * Point1.z(Hull, I, J, K)
                     obj = New Math
                     obj.MatrixBuild(XRotate, YRotate, ZRotate)
                     RotPoint = RotatePoint(TJJ(I, J, K), TJJSkala(I, J, K), TJJZ(I, J, K))
 
+                    TJJ(I, J, K) = RotPoint.X
+                    TJJSkala(I, J, K) = RotPoint.Y
+                    TJJZ(I, J, K) = RotPoint.Z
                 Next
             Next
         Next

@@ -129,6 +129,26 @@ Public Class SimulationTests
     End Sub
 
     <Fact>
+    Public Sub Hull_lines_are_drawn_through_the_hull_points()
+        ' One hull section of two lines, three points each: x 100 to 300, z 100 on line 0 and 150 on line 1.
+        FOC.Type_Section = {"Hull"}
+        ReDim FOC.Point1.x(0, 0, 1, 2), FOC.Point1.y(0, 0, 1, 2), FOC.Point1.z(0, 0, 1, 2)
+        For j = 0 To 1
+            For k = 0 To 2
+                FOC.Point1.x(0, 0, j, k) = 100 + 100 * k
+                FOC.Point1.z(0, 0, j, k) = 100 + 50 * j
+            Next
+        Next
+        Using bmp As New Bitmap(400, 300), g = Graphics.FromImage(bmp)
+            ' Angles that take the view's fixed 50, 35 and 25 degrees back out leave the x-z plane as drawn.
+            Call New AIS.Hull_Line().Hull_Line(g, Nothing, Nothing, Nothing, 1, 2, {2, 2}, -50, -35, -25, 1, 1, 0)
+
+            Assert.Equal(Color.Yellow.ToArgb(), bmp.GetPixel(150, 100).ToArgb())
+            Assert.Equal(Color.Yellow.ToArgb(), bmp.GetPixel(250, 150).ToArgb())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub A_second_simulation_gives_the_same_buoyancy_and_one_more_span_row()
         Using form = OpenForm()
             Click(form, form.Properties, form.Btn_Simulation)
