@@ -2,7 +2,8 @@
 -- Login: user demo, password demo (table [USER], user number 17, representative 17).
 -- Firm 1; seasons 62..67 (LJ = 66, 67; VJ = 64, 65; HJ = 62, 63); brands 1..6; six customers
 -- with orders, invoices, parcels, returns, open items and commissions; two orders captured by
--- user 17 (BSTKOPF); a few rows for each web material.
+-- user 17 (BSTKOPF); a few rows for each web material. Customer 1070809 has accounting data
+-- (KUNDENFIBU) but no product area.
 
 -- FIRMA
 INSERT INTO FIRMA (FAFIR, FANAM) VALUES
@@ -1217,7 +1218,8 @@ INSERT INTO KUNDENFIBU (KFFIR, KFKDN, KFOFFEN, KFWAE, KFMAHNST1, KFMAHNST2, KFMA
 (1, 1030405, 0.00, 'EUR', 0.00, 0.00, 0.00, 0.00, 0.00, NULL, '2026-12-14'),
 (1, 1040506, 1408.00, 'CHF', 0.00, 0.00, 0.00, 0.00, 0.00, NULL, '2026-12-14'),
 (1, 1050607, 212.50, 'EUR', 0.00, 150.00, 0.00, 0.00, 0.00, '2026-11-15', '2026-12-14'),
-(1, 1060708, 0.00, 'EUR', 0.00, 0.00, 0.00, 0.00, 0.00, NULL, '2026-12-14')
+(1, 1060708, 0.00, 'EUR', 0.00, 0.00, 0.00, 0.00, 0.00, NULL, '2026-12-14'),
+(1, 1070809, 0.00, 'EUR', 0.00, 0.00, 0.00, 0.00, 0.00, NULL, '2026-12-14')
 GO
 
 -- VERTRETERPROVISION

@@ -237,7 +237,7 @@ group by KFKDN,KFOFFEN,KFWAE,KFMAHNST1,KFMAHNST2,KFMAHNST3,KFGUTHABEN,KFLMAHNDAT
             If reader.Read Then
                 ' Codes not listed in getKPWERBEKZ_Text give an empty text, which hides the
                 ' warning.
-                lblAchtung.Text = getKPWERBEKZ_Text(reader.GetValue(reader.GetOrdinal("KPWERBEKZ")))
+                lblAchtung.Text = getKPWERBEKZ_Text(reader.GetValue(reader.GetOrdinal("KPWERBEKZ")).ToString)
 
                 'Fibu
                 offeneur.Text = reader.GetValue(reader.GetOrdinal("KFOFFEN"))

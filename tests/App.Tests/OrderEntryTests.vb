@@ -71,6 +71,17 @@ Public Class OrderEntryTests
     End Sub
 
     <Fact>
+    Public Sub CustomerInfoOpensForACustomerWithoutProductArea()
+        Verbinden()
+        ' 1070809 has accounting data but no row in KUNDEN_PBR, so its status code comes back NULL.
+        Using x As New frmKDNInfo With {.FIR = 1, .KDN = 1070809}
+            ' Called as the Load event calls it: Show() under Mono does not pass on an exception of Load.
+            x.frmKDNInfo_Load(x, EventArgs.Empty)
+            Assert.Equal("", x.lblAchtung.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub OrderWithoutCustomerNumberIsRefused()
         Verbinden()
         Using f As New Form
