@@ -2,8 +2,8 @@
 -- Login: user demo, password demo (table [USER], user number 17, representative 17).
 -- Firm 1; seasons 62..67 (LJ = 66, 67; VJ = 64, 65; HJ = 62, 63); brands 1..6; six customers
 -- with orders, invoices, parcels, returns, open items and commissions; two orders captured by
--- user 17 (BSTKOPF); a few rows for each web material. Customer 1070809 has accounting data
--- (KUNDENFIBU) but no product area.
+-- user 17 (BSTKOPF); a few rows for each web material. Customer 1010203 also has one order under
+-- firm 2; customer 1070809 has accounting data (KUNDENFIBU) but no product area.
 
 -- FIRMA
 INSERT INTO FIRMA (FAFIR, FANAM) VALUES
@@ -633,7 +633,8 @@ INSERT INTO LJAUFKOPF (AKAUFKEY, AKFIR, AKAUF, AKKDN, AKPBR, AKAEW, AKKDNGRP, AK
 ('66500026', 1, 500026, 1020304, 1, 50, 'B', 20, 'B-26', 0, 0, 'EUR', '2026-04-30', '2026-05-01', NULL, 0),
 ('67500027', 1, 500027, 1010203, 1, 1, 'A', 10, 'B-27', 17, 0, 'EUR', '2026-09-21', '2026-09-22', NULL, 0),
 ('67500028', 1, 500028, 1020304, 1, 1, 'B', 20, 'B-28', 17, 0, 'EUR', '2026-09-21', '2026-09-22', NULL, 0),
-('67500029', 1, 500029, 1050607, 1, 1, 'C', 0, 'B-29', 17, 0, 'EUR', '2026-09-21', '2026-09-22', NULL, 0)
+('67500029', 1, 500029, 1050607, 1, 1, 'C', 0, 'B-29', 17, 0, 'EUR', '2026-09-21', '2026-09-22', NULL, 0),
+('67500030', 2, 500030, 1010203, 1, 901, 'A', 10, 'B-30', 0, 0, 'EUR', '2026-10-12', '2026-10-13', NULL, 0)
 GO
 
 -- LJAUFPOS2
@@ -762,7 +763,8 @@ INSERT INTO LJAUFPOS (APAUFKEY, APFIR, APAUF, APPOS, APSAI, APSAIKZ, APPBR, APPG
 ('66500026', 1, 500026, 100, 66, 'LJ', 1, 110, 41020, 1, '66111410201', 92, '2026-06-01', '2026-08-31', 8, 8, 239.20, 239.20, 'J'),
 ('67500027', 1, 500027, 100, 67, 'LJ', 1, 950, 99001, 1, '67111990011', 999, '2026-12-01', '2027-03-31', 25, 25, 62.50, 62.50, 'J'),
 ('67500028', 1, 500028, 100, 67, 'LJ', 1, 950, 99001, 1, '67111990011', 999, '2026-12-01', '2027-03-31', 25, 25, 62.50, 62.50, 'J'),
-('67500029', 1, 500029, 100, 67, 'LJ', 1, 950, 99001, 1, '67111990011', 999, '2026-12-01', '2027-03-31', 25, 25, 62.50, 62.50, 'J')
+('67500029', 1, 500029, 100, 67, 'LJ', 1, 950, 99001, 1, '67111990011', 999, '2026-12-01', '2027-03-31', 25, 25, 62.50, 62.50, 'J'),
+('67500030', 2, 500030, 100, 67, 'LJ', 1, 110, 41020, 1, '67111410201', 92, '2026-12-01', '2027-03-31', 5, 0, 149.50, 149.50, 'N')
 GO
 
 -- LJRECHKOPF

@@ -463,7 +463,7 @@ select APSAI,AKAEW,AKBESTDAT,isnull(ARMAR,APPBR) as ARMAR,AKAUF,case when AKAISB
 from {0}AUFKOPF 
 join {1}AUFPOS on AKAUFKEY=APAUFKEY 
 left join Artikel on ARARTKEY=APARTKEY 
-where AKKDN=@KDN and APSAI=@SAI and ARMAR=@MAR and APPGR<@PGR_WERBUNG {2}   
+where AKFIR=@FIR and AKKDN=@KDN and APSAI=@SAI and ARMAR=@MAR and APPGR<@PGR_WERBUNG {2}   
 group by APSAI,AKAEW,AKBESTDAT,isnull(ARMAR,APPBR),AKAUF,case when AKAISBST=0 then AKKDAUFNR else str(AKAISUSR,3,0)+'-'+str(AKAISBST,5,0) end,APKDWDATV,AKWAEKZ 
 order by AKBESTDAT,isnull(ARMAR,APPBR),APKDWDATV
 ", getSaiKZ(SAI), getSaiKZ(SAI), Zusatzbedingung)
@@ -471,6 +471,7 @@ order by AKBESTDAT,isnull(ARMAR,APPBR),APKDWDATV
         Dim cmd2 As New SqlClient.SqlCommand(quer, _sqlcon)
 
         cmd2.Parameters.Clear()
+        cmd2.Parameters.Add(New SqlClient.SqlParameter("@FIR", SqlDbType.Int)).Value = FIR
         cmd2.Parameters.Add(New SqlClient.SqlParameter("@KDN", SqlDbType.Int)).Value = KDN
         cmd2.Parameters.Add(New SqlClient.SqlParameter("@SAI", SqlDbType.Int)).Value = SAI
         cmd2.Parameters.Add(New SqlClient.SqlParameter("@MAR", SqlDbType.Int)).Value = MAR

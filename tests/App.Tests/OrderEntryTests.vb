@@ -71,6 +71,16 @@ Public Class OrderEntryTests
     End Sub
 
     <Fact>
+    Public Sub CustomerInfoTooltipShowsOnlyOrdersOfTheFirm()
+        Verbinden()
+        ' Customer 1010203 has a special-items order (channel 901) of season 67, brand 1 under firm 2 only.
+        Using x As New frmKDNInfo With {.FIR = 1, .KDN = 1010203}
+            x.Show()
+            Assert.Null(x.getAE_Tooltip(x.KDN, 67, 1, "SOPO", " and AKAEW=901 "))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub CustomerInfoOpensForACustomerWithoutProductArea()
         Verbinden()
         ' 1070809 has accounting data but no row in KUNDEN_PBR, so its status code comes back NULL.
