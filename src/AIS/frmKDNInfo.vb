@@ -543,7 +543,7 @@ select APSAI,AKAEW,isnull(ARMAR,APPBR) as ARMAR,AKWAEKZ,sum(APMNG) as APMNG,sum(
 from {0}AUFKOPF 
 join {1}AUFPOS on AKAUFKEY=APAUFKEY 
 left join Artikel on ARARTKEY=APARTKEY 
-where AKKDN=@KDN and APSAI=@SAI and ARMAR=@MAR and APPGR<@PGR_WERBUNG {2}   
+where AKFIR=@FIR and AKKDN=@KDN and APSAI=@SAI and ARMAR=@MAR and APPGR<@PGR_WERBUNG {2}   
 group by APSAI,AKAEW,isnull(ARMAR,APPBR),AKWAEKZ 
 order by AKAEW 
 ", getSaiKZ(SAI), getSaiKZ(SAI), Zusatzbedingung)
@@ -552,6 +552,7 @@ order by AKAEW
         Dim cmd2 As New SqlClient.SqlCommand(quer, _sqlcon)
 
         cmd2.Parameters.Clear()
+        cmd2.Parameters.Add(New SqlClient.SqlParameter("@FIR", SqlDbType.Int)).Value = FIR
         cmd2.Parameters.Add(New SqlClient.SqlParameter("@KDN", SqlDbType.Int)).Value = KDN
         cmd2.Parameters.Add(New SqlClient.SqlParameter("@SAI", SqlDbType.Int)).Value = SAI
         cmd2.Parameters.Add(New SqlClient.SqlParameter("@MAR", SqlDbType.Int)).Value = MAR

@@ -81,6 +81,16 @@ Public Class OrderEntryTests
     End Sub
 
     <Fact>
+    Public Sub CustomerInfoChannelSummaryMatchesTheGridTotal()
+        Verbinden()
+        Using x As New frmKDNInfo With {.FIR = 1, .KDN = 1010203, .Bestellung_wae = "EUR"}
+            x.Show()
+            Dim Zeile As DataRow = x.DsBestellung1.Tables("KDNInfo").Select("APSAI=67 and ARMAR=1")(0)
+            Assert.Contains("<b>" & CDec(Zeile("APSUM")).ToString("##,###,##0 ") & x.wae.Text & "</b>", x.getAE_AEW_Tooltip(x.KDN, 67, 1, "", ""))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub CustomerInfoOpensForACustomerWithoutProductArea()
         Verbinden()
         ' 1070809 has accounting data but no row in KUNDEN_PBR, so its status code comes back NULL.
