@@ -186,11 +186,9 @@ Partial Public Class Subsea_Pipeline_Design
         ZRotate = (0 + ZRotate + N) * 3.141592654 / 180
 
 
-        ' The bounds are fixed at 45, so Txt_Section and Txt_Point above 45 go out of range here
-        ' even though coordinate accepts them.
-        Dim X1(5, 45, 45) As Single 'Pipe_Outer 'name X, then 5 type {R, 0 to CInt(txt_section)}, and 45 point {r, 0 To CInt(txt_point)}
-        Dim Y1(5, 45, 45) As Single 'Pipe_Outer
-        Dim Z1(5, 45, 45) As Single 'Pipe_Outer
+        Dim X1(5, CInt(Txt_Section.Text), CInt(Txt_Point.Text)) As Single 'Pipe_Outer 'name X, then 5 type {R, 0 to CInt(txt_section)}, and point {r, 0 To CInt(txt_point)}
+        Dim Y1(5, CInt(Txt_Section.Text), CInt(Txt_Point.Text)) As Single 'Pipe_Outer
+        Dim Z1(5, CInt(Txt_Section.Text), CInt(Txt_Point.Text)) As Single 'Pipe_Outer
         Dim stype As Integer
         ' Only layer 0 is read, which is the outer wall built from the outer diameter in
         ' coordinate.

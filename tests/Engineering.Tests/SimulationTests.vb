@@ -238,4 +238,27 @@ Public Class SimulationTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Drawing_paints_more_than_45_sections()
+        ' A fault in the Paint handler reaches Application.ThreadException.
+        Dim failures As New List(Of Exception)
+        Dim record As ThreadExceptionEventHandler = Sub(sender, e) failures.Add(e.Exception)
+        AddHandler Application.ThreadException, record
+        Try
+            Using form = OpenForm()
+                Click(form, form.Properties, form.Btn_Simulation)
+                form.Txt_Section.Text = "50"
+                form.Txt_Point.Text = "10"
+                form.full.Checked = False
+                Click(form, form.Drawing, form.Btn_Drawing)
+                form.Check_Diam_out.Checked = True
+                form.Picture_Piping.Refresh()
+            End Using
+        Finally
+            RemoveHandler Application.ThreadException, record
+        End Try
+
+        Assert.Empty(failures)
+    End Sub
+
 End Class
