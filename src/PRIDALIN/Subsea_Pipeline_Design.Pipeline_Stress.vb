@@ -333,7 +333,7 @@ Partial Public Class Subsea_Pipeline_Design
         Txt_P_allow.Text = Format(P_Allow, "0.00")
 
 
-        Theta_Allow = 0.0625 * Modulus_Young * (Initial_Pipe_Thickness / (Radius_Pipe))
+        Theta_Allow = 0.0625 * Modulus_Young * (Initial_Pipe_Thickness / (Radius_Pipe * 1000))
         Txt_S_allow.Text = Format(Theta_Allow, "0.00")
 
 

@@ -261,4 +261,15 @@ Public Class SimulationTests
         Assert.Empty(failures)
     End Sub
 
+    <Fact>
+    Public Sub Radial_buckling_stress_takes_thickness_and_radius_in_one_unit()
+        Using form = OpenForm()
+            Click(form, form.Properties, form.Btn_Simulation)
+
+            ' 0.0625 * 207000 * t / R, with t = 5 mm (before corrosion) and R = 323.9 / 2 mm.
+            Assert.Equal("5.00", form.Txt_wo_Corr_Thickness.Text)
+            Assert.Equal("399.43", form.Txt_S_allow.Text)
+        End Using
+    End Sub
+
 End Class
