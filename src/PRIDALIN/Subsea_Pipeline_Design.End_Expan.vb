@@ -62,9 +62,9 @@ Partial Public Class Subsea_Pipeline_Design
 
         E1 = Modulus_Young * 1000000.0
         q = Burst_Pressure * 1000000.0
-        ' B is picked from bands of D/t. A ratio above 60 falls into the 0.65 band. A ratio of
-        ' exactly 25 matches no branch, so B stays 0 and the rule strain becomes 0.
-        If ((Eff_Out_Diameter / Initial_Pipe_Thickness) = 60) Then
+        ' B is picked from bands of D/t. A ratio of exactly 25 matches no branch, so B stays 0
+        ' and the rule strain becomes 0.
+        If ((Eff_Out_Diameter / Initial_Pipe_Thickness) >= 60) Then
             B = 0.6
         ElseIf (55 < (Eff_Out_Diameter / Initial_Pipe_Thickness)) Then
             B = 0.65

@@ -272,4 +272,17 @@ Public Class SimulationTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Rule_strain_above_D_over_t_60_takes_the_lowest_factor()
+        Using form = OpenForm()
+            form.Txt_Outer_Diameter.Text = "500"
+            form.Txt_W_Depth.Text = "10"
+            form.Txt_Ope_Pressure.Text = "2"
+            Click(form, form.Properties, form.Btn_Simulation)
+
+            ' D/t = 496 / 6.6 = 75: 0.78 * (6.6 / 496 - 0.01) * (1 + 5.75 * (2 - 0.1005) / 7.156) * 1.115 * 0.6.
+            Assert.Equal("0.00436", form.Txt_Inlet_Rule_Strain.Text)
+        End Using
+    End Sub
+
 End Class
