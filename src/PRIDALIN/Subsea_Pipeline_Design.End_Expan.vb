@@ -52,7 +52,7 @@ Partial Public Class Subsea_Pipeline_Design
         ' The entered length is scaled by 1/1000 before use, e.g. 5000 becomes 5.
         Line_Length = Line_Length / 1000
 
-        Force_Pressure_Const = Txt_Force_Pressure_Const.Text * 1000000
+        Force_Pressure_Const = Txt_Force_Pressure_Const.Text * 1000 ' kN to N
         ' Hydrostatic pressure ρ·g·h. Example: 1025 kg/m³ at 100 m gives 1025·9.8067·100 ≈
         ' 1,005,187 Pa.
         Pressure_Head = Sea_Water_density * 9.8067 * Water_Depth

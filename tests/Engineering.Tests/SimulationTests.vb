@@ -285,4 +285,15 @@ Public Class SimulationTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub End_expansion_takes_the_pressure_force_in_kN()
+        Using form = OpenForm()
+            Click(form, form.Properties, form.Btn_Simulation)
+
+            ' Short uniform pipe: alpha * dT = 1.17e-5 * 60 plus the force over E * A = 207e9 * 0.0804 m^2.
+            Assert.Equal("747.48", form.Txt_Force_Pressure_Const.Text)
+            Assert.Equal("0.00075", form.Txt_Inlet_Design_Strain.Text)
+        End Using
+    End Sub
+
 End Class
