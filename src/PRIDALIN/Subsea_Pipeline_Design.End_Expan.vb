@@ -343,7 +343,7 @@ Partial Public Class Subsea_Pipeline_Design
             Exp_force2 = E1 * Outer_Cross_Section_Area * Thermal_Coeff * Temp_Ambient
             Expansion_Outlet = (Force_Pressure_Const + Exp_force2) / (Friction_Factor * Submerged_Weight)
             Friction_force_outlet = Friction_Factor * Submerged_Weight * Expansion_Outlet
-            Expansion_Outlet_22 = Expansion_Outlet / (E1 * Outer_Cross_Section_Area) * (Force_Pressure_Const + Exp_force - Friction_Factor * Submerged_Weight * Expansion_Inlet / 2)
+            Expansion_Outlet_22 = Expansion_Outlet / (E1 * Outer_Cross_Section_Area) * (Force_Pressure_Const + Exp_force2 - Friction_Factor * Submerged_Weight * Expansion_Outlet / 2)
             Pressure_Force2 = (Poisson_Ratio * (Internal_Press * Eff_in_Diameter - Pressure_Head * Eff_Out_Diameter) / (2 * Initial_Pipe_Thickness) - E1 * Thermal_Coeff * Temp_Ambient) * Outer_Cross_Section_Area / 1000
 
             ' With a uniform temperature, a short pipe is split at its midpoint.
@@ -355,7 +355,7 @@ Partial Public Class Subsea_Pipeline_Design
 
             Expansion_Outlet2 = Line_Length - Expansion_Inlet2
             Friction_force_outlet2 = Friction_Factor * Submerged_Weight * Expansion_Outlet2
-            Expansion_Outlet_33 = Expansion_Outlet2 / (E1 * Outer_Cross_Section_Area) * (Force_Pressure_Const + Exp_force3 - Friction_Factor * Submerged_Weight * Expansion_Outlet2 / 2)
+            Expansion_Outlet_33 = Expansion_Outlet2 / (E1 * Outer_Cross_Section_Area) * (Force_Pressure_Const + Exp_force2 - Friction_Factor * Submerged_Weight * Expansion_Outlet2 / 2)
             Pressure_Force4 = (Internal_Press * Outer_Cross_Section_Area - Pressure_Head * (Outer_Cross_Section_Area + Inner_Cross_Section_Area) - Friction_force_inlet2) / Outer_Cross_Section_Area * Outer_Cross_Section_Area / 1000
 
             Total_Expansion_Factor = Expansion_Inlet + Expansion_Outlet
@@ -367,7 +367,7 @@ Partial Public Class Subsea_Pipeline_Design
                 Txt_Outlet_Expansion.Text = Format(Expansion_Outlet_22, "0.00000")
 
                 Pressure_Force6 = Expansion_Inlet_22 / Expansion_Inlet
-                Pressure_Force7 = Expansion_Outlet_22 / Expansion_Inlet
+                Pressure_Force7 = Expansion_Outlet_22 / Expansion_Outlet
 
                 If (q > Internal_Press) Then
                     If Rule_Strain_Inlet5 > Pressure_Force6 Then
@@ -377,10 +377,10 @@ Partial Public Class Subsea_Pipeline_Design
                         Txt_Inlet_Load_Disp_Control.Text = "Fail"
 
                     End If
-                    If Rule_Strain_Outlet5 > Expansion_Outlet_22 / Expansion_Inlet Then
+                    If Rule_Strain_Outlet5 > Expansion_Outlet_22 / Expansion_Outlet Then
                         Txt_Outlet_Load_Disp_Control.Text = "Pass"
 
-                    ElseIf Rule_Strain_Outlet5 < Expansion_Outlet_22 / Expansion_Inlet Then
+                    ElseIf Rule_Strain_Outlet5 < Expansion_Outlet_22 / Expansion_Outlet Then
                         Txt_Outlet_Load_Disp_Control.Text = "Fail"
 
                     End If

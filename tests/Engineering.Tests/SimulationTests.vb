@@ -296,4 +296,23 @@ Public Class SimulationTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Uniform_profile_expands_the_outlet_by_its_own_force()
+        ' Outlet 20 degrees over the installation: Fo = 747.48 kN + E * A * alpha * 20 = 4.64 MN, mu * W = 0.5 * 1552.6 N/m.
+        ' 5 m: the outlet half slides, 2.5 * (Fo - mu * W * 2.5 / 2) / (E * A); 30 km: over Fo / (mu * W) = 5978 m,
+        ' Fo^2 / (2 * E * A * mu * W), and the design strain is Fo / (2 * E * A).
+        For Each row In {({"5000", "SHORT PIPE", "0.00070", "0.00028"}), ({"30000000", "LONG PIPE", "0.83372", "0.00014"})}
+            Using form = OpenForm()
+                form.Txt_Out_Temp.Text = "40"
+                form.Txt_friction_factor.Text = "0.5"
+                form.Txt_Over_All.Text = row(0)
+                Click(form, form.Properties, form.Btn_Simulation)
+
+                Assert.Equal(row(1), form.Txt_Pipe_Case.Text)
+                Assert.Equal(row(2), form.Txt_Outlet_Expansion.Text)
+                Assert.Equal(row(3), form.Txt_Outet_Design_Strain.Text)
+            End Using
+        Next
+    End Sub
+
 End Class
