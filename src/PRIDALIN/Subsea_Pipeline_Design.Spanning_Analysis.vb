@@ -297,17 +297,17 @@ Partial Public Class Subsea_Pipeline_Design
     Sub characteristicLength()
         Dim abc As Single
         abc = (Modulus_Young * InertiaMoment / Submerged_Weight) ^ (1 / 3)
-        Dim KL, naturalfreq, fixedParm As Single, UR, AA As Double
+        Dim KL, fixedParm As Single, UR, AA As Double
 
         KL = (Modulus_Young * 1000) * Eff_Out_Diameter / abc
         UR = (axialTension * 1000) / (abc * Submerged_Weight)
         AA = spanLength / abc
         If UR < 5 Then
             If AA < 1 Then : fixedParm = 0.05 * AA / 1
-            ElseIf 1 >= AA < 2.5 Then : fixedParm = (6 * (AA - 1) + 0.05)
+            ElseIf 1 <= AA And AA < 2.5 Then : fixedParm = (6 * (AA - 1) + 0.05)
             Else : fixedParm = (0.3 * (AA - 2.5) + 0.3)
             End If
-        ElseIf 5 <= UR < 10 Then : fixedParm = AA * 0.114
+        ElseIf 5 <= UR And UR < 10 Then : fixedParm = AA * 0.114
         Else : fixedParm = AA * 0.0857
         End If
         ''''NATURAL FREQ
