@@ -18,9 +18,9 @@ Partial Public Class Subsea_Pipeline_Design
         XRotate = ((0 + XRotate + N) * 3.141592654) / 180
         YRotate = ((0 + YRotate + N) * 3.141592654) / 180
         ZRotate = ((0 + ZRotate + N) * 3.141592654) / 180
-        ' The section and point indices run 0..45, so Txt_Section and Txt_Point must hold whole
-        ' numbers no greater than 45. CInt throws on non-numeric text.
-        Dim x(0 To 5, 0 To 45, 0 To 45), y(0 To 5, 0 To 45, 0 To 45), z(0 To 5, 0 To 45, 0 To 45) As Single
+        ' The section and point indices run 0..Txt_Section and 0..Txt_Point. CInt throws on
+        ' non-numeric text.
+        Dim x(0 To 5, 0 To CInt(Txt_Section.Text), 0 To CInt(Txt_Point.Text)), y(0 To 5, 0 To CInt(Txt_Section.Text), 0 To CInt(Txt_Point.Text)), z(0 To 5, 0 To CInt(Txt_Section.Text), 0 To CInt(Txt_Point.Text)) As Single
         For layer = 0 To 0
             For i = 0 To CInt(Txt_Section.Text)
                 For j = 0 To CInt(Txt_Point.Text)
@@ -129,7 +129,7 @@ Partial Public Class Subsea_Pipeline_Design
         XRotate = ((0 + XRotate + N) * 3.141592654) / 180
         YRotate = ((0 + YRotate + N) * 3.141592654) / 180
         ZRotate = ((0 + ZRotate + N) * 3.141592654) / 180
-        Dim x(0 To 5, 0 To 45, 0 To 45), y(0 To 5, 0 To 45, 0 To 45), z(0 To 5, 0 To 45, 0 To 45) As Single
+        Dim x(0 To 5, 0 To CInt(Txt_Section.Text), 0 To CInt(Txt_Point.Text)), y(0 To 5, 0 To CInt(Txt_Section.Text), 0 To CInt(Txt_Point.Text)), z(0 To 5, 0 To CInt(Txt_Section.Text), 0 To CInt(Txt_Point.Text)) As Single
         For layer = 1 To 1
             For i = 0 To CInt(Txt_Section.Text)
                 For j = 0 To CInt(Txt_Point.Text)

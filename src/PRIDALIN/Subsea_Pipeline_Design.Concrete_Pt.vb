@@ -16,8 +16,7 @@ Partial Public Class Subsea_Pipeline_Design
         XRotate = (0 + XRotate + N) * 3.141592654 / 180
         YRotate = (0 + YRotate + N) * 3.141592654 / 180
         ZRotate = (0 + ZRotate + N) * 3.141592654 / 180
-        ' Each index runs 0 to 45, so Txt_Section and Txt_Point must not exceed 45.
-        Dim XTemp(5, 45, 45), YTemp(5, 45, 45), ZTemp(5, 45, 45) As Single
+        Dim XTemp(5, CInt(Txt_Section.Text), CInt(Txt_Point.Text)), YTemp(5, CInt(Txt_Section.Text), CInt(Txt_Point.Text)), ZTemp(5, CInt(Txt_Section.Text), CInt(Txt_Point.Text)) As Single
         ' Only layer 2 of the point data is drawn.
         For i = 2 To 2
             For j = 0 To CInt(Txt_Section.Text)

@@ -38,12 +38,11 @@ Partial Public Class Subsea_Pipeline_Design
         '''*************************************************************
         '''*****define the variables for inner coordinate visulization ********
         '''*************************************************************
-        Dim X(5, 45, 45), Yv(5, 45, 45), Z(5, 45, 45) As Single
+        Dim X(5, CInt(Txt_Section.Text), CInt(Txt_Point.Text)), Yv(5, CInt(Txt_Section.Text), CInt(Txt_Point.Text)), Z(5, CInt(Txt_Section.Text), CInt(Txt_Point.Text)) As Single
         ' Only page 1 is filled here, though the arrays hold pages 0 to 5.
         For W As Integer = 1 To 1 '6 PAGES of INSULATION-PIPING
-            ' The node loops include their upper bound. Txt_Section and Txt_Point must hold whole
-            ' numbers from 0 to 45: CInt throws on non-numeric text, and anything above 45 runs
-            ' past the array bounds outside any Try.
+            ' The node loops include their upper bound. CInt throws on non-numeric text outside
+            ' any Try.
             For L = 0 To CInt(Txt_Section.Text) ' FOR LOOP is used for # of Lines (element) in Horizontal
                 For C = 0 To CInt(Txt_Point.Text) ' FOR LOOP is used for # of points(nodes) in Vertical direction
                     X(W, L, C) = (GridZoom * XYZskala) * Point1.x(t, W, L, C)
@@ -210,9 +209,8 @@ Partial Public Class Subsea_Pipeline_Design
         '''*************************************************************
         '''*****define the variables for inner coordinate visulization ********
         '''*************************************************************
-        Dim X(5, 45, 45), Yv(5, 45, 45), Z(5, 45, 45) As Single
-        ' Only page 2 is filled here; the 0 to 45 limit on Txt_Section and Txt_Point applies here
-        ' as well.
+        Dim X(5, CInt(Txt_Section.Text), CInt(Txt_Point.Text)), Yv(5, CInt(Txt_Section.Text), CInt(Txt_Point.Text)), Z(5, CInt(Txt_Section.Text), CInt(Txt_Point.Text)) As Single
+        ' Only page 2 is filled here.
         For W As Integer = 2 To 2 '6 PAGES of INSULATION-PIPING
             For L = 0 To CInt(Txt_Section.Text) ' FOR LOOP is used for # of Lines (element) in Horizontal
                 For C = 0 To CInt(Txt_Point.Text) ' FOR LOOP is used for # of points(nodes) in Vertical direction

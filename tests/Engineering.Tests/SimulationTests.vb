@@ -249,9 +249,10 @@ Public Class SimulationTests
                 Click(form, form.Properties, form.Btn_Simulation)
                 form.Txt_Section.Text = "50"
                 form.Txt_Point.Text = "10"
-                form.full.Checked = False
                 Click(form, form.Drawing, form.Btn_Drawing)
                 form.Check_Diam_out.Checked = True
+                form.Check_Diam_in.Checked = True
+                form.CheckConcrete.Checked = True
                 form.Picture_Piping.Refresh()
             End Using
         Finally
