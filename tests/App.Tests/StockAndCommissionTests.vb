@@ -37,8 +37,8 @@ Public Class StockAndCommissionTests
         Return meldungen
     End Function
 
-    <Fact>
-    Public Sub StockBrandFilterNarrowsTheList()
+    ''' <summary>Counts the stock rows after a filter reset and again after the filter action; message boxes fail the test.</summary>
+    Private Shared Function Filtern(ByVal filter As Action(Of AIS.ctlLagerbestand)) As Integer()
         Assert.DoesNotContain(">", Verbindung.Substring(0, 1))
         Dim ctl As New AIS.ctlLagerbestand
         Dim grid As C1.Win.C1TrueDBGrid.C1TrueDBGrid = ctl.dgBestand
@@ -48,31 +48,31 @@ Public Class StockAndCommissionTests
                                             ctl.Visible = True
                                             ctl.btnFilterReset_Click(Nothing, EventArgs.Empty)
                                             alle = grid.Splits(0).Rows.Count
-                                            ctl.btnSM.Pressed = True
-                                            ctl.grpMarke_Button_Click(ctl.btnSM, EventArgs.Empty)
+                                            filter(ctl)
                                             gefiltert = grid.Splits(0).Rows.Count
                                         End Sub)
         Assert.Empty(meldungen)
+        Return {alle, gefiltert}
+    End Function
+
+    <Fact>
+    Public Sub StockBrandFilterNarrowsTheList()
+        Dim zeilen = Filtern(Sub(ctl)
+                                 ctl.btnSM.Pressed = True
+                                 ctl.grpMarke_Button_Click(ctl.btnSM, EventArgs.Empty)
+                             End Sub)
+        Dim alle = zeilen(0), gefiltert = zeilen(1)
         Assert.True(gefiltert > 0, "the brand shows no stock")
         Assert.True(gefiltert < alle, "the brand filter did not narrow " & alle.ToString & " rows")
     End Sub
 
     <Fact>
     Public Sub StockInnerUnderwireButtonNarrowsTheList()
-        Assert.DoesNotContain(">", Verbindung.Substring(0, 1))
-        Dim ctl As New AIS.ctlLagerbestand
-        Dim grid As C1.Win.C1TrueDBGrid.C1TrueDBGrid = ctl.dgBestand
-        Dim alle, gefiltert As Integer
-        Dim meldungen = Ausfuehren(ctl, Sub()
-                                            ctl.init()
-                                            ctl.Visible = True
-                                            ctl.btnFilterReset_Click(Nothing, EventArgs.Empty)
-                                            alle = grid.Splits(0).Rows.Count
-                                            ctl.btnIBU.Pressed = True
-                                            ctl.grpBuegel_Button_Click(ctl.btnIBU, EventArgs.Empty)
-                                            gefiltert = grid.Splits(0).Rows.Count
-                                        End Sub)
-        Assert.Empty(meldungen)
+        Dim zeilen = Filtern(Sub(ctl)
+                                 ctl.btnIBU.Pressed = True
+                                 ctl.grpBuegel_Button_Click(ctl.btnIBU, EventArgs.Empty)
+                             End Sub)
+        Dim alle = zeilen(0), gefiltert = zeilen(1)
         ' No stocked article of the seed has an inner underwire.
         Assert.True(gefiltert < alle, "the inner underwire button did not narrow " & alle.ToString & " rows")
     End Sub
