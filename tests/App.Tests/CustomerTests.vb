@@ -19,6 +19,15 @@ Public Class CustomerTests
         Return DirectCast(c(0), T)
     End Function
 
+    ''' <summary>Shows the customer module on the form and opens the customer's tab.</summary>
+    Private Shared Function Oeffnen(ByVal f As Form, ByVal kd As ctlKD, ByVal KDN As Integer) As ctlKD_Kunde
+        f.Controls.Add(kd)
+        f.Show()
+        kd.init()
+        kd.fill(KDN, "tabAllgemein")
+        Return kd.TabPane1.SelectedPage.Controls.OfType(Of ctlKD_Kunde).Single
+    End Function
+
     Private Shared Function Zeilen(ByVal grid As DevExpress.XtraGrid.GridControl) As Integer
         Return DirectCast(grid.MainView, DevExpress.XtraGrid.Views.Grid.GridView).RowCount
     End Function
@@ -49,11 +58,7 @@ Public Class CustomerTests
     Public Sub Closed_customer_tab_is_released()
         Anmelden()
         Using f As New Form With {.Size = New Size(1280, 900)}, kd As New ctlKD
-            f.Controls.Add(kd)
-            f.Show()
-            kd.init()
-            kd.fill(1010203, "tabAllgemein")
-            Dim kunde As ctlKD_Kunde = kd.TabPane1.SelectedPage.Controls.OfType(Of ctlKD_Kunde).Single
+            Dim kunde As ctlKD_Kunde = Oeffnen(f, kd, 1010203)
             kunde.btnEnde_Click(Nothing, EventArgs.Empty)
             Assert.True(kunde.IsDisposed)
         End Using
@@ -100,11 +105,7 @@ Public Class CustomerTests
     Public Sub Order_channel_button_keeps_the_delivery_and_credit_note_rows()
         Anmelden()
         Using f As New Form With {.Size = New Size(1280, 900)}, kd As New ctlKD
-            f.Controls.Add(kd)
-            f.Show()
-            kd.init()
-            kd.fill(1020304, "tabAllgemein")
-            Dim kunde As ctlKD_Kunde = kd.TabPane1.SelectedPage.Controls.OfType(Of ctlKD_Kunde).Single
+            Dim kunde As ctlKD_Kunde = Oeffnen(f, kd, 1020304)
             Finde(Of RadioButton)(kunde, "radART_EDI").Checked = True
             ' The order-channel buttons filter the order rows; the totals of the delivery row (9) and the
             ' credit-note row (12) stay those of all invoices, as their tooltips list them.
