@@ -103,6 +103,13 @@ Public Class SimulationTests
             Assert.True(thickness > 0)
             Assert.NotEqual("", form.Txt_DTRatio.Text)
             Assert.NotEqual("", form.Txt_Pipe_Case.Text)
+
+            ' Radial buckling stress 0.0625 * 207000 * t / R, with t = 5 mm (before corrosion) and R = 323.9 / 2 mm.
+            Assert.Equal("5.00", form.Txt_wo_Corr_Thickness.Text)
+            Assert.Equal("399.43", form.Txt_S_allow.Text)
+            ' Short uniform pipe: alpha * dT = 1.17e-5 * 60 plus the pressure force in kN over E * A = 207e9 * 0.0804 m^2.
+            Assert.Equal("747.48", form.Txt_Force_Pressure_Const.Text)
+            Assert.Equal("0.00075", form.Txt_Inlet_Design_Strain.Text)
         End Using
     End Sub
 
@@ -263,17 +270,6 @@ Public Class SimulationTests
     End Sub
 
     <Fact>
-    Public Sub Radial_buckling_stress_takes_thickness_and_radius_in_one_unit()
-        Using form = OpenForm()
-            Click(form, form.Properties, form.Btn_Simulation)
-
-            ' 0.0625 * 207000 * t / R, with t = 5 mm (before corrosion) and R = 323.9 / 2 mm.
-            Assert.Equal("5.00", form.Txt_wo_Corr_Thickness.Text)
-            Assert.Equal("399.43", form.Txt_S_allow.Text)
-        End Using
-    End Sub
-
-    <Fact>
     Public Sub Rule_strain_above_D_over_t_60_takes_the_lowest_factor()
         Using form = OpenForm()
             form.Txt_Outer_Diameter.Text = "500"
@@ -283,17 +279,6 @@ Public Class SimulationTests
 
             ' D/t = 496 / 6.6 = 75: 0.78 * (6.6 / 496 - 0.01) * (1 + 5.75 * (2 - 0.1005) / 7.156) * 1.115 * 0.6.
             Assert.Equal("0.00436", form.Txt_Inlet_Rule_Strain.Text)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub End_expansion_takes_the_pressure_force_in_kN()
-        Using form = OpenForm()
-            Click(form, form.Properties, form.Btn_Simulation)
-
-            ' Short uniform pipe: alpha * dT = 1.17e-5 * 60 plus the force over E * A = 207e9 * 0.0804 m^2.
-            Assert.Equal("747.48", form.Txt_Force_Pressure_Const.Text)
-            Assert.Equal("0.00075", form.Txt_Inlet_Design_Strain.Text)
         End Using
     End Sub
 
