@@ -189,7 +189,7 @@ Partial Public Class Subsea_Pipeline_Design
         Txt_Collapse.Text = Format(Collapse_Pipe, "0.00")
 
         Dim Utility As Single
-        Utility = Collapse_Pipe / Collapse_Plastic
+        Utility = External_Pressure / Collapse_Pipe
         Txt_Utility.Text = Format(Utility, "0.00")
 
         Txt_External_Pressure.Text = Format(External_Pressure, "0.00")

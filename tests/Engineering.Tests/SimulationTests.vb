@@ -110,6 +110,8 @@ Public Class SimulationTests
             ' Short uniform pipe: alpha * dT = 1.17e-5 * 60 plus the pressure force in kN over E * A = 207e9 * 0.0804 m^2.
             Assert.Equal("747.48", form.Txt_Force_Pressure_Const.Text)
             Assert.Equal("0.00075", form.Txt_Inlet_Design_Strain.Text)
+            ' Load over capacity: the external pressure 1.32 over the collapse pressure 2.12.
+            Assert.Equal("0.62", form.Txt_Utility.Text)
         End Using
     End Sub
 
