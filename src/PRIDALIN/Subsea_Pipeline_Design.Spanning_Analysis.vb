@@ -317,7 +317,7 @@ Partial Public Class Subsea_Pipeline_Design
 
         ' For example, reducedVelocity 2.0 gives freqRatio 0.4 and selects the 0.167 factor; 2.2
         ' and above select 0.085.
-        reducedVelocity = currentVelocity / (ntrlFreq * Eff_Out_Diameter)
+        reducedVelocity = currentVelocity / (ntrlFreq * (Eff_Out_Diameter / 1000))
         freqRatio = 0.2 * reducedVelocity
 
         If reducedVelocity < 2.2 Then
