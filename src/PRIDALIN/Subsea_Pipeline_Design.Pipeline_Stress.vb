@@ -94,7 +94,7 @@ Partial Public Class Subsea_Pipeline_Design
         ' Hydro Weight 
 
 
-        Hydro_Weight = Weight_Pipe + Weight_Coat + Weight_Concrete - WPW
+        Hydro_Weight = Empty_Weight + WPW
         Txt_Hydro_Weight.Text = Hydro_Weight
 
         'Moment Inertia

@@ -112,6 +112,9 @@ Public Class SimulationTests
             Assert.Equal("0.00075", form.Txt_Inlet_Design_Strain.Text)
             ' Load over capacity: the external pressure 1.32 over the collapse pressure 2.12.
             Assert.Equal("0.62", form.Txt_Utility.Text)
+            ' The hydrotest weight is the empty weight 1701.115 N/m and the sea water in the bore, 586.4258 * 1025 / 800.
+            Assert.Equal("1701.115", form.Txt_Empty_Weight.Text)
+            Assert.Equal("2452.473", form.Txt_Hydro_Weight.Text)
         End Using
     End Sub
 
