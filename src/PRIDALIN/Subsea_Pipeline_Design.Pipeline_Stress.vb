@@ -42,9 +42,8 @@ Partial Public Class Subsea_Pipeline_Design
             Conc_Density = CSng(Txt_Conc_Density.Text)
         End If
 
-        ' This is parsed in every condition, so an empty content density fails even when the
-        ' condition is Empty or Flooded.
-        Content_Density = CSng(Txt_Content_Density.Text)
+        ' Only the Operating condition uses the content density.
+        If Txt_Condition.Text = "Operating" Then Content_Density = CSng(Txt_Content_Density.Text)
         If Txt_Conc_Thick.Text = "" Then
             Conc_Thick = 0
         Else

@@ -119,6 +119,19 @@ Public Class SimulationTests
     End Sub
 
     <Fact>
+    Public Sub Empty_pipe_needs_no_content_density()
+        Dim boxes = Bounded(30, Sub()
+                                    Using form = OpenForm()
+                                        form.Txt_Content_Density.Text = ""
+                                        form.Txt_Condition.SelectedItem = "Empty"
+                                        Click(form, form.Properties, form.Btn_Simulation)
+                                    End Using
+                                End Sub)
+
+        Assert.Empty(boxes)
+    End Sub
+
+    <Fact>
     Public Sub Installation_without_horizontal_force_ends_where_the_pipe_stops_going_down()
         Dim rows As Integer
         Dim boxes = Bounded(30, Sub()
