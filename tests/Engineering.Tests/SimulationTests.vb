@@ -60,6 +60,18 @@ Public Class SimulationTests
         button.PerformClick()
     End Sub
 
+    ' The simulation, then the installation of the given released span and horizontal force at an angle of 85 degrees.
+    Private Shared Sub Install(form As Subsea_Pipeline_Design, spanReleased As String, horizontalForce As String)
+        Click(form, form.Properties, form.Btn_Simulation)
+        form.txtSpanReleased.Text = spanReleased
+        form.txtAngle.Text = "85"
+        form.txtHorizontalForce.Text = horizontalForce
+        form.Txt_Min_X_Coordinate.Text = "0"
+        form.Txt_Max_X_Coordinate.Text = "300"
+        form.Txt_Max_Y_Coordinate.Text = "0"
+        Click(form, form.Pipe_Installation, form.Btn_Installation)
+    End Sub
+
     ' Runs the job on a thread of its own, whose forms it makes; a message box that comes up meanwhile is closed
     ' and returned. A job still running after the given seconds is aborted and fails instead of hanging the suite.
     Private Shared Function Bounded(seconds As Integer, job As Action) As List(Of String)
@@ -136,15 +148,8 @@ Public Class SimulationTests
         Dim rows As Integer
         Dim boxes = Bounded(30, Sub()
                                     Using form = OpenForm()
-                                        Click(form, form.Properties, form.Btn_Simulation)
                                         ' The 50 m hanging from the vessel end above the 100 m depth.
-                                        form.txtSpanReleased.Text = "50"
-                                        form.txtAngle.Text = "85"
-                                        form.txtHorizontalForce.Text = "0"
-                                        form.Txt_Min_X_Coordinate.Text = "0"
-                                        form.Txt_Max_X_Coordinate.Text = "300"
-                                        form.Txt_Max_Y_Coordinate.Text = "0"
-                                        Click(form, form.Pipe_Installation, form.Btn_Installation)
+                                        Install(form, "50", "0")
                                         rows = form.Pipe_List_Coordinates.Items.Count
                                     End Using
                                 End Sub)
@@ -211,14 +216,7 @@ Public Class SimulationTests
         Dim strain As New List(Of Double)
         Dim boxes = Bounded(60, Sub()
                                     Using form = OpenForm()
-                                        Click(form, form.Properties, form.Btn_Simulation)
-                                        form.txtSpanReleased.Text = "300"
-                                        form.txtAngle.Text = "85"
-                                        form.txtHorizontalForce.Text = "200000"
-                                        form.Txt_Min_X_Coordinate.Text = "0"
-                                        form.Txt_Max_X_Coordinate.Text = "300"
-                                        form.Txt_Max_Y_Coordinate.Text = "0"
-                                        Click(form, form.Pipe_Installation, form.Btn_Installation)
+                                        Install(form, "300", "200000")
                                         For Each row As ListViewItem In form.Pipe_List_Coordinates.Items
                                             bending.Add(Double.Parse(row.SubItems(5).Text, CultureInfo.InvariantCulture))
                                             strain.Add(Double.Parse(row.SubItems(6).Text, CultureInfo.InvariantCulture))
